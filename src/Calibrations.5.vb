@@ -1,0 +1,328 @@
+Partial Public Class Calibrations
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Disables every editing control and hides Save and Restore, so the screen can only be viewed
+    ''' and left through Exit.
+    ''' </summary>
+    Private Sub Read_Only_Mode()
+
+        Dim i As Integer
+
+        ' turn off button
+        For i = 1 To 117
+            Try
+                TC_Buttons(i).Enabled = False
+            Catch ex As Exception
+
+            End Try
+        Next
+        For i = 1 To 88
+            TC_Buttons(i).Enabled = False
+        Next
+
+        TextBox_Calib_pt_1.Enabled = False
+        TextBox_Calib_pt_2.Enabled = False
+        TextBox_Calib_pt_3.Enabled = False
+        TextBox_Calib_pt_4.Enabled = False
+        TextBox_Calib_pt_5.Enabled = False
+        TextBox_Calib_pt_6.Enabled = False
+        TextBox_Calib_pt_7.Enabled = False
+        TextBox_Calib_pt_8.Enabled = False
+        TextBox_Calib_pt_9.Enabled = False
+        TextBox_Calib_pt_10.Enabled = False
+        TextBox_Calib_pt_11.Enabled = False
+        TextBox_Console_SN.Enabled = False
+        TextBox_DGM_A_SN.Enabled = False
+        Pump_Trackbar_(False)
+        TextBox_Vac_Zero_ADC.Enabled = False
+        TextBox_Vac_Zero_ADC.Enabled = False
+        TextBox_Vac_Hi_ADC.Enabled = False
+        TextBox_Vac_Hi_mmHg.Enabled = False
+        TextBox_User_Assigned_Console_Name.Enabled = False
+
+        Button_Restore_From_File.Visible = False
+        Button_Save.Visible = False
+        Button_Exit.Text = "EXIT"
+
+    End Sub
+
+    ''' <summary>
+    ''' Each capture button copies the live reading text into its stored calibration field and marks
+    ''' the screen unsaved. No parsing or range check happens here.
+    ''' </summary>
+    Private Sub Button_Baro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Baro.Click
+        TextBox_Baro_ADC.Text = TextBox_Baro.Text
+        NotSaved()
+    End Sub
+
+    Private Sub Button_Delta_P_LO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Delta_P_LO.Click
+        TextBox_DeltaP_Lo_ADC.Text = TextBox_Delta_P.Text
+        NotSaved()
+    End Sub
+
+    Private Sub Button_Delta_P_HI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Delta_P_HI.Click
+        TextBox_DeltaP_Hi_ADC.Text = TextBox_Delta_P.Text
+        NotSaved()
+    End Sub
+
+    Private Sub Button_Delta_P_Zero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Delta_P_Zero.Click
+        TextBox_DeltaP_Zero_ADC.Text = TextBox_Delta_P.Text
+        NotSaved()
+    End Sub
+
+    ''' <summary>
+    ''' The LO button fills the Zero field for Delta H.
+    ''' </summary>
+    Private Sub Button_Delta_H_LO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Delta_H_LO.Click
+        TextBox_DeltaH_Zero_ADC.Text = TextBox_Delta_H.Text
+        NotSaved()
+    End Sub
+
+    Private Sub Button_Delta_H_HI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Delta_H_HI.Click
+        TextBox_DeltaH_Hi_ADC.Text = TextBox_Delta_H.Text
+        NotSaved()
+    End Sub
+
+    Private Sub Button_Vac_LO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Vac_LO.Click
+
+        TextBox_Vac_Zero_ADC.Text = TextBox_Vac_A.Text
+        NotSaved()
+
+    End Sub
+
+    Private Sub Button_Vac_HI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Vac_HI.Click
+        TextBox_Vac_Hi_ADC.Text = TextBox_Vac_A.Text
+        NotSaved()
+    End Sub
+
+    Private Sub Button_Set_Clock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Set_RTC()
+    End Sub
+
+    ''' <summary>
+    ''' Clicking the label does the same as clicking its radio button.
+    ''' </summary>
+    Private Sub Label_Pump_ON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Pump_ON.Click
+        RadioButton_ON.Checked = True
+    End Sub
+
+    Private Sub Label_Pump_OFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Pump_OFF.Click
+        RadioButton_OFF.Checked = True
+    End Sub
+
+    ''' <summary>
+    ''' TrackBar.Value throws when set outside Minimum..Maximum. The empty Catch makes a step past
+    ''' either end leave the valve where it was.
+    ''' </summary>
+    Private Sub Button_Bypass_UU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Bypass_UU.Click
+        Try
+            TrackBar_Bypass.Value += PW_DELAY
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button_Bypass_U_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Bypass_U.Click
+        Try
+            TrackBar_Bypass.Value += 1
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button_Bypass_STOP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Bypass_STOP.Click
+        TrackBar_Bypass.Value = 0
+    End Sub
+
+    Private Sub Button_Bypass_D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Bypass_D.Click
+        Try
+            TrackBar_Bypass.Value -= 1
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button_Bypass_DD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Bypass_DD.Click
+        Try
+            TrackBar_Bypass.Value -= PW_DELAY
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button_Main_UU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Main_UU.Click
+        Try
+            TrackBar_Main.Value += PW_DELAY
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button_Main_U_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Main_U.Click
+        Try
+            TrackBar_Main.Value += 1
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button_Main_STOP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Main_STOP.Click
+        TrackBar_Main.Value = 0
+    End Sub
+
+    Private Sub Button_Main_D_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Main_D.Click
+        Try
+            TrackBar_Main.Value -= 1
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button_Main_DD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Main_DD.Click
+        Try
+            TrackBar_Main.Value -= PW_DELAY
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button_2nd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_2nd.Click
+        ' This opens modally, so this screen stays blocked until Calibrations2 is closed.
+        Dim myfrm As New Calibrations2
+        myfrm.StartPosition = FormStartPosition.CenterScreen
+        myfrm.ShowDialog()
+
+    End Sub
+
+    Private Sub TextBox_Baro_mmHg_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Baro_mmHg.TextChanged
+        NotSaved()
+    End Sub
+
+    Private Sub TextBox_DeltaP_Hi_cmH2O_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_DeltaP_Hi_cmH2O.TextChanged
+        NotSaved()
+    End Sub
+
+    Private Sub TextBox_DeltaP_Zero_cmH2O_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_DeltaP_Zero_cmH2O.TextChanged
+        NotSaved()
+    End Sub
+
+    Private Sub TextBox_DeltaP_Lo_cmH2O_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_DeltaP_Lo_cmH2O.TextChanged
+        NotSaved()
+    End Sub
+
+    Private Sub TextBox_DeltaH_Hi_cmH2O_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_DeltaH_Hi_cmH2O.TextChanged
+        NotSaved()
+    End Sub
+
+    Private Sub TextBox_DeltaH_Zero_cmH2O_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_DeltaH_Zero_cmH2O.TextChanged
+        NotSaved()
+    End Sub
+
+    Private Sub TextBox_Vac_Hi_mmHg_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Vac_Hi_mmHg.TextChanged
+        NotSaved()
+    End Sub
+
+    Private Sub TextBox_Vac_Zero_mmHg_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Vac_Zero_mmHg.TextChanged
+        NotSaved()
+    End Sub
+    Private Sub Button_DGM_Orifice_Cal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_DGM_Orifice_Cal.Click
+        Dim myfrm As New Gammas_Del_H_abs
+        myfrm.StartPosition = FormStartPosition.CenterScreen
+        myfrm.ShowDialog()
+    End Sub
+
+
+#Region "Recording Delta_H for absolute psi"
+
+    Private Sub Button_Record_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' The init call resets the static countdown and the valve start point before the recording
+        ' flag is raised.
+        Do_Record("init")
+
+        b_Record = True
+
+    End Sub
+
+    ''' <summary>
+    ''' Runs the automated sweep. "init" puts the main valve at 950 and arms a countdown of 300
+    ''' calls. Every later call counts down, and at zero it logs one line and then either steps the
+    ''' main valve down by 5 or ends the run.
+    ''' </summary>
+    Public Sub Do_Record(ByVal sWhat2do As String)
+
+        ' Static locals keep their values between calls. Only "init" resets them, so a new run
+        ' must start with "init".
+        Static iCount As Integer = 0
+        Static myLine As String = ""
+
+        If sWhat2do = "init" Then
+
+            TrackBar_Main.Value = 950
+            iCount = 300
+            ' The debug flag is set only around these Log_Events calls and cleared right after
+            ' them.
+            Gb_Console_Debug_Mode = True
+            Log_Events("New Event Log")
+            Log_Events("Start - loging valves")
+            Gb_Console_Debug_Mode = False
+
+        Else
+
+            ' With a count of 300 and a step of 5, a run from 950 logs at 950, 945, and so on. It
+            ' lets 300 calls pass between log lines.
+            If iCount <> 0 Then
+                iCount -= 1
+            Else
+                'Append line
+                myLine = "," & TrackBar_Main.Value & ","
+                myLine = myLine & TextBox_Delta_H.Text & ","
+                myLine = myLine & Label_Del_H_in.Text & ","
+                myLine = myLine & TrackBar_Bypass.Value & ","
+
+                ' A blank Gs_Foo is written back as "0.0", so the last column is never empty. This
+                ' also changes the shared value.
+                If Trim(Gs_Foo) = "" Then Gs_Foo = "0.0"
+                myLine = myLine & Gs_Foo
+                Gb_Console_Debug_Mode = True
+                ' The line is logged before the stop test, so the final line of a run is the
+                ' reading that ended it.
+                Log_Events(myLine)
+                Gb_Console_Debug_Mode = False
+
+                ' Toss out record if roll off occured
+                If CDbl(TextBox_Delta_H.Text) < 234 Or TrackBar_Main.Value < 300 Then
+
+                    b_Record = False
+                    RadioButton_OFF.Checked = True
+
+                    Exit Sub
+                Else  ' Keep record data
+
+                    ' If the step of 5 would leave the trackbar range, the setter throws and the
+                    ' run stops the same way as a roll-off.
+                    Try
+                        TrackBar_Main.Value -= 5
+                        iCount = 300
+
+                    Catch ex As Exception
+
+                        b_Record = False
+                        RadioButton_OFF.Checked = True
+
+                    End Try
+                End If
+            End If
+
+        End If
+
+    End Sub
+
+#End Region
+
+    Private Sub Label57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        TextBox_Protect.Text = "Valves"
+
+    End Sub
+End Class

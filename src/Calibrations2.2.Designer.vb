@@ -1,0 +1,51 @@
+Partial Class Calibrations2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox_Filter_Dif_8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Pwr_7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Dif_7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Pwr_6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Dif_6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Pwr_5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Dif_5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Pwr_4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Dif_4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Pwr_3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Dif_3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Pwr_2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Dif_2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Pwr_1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Dif_1 As System.Windows.Forms.TextBox
+    Friend WithEvents Button_Save_Oven As System.Windows.Forms.Button
+    Friend WithEvents Button_Load_Oven As System.Windows.Forms.Button
+    Friend WithEvents Button_Save_Probe As System.Windows.Forms.Button
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Button_Load_Probe As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Probe_Pwr_8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Dif_8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Pwr_7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Dif_7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Pwr_6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Dif_6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Pwr_5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Dif_5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Pwr_4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Dif_4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Pwr_3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Dif_3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Pwr_2 As System.Windows.Forms.TextBox
+End Class

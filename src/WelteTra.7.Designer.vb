@@ -1,0 +1,54 @@
+Partial Class WelteTra
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBox_Flow_Action As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox_Flow_Tol As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Flow_Reset As System.Windows.Forms.TextBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton_AL_Disabled As System.Windows.Forms.RadioButton
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton_AL_Enabled As System.Windows.Forms.RadioButton
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Panel_2 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Water_Detected As System.Windows.Forms.Label
+    Friend WithEvents Label_Curr_TC_Console_Internal As System.Windows.Forms.Label
+    Friend WithEvents Label_Curr_TC_DGM As System.Windows.Forms.Label
+    Friend WithEvents Label_Curr_TC_Sample_Line As System.Windows.Forms.Label
+    Friend WithEvents Label_Curr_TC_Impinger As System.Windows.Forms.Label
+    Friend WithEvents Label_Curr_TC_Filter As System.Windows.Forms.Label
+    Friend WithEvents Label_Curr_TC_Oven As System.Windows.Forms.Label
+    Friend WithEvents Label_Curr_TC_Probe As System.Windows.Forms.Label
+    Friend WithEvents Label_Curr_TC_Stack As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Water_Action As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox_Returned_Reset As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Return_From_AC_Fail As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Probe_Delay As System.Windows.Forms.TextBox
+    Friend WithEvents Label_AL_TC_Stack As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Stack_Action As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox_Hotbox_Delay As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Stack_Delay As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Stack_Reset As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Reset As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Hotbox_Reset As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Delay As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Reset As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox_Probe_Action As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_Hotbox_Action As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_Filter_Action As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_Impinger_Action As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox_Impinger_Delay As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Impinger_Reset As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Hotbox_Lo As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Stack_Lo As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Stack_Hi As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Lo As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Probe_Hi As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Hotbox_Hi As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Filter_Lo As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,60 @@
+Partial Class WelteTra
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox_Filter_Hi As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Impinger_Lo As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Impinger_Hi As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox_DGM_Action As System.Windows.Forms.ComboBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Internal_Hi As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_DGM_Delay As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Internal_Lo As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_SampleLine_Delay As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_DGM_Hi As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_SampleLine_Reset As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_SampleLine_Hi As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_DGM_Reset As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_SampleLine_Lo As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Internal_Delay As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_DGM_Lo As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Internal_Reset As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_SampleLine_Action As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_Internal_Action As System.Windows.Forms.ComboBox
+    Friend WithEvents AlarmInfo As System.Windows.Forms.Label
+    Friend WithEvents Label_Saved As System.Windows.Forms.Label
+    Friend WithEvents Label_Next_Point As System.Windows.Forms.Label
+    Friend WithEvents Label_Next_ As System.Windows.Forms.Label
+    Friend WithEvents Label_Delta_P As System.Windows.Forms.Label
+    Friend WithEvents Label_Delta_P_Unit As System.Windows.Forms.Label
+    Friend WithEvents Label_Delta_H As System.Windows.Forms.Label
+    Friend WithEvents Label_Stack As System.Windows.Forms.Label
+    Friend WithEvents Label_Stack_ As System.Windows.Forms.Label
+    Friend WithEvents Label_Probe_ As System.Windows.Forms.Label
+    Friend WithEvents Label_AUX As System.Windows.Forms.Label
+    Friend WithEvents Label_Sample_Line_ As System.Windows.Forms.Label
+    Friend WithEvents Label_Oven_ As System.Windows.Forms.Label
+    Friend WithEvents Label_Bypass_ As System.Windows.Forms.Label
+    Friend WithEvents Label_Heater_Probe As System.Windows.Forms.Label
+    Friend WithEvents Label_User_Selected1 As System.Windows.Forms.Label
+    Friend WithEvents Label_User_Selected2 As System.Windows.Forms.Label
+    Friend WithEvents Label_Probe As System.Windows.Forms.Label
+    Friend WithEvents Label_Oven As System.Windows.Forms.Label
+    Friend WithEvents Label_Filter As System.Windows.Forms.Label
+    Friend WithEvents Label_Heater_Filter As System.Windows.Forms.Label
+    Friend WithEvents Label_Heater_Oven As System.Windows.Forms.Label
+    Friend WithEvents Button_Delta_H_Options As System.Windows.Forms.Button
+    Friend WithEvents Label_Next_Port As System.Windows.Forms.Label
+    Friend WithEvents Timer_Main As System.Windows.Forms.Timer
+    Friend WithEvents Timer_Fanboy As System.Windows.Forms.Timer
+    Friend WithEvents Timer_100ms As System.Windows.Forms.Timer
+    Friend WithEvents Panel_Del_H As System.Windows.Forms.Panel
+    Friend WithEvents Button_Del_H_Set As System.Windows.Forms.Button
+    Friend WithEvents TextBox_Set_Del_H As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Del_H_Units As System.Windows.Forms.Label
+    Friend WithEvents Button_Del_H_Cancel As System.Windows.Forms.Button
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Button_Del_H_Done As System.Windows.Forms.Button
+
+End Class
