@@ -1,7 +1,6 @@
 Partial Public Class Audit
     Inherits System.Windows.Forms.Form
 
-    Private Property b_Stop_Flow As Boolean
 
     ''' <summary>
     ''' Fills the three gas meter correction factors from the stored calibration values.

@@ -10,7 +10,6 @@ Imports System.ServiceModel
 Partial Public Class Method_2
     Inherits System.Windows.Forms.Form
 
-    Private Property CheckBox_Stack_Temp_Live As Object
 
     ''' <summary>
     ''' Shared click handler for every traverse point button, which records that point and reveals

@@ -492,7 +492,7 @@ Partial Public Class Method_2
         End If
 
     End Sub
-    Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtOn_Exit.Click
+    Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Cancel.Click
         ' We need to check if anything has been changed
         If Not Label_Read_ONLY.Visible And b_Changed_Flag Then
             If MsgBoxResult.No = MsgBox("Do you want to discard changes that you made on this screen?", MsgBoxStyle.YesNo) Then

@@ -145,24 +145,6 @@ Partial Public Class WelteTra
     Private sExport_Header As String
 #End Region 'Variables
 
-#Region " Alarm Variables "
-    'Old Alarms - Allows detection of Alarms changing form 'Off to On' or 'On to Off'.
-    ''' <summary>
-    ''' A line continuation does not end the declaration. The single As Boolean at the end applies
-    ''' to every name across both lines.
-    ''' </summary>
-    Private Alr_Old_Stack, Alr_Old_Probe, Alr_Old_Oven, Alr_Old_Filter, _
-    Alr_Old_Exit, Alr_Old_Sample_Line, Alr_Old_DGM, Alr_Old_Internal As Boolean
-
-    'Alarm Enable/Disable 
-    ''' <summary>
-    ''' This declaration spans two lines under one As clause, so every name on both lines is
-    ''' Boolean.
-    ''' </summary>
-    Private Alr_Stack, Alr_Probe, Alr_Oven, Alr_Filter, Alr_Exit, _
-    Alr_Sample_Line, Alr_DGM, Alr_Internal As Boolean
-#End Region 'Alarm Variables
-
 #Region " Vars for Averaging Last 4 Seconds"
 
     ''' <summary>
@@ -222,16 +204,6 @@ Partial Public Class WelteTra
     Private listenThread As Thread
 
 #Region " Color types for Converting TC colors. "
-    ''' <summary>
-    ''' None of these has an As clause, so each of the nine fields is Object. A Color stored here is
-    ''' boxed and must be read back with CType(..., Color). A declaration with no As clause only
-    ''' compiles with Option Strict Off.
-    ''' </summary>
-    Private oc_Cur_Val_Normal_BG, oc_Cur_Val_Normal_FG, _
-            oc_Cur_Val_Alert_BG, oc_Cur_Val_Alert_Over_FG, _
-            oc_Cur_Val_Alert_Under_FG, oc_Mon_P_Normal_BG, _
-            oc_Mon_P_Normal_FG, oc_Mon_TC_Normal_BG, _
-            oc_Mon_TC_Normal_FG
 #End Region
 
 #Region " Sampler Config Constants. "

@@ -10,7 +10,6 @@ Partial Module _Public
     Public Gb_Test_Init_Flag_From_Console As Boolean    '-----changed on 13-10-14
     Public Gs_Last_TX_Str As String
     '------End Here on 10-10-14-------------------
-    Public Const sNEWLINE As String = vbCr & vbLf
     Public Gb_CON_Mode_Auto As Boolean
     Public Gb_CON_Mode_Pause As Boolean
     Public Gb_CON_Pump_Current As Boolean

@@ -20,7 +20,6 @@ Partial Module _Public
     Public Const PRO_ALARM_TC_PROBE As Integer = 120
     Public Const PRO_ALARM_TC_HOTBOX As Integer = 121
     Public Const PRO_ALARM_TC_DGM As Integer = 125
-    Public Const sNEWLINE As String = vbNewLine
 
     Public Gd_TC_Stack As Double
     Public Gd_TC_Stack_A As Double
