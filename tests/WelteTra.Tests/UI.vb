@@ -1,0 +1,37 @@
+Imports System.IO
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helper: runs a test body on its own STA thread, as the program's UI thread is, from the
+''' program's working folder run/ (the settings and language files live there). Each thread gets
+''' its own default form instances (My.Forms).
+''' </summary>
+Public Module UI
+    Public ReadOnly RunFolder As String = FindRunFolder()
+
+    Private Function FindRunFolder() As String
+        Dim d As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Do Until d Is Nothing OrElse Directory.Exists(Path.Combine(d.FullName, "run"))
+            d = d.Parent
+        Loop
+        Return Path.Combine(d.FullName, "run")
+    End Function
+
+    Public Sub Run(ByVal body As Action)
+        Dim err As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    Environment.CurrentDirectory = RunFolder
+                                    body()
+                                Catch ex As Exception
+                                    err = ex
+                                End Try
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
+    End Sub
+End Module
