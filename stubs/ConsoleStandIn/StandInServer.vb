@@ -112,6 +112,7 @@ Public Class StandInServer
             SyncLock oLock
                 ' A new connection replaces the old one; the console starts streaming to it at once.
                 If oClient IsNot Nothing Then oClient.Close()
+                c.SendTimeout = 2000
                 oClient = c
                 oStream = c.GetStream()
                 sRx = ""
@@ -487,7 +488,7 @@ Public Class StandInServer
         dDH -= dZero_DH
         dVac -= dZero_Vac
         dDGM += dFlow * 1000 / 60 * dt
-        dBaro = Math.Max(740, Math.Min(780, dBaro + Noise(0.05)))
+        dBaro = Math.Max(740, Math.Min(780, dBaro + Noise(0.1)))
 
         ' Temperatures move toward the heater targets, the stack with the probe in it.
         dProbe = Approach(dProbe, If(iProbe_Target > 0, iProbe_Target, 22), dt)
@@ -606,7 +607,7 @@ Public Class StandInServer
     End Sub
 
     Private Sub Set_TC(ByVal i As Integer, ByVal dC As Double)
-        aF(i) = CInt(dC * 10) + 400
+        aF(i) = CInt((dC + Noise(0.3)) * 10) + 400
         aF(i + 1) = aF(i)
     End Sub
 
