@@ -579,7 +579,7 @@ Public Class StandInServer
         aF(45) = (dtNow.Year Mod 100) * 100 + dtNow.Month
         aF(46) = dtNow.Day * 100 + dtNow.Hour
         aF(47) = dtNow.Minute * 100 + dtNow.Second
-        aF(49) = CInt(dFlow * 100) : aF(50) = aF(49)
+        aF(49) = CInt(dFlow * 1000) \ 10000 : aF(50) = CInt(dFlow * 1000) Mod 10000     'flow mL/min, hi/lo
         aF(52) = CInt(dVac_Max)
         aF(54) = iProbe_Target : aF(55) = iFilter_Target
         aF(56) = If(bRun, iPorts * 100 + iPoints, 0)
