@@ -509,6 +509,8 @@ Partial Public Class WelteTra
     Private Sub Timer_100ms_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_100ms.Tick
         Static i_Cntr As Integer
 
+        Gl_100ms_Counter += 1
+        If i_Wait_4_LF_Timeout > 0 Then i_Wait_4_LF_Timeout -= 1
 
         ' Each tick is 100 ms, so a count of 30 lasts 3 seconds; the counters stop at zero.
         If i_Panel_Buttons_Main_Grayout > CONST_0__OFF Then i_Panel_Buttons_Main_Grayout -= 1

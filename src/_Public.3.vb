@@ -713,6 +713,7 @@ Partial Module _Public
         'bits b5-b3
         'console mode
         Gi_Console_Mode = (b_str32 And 56) / 8
+        Gs_Console_Mode = Choose(Gi_Console_Mode + 1, "MODE_DONT_KNOW", "MODE_SETUP", "MODE_PAUSED", "MODE_RUNNING", "MODE_DONE")
 
         'b6
         'change notification

@@ -450,7 +450,7 @@ Partial Module _Public
         For cl_Loop_Counter = 0 To 255
             si_Temp_Cal = Left(s_Get_Lookup_Table_CRC16, 8)
             si_Temp_Cal = Mid$(si_Temp_Cal, 3, 4)
-            i_CRC_Table(cl_Loop_Counter) = ASC_HEX16_2_Int(si_Temp_Cal)
+            i_CRC_Table(cl_Loop_Counter) = Convert4HEX2int(si_Temp_Cal)
             s_Get_Lookup_Table_CRC16 = Right(s_Get_Lookup_Table_CRC16, Len(s_Get_Lookup_Table_CRC16) - 8)
         Next
 
@@ -550,7 +550,8 @@ Partial Module _Public
     End Sub
     Public Sub Set_Oper_Mode_With_Retries(iTemp)
         Gi_Mode_To_Get_To = iTemp
-        ' Only records the target mode and the value 50. No command is sent here.
+        ' Only records the target mode and the value 50; Tx2_Service_including_the_Queues sends it
+        ' until the console reports that mode.
         Gi_Mode_To_Get_To_Active = 50
     End Sub
     Public Sub Set_Oper_Mode(iTemp)
