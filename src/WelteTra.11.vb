@@ -375,4 +375,43 @@ Partial Public Class WelteTra
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The gate before Sample Data starts a test: the console connected and in setup mode, and
+    ''' valid alarm limits, which the run takes (the Alerts tab is shown when they are not).
+    ''' </summary>
+    Public Function Ready_2_Sample() As Boolean
+        If Not Gb_Connected Or Gi_Console_Mode <> Gi_MODE_SETUP Then
+            MsgBox("The console must be connected and in setup mode to start sampling.")
+            Return False
+        End If
+        If Not Validate_Alarm_Screen() Then
+            TabControl1.SelectedIndex = TAB_CONTL_ALERT
+            Return False
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Clears the run values the PC keeps (sums and 201a readings, notes, port and point labels)
+    ''' around a project load; the console is not told.
+    ''' </summary>
+    Public Sub Clear_Current_PCs_Side_Stuff()
+        Clear_Sums()
+        TextBox_Notes.Text = ""
+        Label_Current_Port.Text = ""
+        Label_Current_Point.Text = ""
+        Label_Next_Port.Text = ""
+        Label_Next_Point.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Cancels a manual Delta H target: "h0000" tells the console, and the 201a resend is dropped.
+    ''' </summary>
+    Public Sub Clear_Manual_Del_H_Target()
+        Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET) = Gc_CMD_SET_MANUAL_DEL_H_TARGET & "0000"
+        Gi_Update_New_Del_H_2_Console = 0
+        Label_User_Selected1.Visible = False
+        Label_User_Selected2.Visible = False
+    End Sub
+
 End Class

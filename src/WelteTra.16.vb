@@ -441,6 +441,7 @@ Partial Public Class WelteTra
     Public Sub Task_Group_6()
         Static __iT23 As Integer = 0
         Dim l As Exception
+        Dim iTenths_Minute_Pt, iPoint As Integer
         If Gb_Not_Connected = False Then
             __iT23 += 1
             ' Runs on every sixth call while connected.
@@ -565,6 +566,69 @@ Partial Public Class WelteTra
             Button_Same_Test.ForeColor = Color.Gray
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Pause and "pause at the end of point" are shown while a test runs or is paused, or when the
+    ''' caller says it does (b_Run).
+    ''' </summary>
+    Public Sub Update_Main_Buttons(ByVal b_Run As Boolean)
+        b_Run = b_Run Or Gi_Console_Mode = Gi_Mode_Run_Live Or Gi_Console_Mode = Gi_Mode_Run_Paused
+        Button_Pause.Visible = b_Run
+        CheckBox_Pause_at_End_Pt.Visible = b_Run
+    End Sub
+
+    Public Sub Update_Monitor()
+        Label_Console_Mode2.Text = Gs_Console_Mode
+    End Sub
+
+    ''' <summary>
+    ''' The console's Delta H target (register 43, tenths of a mm H2O) in the display unit.
+    ''' </summary>
+    Public Sub Update_Target_Flow()
+        Dim d_Target As Double = Gi_Inbound_RW(43) / 10
+        If Gb_English_Unit Then
+            Label_Del_H_Target.Text = Format4Two(Conv_mm2in(d_Target))
+        ElseIf Trim(Gs_Run_Profile(113)) = "True" Then
+            Label_Del_H_Target.Text = Int(Conv_mmH2O2Pa(d_Target))
+        Else
+            Label_Del_H_Target.Text = Format4One(d_Target)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The point's remaining time flashes once it is within the profile's notice time.
+    ''' </summary>
+    Public Sub Task_Group_8()
+        b_Flash = Gi_Seconds_Remained <= Val(Gs_Run_Profile(PRO_SEC_2_NOTIFY))
+        Notification_Updates()
+    End Sub
+
+    ''' <summary>
+    ''' The stack velocity, per second or (after a click on it) per minute; "--" when it cannot be
+    ''' worked out.
+    ''' </summary>
+    Public Sub Task_Group_9()
+        Dim d_Vs As Double = Stack_Velocity()
+        Dim s_Unit As String = "sec"
+        If b_Velocity_Big_Unit Then d_Vs *= 60 : s_Unit = "min"
+        If Gb_English_Unit Then d_Vs = Conv_m2ft(d_Vs) : s_Unit = "ft/" & s_Unit Else s_Unit = "m/" & s_Unit
+        Label_Stack_Velocity_Unit.Text = "(" & s_Unit & ")"
+        If d_Vs < 0 Then Label_Stack_Velocity.Text = "--" Else Label_Stack_Velocity.Text = Format4One(d_Vs)
+    End Sub
+
+    Public Sub Task_Group_10()
+        Update_K_Factor()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the Debug screen unless it is open already (it keeps Gi_Debug_Scrn_Alive up).
+    ''' </summary>
+    Public Sub Start_Debug_Screen()
+        If Gi_Debug_Scrn_Alive <> 0 Then Exit Sub
+        Dim Debug As New Debug
+        Debug.StartPosition = FormStartPosition.CenterScreen
+        Debug.Show()
     End Sub
 
 End Class

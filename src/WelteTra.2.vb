@@ -144,4 +144,50 @@ Partial Public Class WelteTra
 
     'Required by the Windows Form Designer
 
+    ''' <summary>
+    ''' Opens the read-only monitor listener on the settings file's port. Each client that connects
+    ''' is kept in clients and is sent the live line by Wireless_Tx. A busy or bad port leaves the
+    ''' program without the listener.
+    ''' </summary>
+    Public Sub Start_TCP_Listen()
+        Try
+            listener = New TcpListener(Net.IPAddress.Any, CInt(Gs_CFG_Listen_Port))
+            listener.Start()
+        Catch ex As Exception
+            Log_Events("Start_TCP_Listen(): " & ex.Message)
+            Exit Sub
+        End Try
+        listenThread = New Thread(AddressOf Accept_Clients)
+        listenThread.IsBackground = True
+        listenThread.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Runs on listenThread until the listener is stopped.
+    ''' </summary>
+    Private Sub Accept_Clients()
+        Try
+            Do
+                Dim client As New ConnectedClient(listener.AcceptTcpClient())
+                SyncLock clients
+                    clients.Add(client)
+                End SyncLock
+            Loop
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sends Gs_Wireless_Out to every connected client and drops the ones that are gone.
+    ''' </summary>
+    Public Sub Wireless_Tx()
+        SyncLock clients
+            clients.RemoveAll(Function(c) Not c.SendMessage(Gs_Wireless_Out))
+        End SyncLock
+    End Sub
+
+    Private Sub WelteTra_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If listener IsNot Nothing Then listener.Stop()
+    End Sub
+
 End Class

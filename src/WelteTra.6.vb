@@ -364,4 +364,21 @@ Partial Public Class WelteTra
         Do_Exit()
     End Sub
 
+    ''' <summary>
+    ''' A valve opening from its register (39 main, 40 bypass), in tenths of a percent: 455 gives
+    ''' "45.5".
+    ''' </summary>
+    Public Function Valve_Value(ByVal i As Integer) As String
+        Return Format4One(i / 10)
+    End Function
+
+    ''' <summary>
+    ''' Keeps the notes within one console note (Gi_NOTES_LENGTH_64 characters) and Save usable
+    ''' only while no save is under way; Task_Group_2 enables it again once a note is sent.
+    ''' </summary>
+    Public Sub User_Notes_Safety_Check()
+        TextBox_Notes.MaxLength = Gi_NOTES_LENGTH_64
+        Button_Save_Current.Enabled = Not (Gb_Still_Saving_2_Console Or b_Clear_User_Notes_Text)
+    End Sub
+
 End Class

@@ -746,4 +746,46 @@ Partial Public Class WelteTra
     End Sub
 
 
+    ''' <summary>
+    ''' The Fanboy duties no other code does (skipped while saving to the console): ending the
+    ''' program once Exit or Lost_Connection set Gb_Prog_End, the disconnection watch, the
+    ''' countdowns nothing else moves, and the fan turning while the pump runs.
+    ''' </summary>
+    Public Sub Fanboy_Housekeeping()
+        Static i_Fan As Integer = 0
+        Static o_Fan As Image() = {My.Resources.fan1, My.Resources.fan2, My.Resources.fan3}
+
+        If Gb_Prog_End Then
+            ' Gb_End ends the program from the loops and screens that wait on it as well.
+            Gb_End = True
+            Close()
+            Exit Sub
+        End If
+
+        ' Timer_Main zeroes the count on each good block. About 5 s (50 ticks) without one, outside
+        ' a large read, means the console is lost; Lost_Connection reconnects and closes itself.
+        If Not (Gb_Not_Connected Or Gb_No_Disconnection_Checking Or Gb_Lost_Connection_Active Or Gb_Large_Block_Mode) Then
+            i_Disconnection_Delay += 1
+            If i_Disconnection_Delay > 50 Then
+                i_Disconnection_Delay = 0
+                Gb_Not_Connected = True
+                Dim Lost_Connection As New Lost_Connection
+                Lost_Connection.StartPosition = FormStartPosition.CenterScreen
+                Lost_Connection.Show()
+            End If
+        End If
+
+        If Gi_Auto_Set_Mode_Delay > 0 Then Gi_Auto_Set_Mode_Delay -= 1
+        ' The console reloads its alarms once a saved profile has had its 5 s (50 counts).
+        If Gi_Alarm_Reload_TX_Counter > 0 Then
+            Gi_Alarm_Reload_TX_Counter -= 1
+            If Gi_Alarm_Reload_TX_Counter = 0 Then Gs_TX_Queue(Gi_Q_CMD_ALARM_RELOAD) = Gc_CMD_ALARM_RELOAD
+        End If
+
+        If Gb_CON_Pump_Current Then
+            i_Fan = (i_Fan + 1) Mod 3
+            PictureBox_Fan1.Image = o_Fan(i_Fan)
+        End If
+    End Sub
+
 End Class

@@ -239,4 +239,22 @@ Partial Module _Public
 
     End Sub
 
+    ' The main form's names for the console modes, its on/off steps, the profile's method entry and
+    ' the flow-control tags of register 79 (thousands: 1000 auto, 2000 manual, 3000 no adjustment).
+    Public Const CONST_0__OFF As Integer = 0
+    Public Const CONST_1_YES As Integer = 1
+    Public Const CONST_0_MODE_INIT As Integer = Gi_MODE_DONT_KNOW
+    Public Const CONST_1_MODE_SETUP As Integer = Gi_MODE_SETUP
+    Public Const CONST_4_MODE_DONE As Integer = Gi_MODE_DONE
+    Public Const Gi_Mode_Run_Live As Integer = Gi_MODE_SAMPLING
+    Public Const Gi_Mode_Run_Paused As Integer = Gi_MODE_PAUSED
+    ''' <summary>
+    ''' The console reports modes 0 to 4 and no simulation mode, so no reported mode equals this.
+    ''' </summary>
+    Public Const Gi_Mode_Run_Sim As Integer = 5
+    Public Const Gi_ndx_Run_Prof_Method As Integer = PRO_EPA_METHOD
+    Public Const Gi_Delta_H_Flow_Auto_HI_Manual_HI As Integer = Gi_FLOW_CONTROL_NO_CONTL_CODE_TAG
+    Public Const Gi_Delta_H_Flow_Auto_LO_Manual_HI As Integer = Gi_FLOW_CONTROL_MANUAL_CODE_TAG
+    Public Const Gi_Delta_H_Flow_Auto_HI_Manual_LO As Integer = Gi_FLOW_CONTROL_AUTO_CODE_TAG
+
 End Module
