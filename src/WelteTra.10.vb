@@ -200,6 +200,12 @@ Partial Public Class WelteTra
         Job_Info.ShowDialog()
     End Sub
 
+    Private Sub Button_Job_Info_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Job_Info.Click
+        If Gb_Busy_Msg_Active Then Exit Sub
+
+        Do_Job_Info()
+    End Sub
+
     Private Sub Button_Pre_Console_Audit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Pre_Console_Audit.Click
         If Gb_Busy_Msg_Active Then Exit Sub
 
