@@ -454,6 +454,28 @@ Partial Public Class WelteTra
         Default_Profile()
     End Sub
 
+    ''' <summary>
+    ''' The profile and the checklist are cleared (and, when connected, the console's project and
+    ''' test data too), then Job_Info opens as for a new project.
+    ''' </summary>
+    Private Sub Button_New_Project_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_New_Project.Click
+        If Gb_Busy_Msg_Active Then Exit Sub
+
+        Gs_Busy_Msg = "New Project"
+        New_Project()
+        Clear_Check_Boxes()
+        Clear_Current_PCs_Side_Stuff()
+        ' New_Project_x waits for the console to take the setup mode, so only when connected.
+        If Gb_Connected Then
+            New_Project_x(True)
+            Console_2Clear_Project("")
+        End If
+        Gs_Busy_Msg = ""
+        Gb_Job_Info_New_Project_Flag = True
+        Do_Job_Info()
+        Gb_Job_Info_New_Project_Flag = False
+    End Sub
+
     Private Sub Button_Pre_Leak_Tests_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Pre_Leak_Tests.Click
         ' Runs before the busy check, so the job init is resent even while a busy message is up,
         ' once the traverse has moved past port 1 point 1.
