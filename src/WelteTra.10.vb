@@ -476,6 +476,22 @@ Partial Public Class WelteTra
         Gb_Job_Info_New_Project_Flag = False
     End Sub
 
+    ''' <summary>
+    ''' The next run takes the current project: the steps of the last run (leak tests, sampling,
+    ''' post audit) and the PC's run values are cleared, and the console goes back to setup.
+    ''' </summary>
+    Private Sub Button_Same_Test_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Same_Test.Click
+        If Gb_Busy_Msg_Active Then Exit Sub
+
+        Gb_CheckBox_Pre_Leak_Test = False
+        Gb_CheckBox_Sample_Data = False
+        Gb_CheckBox_Post_Leak_Test = False
+        Gb_CheckBox_Post_Console_Audit = False
+        Gb_Do_Postleak = False
+        Clear_Current_PCs_Side_Stuff()
+        Set_Oper_Mode_With_Retries(Gi_MODE_SETUP)
+    End Sub
+
     Private Sub Button_Pre_Leak_Tests_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Pre_Leak_Tests.Click
         ' Runs before the busy check, so the job init is resent even while a busy message is up,
         ' once the traverse has moved past port 1 point 1.
@@ -485,6 +501,18 @@ Partial Public Class WelteTra
 
         If Gb_Busy_Msg_Active Then Exit Sub
 
+        Dim Leak_Test As New Leak_Test
+        Leak_Test.StartPosition = FormStartPosition.CenterScreen
+        Leak_Test.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The Monitor tab's leak test: a post-leak test once the run is done, a pre-leak test before.
+    ''' </summary>
+    Private Sub Button_Leak_Test_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Leak_Test.Click
+        If Gb_Busy_Msg_Active Then Exit Sub
+
+        Gb_Do_Postleak = (Gi_Console_Mode = Gi_MODE_DONE)
         Dim Leak_Test As New Leak_Test
         Leak_Test.StartPosition = FormStartPosition.CenterScreen
         Leak_Test.ShowDialog()
