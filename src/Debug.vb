@@ -28,7 +28,7 @@ Public Class Debug
     ''' Ten lines numbered 1 to 9, then 0. The timer shows them in Label_Dbl while Update STATs is
     ''' checked.
     ''' </summary>
-    Function Debug_Stats() As String
+    Shared Function Debug_Stats() As String
         Dim sTemp As String = ""
         sTemp = sTemp & "1.Firmware        " & Gl_Stat_Firmware & vbNewLine
         sTemp = sTemp & "2.SD_Bad_Block    " & Gl_Stat_SD_Bad_Block & vbNewLine

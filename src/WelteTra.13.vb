@@ -495,8 +495,44 @@ Partial Public Class WelteTra
         Call Upload_Firmware()
     End Sub
 
-    Private Sub Button_Debug_Scrn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_Debug_Scrn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Debug.Click
         Call Start_Debug_Screen()
+    End Sub
+
+    ''' <summary>
+    ''' Asks the console to clear its alarm ("Q", which reloads the alarms).
+    ''' </summary>
+    Private Sub Button_Clr_Alarm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Clr_Alarm.Click, Button_Clr_Alarm_.Click
+        Gs_TX_Queue(Gi_Q_CMD_ALARM_RELOAD) = Gc_CMD_ALARM_RELOAD
+    End Sub
+
+    ''' <summary>
+    ''' Shows the console statistics gathered from the inbound blocks.
+    ''' </summary>
+    Private Sub Button_Statistics_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Statistics.Click
+        Gs_Text_View = Debug.Debug_Stats()
+        Dim form As New Text_View
+        form.StartPosition = FormStartPosition.CenterScreen
+        form.ShowDialog()
+    End Sub
+
+    Private Sub Button_Flow_Control_Adjust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Flow_Control_Adjust.Click
+        Dim form As New Flow_Control_Adjustment
+        form.StartPosition = FormStartPosition.CenterScreen
+        form.ShowDialog()
+    End Sub
+
+    Private Sub Button_Debug_Auto_Flow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Debug_Auto_Flow.Click
+        Dim form As New Debug_Auto_Flow
+        form.StartPosition = FormStartPosition.CenterScreen
+        form.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Save Values 2 File: keeps the inbound stream until Timer_Fanboy has 400 characters.
+    ''' </summary>
+    Private Sub Button_Debug2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Debug2.Click
+        Gb_Save_Data_Stream = True
     End Sub
 
     ''' <summary>
