@@ -631,4 +631,16 @@ Partial Public Class WelteTra
         Debug.Show()
     End Sub
 
+    ''' <summary>
+    ''' Save Notes/Current Values: the console saves the present readings ("S") and the notes as a
+    ''' user note section; Task_Group_2 shows "Saved" and then clears the notes.
+    ''' </summary>
+    Private Sub Button_Save_Current_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Save_Current.Click
+        Button_Save_Current.Enabled = False
+        Gs_TX_Queue(Gi_Q_CMD_SAVE_DATA_NOW) = Gc_CMD_SAVE_DATA_NOW
+        If Trim(TextBox_Notes.Text) <> "" Then Gs_TX_Queue(Gi_Q_CMD_SAVE_USERS_NOTES) = Gc_CMD_SAVE_UPLOAD_DATA_SECTION & SUB_BLOCK_NOTE_USER & Clean_Text_4_Console(TextBox_Notes.Text)
+        i_Save_Note_Msg = 6
+        b_Clear_User_Notes_Text = True
+    End Sub
+
 End Class
