@@ -643,4 +643,12 @@ Partial Public Class WelteTra
         b_Clear_User_Notes_Text = True
     End Sub
 
+    Private Sub CheckBox_Pause_at_End_Pt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Pause_at_End_Pt.CheckedChanged
+        If CheckBox_Pause_at_End_Pt.Checked Then
+            Gs_TX_Queue(Gi_Q_CMD_PAUSE_AT_NEXT_PT) = Gc_CMD_PAUSE_AT_NEXT_PT & "1"
+        Else
+            Gs_TX_Queue(Gi_Q_CMD_PAUSE_AT_NEXT_PT) = Gc_CMD_PAUSE_AT_NEXT_PT & "0"
+        End If
+    End Sub
+
 End Class
