@@ -651,4 +651,24 @@ Partial Public Class WelteTra
         End If
     End Sub
 
+    ''' <summary>
+    ''' Re-Calculate Target Delta-H: Task_Group_1 sends the 201a target (profile 146) when the
+    ''' countdown reaches 1 and then enables the box and label again.
+    ''' </summary>
+    Private Sub CheckBox_ReCal_Tar_Del_H_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_ReCal_Tar_Del_H.Click
+        CheckBox_ReCal_Tar_Del_H.Checked = False
+        CheckBox_ReCal_Tar_Del_H.Enabled = False
+        Label_Re_Cal_Target_Del_H.Enabled = False
+        Gi_Update_New_Del_H_2_Console = 3
+    End Sub
+
+    ''' <summary>
+    ''' Switches the display between English and metric units; Task_Group_2 rebuilds the alarm
+    ''' screen for it.
+    ''' </summary>
+    Private Sub Button_Unit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Unit.Click
+        Gb_English_Unit = Not Gb_English_Unit
+        Gb_DGM_English_Unit = Gb_English_Unit
+    End Sub
+
 End Class
