@@ -671,4 +671,47 @@ Partial Public Class WelteTra
         Gb_DGM_English_Unit = Gb_English_Unit
     End Sub
 
+    Private Sub Button_Change_Set_Temp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Change_Set_Temp.Click
+        Panel_Change_Temp.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' "Change" opens the two set temperatures for editing ("Previous" puts back the job's); "Set"
+    ''' sends them to the console in whole degrees C, as Other_Data does.
+    ''' </summary>
+    Private Sub Button_Change_Temp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Change_Temp.Click
+        Dim d_Probe As Double = Val(TextBox_Probe_Target.Text)
+        Dim d_Filter As Double = Val(TextBox_Oven_Filter_Target.Text)
+
+        If Button_Change_Temp.Text = "Change" Then
+            Edit_Set_Temperatures(True)
+        Else
+            Gi_Temp_Probe_Target = d_Probe
+            Gi_Temp_Heater_Filter_Target = d_Filter
+            If Gb_English_Unit Then d_Probe = Conv_F2C(d_Probe) : d_Filter = Conv_F2C(d_Filter)
+            Set_Set_Temperatures(Int(d_Probe + 0.5), Int(d_Filter + 0.5))
+            Edit_Set_Temperatures(False)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Update_Boxes leaves the target boxes alone while the button reads "Set".
+    ''' </summary>
+    Private Sub Edit_Set_Temperatures(ByVal b_Edit As Boolean)
+        TextBox_Probe_Target.Enabled = b_Edit
+        TextBox_Oven_Filter_Target.Enabled = b_Edit
+        Button_Default_Temp.Visible = b_Edit
+        If b_Edit Then Button_Change_Temp.Text = "Set" Else Button_Change_Temp.Text = "Change"
+    End Sub
+
+    Private Sub Button_Default_Temp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Default_Temp.Click
+        TextBox_Probe_Target.Text = Gs_Run_Profile(PRO_SET_TEMP_PROBE)
+        TextBox_Oven_Filter_Target.Text = Gs_Run_Profile(PRO_SET_TEMP_FILTER)
+    End Sub
+
+    Private Sub Button_Temp_Done_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Temp_Done.Click
+        Edit_Set_Temperatures(False)
+        Panel_Change_Temp.Visible = False
+    End Sub
+
 End Class

@@ -298,6 +298,7 @@ Partial Public Class WelteTra
         Else
             Label_Oven_Filter_Current.Text = Label_Filter.Text
         End If
+        Label_Probe_Current.Text = Label_Probe.Text
 
         'Gb_English_Unit = 0 metric unit
         If Gb_English_Unit Then
