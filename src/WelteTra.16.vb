@@ -714,4 +714,48 @@ Partial Public Class WelteTra
         Panel_Change_Temp.Visible = False
     End Sub
 
+    Private Sub Button_Delta_H_Options_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Delta_H_Options.Click
+        Label_Del_H_Units.Text = Label_Delta_H_Unit.Text
+        Panel_Del_H.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' A manual Delta H target typed in the display unit.
+    ''' </summary>
+    Private Sub Button_Del_H_Set_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Del_H_Set.Click
+        Dim d_Del_H As Double = Val(TextBox_Set_Del_H.Text)
+
+        If Gb_English_Unit Then
+            d_Del_H = Conv_in2mm(d_Del_H)
+        ElseIf Trim(Gs_Run_Profile(113)) = "True" Then
+            d_Del_H = Conv_PaH2O2mm(d_Del_H)
+        End If
+        Set_Manual_Del_H_Target(d_Del_H)
+    End Sub
+
+    ''' <summary>
+    ''' A manual flow rate in the unit the button shows. The orifice flow goes with the square root
+    ''' of Delta H, so the target is the present Delta H times the square of the flow ratio.
+    ''' </summary>
+    Private Sub Button_Manual_Flow_Rate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Manual_Flow_Rate.Click
+        If Val(Label_Flow_Rate_Min.Text) > 0 Then Set_Manual_Del_H_Target(Gd_Delta_H * (Val(TextBox_Man_Flow_Rate.Text) / Val(Label_Flow_Rate_Min.Text)) ^ 2)
+    End Sub
+
+    ''' <summary>
+    ''' "h" and the target in tenths of a mm H2O, four digits: 38.14 mm gives "h0381".
+    ''' </summary>
+    Private Sub Set_Manual_Del_H_Target(ByVal d_Del_H_mm As Double)
+        Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET) = Gc_CMD_SET_MANUAL_DEL_H_TARGET & Format(Int(d_Del_H_mm * 10 + 0.5), "0000")
+        Label_User_Selected1.Visible = True
+        Label_User_Selected2.Visible = True
+    End Sub
+
+    Private Sub Button_Del_H_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Del_H_Cancel.Click
+        Clear_Manual_Del_H_Target()
+    End Sub
+
+    Private Sub Button_Del_H_Done_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Del_H_Done.Click
+        Panel_Del_H.Visible = False
+    End Sub
+
 End Class
