@@ -572,6 +572,8 @@ Partial Public Class WelteTra
         If i_TX_File_Name_Timeout > CONST_0__OFF Then
             i_TX_File_Name_Timeout -= 1
         End If
+        ' Exit waits on this one (5 s) while a save to the console finishes.
+        If i_Get_Out_Counter > CONST_0__OFF Then i_Get_Out_Counter -= 1
 
         If b_Trying_To_Connect Then
             If i_Connect_Timeout > CONST_0__OFF Then

@@ -329,14 +329,12 @@ Partial Public Class WelteTra
 
 
     Public Sub Do_Check_Boxes()
-        ' The post-leak flag drives the sample-data box as well.
         If Gb_CheckBox_Post_Leak_Test Then
             CheckBox_Post_Leak_Test.Checked = True
-            CheckBox_Sample_Data.Checked = True
         Else
             CheckBox_Post_Leak_Test.Checked = False
-            CheckBox_Sample_Data.Checked = False
         End If
+        CheckBox_Sample_Data.Checked = Gb_CheckBox_Sample_Data
 
         ' Each completed checklist step enables the button for the next one, so each flag gates
         ' the button that follows it.
