@@ -200,6 +200,12 @@ Partial Public Class WelteTra
         Job_Info.ShowDialog()
     End Sub
 
+    Private Sub Button_Job_Info_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Job_Info.Click
+        If Gb_Busy_Msg_Active Then Exit Sub
+
+        Do_Job_Info()
+    End Sub
+
     Private Sub Button_Pre_Console_Audit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Pre_Console_Audit.Click
         If Gb_Busy_Msg_Active Then Exit Sub
 
@@ -448,6 +454,44 @@ Partial Public Class WelteTra
         Default_Profile()
     End Sub
 
+    ''' <summary>
+    ''' The profile and the checklist are cleared (and, when connected, the console's project and
+    ''' test data too), then Job_Info opens as for a new project.
+    ''' </summary>
+    Private Sub Button_New_Project_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_New_Project.Click
+        If Gb_Busy_Msg_Active Then Exit Sub
+
+        Gs_Busy_Msg = "New Project"
+        New_Project()
+        Clear_Check_Boxes()
+        Clear_Current_PCs_Side_Stuff()
+        ' New_Project_x waits for the console to take the setup mode, so only when connected.
+        If Gb_Connected Then
+            New_Project_x(True)
+            Console_2Clear_Project("")
+        End If
+        Gs_Busy_Msg = ""
+        Gb_Job_Info_New_Project_Flag = True
+        Do_Job_Info()
+        Gb_Job_Info_New_Project_Flag = False
+    End Sub
+
+    ''' <summary>
+    ''' The next run takes the current project: the steps of the last run (leak tests, sampling,
+    ''' post audit) and the PC's run values are cleared, and the console goes back to setup.
+    ''' </summary>
+    Private Sub Button_Same_Test_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Same_Test.Click
+        If Gb_Busy_Msg_Active Then Exit Sub
+
+        Gb_CheckBox_Pre_Leak_Test = False
+        Gb_CheckBox_Sample_Data = False
+        Gb_CheckBox_Post_Leak_Test = False
+        Gb_CheckBox_Post_Console_Audit = False
+        Gb_Do_Postleak = False
+        Clear_Current_PCs_Side_Stuff()
+        Set_Oper_Mode_With_Retries(Gi_MODE_SETUP)
+    End Sub
+
     Private Sub Button_Pre_Leak_Tests_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Pre_Leak_Tests.Click
         ' Runs before the busy check, so the job init is resent even while a busy message is up,
         ' once the traverse has moved past port 1 point 1.
@@ -457,6 +501,18 @@ Partial Public Class WelteTra
 
         If Gb_Busy_Msg_Active Then Exit Sub
 
+        Dim Leak_Test As New Leak_Test
+        Leak_Test.StartPosition = FormStartPosition.CenterScreen
+        Leak_Test.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The Monitor tab's leak test: a post-leak test once the run is done, a pre-leak test before.
+    ''' </summary>
+    Private Sub Button_Leak_Test_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Leak_Test.Click
+        If Gb_Busy_Msg_Active Then Exit Sub
+
+        Gb_Do_Postleak = (Gi_Console_Mode = Gi_MODE_DONE)
         Dim Leak_Test As New Leak_Test
         Leak_Test.StartPosition = FormStartPosition.CenterScreen
         Leak_Test.ShowDialog()
@@ -518,6 +574,8 @@ Partial Public Class WelteTra
         If i_TX_File_Name_Timeout > CONST_0__OFF Then
             i_TX_File_Name_Timeout -= 1
         End If
+        ' Exit waits on this one (5 s) while a save to the console finishes.
+        If i_Get_Out_Counter > CONST_0__OFF Then i_Get_Out_Counter -= 1
 
         If b_Trying_To_Connect Then
             If i_Connect_Timeout > CONST_0__OFF Then

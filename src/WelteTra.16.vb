@@ -441,6 +441,7 @@ Partial Public Class WelteTra
     Public Sub Task_Group_6()
         Static __iT23 As Integer = 0
         Dim l As Exception
+        Dim iTenths_Minute_Pt, iPoint As Integer
         If Gb_Not_Connected = False Then
             __iT23 += 1
             ' Runs on every sixth call while connected.
@@ -565,6 +566,196 @@ Partial Public Class WelteTra
             Button_Same_Test.ForeColor = Color.Gray
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Pause and "pause at the end of point" are shown while a test runs or is paused, or when the
+    ''' caller says it does (b_Run).
+    ''' </summary>
+    Public Sub Update_Main_Buttons(ByVal b_Run As Boolean)
+        b_Run = b_Run Or Gi_Console_Mode = Gi_Mode_Run_Live Or Gi_Console_Mode = Gi_Mode_Run_Paused
+        Button_Pause.Visible = b_Run
+        CheckBox_Pause_at_End_Pt.Visible = b_Run
+    End Sub
+
+    Public Sub Update_Monitor()
+        Label_Console_Mode2.Text = Gs_Console_Mode
+    End Sub
+
+    ''' <summary>
+    ''' The console's Delta H target (register 43, tenths of a mm H2O) in the display unit.
+    ''' </summary>
+    Public Sub Update_Target_Flow()
+        Dim d_Target As Double = Gi_Inbound_RW(43) / 10
+        If Gb_English_Unit Then
+            Label_Del_H_Target.Text = Format4Two(Conv_mm2in(d_Target))
+        ElseIf Trim(Gs_Run_Profile(113)) = "True" Then
+            Label_Del_H_Target.Text = Int(Conv_mmH2O2Pa(d_Target))
+        Else
+            Label_Del_H_Target.Text = Format4One(d_Target)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The point's remaining time flashes once it is within the profile's notice time.
+    ''' </summary>
+    Public Sub Task_Group_8()
+        b_Flash = Gi_Seconds_Remained <= Val(Gs_Run_Profile(PRO_SEC_2_NOTIFY))
+        Notification_Updates()
+    End Sub
+
+    ''' <summary>
+    ''' The stack velocity, per second or (after a click on it) per minute; "--" when it cannot be
+    ''' worked out.
+    ''' </summary>
+    Public Sub Task_Group_9()
+        Dim d_Vs As Double = Stack_Velocity()
+        Dim s_Unit As String = "sec"
+        If b_Velocity_Big_Unit Then d_Vs *= 60 : s_Unit = "min"
+        If Gb_English_Unit Then d_Vs = Conv_m2ft(d_Vs) : s_Unit = "ft/" & s_Unit Else s_Unit = "m/" & s_Unit
+        Label_Stack_Velocity_Unit.Text = "(" & s_Unit & ")"
+        If d_Vs < 0 Then Label_Stack_Velocity.Text = "--" Else Label_Stack_Velocity.Text = Format4One(d_Vs)
+    End Sub
+
+    Public Sub Task_Group_10()
+        Update_K_Factor()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the Debug screen unless it is open already (it keeps Gi_Debug_Scrn_Alive up).
+    ''' </summary>
+    Public Sub Start_Debug_Screen()
+        If Gi_Debug_Scrn_Alive <> 0 Then Exit Sub
+        Dim Debug As New Debug
+        Debug.StartPosition = FormStartPosition.CenterScreen
+        Debug.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Save Notes/Current Values: the console saves the present readings ("S") and the notes as a
+    ''' user note section; Task_Group_2 shows "Saved" and then clears the notes.
+    ''' </summary>
+    Private Sub Button_Save_Current_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Save_Current.Click
+        Button_Save_Current.Enabled = False
+        Gs_TX_Queue(Gi_Q_CMD_SAVE_DATA_NOW) = Gc_CMD_SAVE_DATA_NOW
+        If Trim(TextBox_Notes.Text) <> "" Then Gs_TX_Queue(Gi_Q_CMD_SAVE_USERS_NOTES) = Gc_CMD_SAVE_UPLOAD_DATA_SECTION & SUB_BLOCK_NOTE_USER & Clean_Text_4_Console(TextBox_Notes.Text)
+        i_Save_Note_Msg = 6
+        b_Clear_User_Notes_Text = True
+    End Sub
+
+    Private Sub CheckBox_Pause_at_End_Pt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Pause_at_End_Pt.CheckedChanged
+        If CheckBox_Pause_at_End_Pt.Checked Then
+            Gs_TX_Queue(Gi_Q_CMD_PAUSE_AT_NEXT_PT) = Gc_CMD_PAUSE_AT_NEXT_PT & "1"
+        Else
+            Gs_TX_Queue(Gi_Q_CMD_PAUSE_AT_NEXT_PT) = Gc_CMD_PAUSE_AT_NEXT_PT & "0"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Re-Calculate Target Delta-H: Task_Group_1 sends the 201a target (profile 146) when the
+    ''' countdown reaches 1 and then enables the box and label again.
+    ''' </summary>
+    Private Sub CheckBox_ReCal_Tar_Del_H_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_ReCal_Tar_Del_H.Click
+        CheckBox_ReCal_Tar_Del_H.Checked = False
+        CheckBox_ReCal_Tar_Del_H.Enabled = False
+        Label_Re_Cal_Target_Del_H.Enabled = False
+        Gi_Update_New_Del_H_2_Console = 3
+    End Sub
+
+    ''' <summary>
+    ''' Switches the display between English and metric units; Task_Group_2 rebuilds the alarm
+    ''' screen for it.
+    ''' </summary>
+    Private Sub Button_Unit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Unit.Click
+        Gb_English_Unit = Not Gb_English_Unit
+        Gb_DGM_English_Unit = Gb_English_Unit
+    End Sub
+
+    Private Sub Button_Change_Set_Temp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Change_Set_Temp.Click
+        Panel_Change_Temp.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' "Change" opens the two set temperatures for editing ("Previous" puts back the job's); "Set"
+    ''' sends them to the console in whole degrees C, as Other_Data does.
+    ''' </summary>
+    Private Sub Button_Change_Temp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Change_Temp.Click
+        Dim d_Probe As Double = Val(TextBox_Probe_Target.Text)
+        Dim d_Filter As Double = Val(TextBox_Oven_Filter_Target.Text)
+
+        If Button_Change_Temp.Text = "Change" Then
+            Edit_Set_Temperatures(True)
+        Else
+            Gi_Temp_Probe_Target = d_Probe
+            Gi_Temp_Heater_Filter_Target = d_Filter
+            If Gb_English_Unit Then d_Probe = Conv_F2C(d_Probe) : d_Filter = Conv_F2C(d_Filter)
+            Set_Set_Temperatures(Int(d_Probe + 0.5), Int(d_Filter + 0.5))
+            Edit_Set_Temperatures(False)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Update_Boxes leaves the target boxes alone while the button reads "Set".
+    ''' </summary>
+    Private Sub Edit_Set_Temperatures(ByVal b_Edit As Boolean)
+        TextBox_Probe_Target.Enabled = b_Edit
+        TextBox_Oven_Filter_Target.Enabled = b_Edit
+        Button_Default_Temp.Visible = b_Edit
+        If b_Edit Then Button_Change_Temp.Text = "Set" Else Button_Change_Temp.Text = "Change"
+    End Sub
+
+    Private Sub Button_Default_Temp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Default_Temp.Click
+        TextBox_Probe_Target.Text = Gs_Run_Profile(PRO_SET_TEMP_PROBE)
+        TextBox_Oven_Filter_Target.Text = Gs_Run_Profile(PRO_SET_TEMP_FILTER)
+    End Sub
+
+    Private Sub Button_Temp_Done_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Temp_Done.Click
+        Edit_Set_Temperatures(False)
+        Panel_Change_Temp.Visible = False
+    End Sub
+
+    Private Sub Button_Delta_H_Options_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Delta_H_Options.Click
+        Label_Del_H_Units.Text = Label_Delta_H_Unit.Text
+        Panel_Del_H.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' A manual Delta H target typed in the display unit.
+    ''' </summary>
+    Private Sub Button_Del_H_Set_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Del_H_Set.Click
+        Dim d_Del_H As Double = Val(TextBox_Set_Del_H.Text)
+
+        If Gb_English_Unit Then
+            d_Del_H = Conv_in2mm(d_Del_H)
+        ElseIf Trim(Gs_Run_Profile(113)) = "True" Then
+            d_Del_H = Conv_PaH2O2mm(d_Del_H)
+        End If
+        Set_Manual_Del_H_Target(d_Del_H)
+    End Sub
+
+    ''' <summary>
+    ''' A manual flow rate in the unit the button shows. The orifice flow goes with the square root
+    ''' of Delta H, so the target is the present Delta H times the square of the flow ratio.
+    ''' </summary>
+    Private Sub Button_Manual_Flow_Rate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Manual_Flow_Rate.Click
+        If Val(Label_Flow_Rate_Min.Text) > 0 Then Set_Manual_Del_H_Target(Gd_Delta_H * (Val(TextBox_Man_Flow_Rate.Text) / Val(Label_Flow_Rate_Min.Text)) ^ 2)
+    End Sub
+
+    ''' <summary>
+    ''' "h" and the target in tenths of a mm H2O, four digits: 38.14 mm gives "h0381".
+    ''' </summary>
+    Private Sub Set_Manual_Del_H_Target(ByVal d_Del_H_mm As Double)
+        Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET) = Gc_CMD_SET_MANUAL_DEL_H_TARGET & Format(Int(d_Del_H_mm * 10 + 0.5), "0000")
+        Label_User_Selected1.Visible = True
+        Label_User_Selected2.Visible = True
+    End Sub
+
+    Private Sub Button_Del_H_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Del_H_Cancel.Click
+        Clear_Manual_Del_H_Target()
+    End Sub
+
+    Private Sub Button_Del_H_Done_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Del_H_Done.Click
+        Panel_Del_H.Visible = False
     End Sub
 
 End Class
