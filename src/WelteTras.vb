@@ -2,8 +2,7 @@ Imports System.IO
 Imports System.IO.Ports
 Imports System.Xml.Serialization
 
-Partial Public Class WelteTra
-    Inherits System.Windows.Forms.Form
+Public Module WelteTras
 
     Public Function Add_Line_Seperator_Between_Leak_Checks(ByVal sTemp As String) As String
 
@@ -462,4 +461,29 @@ Partial Public Class WelteTra
         Next
         Return d
     End Function
-End Class
+
+    ''' <summary>
+    ''' Puts the 12-hour times in the note lines ("01:05:09 PM", as Gs_DT_String_ writes them) into
+    ''' 24-hour form when Gb_Military_Time_Format is set. Otherwise the text is returned as it is.
+    ''' </summary>
+    Function Correct4Date_Time_Format(ByVal sIn As String) As String
+        If Not Gb_Military_Time_Format Then Return sIn
+        Return System.Text.RegularExpressions.Regex.Replace(sIn, "\b(\d{1,2}):(\d\d):(\d\d) ?([AP])M\b",
+            Function(m) TwoCharStr((CInt(m.Groups(1).Value) Mod 12) + IIf(m.Groups(4).Value = "P", 12, 0)) & ":" & m.Groups(2).Value & ":" & m.Groups(3).Value)
+    End Function
+
+    ''' <summary>
+    ''' Keeps only the characters a date is written with: digits and the separators / - and . .
+    ''' Quotes, tabs, commas and spaces are dropped, so a quoted date field followed by tab and comma
+    ''' gives the bare date.
+    ''' </summary>
+    Function Valid_Date_Char_Only(ByVal sIn As String) As String
+        Dim i As Integer
+        Dim sOut As String = ""
+
+        For i = 1 To Len(sIn)
+            If InStr("0123456789/-.", Mid$(sIn, i, 1)) <> 0 Then sOut = sOut & Mid$(sIn, i, 1)
+        Next
+        Return sOut
+    End Function
+End Module

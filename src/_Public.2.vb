@@ -590,4 +590,79 @@ Partial Module _Public
         Int2Asc5Places = Asc_Array(0) + Asc_Array(1) + Asc_Array(2) + Asc_Array(3) + Asc_Array(4)
     End Function
 
+    ''' <summary>
+    ''' Date and time columns of one export row, each in double quotes and each followed by sSep.
+    ''' The year is 20YY. The date is mm/dd/yyyy, or dd/mm/yyyy when Gb_dd_mm_yy is set; the time
+    ''' is 24-hour when Gb_Military_Time_Format is set, otherwise 12-hour with AM/PM.
+    ''' </summary>
+    Public Function Date_Time_String(ByVal sYY As String, ByVal sMM As String, ByVal sDD As String, ByVal sHH As String,
+                                     ByVal sMn As String, ByVal sSS As String, ByVal sSep As String) As String
+        Dim sDate As String
+        Dim sTime As String
+        Dim iHH As Integer = Val(sHH)
+
+        If Gb_dd_mm_yy Then
+            sDate = sDD & "/" & sMM & "/20" & sYY
+        Else
+            sDate = sMM & "/" & sDD & "/20" & sYY
+        End If
+        If Gb_Military_Time_Format Then
+            sTime = sHH & ":" & sMn & ":" & sSS
+        Else
+            sTime = TwoCharStr(((iHH + 11) Mod 12) + 1) & ":" & sMn & ":" & sSS & IIf(iHH < 12, " AM", " PM")
+        End If
+        Date_Time_String = Chr(34) & sDate & Chr(34) & sSep & Chr(34) & sTime & Chr(34) & sSep
+    End Function
+
+    ''' <summary>
+    ''' Value of a hex word such as "1A2F". Unlike Convert4HEX2int it throws on text that is not
+    ''' hex (or is empty), so the export can mark such a word -999.
+    ''' </summary>
+    Public Function Conv_Hex_String_2Dec(ByVal sHex As String) As Integer
+        Conv_Hex_String_2Dec = Convert.ToInt32(sHex, 16)
+    End Function
+
+    ''' <summary>
+    ''' English export temperature: whole degrees F, rounded half up, as Save_Data_Pt writes them.
+    ''' </summary>
+    Public Function Format4Expt_Temperature(ByVal dTemp As Double) As String
+        Format4Expt_Temperature = CStr(Int(dTemp + 0.5))
+    End Function
+
+    ''' <summary>
+    ''' Raw vacuum word as signed whole mm Hg, as Get_Vac reads it: above 5000 means negative, so
+    ''' 9950 gives "-50".
+    ''' </summary>
+    Public Function Vac_Number_Format(ByVal iVac As Integer) As String
+        If iVac > 5000 Then iVac = iVac - 10000
+        Vac_Number_Format = CStr(iVac)
+    End Function
+
+    ''' <summary>
+    ''' Value of profile entry iIndex in a console copy of the run profile (lines "  NNN: value" as
+    ''' Run_Profile_Save writes them, maybe inside the text markers). "" when the entry is absent.
+    ''' </summary>
+    Public Function Get_Content_In_Profile(ByVal iIndex As Integer, ByVal sRun_Profile As Object) As String
+        Dim sLine As String
+
+        For Each sLine In Split(Replace(CStr(sRun_Profile & ""), Gs_START_OF_TXT_MARKER, ""), vbLf)
+            If Trim(VB.Left(sLine, PROFILE_LINE_HEADER_LEN)) = CStr(iIndex) & ":" Then
+                Return Replace(Replace(Mid(sLine, PROFILE_LINE_HEADER_LEN + 1), vbCr, ""), Gs_END_OF_TXT_MARKER, "")
+            End If
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Part 1 (Delta P) or part 2 (temperature) of a pre-test entry "dp|temp" (profile 26 on, as
+    ''' Method_2 writes it), trimmed. An entry without the separator gives all of it as part 1 and
+    ''' "" as part 2.
+    ''' </summary>
+    Public Function Extract_Dp_n_Temperature_Val_(ByVal sEntry As String, ByVal iPart As Integer) As String
+        Dim sParts() As String = Split(sEntry & "", sDP_TEMPERATURE_SEP_CHAR)
+
+        If iPart < 1 Or iPart > sParts.Length Then Return ""
+        Return Trim(sParts(iPart - 1))
+    End Function
+
 End Module
