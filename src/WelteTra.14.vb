@@ -716,4 +716,141 @@ Partial Public Class WelteTra
 
 #End Region
 
+    ''' <summary>
+    ''' Export To File. Asks for the file, reads the test data the console keeps from
+    ''' Gi_SD_ADD_START_TEST_DATA on (100 sectors at a time until the end marker), cuts the stream into
+    ''' its sub-blocks and turns each into rows with Par_Sub_Blocks until "EOF". Then come the summary
+    ''' of the data points, the leak-check and notes sections and, for a Method 201a run, the 201a
+    ''' values. Columns are separated as Par_Sub_Blocks separates them.
+    ''' </summary>
+    Public Sub Export_2_File()
+        Dim sStream As String = ""
+        Dim sChunk As String
+        Dim iAddress As Integer = Gi_SD_ADD_START_TEST_DATA
+        Dim sPiece, sSB, sRow As String
+        Dim sRows As String = ""
+        Dim sLeak As String = ""
+        Dim sNotes As String = ""
+        Dim sOut As String
+        Dim sT, sHg, sH2O, sVol, sVac_Max As String
+
+        Update_Loc()
+        If Gb_Busy_Msg_Active Or Gb_Export_Active Then Exit Sub
+
+        dlgSaveFile.AddExtension = True
+        dlgSaveFile.DefaultExt = ".txt"
+        dlgSaveFile.FileName = ""
+        dlgSaveFile.InitialDirectory = Gs_Working_Path_Name
+        dlgSaveFile.Filter = "Export Files (*.txt)|*.txt|All Files (*.*)|*.*"
+        If dlgSaveFile.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Gs_Exporting_File_Name = dlgSaveFile.FileName
+
+        ' Units of the columns, as Par_Sub_Blocks converts them.
+        sT = "(C)" : sHg = "(mm Hg)" : sH2O = "(mm H2O)" : sVol = "(m3)" : sVac_Max = "(mm Hg)"
+        If Gb_English_Unit Then
+            sT = "(F)" : sHg = "(in. Hg)" : sH2O = "(in. H2O)" : sVol = "(CF)" : sVac_Max = "(in. Hg)"
+        ElseIf Trim(Gs_Run_Profile(113)) = "True" Then
+            sHg = "(kPa)" : sH2O = "(Pa)"
+        End If
+        sExport_Header = "Date" & Gs_Exp_Seperator & "Time" & Gs_Exp_Seperator & "Data_Type" & Gs_Exp_Seperator &
+            "Stack " & sT & ",Probe " & sT & ",Filter " & sT & ",Oven " & sT & ",Exit " & sT & ",Aux " & sT & ",DGM " & sT &
+            ",Spare " & sT & ",Ext1,Ext2,Baro " & sHg & ",Delta P " & sH2O & ",Sqrt Delta P,Delta H " & sH2O &
+            ",Delta H Target " & sH2O & ",Vac " & sHg & ",DGM Volume " & sVol & ",DGM Std Volume " & sVol &
+            ",Volume " & sVol & ",Std Volume " & sVol & ",Internal " & sT & ",Vac Max " & sVac_Max &
+            ",Valve M,Valve B,Port,Point,Iso (%)" & vbCrLf
+
+        ' The state Par_Sub_Blocks reads: a fresh first parse, the header still to write, pause and
+        ' resume dropped until the test start.
+        Clear_Sums()
+        Gb_Export_Active = True
+        Gb_First_Time_Parse = True
+        Gb_Export_Skip_Until_TEST_START = True
+        Gs_Export_Header = sExport_Header
+        Gi_SD_Data_PT_Processed = 0
+        Gi_Export_Fix_Hanging_at_the_end = 0
+
+        Try
+            Console_Slow_TX()
+            Do
+                sChunk = Read_SD_Blocks(iAddress, 100)
+                sStream = sStream & sChunk
+                iAddress = iAddress + 100
+            Loop Until InStr(sChunk, Gs_LAST_SD_WRITTEN_BLOCK) > 0 Or InStr(sChunk, s_BLOCK_PC_START) = 0
+            Console_Normal_TX()
+
+            If InStr(sStream, s_BLOCK_PC_START) = 0 Then
+                MsgBox("There is no test data on the console to export.")
+                Exit Sub
+            End If
+
+            ' Each sub-block starts with the block start character; the end marker becomes a
+            ' piece of its own, so the last sub-block is parsed before Par_Sub_Blocks gives "EOF".
+            For Each sPiece In Split(Replace(sStream, Gs_LAST_SD_WRITTEN_BLOCK, s_BLOCK_PC_START & Gs_LAST_SD_WRITTEN_BLOCK), s_BLOCK_PC_START)
+                If sPiece = "" Then Continue For
+                sSB = s_BLOCK_PC_START & sPiece
+                ' The console keeps a note as bare text; the parser reads it between the text
+                ' markers, as a quoted field.
+                If (Mid(sSB, 14, 1) = SUB_BLOCK_NOTE_USER Or Mid(sSB, 14, 1) = SUB_BLOCK_TYPE_PC) And InStr(sSB, Gs_END_OF_TXT_MARKER) = 0 Then
+                    sSB = Strings.Left(sSB, 15) & Gs_START_OF_TXT_MARKER & Chr(34) & Mid(sSB, 16) & Chr(34) & Gs_END_OF_TXT_MARKER
+                End If
+                sRow = Par_Sub_Blocks(sSB)
+                If sRow = "EOF" Then Exit For
+                If Mid(sSB, 14, 1) = SUB_BLOCK_LEAK_TEST Or Mid(sSB, 14, 1) = SUB_BLOCK_TEST_PITOT Then
+                    ' Leak and pitot checks are text rows, maybe cut over several sub-blocks; they
+                    ' are joined again for their own section.
+                    sLeak = sLeak & Mid(sSB, 16)
+                ElseIf sRow <> "" Then
+                    sRows = sRows & sRow & vbCrLf
+                    If Mid(sSB, 14, 1) = SUB_BLOCK_NOTE_USER Then sNotes = sNotes & sRow & vbCrLf
+                End If
+            Next
+
+            sOut = sRows & vbCrLf & "---[ SUMMARY START ]---" & vbCrLf
+            sOut = sOut & "Data Points" & Gs_Exp_Seperator & d_Sum_Count & vbCrLf
+            If d_Sum_Count > 0 Then
+                d_Baro_Average = Val(Format4Two(d_Sum_Baro / d_Sum_Count))
+                ' A disconnected thermocouple adds nothing to its sum, so it is left out of the count.
+                Dim TC_Avg = Function(dSum As Double, dDisc As Double) IIf(d_Sum_Count > dDisc, Format4One(dSum / (d_Sum_Count - dDisc)), s_EXP_DISC)
+                sOut = sOut & "Stack " & sT & Gs_Exp_Seperator & TC_Avg(d_Sum_TC_Stack, d_Sum_TC_Stack_Disc) & vbCrLf
+                sOut = sOut & "Probe " & sT & Gs_Exp_Seperator & TC_Avg(d_Sum_TC_Probe, d_Sum_TC_Probe_Disc) & vbCrLf
+                sOut = sOut & "Filter " & sT & Gs_Exp_Seperator & TC_Avg(d_Sum_TC_Filter, d_Sum_TC_Filter_Disc) & vbCrLf
+                sOut = sOut & "Oven " & sT & Gs_Exp_Seperator & TC_Avg(d_Sum_TC_Oven, d_Sum_TC_Oven_Disc) & vbCrLf
+                sOut = sOut & "Exit " & sT & Gs_Exp_Seperator & TC_Avg(d_Sum_TC_Exit, d_Sum_TC_Exit_Disc) & vbCrLf
+                sOut = sOut & "Aux " & sT & Gs_Exp_Seperator & TC_Avg(d_Sum_TC_Aux, d_Sum_TC_Aux_Disc) & vbCrLf
+                sOut = sOut & "DGM " & sT & Gs_Exp_Seperator & TC_Avg(d_Sum_TC_DGM, d_Sum_TC_DGM_Disc) & vbCrLf
+                sOut = sOut & "Spare " & sT & Gs_Exp_Seperator & TC_Avg(d_Sum_TC_Spare, d_Sum_TC_Spare_Disc) & vbCrLf
+                sOut = sOut & "Ext1" & Gs_Exp_Seperator & Format4One(d_Sum_Ext1 / d_Sum_Count) & vbCrLf
+                sOut = sOut & "Ext2" & Gs_Exp_Seperator & Format4One(d_Sum_Ext2 / d_Sum_Count) & vbCrLf
+                sOut = sOut & "Baro " & sHg & Gs_Exp_Seperator & Format4Two(d_Baro_Average) & vbCrLf
+                sOut = sOut & "Delta P " & sH2O & Gs_Exp_Seperator & Format4Two(d_Sum_Delta_P / d_Sum_Count) & vbCrLf
+                sOut = sOut & "Delta H " & sH2O & Gs_Exp_Seperator & Format4Two(d_Sum_Delta_H / d_Sum_Count) & vbCrLf
+                sOut = sOut & "Delta H Target " & sH2O & Gs_Exp_Seperator & Format4Two(d_Sum_Delta_H_Target / d_Sum_Count) & vbCrLf
+                sOut = sOut & "Vac " & sHg & Gs_Exp_Seperator & Format4One(d_Sum_Vac / d_Sum_Count) & vbCrLf
+                sOut = sOut & "Iso (%)" & Gs_Exp_Seperator & Format4One(d_Sum_Iso / d_Sum_Count) & vbCrLf
+            End If
+            If Gb_English_Unit Then
+                sOut = sOut & "Vac Max " & sVac_Max & Gs_Exp_Seperator & Format4One(Conv_mm2in(i_Vac_Max_Observed)) & vbCrLf
+            Else
+                sOut = sOut & "Vac Max " & sVac_Max & Gs_Exp_Seperator & i_Vac_Max_Observed & vbCrLf
+            End If
+            sOut = sOut & "DGM Volume " & sVol & Gs_Exp_Seperator & Format4Five(d_Corr_DGM) & vbCrLf
+            sOut = sOut & "DGM Std Volume " & sVol & Gs_Exp_Seperator & Format4Five(d_Std_DGM) & vbCrLf
+            sOut = sOut & "Volume " & sVol & Gs_Exp_Seperator & Format4Five(d_Corr_Volume) & vbCrLf
+            sOut = sOut & "Std Volume " & sVol & Gs_Exp_Seperator & Format4Five(d_Std_Volume) & vbCrLf
+            sOut = sOut & "---[ /SUMMARY END ]---" & vbCrLf
+
+            If sLeak <> "" Then sOut = sOut & vbCrLf & Add_Line_Seperator_Between_Leak_Checks(sLeak) & vbCrLf
+            If sNotes <> "" Then sOut = sOut & vbCrLf & Notes_Parse(Clean_Notes(sNotes))
+            If Gs_Run_Profile(PRO_EPA_METHOD) = Gs_EPA_METHOD_201a Then
+                sOut = sOut & vbCrLf & Get_201a_Values(Read_SD_Blocks(Gi_SD_ADD_TEST_RUN_PROFILE, 10))
+            End If
+
+            IO.File.WriteAllText(Gs_Exporting_File_Name, sOut)
+        Catch ex As Exception
+            MsgBox("ERROR: Unable to export to file: " & Gs_Exporting_File_Name)
+        Finally
+            Gb_Export_Active = False
+        End Try
+    End Sub
+
 End Class
