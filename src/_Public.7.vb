@@ -648,4 +648,33 @@ Partial Module _Public
 
     End Function
 
+    ''' <summary>
+    ''' The console clock (Gi_Inbound 45 = YYMM, 46 = DDHH, 47 = MMSS) as "date time", with no space
+    ''' in the date (Get_Display_DT splits at the first one): mm/dd/yy, or dd/mm/yy with Gb_dd_mm_yy,
+    ''' then h:mm:ss AM/PM, or hh:mm:ss with Gb_Military_Time_Format. Until the console has sent its
+    ''' clock (month 0) the PC clock stands in.
+    ''' </summary>
+    Public Function Get_Proper_Date_Time_String() As String
+        Dim dNow As Date = Now
+        Dim iYY As Integer = dNow.Year Mod 100, iMo As Integer = dNow.Month, iDD As Integer = dNow.Day
+        Dim iHH As Integer = dNow.Hour, iMi As Integer = dNow.Minute, iSS As Integer = dNow.Second
+
+        If Gi_Inbound(45) Mod 100 <> 0 Then
+            iYY = Int(Gi_Inbound(45) / 100) : iMo = Gi_Inbound(45) Mod 100
+            iDD = Int(Gi_Inbound(46) / 100) : iHH = Gi_Inbound(46) Mod 100
+            iMi = Int(Gi_Inbound(47) / 100) : iSS = Gi_Inbound(47) Mod 100
+        End If
+
+        Dim sDate As String = Format(iMo, "00") & "/" & Format(iDD, "00")
+        If Gb_dd_mm_yy Then sDate = Format(iDD, "00") & "/" & Format(iMo, "00")
+        Dim sTime As String = ":" & Format(iMi, "00") & ":" & Format(iSS, "00")
+        If Gb_Military_Time_Format Then
+            sTime = Format(iHH, "00") & sTime
+        Else
+            sTime = CStr((iHH + 11) Mod 12 + 1) & sTime & IIf(iHH < 12, " AM", " PM")
+        End If
+
+        Return sDate & "/" & Format(iYY, "00") & " " & sTime
+    End Function
+
 End Module
