@@ -99,7 +99,7 @@ Partial Public Class Alamr_Notification
     ''' _Public.Gs_Ext_Notification. Calling Populate_Screen alone would only show the values
     ''' already held.
     ''' </summary>
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
         _Public.Read_Gs_Notification_File()
         Populate_Screen()
     End Sub
@@ -108,27 +108,27 @@ Partial Public Class Alamr_Notification
     ''' Each e-mail button passes its own number, 1 to 6, using the same numbering as
     ''' TextBox_Email_1 to TextBox_Email_6 and CheckBox_Email_En_1 to CheckBox_Email_En_6.
     ''' </summary>
-    Private Sub Button_E1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button_E1_Click(sender As System.Object, e As System.EventArgs) Handles Button_E1.Click
         _Public.Send_Email(1)
     End Sub
 
-    Private Sub Button_E2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button_E2_Click(sender As System.Object, e As System.EventArgs) Handles Button_E2.Click
         _Public.Send_Email(2)
     End Sub
 
-    Private Sub Button_E3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button_E3_Click(sender As System.Object, e As System.EventArgs) Handles Button_E3.Click
         _Public.Send_Email(3)
     End Sub
 
-    Private Sub Button_E4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button_E4_Click(sender As System.Object, e As System.EventArgs) Handles Button_E4.Click
         _Public.Send_Email(4)
     End Sub
 
-    Private Sub Button_E5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button_E5_Click(sender As System.Object, e As System.EventArgs) Handles Button_E5.Click
         _Public.Send_Email(5)
     End Sub
 
-    Private Sub Button_E6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button_E6_Click(sender As System.Object, e As System.EventArgs) Handles Button_E6.Click
         _Public.Send_Email(6)
     End Sub
 
@@ -136,7 +136,27 @@ Partial Public Class Alamr_Notification
     ''' Passes 1, using the same numbering as TextBox_TM_Phone_1 and CheckBox_Text_Msg_En_1, which
     ''' is the first block of row 2.
     ''' </summary>
-    Private Sub Button_Text_Msg_1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button_Text_Msg_1_Click(sender As System.Object, e As System.EventArgs) Handles Button_Text_Msg_1.Click
         _Public.Send_Text(1)
+    End Sub
+
+    Private Sub Button_Text_Msg_2_Click(sender As System.Object, e As System.EventArgs) Handles Button_Text_Msg_2.Click
+        _Public.Send_Text(2)
+    End Sub
+
+    Private Sub Button_Text_Msg_3_Click(sender As System.Object, e As System.EventArgs) Handles Button_Text_Msg_3.Click
+        _Public.Send_Text(3)
+    End Sub
+
+    Private Sub Button_Text_Msg_4_Click(sender As System.Object, e As System.EventArgs) Handles Button_Text_Msg_4.Click
+        _Public.Send_Text(4)
+    End Sub
+
+    Private Sub Button_Text_Msg_5_Click(sender As System.Object, e As System.EventArgs) Handles Button_Text_Msg_5.Click
+        _Public.Send_Text(5)
+    End Sub
+
+    Private Sub Button_Text_Msg_6_Click(sender As System.Object, e As System.EventArgs) Handles Button_Text_Msg_6.Click
+        _Public.Send_Text(6)
     End Sub
 End Class

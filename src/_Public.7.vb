@@ -426,6 +426,7 @@ Partial Module _Public
         For k = 0 To 41
             Gs_Ext_Notification(2, k) = sr_Notification_File.ReadLine
         Next
+        sr_Notification_File.Close()
 
     End Sub
 
@@ -441,8 +442,8 @@ Partial Module _Public
         Dim sPass As String = Trim(Gs_Ext_Notification(0, 5))
 
         Try ' get the target Email
-            ' An index outside the array exits without sending.
-            sTargetEmail = Gs_Ext_Notification(1 * iIndex, 0)
+            ' Address n is stored at column 2(n-1) of row 1, its enable flag after it.
+            sTargetEmail = Gs_Ext_Notification(1, 2 * (iIndex - 1))
         Catch
             Exit Sub
         End Try
@@ -454,38 +455,38 @@ Partial Module _Public
             .Host = sEmail
             .Port = sPort
             .UseDefaultCredentials = False
+            .Credentials = New System.Net.NetworkCredential(sUser, sPass)
         End With
 
-        Mail_Client = New SmtpClient(sEmail)
         Mail_Client.SendAsync(sFrom, Trim(sTargetEmail), sSubject, Get_Proper_Date_Time_String, msg)
 
     End Sub
 
     Public Sub Send_Text(ByVal iIndex As Integer)
         Dim sTargetEmail As String
-        sTargetEmail = "smtp-bb.vtext.com"
+        sTargetEmail = Trim(Gs_Ext_Notification(0, 0))
 
         Dim sPort As String = Trim(Gs_Ext_Notification(0, 1))
         Dim sFrom As String = Trim(Gs_Ext_Notification(0, 2))
         Dim sSubject As String = Trim(Gs_Ext_Notification(0, 3))
         Dim sUser As String = Trim(Gs_Ext_Notification(0, 4))
         Dim sPass As String = Trim(Gs_Ext_Notification(0, 5))
-        Dim sMsg As String = Gs_Ext_Notification(2, 0)
         Dim sServer As String = ""
 
         ' iIndex arrives counted from 1.
         iIndex = iIndex - 1
+        Dim sMsg As String = Gs_Ext_Notification(2, iIndex * 7)
 
         'lets map out which provider is selected
         Try
-            ' Each alert slot owns 8 entries in row 2, with provider flags at offsets 1 to 5, so
-            ' iIndex 2 reads entries 9 to 13. When several flags are set the last one wins. A flag
+            ' Each alert slot owns 7 entries in row 2, with provider flags at offsets 1 to 5, so
+            ' iIndex 2 reads entries 15 to 19. When several flags are set the last one wins. A flag
             ' that cannot convert to Boolean exits without sending.
-            If Gs_Ext_Notification(2, 1 + iIndex * 8) Then sServer = "@vtext.com"
-            If Gs_Ext_Notification(2, 2 + iIndex * 8) Then sServer = "@txt.att.net"
-            If Gs_Ext_Notification(2, 3 + iIndex * 8) Then sServer = "@messaging.sprintpcs.com"
-            If Gs_Ext_Notification(2, 4 + iIndex * 8) Then sServer = "@messaging.nextel.com"
-            If Gs_Ext_Notification(2, 5 + iIndex * 8) Then sServer = "@tmomail.net"
+            If Gs_Ext_Notification(2, 1 + iIndex * 7) Then sServer = "@vtext.com"
+            If Gs_Ext_Notification(2, 2 + iIndex * 7) Then sServer = "@txt.att.net"
+            If Gs_Ext_Notification(2, 3 + iIndex * 7) Then sServer = "@messaging.sprintpcs.com"
+            If Gs_Ext_Notification(2, 4 + iIndex * 7) Then sServer = "@messaging.nextel.com"
+            If Gs_Ext_Notification(2, 5 + iIndex * 7) Then sServer = "@tmomail.net"
 
         Catch
             Exit Sub
@@ -493,8 +494,7 @@ Partial Module _Public
 
         If sServer = "" Then Exit Sub 'Aborting due to problem
 
-        ' The number is the digits of row 2 entry 0, the same for every slot, joined to the
-        ' provider domain.
+        ' The number is the digits of the slot's first entry, joined to the provider domain.
         sServer = Numbers_Only(sMsg) & sServer
 
         'now that we have a target lets send it
@@ -506,12 +506,11 @@ Partial Module _Public
         With Mail_Client
             .Host = sTargetEmail
             .Port = sPort
-            .Credentials = New System.Net.NetworkCredential(sUser, sPass)
             .UseDefaultCredentials = False
+            .Credentials = New System.Net.NetworkCredential(sUser, sPass)
         End With
 
-        Mail_Client = New SmtpClient(sTargetEmail)
-        Mail_Client.SendAsync(sFrom, sServer, sSubject, "Now", msg)
+        Mail_Client.SendAsync(sFrom, sServer, sSubject, Get_Proper_Date_Time_String, msg)
 
     End Sub
 
