@@ -34,6 +34,7 @@ Public Class Lost_Connection
             Gb_Not_Connected = False
             Gb_Lost_Connection_Active = False
             Me.Dispose()
+            Exit Sub
 
         End If
 
@@ -100,7 +101,7 @@ Public Class Lost_Connection
     End Sub
 
     Private Sub Button_End_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_End.Click
-        Gb_Prog_End = True
+        Gb_End = True
     End Sub
 
     Private Sub PictureBox_Connection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox_Connection.Click
