@@ -212,11 +212,11 @@ Public Class Debug
         sTemp = sTemp & "      FALSE"
         sTemp = sTemp & "     " & Gi_Console_Mode
 
-        ' Only 0, 2, 3 and 4 get a name. Any other mode shows the number alone.
+        ' Only 0, 1, 2 and 3 get a name. Any other mode shows the number alone.
         Select Case Gi_Console_Mode
             Case 0
                 sTemp = sTemp & "  MODE_DONT_KNOW"
-            Case 4
+            Case 1
                 sTemp = sTemp & "  MODE_SETUP"
             Case 3
                 sTemp = sTemp & "  MODE_RUNNING"
@@ -323,7 +323,7 @@ Public Class Debug
 
         Gs_Large_Block = "" ' clear this before we read from little block
         Gs_TX_Queue(18) = "U" & Format4Long(iAddress) & " D " & sTemp
-        Do While Len(Gs_TX_Queue(14)) > 0
+        Do While Len(Gs_TX_Queue(18)) > 0
             System.Windows.Forms.Application.DoEvents()
         Loop
     End Sub
