@@ -32,6 +32,9 @@ Public Class Flow_Control_Adjustment
             End If
         End If
 
+        ' Shown as the timer shows the console's value, so the wait below can match it.
+        TextBox_Set_Val.Text = Format4One(d_New_Val)
+
         ' Encoding: percent*10+500 plus a mode offset (auto 1000, manual 2000, none 3000), e.g.
         ' manual 12.3 gives 123+500+2000 = 2623, sent as "f2623".
         d_New_Val = d_New_Val * 10
@@ -50,9 +53,9 @@ Public Class Flow_Control_Adjustment
         i_TX_Timeout = 5
 
         Enabled = False
-        ' The wait ends when the value the timer decodes matches the entered text as strings, so
-        ' both must be in the same text format. The form stays disabled so input cannot change the
-        ' request while DoEvents runs.
+        ' The wait ends when the value the timer decodes matches the entered value, both in
+        ' Format4One text. The form stays disabled so input cannot change the request while
+        ' DoEvents runs.
         Do Until Label_Current.Text = TextBox_Set_Val.Text
             System.Windows.Forms.Application.DoEvents()
 
