@@ -235,9 +235,10 @@ Public Class Firmware_Upload
                         sendCodeUpdateData = -20
                     End If
                 Loop
-                ' This only reports. The loop goes on to the next block.
-                If (i_Bootload_Attempt = Gi_PROG_TRIES) Then
+                ' A block that no try got a "K" for fails the whole upload.
+                If b_Unknown Then
                     Update_Upload("Fail Trying to upload!")
+                    Return sendCodeUpdateData
                 End If
             End If
         Next
