@@ -1,0 +1,229 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading
+
+''' <summary>
+''' Config / Utilities and the small screens: each job through the program's own handlers. Modal
+''' dialogs are closed from a timer, files the jobs write are put back afterwards.
+''' </summary>
+Public Class ConfigAndScreensTests
+
+    ''' <summary>Runs act on the first open form of type T once one shows (a modal dialog).</summary>
+    Private Shared Sub OnDialog(Of T As Form)(ByVal act As Action(Of T))
+        Dim tm As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                If f Is Nothing OrElse Not f.Visible Then Return
+                                tm.Dispose()
+                                act(f)
+                            End Sub
+        tm.Start()
+    End Sub
+
+    Private Shared Function WaitFor(ByVal cond As Func(Of Boolean), Optional ByVal ms As Integer = 5000) As Boolean
+        Dim t0 = Environment.TickCount
+        Do Until cond() OrElse Environment.TickCount - t0 > ms
+            Application.DoEvents() : Thread.Sleep(10)
+        Loop
+        Return cond()
+    End Function
+
+    ''' <summary>Runs body, then puts the file back as it was (or removes it).</summary>
+    Private Shared Sub KeepFile(ByVal sName As String, ByVal body As Action)
+        Dim old As Byte() = If(File.Exists(sName), File.ReadAllBytes(sName), Nothing)
+        Try
+            body()
+        Finally
+            If old Is Nothing Then File.Delete(sName) Else File.WriteAllBytes(sName, old)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ConfigFromMainFormSavesTheConsoleAddress()
+        UI.Run(Sub()
+                   Dim sIP = Gs_CFG_Target_IP, sPort = Gs_CFG_Target_Port
+                   KeepFile("C:\Apex_5\XC5000_Config.txt",
+                       Sub()
+                           Dim f = WelteTra.My.Forms.WelteTra
+                           f.Show()
+                           Dim sShown As String = ""
+                           OnDialog(Of Config)(Sub(c)
+                                                   sShown = c.TextBox_IP.Text & ":" & c.TextBox_Port.Text
+                                                   c.TextBox_Port.Text = "5099"
+                                                   c.Button_Save_Comm.PerformClick()
+                                                   c.Button_Exit.PerformClick()
+                                               End Sub)
+                           f.Button_Config_Util.PerformClick()
+                           Assert.Equal(sIP & ":" & sPort, sShown)
+                           Assert.Equal("5099", Gs_CFG_Target_Port)
+                           Assert.Contains("5099", File.ReadAllText("C:\Apex_5\XC5000_Config.txt"))
+                           f.Close()
+                       End Sub)
+                   Gs_CFG_Target_IP = sIP : Gs_CFG_Target_Port = sPort
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ConfigFirmwareButtonHandsTheUploadToTheMainForm()
+        UI.Run(Sub()
+                   Dim c As New Config
+                   c.Show()
+                   c.Button_Upload_Firmware.PerformClick()
+                   Dim b = Gb_Uploading_Launch
+                   Gb_Uploading_Launch = False
+                   Assert.True(b)
+                   Assert.True(c.IsDisposed)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ConfigSetsTheConsoleClockFromThePC()
+        UI.Run(Sub()
+                   Dim c As New Config
+                   c.Show()
+                   Dim sMsg As String = ""
+                   OnDialog(Of Msg_Screen)(Sub(m)
+                                               sMsg = m.Label_Msg.Text
+                                               m.Button_Close.PerformClick()
+                                           End Sub)
+                   c.Button_Set_Clock.PerformClick()
+                   Dim sCmd = Gs_TX_Queue(6)
+                   Gs_TX_Queue(6) = ""
+                   c.Dispose()
+                   Assert.Contains("PC Clock", sMsg)
+                   Dim dSent = Date.ParseExact(Mid(sCmd, 2), "yyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
+                   Assert.Equal("c", Left(sCmd, 1))
+                   Assert.InRange((Now - dSent).TotalSeconds, 0, 5)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AlarmLimitErrorShowsErrorScreenWithItsMessage()
+        UI.Run(Sub()
+                   Dim bEng = Gb_English_Unit
+                   Dim f = WelteTra.My.Forms.WelteTra
+                   f.Show()
+                   Gb_English_Unit = True
+                   f.RadioButton_AL_Disabled.Checked = False
+                   f.ComboBox_Vac_Action.Text = "Alert"
+                   f.TextBox_Vac_Hi.Text = "30"
+                   Dim bValid = f.Validate_Alarm_Screen()
+                   Gb_English_Unit = bEng
+                   Dim es = Application.OpenForms.OfType(Of Error_Screen)().Single()
+                   Assert.False(bValid)
+                   Assert.Equal("High Vacuum Level: must be less than 25 in.", es.Label_Message.Text)
+                   es.Button_Close.PerformClick()
+                   Assert.True(es.IsDisposed)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The console clock comes back as "date time" in the set formats, and Get_Display_DT (the
+    ''' metric clock label) turns it round at the space.
+    ''' </summary>
+    <Fact>
+    Public Sub DateTimeStringFollowsTheConsoleClockAndFormats()
+        Dim iOld = {Gi_Inbound(45), Gi_Inbound(46), Gi_Inbound(47)}
+        Dim bEng = Gb_English_Unit
+        Try
+            Gi_Inbound(45) = 1103 : Gi_Inbound(46) = 2115 : Gi_Inbound(47) = 315
+            Gb_English_Unit = False
+            Assert.Equal("03/21/11 3:03:15 PM", Get_Proper_Date_Time_String())
+            Assert.Equal("3:03:15 PM - 03/21/11", Trim(Get_Display_DT()))
+            Gb_dd_mm_yy = True : Gb_Military_Time_Format = True
+            Gi_Inbound(46) = 2100
+            Assert.Equal("21/03/11 00:03:15", Get_Proper_Date_Time_String())
+        Finally
+            Gb_dd_mm_yy = False : Gb_Military_Time_Format = False : Gb_English_Unit = bEng
+            Gi_Inbound(45) = iOld(0) : Gi_Inbound(46) = iOld(1) : Gi_Inbound(47) = iOld(2)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Editing the screen enables Accept, Accept saves the settings file, and a row's test button
+    ''' mails its address through the saved server, port and login (a receiver on 127.0.0.1 here).
+    ''' </summary>
+    <Fact>
+    Public Sub NotificationScreenSavesAndSendsATestEmail()
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim sLog As New System.Text.StringBuilder
+        Dim th As New Thread(Sub() SmtpSession(l, sLog))
+        th.Start()
+        UI.Run(Sub()
+                   KeepFile(Gs_Ext_Notification_File,
+                       Sub()
+                           Dim a As New Alamr_Notification
+                           a.Show()
+                           WaitFor(Function() False, 700)
+                           a.TextBox_Mail_Server_Add.Text = "127.0.0.1"
+                           a.TextBox_Port.Text = CStr(CType(l.LocalEndpoint, IPEndPoint).Port)
+                           a.TextBox_From.Text = "program@example.test"
+                           a.TextBox_User_Name.Text = "tester"
+                           a.TextBox_Email_2.Text = "row2@example.test"
+                           Assert.True(WaitFor(Function() a.Button_Accept.Enabled))
+                           a.Button_Accept.PerformClick()
+                           Assert.Contains("row2@example.test", File.ReadAllText(Gs_Ext_Notification_File))
+                           a.Button_E2.PerformClick()
+                           Assert.True(WaitFor(Function() Not th.IsAlive, 10000))
+                           a.Dispose()
+                       End Sub)
+                   Read_Gs_Notification_File()
+               End Sub)
+        l.Stop()
+        Dim s = sLog.ToString()
+        Assert.Contains("RCPT TO:<row2@example.test>", s)
+        Assert.Contains(Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("tester")), s)
+    End Sub
+
+    ''' <summary>A plain SMTP receiver for one session, with AUTH LOGIN, that logs every line.</summary>
+    Private Shared Sub SmtpSession(ByVal l As TcpListener, ByVal sLog As System.Text.StringBuilder)
+        Using c = l.AcceptTcpClient()
+            Dim r As New StreamReader(c.GetStream())
+            Dim w As New StreamWriter(c.GetStream()) With {.NewLine = vbCrLf, .AutoFlush = True}
+            w.WriteLine("220 ready")
+            Dim sLine = r.ReadLine(), bData = False
+            Do Until sLine Is Nothing
+                sLog.AppendLine(sLine)
+                If bData Then
+                    If sLine = "." Then bData = False : w.WriteLine("250 ok")
+                ElseIf sLine.StartsWith("EHLO") Then
+                    w.WriteLine("250-here") : w.WriteLine("250 AUTH LOGIN")
+                ElseIf sLine.StartsWith("AUTH") Then
+                    w.WriteLine("334 VXNlcm5hbWU6") : sLog.AppendLine(r.ReadLine())
+                    w.WriteLine("334 UGFzc3dvcmQ6") : sLog.AppendLine(r.ReadLine())
+                    w.WriteLine("235 ok")
+                ElseIf sLine = "DATA" Then
+                    bData = True : w.WriteLine("354 go")
+                ElseIf sLine = "QUIT" Then
+                    w.WriteLine("221 bye") : Exit Do
+                Else
+                    w.WriteLine("250 ok")
+                End If
+                sLine = r.ReadLine()
+            Loop
+        End Using
+    End Sub
+
+    ''' <summary>Save to SDRAM queues its sector in slot 18 and waits until that slot is sent.</summary>
+    <Fact>
+    Public Sub DebugSaveWaitsForItsOwnSlot()
+        UI.Run(Sub() KeepFile(Debug.sTX_FILE_NAME, Sub()
+                   Dim d As New Debug
+                   d.Show()
+                   Dim sSent As String = ""
+                   Dim tm As New System.Windows.Forms.Timer With {.Interval = 200}
+                   AddHandler tm.Tick, Sub()
+                                           tm.Dispose()
+                                           sSent = Gs_TX_Queue(18) : Gs_TX_Queue(18) = ""
+                                       End Sub
+                   tm.Start()
+                   d.Button_Save.PerformClick()
+                   d.Dispose()
+                   Assert.StartsWith("U00000401 D YYY", sSent)
+                   Assert.Equal(12 + 508, Len(sSent))
+               End Sub))
+    End Sub
+End Class
