@@ -42,11 +42,12 @@ Public Class ConfigAndScreensTests
     <Fact>
     Public Sub ConfigFromMainFormSavesTheConsoleAddress()
         UI.Run(Sub()
-                   Dim sIP = Gs_CFG_Target_IP, sPort = Gs_CFG_Target_Port
+                   Dim sIP As String = "", sPort As String = ""
                    KeepFile("C:\Apex_5\XC5000_Config.txt",
                        Sub()
-                           Dim f = WelteTra.My.Forms.WelteTra
+                           Dim f = Global.WelteTra.My.Forms.WelteTra
                            f.Show()
+                           sIP = Gs_CFG_Target_IP : sPort = Gs_CFG_Target_Port
                            Dim sShown As String = ""
                            OnDialog(Of Config)(Sub(c)
                                                    sShown = c.TextBox_IP.Text & ":" & c.TextBox_Port.Text
@@ -102,7 +103,7 @@ Public Class ConfigAndScreensTests
     Public Sub AlarmLimitErrorShowsErrorScreenWithItsMessage()
         UI.Run(Sub()
                    Dim bEng = Gb_English_Unit
-                   Dim f = WelteTra.My.Forms.WelteTra
+                   Dim f = Global.WelteTra.My.Forms.WelteTra
                    f.Show()
                    Gb_English_Unit = True
                    f.RadioButton_AL_Disabled.Checked = False
