@@ -484,33 +484,8 @@ Partial Public Class Audit
             'Save validation string
             sTemp = sTemp & "'File Validation String:',"
 
-            'Get validation string and drop its last character
-            sValidationString = Get_Validation_String(sTemp2, 0, 0)
-            sValidationString = Strings.Left(sValidationString, Len(sValidationString) - 1)
-            ' The new last character must be a digit, because its value becomes the shift offset.
-            ' A character below '0' makes CByte overflow: the outer Catch shows the save error and
-            ' no file is created.
-            byTemp1 = CByte(AscW(Strings.Right(sValidationString, 1)) - &H30)
-
-            sTempHolder = ""
-            'Add the rest of the string to the validation string
-            For j = 2 To Len(sValidationString) - 1
-                byTemp2 = CByte(AscW(Mid$(sValidationString, j, 1)))
-                byTemp3 = &H30
-                byTemp4 = CByte(byTemp2 - byTemp3)
-                byTemp4 = CByte(byTemp4 + byTemp1)
-                If byTemp4 > 9 Then byTemp4 = CByte(byTemp4 - &HA)
-
-                sTempHolder = sTempHolder & CStr(byTemp4)
-            Next j
-
-            ' Apostrophes are stripped from both hashes before joining, and the finished key is
-            ' written between apostrophes. The key is hash-of-hash, then hash, then the shifted
-            ' digits, then the offset digit, all passed through Get_Val_Key with "G".
-            sTemp3 = No_Quote(Get_Validation_String(sTempHolder, 0, 0))
-            sTemp4 = No_Quote(Get_Validation_String(sTemp3, 0, 0))
-            sValidationKey = (sTemp4 & sTemp3 & sTempHolder & byTemp1)
-            sValidationKey = Get_Val_Key(sValidationKey, "G")
+            'Get validation key (the same steps File_Validation_Result repeats)
+            sValidationKey = Get_Audit_File_Key(sTemp2)
 
             'Add validation strings
             sTemp = sTemp & "'" & sValidationKey & "'"
@@ -541,24 +516,6 @@ Partial Public Class Audit
 
     End Sub
 
-    'Strips quote from string
-    Public Function No_Quote(ByVal sTemp As Object) As String
-
-        Dim sTempHolder As String = ""
-
-        ' Only apostrophes are removed; double quotes stay. Nothing gives an empty string because
-        ' Len(Nothing) is 0.
-        For i = 1 To Len(sTemp)
-            If Mid(sTemp, i, 1) <> "'" Then
-
-                sTempHolder = sTempHolder & Mid(sTemp, i, 1)
-
-            End If
-        Next i
-
-        No_Quote = sTempHolder
-
-    End Function
 
 #End Region
 

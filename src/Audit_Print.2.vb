@@ -4,6 +4,41 @@ Partial Public Class Audit_Print
     Inherits Form
 
     ''' <summary>
+    ''' The next field of Gs_Str_2_Print, which Audit.Assemble_String fills just before this form
+    ''' opens: the field and its separator (Gs_Member_Sep) are taken off the front, the last field
+    ''' is the rest, and "" comes back once it is empty.
+    ''' </summary>
+    Private Function Get_Str() As String
+        Dim iPos As Integer = InStr(Gs_Str_2_Print, Gs_Member_Sep)
+        If iPos = 0 Then
+            Get_Str = Gs_Str_2_Print & ""
+            Gs_Str_2_Print = ""
+        Else
+            Get_Str = Strings.Left(Gs_Str_2_Print, iPos - 1)
+            Gs_Str_2_Print = Mid(Gs_Str_2_Print, iPos + Len(Gs_Member_Sep))
+        End If
+    End Function
+
+    ''' <summary>
+    ''' The program and console firmware versions, as Save_Audit writes them in the audit file.
+    ''' </summary>
+    Private Function Software_Firmware() As String
+        Software_Firmware = "Software/Firmware: " & Gs_Version
+        If Gi_Main_Version > 0 Then Software_Firmware = Software_Firmware & "-" & CStr(Gi_Main_Version)
+    End Function
+
+    Private Sub Audit_Print_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Populate_Screen()
+    End Sub
+
+    ''' <summary>
+    ''' Once on screen, the audit is saved to the .bmp file named in its first field.
+    ''' </summary>
+    Private Sub Audit_Print_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+        Print2File(sFilename)
+    End Sub
+
+    ''' <summary>
     ''' Fills every control on the audit form from the saved audit, one stored value per field, in a
     ''' fixed order.
     ''' </summary>
@@ -407,29 +442,17 @@ Partial Public Class Audit_Print
         ' panel's full scrollable display area.
         Dim bm As New Bitmap(Panel_Main.DisplayRectangle.Width, Panel_Main.DisplayRectangle.Height)
 
-        Dim GGG As Graphics = Graphics.FromImage(bm)
-
-        Dim hdc As IntPtr = GGG.GetHdc
-
-        ' &H317 is WM_PRINT, which asks the panel to draw itself into the bitmap's device context.
-        ' &H36 combines the EDrawingOptions flags: 2 + 4 + 16 + 32 = 54, meaning non-client area,
-        ' client area, children and owned windows.
-        SendMessage(Panel_Main.Handle, &H317, hdc, &H36)
-
-        ' The Graphics object cannot be used while its device context is held, so the handle is
-        ' released before the bitmap is saved.
-        GGG.ReleaseHdc(hdc)
+        ' The panel draws itself and its children into the bitmap.
+        Panel_Main.DrawToBitmap(bm, New Rectangle(0, 0, bm.Width, bm.Height))
 
         Try
-            ' No image format is passed, so the file type does not follow the file name's
-            ' extension. A failed save only shows a message, and the caller is not told.
-            bm.Save(sFilename)
+            ' A failed save only shows a message, and the caller is not told.
+            bm.Save(sFilename, System.Drawing.Imaging.ImageFormat.Bmp)
         Catch ex As Exception
             MsgBox("ERROR: Unable to save to file_: " & sFilename)
         End Try
 
-        GGG.Dispose()
-        GGG = Nothing
+        bm.Dispose()
         bm = Nothing
 
     End Sub

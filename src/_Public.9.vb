@@ -587,5 +587,150 @@ Partial Module _Public
         Return ""
     End Function
 
+    '==========================================================================================
+    ' Console audit (Audit, Audit_Print, Pre_Console_Audit)
+    '==========================================================================================
+
+    ''' <summary>
+    ''' Zeroes the console's dry gas meter volume; the Audit timer repeats it until the volume
+    ''' reads zero.
+    ''' </summary>
+    Public Sub Clr_DGM_Encoder()
+        Gs_TX_Queue(Gi_Q_CMD_ZERO_DGM) = Gc_CMD_ZERO_DGM & "0000"
+    End Sub
+
+    ''' <summary>
+    ''' Gives the console the Delta H (mm H2O) its own flow control is to hold, sent in tenths of a
+    ''' mm: 12 gives "h0120". 0 sends "h0000", which ends it and hands the valves back to the PC.
+    ''' </summary>
+    Public Sub Manual_Flow(ByVal iDel_H_Target As Integer)
+        Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET) = Gc_CMD_SET_MANUAL_DEL_H_TARGET & Format(iDel_H_Target * 10, "0000")
+    End Sub
+
+    ''' <summary>
+    ''' Stands for a line break of the audit notes in the audit file, where the notes take one line.
+    ''' </summary>
+    Public Const Gs_NOTES_NEW_LINE As String = "<CR>"
+
+    ''' <summary>
+    ''' Puts the audit notes on one line of the audit file: line breaks become Gs_NOTES_NEW_LINE and
+    ''' tabs (part of the cell delimiter) become spaces.
+    ''' </summary>
+    Public Function format_notes(ByVal sNotes As String) As String
+        sNotes = Replace(Replace(Replace(sNotes & "", vbCrLf, Gs_NOTES_NEW_LINE), vbCr, Gs_NOTES_NEW_LINE), vbLf, Gs_NOTES_NEW_LINE)
+        Return Replace(sNotes, vbTab, " ")
+    End Function
+
+    ''' <summary>
+    ''' The notes of an audit file line as format_notes wrote them between quotes, line breaks
+    ''' restored; "" when the line holds no quoted text.
+    ''' </summary>
+    Public Function Extract_Audit_Notes(ByVal sLine As String) As String
+        Dim iFirst As Integer = InStr(sLine, Chr(34))
+        Dim iLast As Integer = InStrRev(sLine & "", Chr(34))
+        If iLast <= iFirst Then Return ""
+        Return Replace(Mid(sLine, iFirst + 1, iLast - iFirst - 1), Gs_NOTES_NEW_LINE, vbCrLf)
+    End Function
+
+    ''' <summary>
+    ''' Checksum of sText from character iStart + 1 on, iLen characters (0 = to the end): the
+    ''' CRC-16 of its UTF-8 bytes as five digits between apostrophes, e.g. "'04711'".
+    ''' </summary>
+    Public Function Get_Validation_String(ByVal sText As String, ByVal iStart As Integer, ByVal iLen As Integer) As String
+        If iLen = 0 Then iLen = Len(sText) - iStart
+        Dim byData() As Byte = System.Text.Encoding.UTF8.GetBytes(Mid(sText & "", iStart + 1, iLen))
+        Return "'" & Format(Calculate_CRC16(byData, byData.Length - 1), "00000") & "'"
+    End Function
+
+    ''' <summary>
+    ''' Mode "G" makes the stored key from the digits of the validation steps: each digit, moved on
+    ''' by its place, becomes a letter A to J ("0123" gives "ACEG"). Other modes return sKey.
+    ''' </summary>
+    Public Function Get_Val_Key(ByVal sKey As String, ByVal sMode As String) As String
+        Dim sOut As String = ""
+        If sMode <> "G" Then Return sKey
+        For i = 1 To Len(sKey)
+            sOut = sOut & Chr(65 + (Val(Mid(sKey, i, 1)) + i - 1) Mod 10)
+        Next
+        Return sOut
+    End Function
+
+    ''' <summary>
+    ''' The validation key of an audit file's text (all that comes before its "'File Validation
+    ''' String:'," line), as Save_Audit writes it and File_Validation_Result checks it.
+    ''' </summary>
+    Public Function Get_Audit_File_Key(ByVal sTemp2 As String) As String
+        Dim sValidationString As String
+        Dim sValidationKey As String
+        Dim sTempHolder As String
+        Dim sTemp3 As String
+        Dim sTemp4 As String
+        Dim byTemp1, byTemp2, byTemp3, byTemp4 As Byte
+
+        'Get validation string and drop its last character
+        sValidationString = Get_Validation_String(sTemp2, 0, 0)
+        sValidationString = Strings.Left(sValidationString, Len(sValidationString) - 1)
+        ' The new last character must be a digit, because its value becomes the shift offset.
+        ' A character below '0' makes CByte overflow, which Save_Audit reports as a save error.
+        byTemp1 = CByte(AscW(Strings.Right(sValidationString, 1)) - &H30)
+
+        sTempHolder = ""
+        'Add the rest of the string to the validation string
+        For j = 2 To Len(sValidationString) - 1
+            byTemp2 = CByte(AscW(Mid$(sValidationString, j, 1)))
+            byTemp3 = &H30
+            byTemp4 = CByte(byTemp2 - byTemp3)
+            byTemp4 = CByte(byTemp4 + byTemp1)
+            If byTemp4 > 9 Then byTemp4 = CByte(byTemp4 - &HA)
+
+            sTempHolder = sTempHolder & CStr(byTemp4)
+        Next j
+
+        ' Apostrophes are stripped from both hashes before joining, and the finished key is
+        ' written between apostrophes. The key is hash-of-hash, then hash, then the shifted
+        ' digits, then the offset digit, all passed through Get_Val_Key with "G".
+        sTemp3 = No_Quote(Get_Validation_String(sTempHolder, 0, 0))
+        sTemp4 = No_Quote(Get_Validation_String(sTemp3, 0, 0))
+        sValidationKey = (sTemp4 & sTemp3 & sTempHolder & byTemp1)
+        sValidationKey = Get_Val_Key(sValidationKey, "G")
+        Return sValidationKey
+    End Function
+
+    'Strips quote from string
+    Public Function No_Quote(ByVal sTemp As Object) As String
+
+        Dim sTempHolder As String = ""
+
+        ' Only apostrophes are removed; double quotes stay. Nothing gives an empty string because
+        ' Len(Nothing) is 0.
+        For i = 1 To Len(sTemp)
+            If Mid(sTemp, i, 1) <> "'" Then
+
+                sTempHolder = sTempHolder & Mid(sTemp, i, 1)
+
+            End If
+        Next i
+
+        No_Quote = sTempHolder
+
+    End Function
+
+    ''' <summary>
+    ''' Checks an audit file against the key Save_Audit wrote at its end: "YES" when it matches,
+    ''' "NO" when the text was changed, else "NO VALIDATION STRING" or "UNABLE TO READ FILE".
+    ''' </summary>
+    Public Function File_Validation_Result(ByVal sFileName As String) As String
+        Const sMARK As String = "'File Validation String:',"
+        Dim sText As String
+        Try
+            sText = File.ReadAllText(sFileName)
+        Catch ex As Exception
+            Return "UNABLE TO READ FILE"
+        End Try
+        Dim iPos As Integer = InStrRev(sText, sMARK)
+        If iPos = 0 Then Return "NO VALIDATION STRING"
+        If Trim(Mid(sText, iPos + Len(sMARK))) = "'" & Get_Audit_File_Key(Strings.Left(sText, iPos - 1)) & "'" Then Return "YES"
+        Return "NO"
+    End Function
 
 End Module
