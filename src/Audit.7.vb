@@ -420,11 +420,11 @@ Partial Public Class Audit
     ''' <summary>
     ''' The Pos and Neg boxes exclude each other, but both may be unchecked.
     ''' </summary>
-    Private Sub CheckBox_Dis_From_Orifice_Pos_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox_Dis_From_Orifice_Pos_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Dis_From_Orifice_Pos.CheckedChanged
         If (CheckBox_Dis_From_Orifice_Pos.Checked = True) Then CheckBox_Dis_From_Orifice_Neg.Checked = False
     End Sub
 
-    Private Sub CheckBox_Dis_From_Orifice_Neg_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox_Dis_From_Orifice_Neg_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Dis_From_Orifice_Neg.CheckedChanged
         If (CheckBox_Dis_From_Orifice_Neg.Checked = True) Then CheckBox_Dis_From_Orifice_Pos.Checked = False
     End Sub
 
@@ -463,13 +463,13 @@ Partial Public Class Audit
     ''' Unlike buttons 2 and 3, this handler calls Set_Vales_2_DGM_Audit on uncheck as well as on
     ''' check.
     ''' </summary>
-    Private Sub RadioButton_Enable_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton_Enable_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Enable_1.CheckedChanged
         If (RadioButton_Enable_1.Checked = True) Then Call DGM_Init_1()
         Call Set_Vales_2_DGM_Audit()
 
     End Sub
 
-    Private Sub RadioButton_Enable_2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton_Enable_2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Enable_2.CheckedChanged
         If (RadioButton_Enable_2.Checked = True) Then
             Panel_DGM_B2.Enabled = True
             Call DGM_Init_2()
@@ -477,7 +477,7 @@ Partial Public Class Audit
         End If
     End Sub
 
-    Private Sub RadioButton_Enable_3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton_Enable_3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Enable_3.CheckedChanged
         If (RadioButton_Enable_3.Checked = True) Then
             Panel_DGM_B3.Enabled = True
             Call DGM_Init_3()
@@ -528,8 +528,8 @@ Partial Public Class Audit
     End Sub
     Public Sub Stop_Everything()
         b_Stop_Flow_Flag = True
-        Gi_PWM_Main_Audit = CInt(TrackBar_Main.Value = 0)
-        Gi_PWM_Bypass_Audit = CInt(TrackBar_Bypass.Value = 0)
+        TrackBar_Main.Value = 0 : Gi_PWM_Main_Audit = 0
+        TrackBar_Bypass.Value = 0 : Gi_PWM_Bypass_Audit = 0
         Gi_Del_H_To_Get_To = 0
 
     End Sub

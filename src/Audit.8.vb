@@ -52,7 +52,7 @@ Partial Public Class Audit
     ''' Box 1 drives boxes 2 and 3 to its own state. Changing box 2 or 3 directly never changes box
     ''' 1, so the three can differ.
     ''' </summary>
-    Private Sub CheckBox_Vol_Already_Std_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox_Vol_Already_Std_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Vol_Already_Std_1.CheckedChanged
         If CheckBox_Vol_Already_Std_1.Checked = True Then
             CheckBox_Vol_Already_Std_2.Checked = True
             CheckBox_Vol_Already_Std_3.Checked = True
