@@ -579,33 +579,33 @@ Partial Public Class Audit
                 ' Readings are narrowed to Single before they are formatted.
                 Dim TCvac As Single
 
-                ' Rows 1 to 8 are AUX, Stack, Probe, Oven, Filter, Exit, Spare and DGM. The TC_2
-                ' set in Case 4 uses the same order.
+                ' Rows 1 to 8 are Stack, Probe, Oven, Filter, Exit, AUX, DGM and Spare, the numbers
+                ' of the row controls, as saved and printed. The TC_2 set in Case 4 uses the same order.
                 For k1 = 1 To 8
 
                     If k1 = 1 Then
-                        TCvac = Gd_TC_AUX
-                    End If
-                    If k1 = 2 Then
                         TCvac = Gd_TC_Stack
                     End If
-                    If k1 = 3 Then
+                    If k1 = 2 Then
                         TCvac = Gd_TC_Probe
                     End If
-                    If k1 = 4 Then
+                    If k1 = 3 Then
                         TCvac = Gd_TC_Oven
                     End If
-                    If k1 = 5 Then
+                    If k1 = 4 Then
                         TCvac = Gd_TC_Filter
                     End If
-                    If k1 = 6 Then
+                    If k1 = 5 Then
                         TCvac = Gd_TC_Exit
                     End If
+                    If k1 = 6 Then
+                        TCvac = Gd_TC_AUX
+                    End If
                     If k1 = 7 Then
-                        TCvac = Gd_TC_Spare
+                        TCvac = Gd_TC_DGM
                     End If
                     If k1 = 8 Then
-                        TCvac = Gd_TC_DGM
+                        TCvac = Gd_TC_Spare
                     End If
 
                     If b_Local_English = True Then
@@ -704,28 +704,28 @@ Partial Public Class Audit
                 For k1 = 1 To 8
 
                     If k1 = 1 Then
-                        TCvac = Gd_TC_AUX
-                    End If
-                    If k1 = 2 Then
                         TCvac = Gd_TC_Stack
                     End If
-                    If k1 = 3 Then
+                    If k1 = 2 Then
                         TCvac = Gd_TC_Probe
                     End If
-                    If k1 = 4 Then
+                    If k1 = 3 Then
                         TCvac = Gd_TC_Oven
                     End If
-                    If k1 = 5 Then
+                    If k1 = 4 Then
                         TCvac = Gd_TC_Filter
                     End If
-                    If k1 = 6 Then
+                    If k1 = 5 Then
                         TCvac = Gd_TC_Exit
                     End If
+                    If k1 = 6 Then
+                        TCvac = Gd_TC_AUX
+                    End If
                     If k1 = 7 Then
-                        TCvac = Gd_TC_Spare
+                        TCvac = Gd_TC_DGM
                     End If
                     If k1 = 8 Then
-                        TCvac = Gd_TC_DGM
+                        TCvac = Gd_TC_Spare
                     End If
 
                     If b_Local_English = True Then

@@ -687,6 +687,8 @@ Partial Public Class Audit
                 Exit Sub
             End Try
 
+        Else
+            Exit Sub
         End If
 
         Save_Audit(FileName)

@@ -181,8 +181,9 @@ Partial Public Class Audit
         'TextBox_Vac_Ref(),Label_Vac_Max(), and Label_Vac_Con(),Label_Vac_Min, Label_Vac_Result
 
         TextBox_Vac_Max.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 63), 4)
-        ' Row Temp + 63 = 72, the same row as the maximum vacuum value just above.
-        Label_Vac_Unit2.Text = Get_Str_Inside_Paren(Get_CSV_Member(Gs_Audit_File_Line(Temp + 63), 4))
+        ' Row Temp + 63 = 72, the same row as the maximum vacuum value just above; the unit is in
+        ' the caption, column 3.
+        Label_Vac_Unit2.Text = Get_Str_Inside_Paren(Get_CSV_Member(Gs_Audit_File_Line(Temp + 63), 3))
 
         ' Two vacuum rows, Temp + 64 + i, which are rows 74 and 75.
         For i = 1 To 2
