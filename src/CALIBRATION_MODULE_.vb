@@ -336,4 +336,16 @@ Module Calibration_Module_
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The mean Delta H@ in mm H2O of the five rows of the orifice table (Gammas_Del_H_abs), each
+    ''' stored times 100000 as high * 10000 + low.
+    ''' </summary>
+    Public Function Get_Delta_H_Abs_Average() As Double
+        Dim dSum As Double = 0
+        For i As Integer = Gi_CAL_TABLE_DEL_H_ABS_H_1 To Gi_CAL_TABLE_DEL_H_ABS_H_5 Step 5
+            dSum += (Gi_Calibration_Val_(i) * 10000.0 + Gi_Calibration_Val_(i + 1)) / 100000
+        Next
+        Return dSum / 5
+    End Function
+
 End Module

@@ -5,7 +5,7 @@ Imports System.IO.Ports
 Imports WelteTra.Constants
 Imports WelteTra.VariableArrays._MainForm
 Imports WelteTra.Shared
-Imports _Public.ControlArrayUtils
+Imports WelteTra._Public.ControlArrayUtils
 Imports _Public.Forms
 '~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~~
 

@@ -325,4 +325,73 @@ Partial Public Class Calibrations
         TextBox_Protect.Text = "Valves"
 
     End Sub
+    ''' <summary>
+    ''' Marks the screen "not saved" once Load has filled it (b_Enable), so the changes made while
+    ''' loading do not count.
+    ''' </summary>
+    Private Sub NotSaved()
+        If b_Enable Then Label_Msg.Text = "not saved"
+    End Sub
+
+    ''' <summary>
+    ''' One thermocouple calibration point must be a number the table can hold (-4999 to 5000, see
+    ''' Fill_in_Cal_Temperature_Pts). Shows its own message and returns False when it is not.
+    ''' </summary>
+    Private Function TC_Cal_Validation(ByVal sText As String, ByVal iPoint As Integer) As Boolean
+        sText = Trim(sText)
+        If Is_a_Number(sText) AndAlso Val(sText) >= -4999 AndAlso Val(sText) <= 5000 Then Return True
+        MsgBox("The thermocouple calibration point #" & iPoint & " must be a number between -4999 and 5000.")
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Fills the rest of the screen from the calibration table (Fill_in_Cal_Temperature_Pts does the
+    ''' 11 temperature points): the 88 TC points, the pressure and vacuum points, cm3/pause and the
+    ''' serial numbers and name. Baro, Delta P and Delta H are held in tenths, as the console streams
+    ''' them; vacuum in whole mmHg; cm3/pause times 100000 as high * 10000 + low.
+    ''' </summary>
+    Private Sub Make_Screen_Nicer()
+        For k As Integer = 1 To 88
+            mButtons(k).Text = Gi_Calibration_Val_(k)
+        Next
+        TextBox_Baro_ADC.Text = Gi_Calibration_Val_(Gi_CAL_BARO_ADC)
+        TextBox_Baro_mmHg.Text = Gi_Calibration_Val_(Gi_CAL_BARO_mmHG) / 10
+        TextBox_DeltaP_Hi_ADC.Text = Gi_Calibration_Val_(Gi_CAL_DELTA_P_POS_ADC)
+        TextBox_DeltaP_Hi_cmH2O.Text = Gi_Calibration_Val_(Gi_CAL_DELTA_P_POS_mmH2O) / 10
+        TextBox_DeltaP_Zero_ADC.Text = Gi_Calibration_Val_(Gi_CAL_DELTA_P_ZERO_ADC)
+        TextBox_DeltaP_Zero_cmH2O.Text = Gi_Calibration_Val_(Gi_CAL_DELTA_P_ZERO_mmH2O) / 10
+        TextBox_DeltaP_Lo_ADC.Text = Gi_Calibration_Val_(Gi_CAL_DELTA_P_NEG_ADC)
+        TextBox_DeltaP_Lo_cmH2O.Text = Gi_Calibration_Val_(Gi_CAL_DELTA_P_NEG_mmH2O) / 10
+        TextBox_DeltaH_Hi_ADC.Text = Gi_Calibration_Val_(Gi_CAL_DELTA_H_POS_ADC)
+        TextBox_DeltaH_Hi_cmH2O.Text = Gi_Calibration_Val_(Gi_CAL_DELTA_H_POS_mmH2O) / 10
+        TextBox_DeltaH_Zero_ADC.Text = Gi_Calibration_Val_(Gi_CAL_DELTA_H_ZERO_ADC)
+        TextBox_DeltaH_Zero_cmH2O.Text = Gi_Calibration_Val_(Gi_CAL_DELTA_H_ZERO_mmH2O) / 10
+        TextBox_Vac_Hi_ADC.Text = Gi_Calibration_Val_(Gi_CAL_VAC_HI_ADC)
+        TextBox_Vac_Hi_mmHg.Text = Gi_Calibration_Val_(Gi_CAL_VAC_HI_mmHG)
+        TextBox_Vac_Zero_ADC.Text = Gi_Calibration_Val_(Gi_CAL_VAC_LO_ADC)
+        TextBox_Vac_Zero_mmHg.Text = Gi_Calibration_Val_(Gi_CAL_VAC_LO_mmHG)
+        TextBox_DGM_cm3_pause.Text = (Gi_Calibration_Val_(Gi_CAL_CM3_PAUSE_H) * 10000.0 + Gi_Calibration_Val_(Gi_CAL_CM3_PAUSE_L)) / 100000
+        TextBox_Console_SN.Text = Trim(Gs_Console_Serial_Number)
+        TextBox_DGM_A_SN.Text = Trim(Gs_DGM_Serial_Number)
+        TextBox_User_Assigned_Console_Name.Text = Trim(Gs_User_Assigned_Console_Name)
+    End Sub
+
+    ''' <summary>
+    ''' User mode: the pump and valves on this screen drive the console by hand. The trackbars start
+    ''' where the valves were last set, and Timer1 hands them on to Trans_Valves.
+    ''' </summary>
+    Private Sub Set_Flow_Control_2_Manual()
+        Pump_Trackbar_(True)
+        Button_DGM_Orifice_Cal.Enabled = True
+        TrackBar_Main.Value = Math.Max(TrackBar_Main.Minimum, Math.Min(TrackBar_Main.Maximum, Gi_PWM_Main))
+        TrackBar_Bypass.Value = Math.Max(TrackBar_Bypass.Minimum, Math.Min(TrackBar_Bypass.Maximum, Gi_PWM_Bypass))
+    End Sub
+
+    ''' <summary>
+    ''' Enables or disables the pump radios and both valve trackbars with their step buttons.
+    ''' </summary>
+    Private Sub Pump_Trackbar_(ByVal bEnable As Boolean)
+        Panel_Pump_Cntl.Enabled = bEnable
+        Panel_Valves_Controls.Enabled = bEnable
+    End Sub
 End Class

@@ -277,19 +277,19 @@ Public Class K_Factor_Cal
         Gs_Run_Profile(83) = TextBox_Pm.Text
 
         Gs_Run_Profile(92) = TextBox_Orifice_Coeff.Text
-        Gs_Run_Profile(78) = Left(Gs_Run_Profile(78), 9) '30 characters on info file.. cal's need 8 char... and a space
-        Gs_Run_Profile(92) = Left(Gs_Run_Profile(92), 9)
+        Gs_Run_Profile(78) = Strings.Left(Gs_Run_Profile(78), 9) '30 characters on info file.. cal's need 8 char... and a space
+        Gs_Run_Profile(92) = Strings.Left(Gs_Run_Profile(92), 9)
 
         Gs_Run_Profile(76) = TextBox_Cp.Text
-        Gs_Run_Profile(76) = Left(Gs_Run_Profile(76), 9)
+        Gs_Run_Profile(76) = Strings.Left(Gs_Run_Profile(76), 9)
 
         ' This stores the fraction form of the percent in the box, e.g. 18 becomes 0.18.
         Gs_Run_Profile(86) = CStr(Val(TextBox_Bws.Text) / 100)
 
-        Gs_Run_Profile(86) = Left(Gs_Run_Profile(86), 9)
+        Gs_Run_Profile(86) = Strings.Left(Gs_Run_Profile(86), 9)
 
         Gs_Run_Profile(10) = TextBox_Md.Text
-        Gs_Run_Profile(10) = Left(Gs_Run_Profile(10), 9)
+        Gs_Run_Profile(10) = Strings.Left(Gs_Run_Profile(10), 9)
         Gs_Run_Profile(93) = Label_K.Text
         Gf_Nozzle_Size_Selected = Gs_Run_Profile(88)
         Gf_Orifice_Coefficient = Gs_Run_Profile(92)
@@ -322,7 +322,7 @@ Public Class K_Factor_Cal
             Gs_Run_Profile(108) = "Manual"
         End If
         Gs_Run_Profile(112) = Trim(Label_K_Manual.Text)
-        Gs_Run_Profile(112) = Left(Gs_Run_Profile(112), 9)
+        Gs_Run_Profile(112) = Strings.Left(Gs_Run_Profile(112), 9)
         ' The profile is saved before the info file is updated and before Do_exit disposes the
         ' form.
         Run_Profile_Save(Gs_Default_Profile, "k")

@@ -600,4 +600,34 @@ Partial Module _Public
 
 #End Region
 
+    ''' <summary>
+    ''' Control arrays by name, as the forms use them.
+    ''' </summary>
+    Public Class ControlArrayUtils
+        ''' <summary>
+        ''' Returns the direct children of oContainer named sPrefix &amp; number &amp; sSuffix, each at the index
+        ''' of its number (unused indices are Nothing), in an array of the controls' own type so that
+        ''' it can be assigned to a Button(), Label() or TextBox() field. Nothing when none matches.
+        ''' </summary>
+        Public Shared Function getControlArray(ByVal oContainer As Control, ByVal sPrefix As String, ByVal sSuffix As String) As Object
+            Dim oFound As New Dictionary(Of Integer, Control)
+            Dim oType As Type = Nothing
+            Dim oMatch As System.Text.RegularExpressions.Match
+            For Each oCtl As Control In oContainer.Controls
+                oMatch = System.Text.RegularExpressions.Regex.Match(oCtl.Name, "^" & System.Text.RegularExpressions.Regex.Escape(sPrefix) & "([0-9]+)" & System.Text.RegularExpressions.Regex.Escape(sSuffix) & "$")
+                If oMatch.Success Then
+                    oFound(CInt(oMatch.Groups(1).Value)) = oCtl
+                    ' Controls of mixed types go into a Control array.
+                    If oType Is Nothing Then oType = oCtl.GetType() Else If oType IsNot oCtl.GetType() Then oType = GetType(Control)
+                End If
+            Next
+            If oType Is Nothing Then Return Nothing
+            Dim aCtls As Array = Array.CreateInstance(oType, oFound.Keys.Max() + 1)
+            For Each oPair In oFound
+                aCtls.SetValue(oPair.Value, oPair.Key)
+            Next
+            Return aCtls
+        End Function
+    End Class
+
 End Module
