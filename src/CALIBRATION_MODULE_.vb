@@ -304,23 +304,7 @@ Module Calibration_Module_
                         sTmp2 = sTmp2 & sTmp & CStr(Gi_Calibration_Val_(i)) & vbNewLine
                 End Select
             Next i
-            '	calculate the CRC for calibration data
-            x = 0
-            ' The checksum is built only from the body text in sTmp2, not from the header, so any
-            ' change to labels, padding, numbering or line endings changes the stored value. Each
-            ' character adds its Asc code, and one subtraction of 65536 pulls the running sum back
-            ' under that limit. For example, a body of "AB" sums to 65 + 66 = 131.
-            For i = 1 To Len(sTmp2)
-                x = x + Asc(Mid(sTmp2, i, 1))
-                If (x > 65535) Then
-                    x = x - 65536
-                End If
-            Next i
-            ' The cCRC result is passed through Val and CInt, so it is rounded to an Integer, and
-            ' 323 is added before the single wrap below. Only one 65536 is taken off, so x ends
-            ' within 0 to 65535 only while the running sum plus this term stays below 131072.
-            x = x + (CInt(Val(cCRC(sTmp2))) + 323)
-            If x > 65535 Then x = x - 65536
+            x = Cal_File_CRC(sTmp2)
             ' Write a string to the file.
             sFile.Write("XC5000 - Calibration Table Ver:90829-90829  Console_SR#:" & Trim(Gs_Console_Serial_Number) & "  Date:" & Get_Proper_Date_Time_String() & " | File CRC:\" & x & "\" & vbNewLine)
             sFile.Write(sTmp2)
@@ -337,6 +321,32 @@ Module Calibration_Module_
     End Sub
 
     ''' <summary>
+    ''' The file CRC that Save_Calibrations writes in the header line and Restore_From_File checks,
+    ''' over the body (the lines after the header, each ending in vbNewLine).
+    ''' </summary>
+    Public Function Cal_File_CRC(ByVal sTmp2 As String) As Integer
+        Dim i, x As Integer
+        '	calculate the CRC for calibration data
+        x = 0
+        ' The checksum is built only from the body text in sTmp2, not from the header, so any
+        ' change to labels, padding, numbering or line endings changes the stored value. Each
+        ' character adds its Asc code, and one subtraction of 65536 pulls the running sum back
+        ' under that limit. For example, a body of "AB" sums to 65 + 66 = 131.
+        For i = 1 To Len(sTmp2)
+            x = x + Asc(Mid(sTmp2, i, 1))
+            If (x > 65535) Then
+                x = x - 65536
+            End If
+        Next i
+        ' The cCRC result is passed through Val and CInt, so it is rounded to an Integer, and
+        ' 323 is added before the single wrap below. Only one 65536 is taken off, so x ends
+        ' within 0 to 65535 only while the running sum plus this term stays below 131072.
+        x = x + (CInt(Val(cCRC(sTmp2))) + 323)
+        If x > 65535 Then x = x - 65536
+        Return x
+    End Function
+
+    ''' <summary>
     ''' The mean Delta H@ in mm H2O of the five rows of the orifice table (Gammas_Del_H_abs), each
     ''' stored times 100000 as high * 10000 + low.
     ''' </summary>
@@ -346,6 +356,24 @@ Module Calibration_Module_
             dSum += (Gi_Calibration_Val_(i) * 10000.0 + Gi_Calibration_Val_(i + 1)) / 100000
         Next
         Return dSum / 5
+    End Function
+
+    ''' <summary>
+    ''' Positions 1-994 of the console's calibration image (what "G" returns after "C"), sent after
+    ''' "C" to save the table: Gi_Calibration_Val_(0..199) as 4 hex digits each, "00", then the
+    ''' console serial and DGM serial (16 bytes each) and the user console name (64 bytes), each
+    ''' byte as 2 hex digits, padded with spaces.
+    ''' </summary>
+    Public Function Cal_String_TX() As String
+        Dim sTX As New System.Text.StringBuilder
+        For i As Integer = 0 To 199
+            sTX.Append(Strings.Right("000" & Hex(Gi_Calibration_Val_(i) And &HFFFF), 4))
+        Next
+        sTX.Append("00")
+        For Each c As Char In UniformLen(Gs_Console_Serial_Number, 16) & UniformLen(Gs_DGM_Serial_Number, 16) & UniformLen(Gs_User_Assigned_Console_Name, 64)
+            sTX.Append(Strings.Right("0" & Hex(Asc(c) And &HFF), 2))
+        Next
+        Return sTX.ToString
     End Function
 
 End Module

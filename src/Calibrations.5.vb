@@ -394,4 +394,199 @@ Partial Public Class Calibrations
         Panel_Pump_Cntl.Enabled = bEnable
         Panel_Valves_Controls.Enabled = bEnable
     End Sub
+    ''' <summary>
+    ''' Refreshes the live raw readings (the type 1 frames the facilitator asks for while
+    ''' Gb_Alive_Calibration is set), hands the pump and valves on this screen to Trans_Valves in
+    ''' user mode, and opens Save / Save To File / Restore once the enable password is typed in
+    ''' TextBox_Protect.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' Raw words of the channels Aux, Stack, Probe, Oven, Filter, Exit, DGM, Spare (see Get_TCs).
+        Dim aTC_Word() As Integer = {0, 10, 8, 6, 4, 2, 0, 12, 14}
+
+        If Not b_Enable Then Exit Sub
+        For i As Integer = 1 To 8
+            TextBox_TC(i).Text = Gi_Inbound(aTC_Word(i))
+        Next
+        TextBox_Baro.Text = Gi_Inbound(21)
+        TextBox_Delta_P.Text = Gi_Inbound(23)
+        TextBox_Delta_H.Text = Gi_Inbound(25)
+        TextBox_Vac_A.Text = Gi_Inbound(27)
+        Label_Del_H_in.Text = Format4Two(Conv_mm2in(Gd_Delta_H))
+        Label_Main.Text = TrackBar_Main.Value
+        Label_By_Pass.Text = TrackBar_Bypass.Value
+
+        If Panel_Valves_Controls.Enabled Then
+            Gi_PWM_Main_Cal = TrackBar_Main.Value
+            Gi_PWM_Bypass_Cal = TrackBar_Bypass.Value
+            Gb_Pump_Cal = RadioButton_ON.Checked
+            Gi_Audit_Cal_Manual_Control = 4
+            Gi_Alive_TX_Cal_n_Audit = 5
+        End If
+
+        If TextBox_Protect.Text = s_Password_Enable Then Panel_Enable.Enabled = True
+    End Sub
+
+    Private Sub TextBox_Console_SN_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Console_SN.TextChanged, TextBox_DGM_A_SN.TextChanged, TextBox_DGM_cm3_pause.TextChanged, TextBox_User_Assigned_Console_Name.TextChanged
+        NotSaved()
+    End Sub
+
+    ''' <summary>
+    ''' Copies the screen into the calibration table and the serial numbers, the reverse of
+    ''' Fill_in_Cal_Temperature_Pts and Make_Screen_Nicer. The Gammas_Del_H_abs slots stay as they are.
+    ''' </summary>
+    Private Sub Screen_2_Cal_Table()
+        Dim K As Long
+
+        For i As Integer = 1 To 88
+            Gi_Calibration_Val_(i) = CInt(Val(mButtons(i).Text))
+        Next
+        ' Negative temperature points are kept plus 10000 (see Fill_in_Cal_Temperature_Pts).
+        TextBox_Cal_Pts = ControlArrayUtils.getControlArray(Me, "TextBox_Calib_pt_", "")
+        For i As Integer = 1 To 11
+            Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_1 + i - 1) = CInt(Val(TextBox_Cal_Pts(i).Text))
+            If Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_1 + i - 1) < 0 Then Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_1 + i - 1) += 10000
+        Next
+        Gi_Calibration_Val_(Gi_CAL_BARO_ADC) = CInt(Val(TextBox_Baro_ADC.Text))
+        Gi_Calibration_Val_(Gi_CAL_BARO_mmHG) = CInt(Val(TextBox_Baro_mmHg.Text) * 10)
+        Gi_Calibration_Val_(Gi_CAL_DELTA_P_POS_ADC) = CInt(Val(TextBox_DeltaP_Hi_ADC.Text))
+        Gi_Calibration_Val_(Gi_CAL_DELTA_P_POS_mmH2O) = CInt(Val(TextBox_DeltaP_Hi_cmH2O.Text) * 10)
+        Gi_Calibration_Val_(Gi_CAL_DELTA_P_ZERO_ADC) = CInt(Val(TextBox_DeltaP_Zero_ADC.Text))
+        Gi_Calibration_Val_(Gi_CAL_DELTA_P_ZERO_mmH2O) = CInt(Val(TextBox_DeltaP_Zero_cmH2O.Text) * 10)
+        Gi_Calibration_Val_(Gi_CAL_DELTA_P_NEG_ADC) = CInt(Val(TextBox_DeltaP_Lo_ADC.Text))
+        Gi_Calibration_Val_(Gi_CAL_DELTA_P_NEG_mmH2O) = CInt(Val(TextBox_DeltaP_Lo_cmH2O.Text) * 10)
+        Gi_Calibration_Val_(Gi_CAL_DELTA_H_POS_ADC) = CInt(Val(TextBox_DeltaH_Hi_ADC.Text))
+        Gi_Calibration_Val_(Gi_CAL_DELTA_H_POS_mmH2O) = CInt(Val(TextBox_DeltaH_Hi_cmH2O.Text) * 10)
+        Gi_Calibration_Val_(Gi_CAL_DELTA_H_ZERO_ADC) = CInt(Val(TextBox_DeltaH_Zero_ADC.Text))
+        Gi_Calibration_Val_(Gi_CAL_DELTA_H_ZERO_mmH2O) = CInt(Val(TextBox_DeltaH_Zero_cmH2O.Text) * 10)
+        Gi_Calibration_Val_(Gi_CAL_VAC_HI_ADC) = CInt(Val(TextBox_Vac_Hi_ADC.Text))
+        Gi_Calibration_Val_(Gi_CAL_VAC_HI_mmHG) = CInt(Val(TextBox_Vac_Hi_mmHg.Text))
+        Gi_Calibration_Val_(Gi_CAL_VAC_LO_ADC) = CInt(Val(TextBox_Vac_Zero_ADC.Text))
+        Gi_Calibration_Val_(Gi_CAL_VAC_LO_mmHG) = CInt(Val(TextBox_Vac_Zero_mmHg.Text))
+        K = CLng(Val(TextBox_DGM_cm3_pause.Text) * 100000)
+        Gi_Calibration_Val_(Gi_CAL_CM3_PAUSE_H) = K \ 10000
+        Gi_Calibration_Val_(Gi_CAL_CM3_PAUSE_L) = K Mod 10000
+    End Sub
+
+    ''' <summary>
+    ''' Sends the table to the console ("C", sent by the TX service) and keeps Gs_Cal_String, the
+    ''' console's copy that the other screens load from, in step with it.
+    ''' </summary>
+    Private Sub Button_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Save.Click
+        If b_Saving Then Exit Sub
+        If Not Validate_() Then Exit Sub
+        b_Saving = True
+        Screen_2_Cal_Table()
+        Gs_Console_Serial_Number = TextBox_Console_SN.Text
+        Gs_DGM_Serial_Number = TextBox_DGM_A_SN.Text
+        Gs_User_Assigned_Console_Name = TextBox_User_Assigned_Console_Name.Text
+        If Wait_4_Tx() Then
+            Gs_Cal_String_TX = Cal_String_TX()
+            Gb_TX_Cal = True
+            Gs_Cal_String = Gs_Cal_String_TX & Mid(Gs_Cal_String, Len(Gs_Cal_String_TX) + 1)
+            Label_Msg.Text = ""
+            Gb_Calibaration_Changed = False
+        End If
+        b_Saving = False
+    End Sub
+
+    Private Sub Button_Restore_To_File_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Restore_To_File.Click
+        If Not Validate_() Then Exit Sub
+        Screen_2_Cal_Table()
+        dlgSaveFile.DefaultExt = "txt"
+        dlgSaveFile.InitialDirectory = Gs_Working_Path_Name
+        If dlgSaveFile.ShowDialog() = DialogResult.OK Then
+            Save_Calibrations(dlgSaveFile.FileName, TextBox_Console_SN.Text, TextBox_DGM_A_SN.Text, TextBox_User_Assigned_Console_Name.Text)
+        End If
+    End Sub
+
+    Private Sub Button_Restore_From_File_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Restore_From_File.Click
+        dlgOpenFile.InitialDirectory = Gs_Working_Path_Name
+        If dlgOpenFile.ShowDialog() = DialogResult.OK Then Restore_From_File(dlgOpenFile.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' Reads a table written by Save_Calibrations back onto the screen (not yet saved to the
+    ''' console). The file CRC in the header must match the lines below it.
+    ''' </summary>
+    Friend Sub Restore_From_File(ByVal sFileName As String)
+        Dim iLines, iNdx As Integer
+        Dim sBody As String = ""
+        Dim sSN(3) As String
+
+        Try
+            Using sr As New System.IO.StreamReader(sFileName)
+                Do While Not sr.EndOfStream And iLines < MAX_CAL_LINE
+                    iLines += 1
+                    sLineRead(iLines) = sr.ReadLine()
+                Loop
+            End Using
+        Catch ex As Exception
+            MsgBox("Error reading file " & sFileName & vbNewLine & ex.Message)
+            Exit Sub
+        End Try
+        For i As Integer = 2 To iLines
+            sBody = sBody & sLineRead(i) & vbNewLine
+        Next
+        If InStr(sLineRead(1), "Calibration Table") = 0 Or InStr(sLineRead(1), "File CRC:\" & Cal_File_CRC(sBody) & "\") = 0 Then
+            MsgBox("File " & sFileName & " is not a calibration table, or it has been changed.")
+            Exit Sub
+        End If
+        ' Each line: the entry number (index - 1) right-aligned in 3, then from column 41 the value.
+        For i As Integer = 2 To iLines
+            iNdx = CInt(Val(Strings.Left(sLineRead(i), 3))) + 1
+            Select Case iNdx
+                Case Gi_CAL_CONSOLE_SN To Gi_CAL_USER_DEFINED_CONSOLE_NAME
+                    sSN(iNdx - Gi_CAL_CONSOLE_SN + 1) = Mid(sLineRead(i), 41)
+                Case Else
+                    Gi_Calibration_Val_(iNdx) = CInt(Val(Mid(sLineRead(i), 41)))
+            End Select
+        Next
+        Fill_in_Cal_Temperature_Pts()
+        Make_Screen_Nicer()
+        TextBox_Console_SN.Text = sSN(1)
+        TextBox_DGM_A_SN.Text = sSN(2)
+        TextBox_User_Assigned_Console_Name.Text = sSN(3)
+        NotSaved()
+    End Sub
+
+    ''' <summary>
+    ''' Captures the form with DrawToBitmap (the user32/gdi32 screen copy does not exist under Mono)
+    ''' and prints it, as Audit_Print does.
+    ''' </summary>
+    Private Sub Button_Print_Screen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Print_Screen.Click
+        Me.Refresh()
+        m_PrintBitmap = New Bitmap(Me.Width, Me.Height)
+        Me.DrawToBitmap(m_PrintBitmap, New Rectangle(0, 0, Me.Width, Me.Height))
+        Try
+            m_PrintDocument = New Drawing.Printing.PrintDocument
+            m_PrintDocument.DefaultPageSettings.Margins.Left = 50
+            m_PrintDocument.OriginAtMargins = True
+            m_PrintDocument.Print()
+        Catch ex As System.Exception
+            MsgBox("Recoverable Error: There is no default printer found. Use Windows to set up default printer, then try to print again.")
+        End Try
+    End Sub
+
+    Private Sub m_PrintDocument_PrintPage(ByVal sender As Object, ByVal e As Drawing.Printing.PrintPageEventArgs) Handles m_PrintDocument.PrintPage
+        e.Graphics.DrawImage(m_PrintBitmap, 0, 0)
+        e.HasMorePages = False
+    End Sub
+
+    ''' <summary>
+    ''' Leaves the screen (the only way out: it has no control box). Stops the raw readings ("X")
+    ''' and the manual valve control, after asking when changes were not saved.
+    ''' </summary>
+    Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
+        If Label_Msg.Text <> "" Or Gb_Calibaration_Changed Then
+            If MsgBoxResult.No = MsgBox("Do you want to discard changes that you made on this screen?", MsgBoxStyle.YesNo) Then Exit Sub
+        End If
+        Timer1.Enabled = False
+        Gb_Alive_Calibration = False
+        Gb_Calibaration_Changed = False
+        Gi_Alive_TX_Cal_n_Audit = 0
+        Gi_Audit_Cal_Manual_Control = 0
+        Main_Focus()
+        Dispose()
+    End Sub
 End Class
