@@ -26,7 +26,7 @@ Partial Public Class Calibrations2
         Label_Read_ONLY.Visible = True
     End Sub
 
-    Private Sub Button_Relay_Change_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_Relay_Change_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Relay_Change.Click
         If B_Delay(0) Then
             Exit Sub
         End If
@@ -34,8 +34,11 @@ Partial Public Class Calibrations2
         Button_Relay_Change.Enabled = False
         Me.Refresh()
 
+        ' The timer shows the capture controls of the mode the relay is in.
         If Label_Ext_Input_Type.Text = "Voltage" Then
+            Gb_Ext_Flow_Relay_Energized = True
         Else            '4 to 20 mA
+            Gb_Ext_Flow_Relay_Energized = False
         End If
 
         Button_Relay_Change.Enabled = True
@@ -76,7 +79,7 @@ Partial Public Class Calibrations2
     ''' <summary>
     ''' Only array slots 1 to 8 are shown on this page, so slot 0 is never displayed.
     ''' </summary>
-    Public Sub Heater_Load_Probe()
+    Public Sub Heater_Load_Probe() Handles Button_Load_Probe.Click
         TextBox_Probe_Dif_1.Text = Gi_Probe_Dif(1)
         TextBox_Probe_Dif_2.Text = Gi_Probe_Dif(2)
         TextBox_Probe_Dif_3.Text = Gi_Probe_Dif(3)
@@ -96,7 +99,7 @@ Partial Public Class Calibrations2
         TextBox_Probe_Pwr_8.Text = Gi_Probe_Pwr(8)
     End Sub
 
-    Public Sub Heater_Load_Oven()
+    Public Sub Heater_Load_Oven() Handles Button_Load_Oven.Click
         TextBox_Oven_Dif_1.Text = Gi_Oven_Dif(1)
         TextBox_Oven_Dif_2.Text = Gi_Oven_Dif(2)
         TextBox_Oven_Dif_3.Text = Gi_Oven_Dif(3)

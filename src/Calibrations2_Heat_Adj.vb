@@ -5,7 +5,7 @@ Partial Public Class Calibrations2
     ''' Copies the eight filter steps from the globals into the text boxes. Index 0 of each array is
     ''' never shown here.
     ''' </summary>
-    Public Sub Heater_Load_Filter()
+    Public Sub Heater_Load_Filter() Handles Button_Load_Filter.Click
         TextBox_Filter_Dif_1.Text = Gi_Filter_Dif(1)
         TextBox_Filter_Dif_2.Text = Gi_Filter_Dif(2)
         TextBox_Filter_Dif_3.Text = Gi_Filter_Dif(3)
@@ -30,7 +30,7 @@ Partial Public Class Calibrations2
     ''' Parses the probe table into the globals, then requires both columns to rise strictly from
     ''' item 1 to item 8. Returns False after showing a message box.
     ''' </summary>
-    Public Function Validate_Heater_Probe() As Boolean
+    Public Function Validate_Heater_Probe() As Boolean Handles Button_Save_Probe.Click
 
         Dim b_Success As Boolean
         Dim i_Last, i_Iter As Integer
@@ -105,7 +105,7 @@ Partial Public Class Calibrations2
     ''' Same parse-then-check sequence as the probe table, for the oven. Label_Msg is hidden only
     ''' when every field parses.
     ''' </summary>
-    Public Function Validate_Heater_Oven() As Boolean
+    Public Function Validate_Heater_Oven() As Boolean Handles Button_Save_Oven.Click
 
         Dim b_Success As Boolean
         Dim i_Last, i_Iter As Integer
@@ -179,7 +179,7 @@ Partial Public Class Calibrations2
     ''' Same sequence again for the filter table. Any change to the rule should be made in all three
     ''' functions.
     ''' </summary>
-    Public Function Validate_Heater_Filter() As Boolean
+    Public Function Validate_Heater_Filter() As Boolean Handles Button_Save_Filter.Click
 
         Dim b_Success As Boolean
         Dim i_Last, i_Iter As Integer
@@ -351,7 +351,7 @@ Partial Public Class Calibrations2
     ''' <summary>
     ''' Closes the form without running any of the validation functions.
     ''' </summary>
-    Private Sub Button_Return_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_Return_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Return.Click
 
         Dispose()
 
@@ -360,7 +360,14 @@ Partial Public Class Calibrations2
     ''' <summary>
     ''' Flags unsaved edits. The timer shows Label_Msg on its next tick.
     ''' </summary>
-    Public Sub NotSaved()
+    Public Sub NotSaved() Handles TextBox_Probe_Dif_1.TextChanged, TextBox_Probe_Dif_2.TextChanged, TextBox_Probe_Dif_3.TextChanged, TextBox_Probe_Dif_4.TextChanged, TextBox_Probe_Dif_5.TextChanged, TextBox_Probe_Dif_6.TextChanged, TextBox_Probe_Dif_7.TextChanged, TextBox_Probe_Dif_8.TextChanged, _
+            TextBox_Probe_Pwr_1.TextChanged, TextBox_Probe_Pwr_2.TextChanged, TextBox_Probe_Pwr_3.TextChanged, TextBox_Probe_Pwr_4.TextChanged, TextBox_Probe_Pwr_5.TextChanged, TextBox_Probe_Pwr_6.TextChanged, TextBox_Probe_Pwr_7.TextChanged, TextBox_Probe_Pwr_8.TextChanged, _
+            TextBox_Oven_Dif_1.TextChanged, TextBox_Oven_Dif_2.TextChanged, TextBox_Oven_Dif_3.TextChanged, TextBox_Oven_Dif_4.TextChanged, TextBox_Oven_Dif_5.TextChanged, TextBox_Oven_Dif_6.TextChanged, TextBox_Oven_Dif_7.TextChanged, TextBox_Oven_Dif_8.TextChanged, _
+            TextBox_Oven_Pwr_1.TextChanged, TextBox_Oven_Pwr_2.TextChanged, TextBox_Oven_Pwr_3.TextChanged, TextBox_Oven_Pwr_4.TextChanged, TextBox_Oven_Pwr_5.TextChanged, TextBox_Oven_Pwr_6.TextChanged, TextBox_Oven_Pwr_7.TextChanged, TextBox_Oven_Pwr_8.TextChanged, _
+            TextBox_Filter_Dif_1.TextChanged, TextBox_Filter_Dif_2.TextChanged, TextBox_Filter_Dif_3.TextChanged, TextBox_Filter_Dif_4.TextChanged, TextBox_Filter_Dif_5.TextChanged, TextBox_Filter_Dif_6.TextChanged, TextBox_Filter_Dif_7.TextChanged, TextBox_Filter_Dif_8.TextChanged, _
+            TextBox_Filter_Pwr_1.TextChanged, TextBox_Filter_Pwr_2.TextChanged, TextBox_Filter_Pwr_3.TextChanged, TextBox_Filter_Pwr_4.TextChanged, TextBox_Filter_Pwr_5.TextChanged, TextBox_Filter_Pwr_6.TextChanged, TextBox_Filter_Pwr_7.TextChanged, TextBox_Filter_Pwr_8.TextChanged, _
+            TextBox_Flow_Voltage_1.TextChanged, TextBox_Flow_Voltage_10.TextChanged, TextBox_Flow_Current_4.TextChanged, TextBox_Flow_Current_20.TextChanged, _
+            TextBox_MAC_Voltage_1.TextChanged, TextBox_MAC_Voltage_10.TextChanged, TextBox_MAC_Current_4.TextChanged, TextBox_MAC_Current_20.TextChanged
 
         bChanged = True
 
@@ -507,6 +514,31 @@ Partial Public Class Calibrations2
 
         NotSaved()
 
+    End Sub
+    Private Sub Button_Flow_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Flow_4.Click
+        TextBox_Flow_Current_4.Text = TextBox_ADC1.Text
+        NotSaved()
+    End Sub
+    Private Sub Button_Flow_20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Flow_20.Click
+        TextBox_Flow_Current_20.Text = TextBox_ADC1.Text
+        NotSaved()
+    End Sub
+    ' The moisture (MAC) points are taken from ADC2 the same way.
+    Private Sub Button_MAC_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_MAC_1.Click
+        TextBox_MAC_Voltage_1.Text = TextBox_ADC2.Text
+        NotSaved()
+    End Sub
+    Private Sub Button_MAC_10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_MAC_10.Click
+        TextBox_MAC_Voltage_10.Text = TextBox_ADC2.Text
+        NotSaved()
+    End Sub
+    Private Sub Button_MAC_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_MAC_4.Click
+        TextBox_MAC_Current_4.Text = TextBox_ADC2.Text
+        NotSaved()
+    End Sub
+    Private Sub Button_MAC_20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_MAC_20.Click
+        TextBox_MAC_Current_20.Text = TextBox_ADC2.Text
+        NotSaved()
     End Sub
 
 
