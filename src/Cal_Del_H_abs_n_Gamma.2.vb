@@ -216,12 +216,11 @@ Partial Public Class Cal_Del_H_abs_n_Gamma
 
 
     ''' <summary>
-    ''' End stops the process at once, so FormClosing and other shutdown handlers on this screen do
-    ''' not run.
+    ''' Exit closes this screen only.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
      Handles Button2.Click
-        End
+        Dispose()
     End Sub
 
     ''' <summary>

@@ -73,13 +73,15 @@ Public Class Gammas_Del_H_abs
         ' -----DEL_H 1st Calibration Point-----
 
         Dim K As Long
+        ' Each row's gamma slots hold the DGM gamma the rows were taken with, stored like 118/119.
+        Dim K_Gamma As Long = CLng(Val(TextBox_DGM_Gamma.Text) * 100000)
 
         ' Read the calibration Delta_H and the Absorbence from the form text boxes
         ' and save them into the global array
         Gi_Calibration_Val_(124) = Val(CDbl(Val(TextBox_Del_H_1.Text)) * 10) ' One digit after decimal point
 
-        Gi_Calibration_Val_(125) = Int(Val(K / 10000))
-        Gi_Calibration_Val_(126) = K Mod 10000
+        Gi_Calibration_Val_(125) = Int(Val(K_Gamma / 10000))
+        Gi_Calibration_Val_(126) = K_Gamma Mod 10000
 
 
         ' Each Delta_H@ value is stored times 100000 and split across two slots, high part and
@@ -91,8 +93,8 @@ Public Class Gammas_Del_H_abs
         ' -----Delta_H 2nd Calibration Point------
 
         Gi_Calibration_Val_(129) = Val(CDbl(Val(TextBox_Del_H_2.Text)) * 10)
-        Gi_Calibration_Val_(130) = Int(Val(K / 10000))
-        Gi_Calibration_Val_(131) = K Mod 10000
+        Gi_Calibration_Val_(130) = Int(Val(K_Gamma / 10000))
+        Gi_Calibration_Val_(131) = K_Gamma Mod 10000
 
         K = CInt(Val(CDbl(Val(TextBox_Abs_2.Text)) * 100000))
         Gi_Calibration_Val_(132) = Int(Val(K / 10000))
@@ -100,16 +102,16 @@ Public Class Gammas_Del_H_abs
 
         ' -----Delta_H 3th Calibration Point---------------------------------
         Gi_Calibration_Val_(134) = Val(CDbl(Val(TextBox_Del_H_3.Text)) * 10)
-        Gi_Calibration_Val_(135) = Int(Val(K / 10000))
-        Gi_Calibration_Val_(136) = K Mod 10000
+        Gi_Calibration_Val_(135) = Int(Val(K_Gamma / 10000))
+        Gi_Calibration_Val_(136) = K_Gamma Mod 10000
 
         K = CInt(Val(CDbl(Val(TextBox_Abs_3.Text)) * 100000))
         Gi_Calibration_Val_(137) = Int(Val(K / 10000))
         Gi_Calibration_Val_(138) = K Mod 10000
         ' -----Delta_H 4th Calibration Point-----------------------------------------
         Gi_Calibration_Val_(139) = Val(CDbl(Val(TextBox_Del_H_4.Text)) * 10)
-        Gi_Calibration_Val_(140) = Int(Val(K / 10000))
-        Gi_Calibration_Val_(141) = K Mod 10000
+        Gi_Calibration_Val_(140) = Int(Val(K_Gamma / 10000))
+        Gi_Calibration_Val_(141) = K_Gamma Mod 10000
 
         K = CInt(Val(CDbl(Val(TextBox_Abs_4.Text)) * 100000))
         Gi_Calibration_Val_(142) = Int(Val(K / 10000))
@@ -117,8 +119,8 @@ Public Class Gammas_Del_H_abs
 
         ' -----Delta_H 5th Calibration Point-------------------------------------
         Gi_Calibration_Val_(144) = Val(CDbl(Val(TextBox_Del_H_5.Text)) * 10)
-        Gi_Calibration_Val_(145) = Int(Val(K / 10000))
-        Gi_Calibration_Val_(146) = K Mod 10000
+        Gi_Calibration_Val_(145) = Int(Val(K_Gamma / 10000))
+        Gi_Calibration_Val_(146) = K_Gamma Mod 10000
 
         K = CInt(Val(CDbl(Val(TextBox_Abs_5.Text)) * 100000))
         Gi_Calibration_Val_(147) = Int(Val(K / 10000))
@@ -220,7 +222,8 @@ Public Class Gammas_Del_H_abs
 
         Dim L_Abs As Double
 
-        For J = 1 To 4
+        ' Every row's Delta_H@ enters the average (Get_Delta_H_Abs_Average), row 5 too.
+        For J = 1 To CAL_POINTS
             Try
                 L_Abs = Val(TextBox_Abs(J).Text)
                 If L_Abs = 0.0 Then

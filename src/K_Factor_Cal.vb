@@ -299,7 +299,6 @@ Public Class K_Factor_Cal
         Gf_Meter_Temperature = Gs_Run_Profile(84)
         Gf_Stack_Absolute_Pressure = Gs_Run_Profile(78)
         Gf_Stack_Temperature = Gs_Run_Profile(77)
-        Gf_Stack_Absolute_Pressure = Gs_Run_Profile(83)
         Gf_K_Value = Gs_Run_Profile(93)
         If (CheckBox_Stack_Temp_Live.Checked) Then
             Gs_Run_Profile(109) = "T"
