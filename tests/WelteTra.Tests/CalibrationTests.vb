@@ -1,0 +1,266 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' The calibration screens' jobs through the forms' own handlers, and the rules they rest on.
+''' </summary>
+Public Class CalibrationTests
+
+    ''' <summary>Runs body while a timer closes every modal box it opens; returns how many it closed.</summary>
+    Private Shared Function Boxes_Closed(ByVal body As Action) As Integer
+        Dim iClosed As Integer = 0
+        Dim t As New Timer With {.Interval = 150}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.Modal Then f.Close() : iClosed += 1
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            body()
+        Finally
+            t.Stop()
+        End Try
+        Return iClosed
+    End Function
+
+    Private Shared Sub Pump(ByVal iMs As Integer)
+        Dim tEnd As Date = Now.AddMilliseconds(iMs)
+        Do While Now < tEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>A calibration table that passes the screen's validation (values as the console keeps them).</summary>
+    Private Shared Sub Set_Valid_Table()
+        Dim aPts() As Integer = {9960, 0, 50, 100, 150, 200, 300, 400, 500, 600, 700}   ' -40 kept as 9960
+        Array.Clear(Gi_Calibration_Val_, 0, Gi_Calibration_Val_.Length)
+        For i As Integer = 1 To 88 : Gi_Calibration_Val_(i) = 1000 + i : Next
+        For i As Integer = 0 To 10 : Gi_Calibration_Val_(89 + i) = aPts(i) : Next
+        For Each p As Integer() In {({100, 3000}), ({101, 7600}), ({102, 3000}), ({103, 1000}), ({104, 2000}), ({106, 1000}), ({107, 500}),
+                                   ({108, 3000}), ({109, 1000}), ({110, 2000}), ({114, 3000}), ({115, 500}), ({116, 100}), ({120, 5})}
+            Gi_Calibration_Val_(p(0)) = p(1)
+        Next
+        Gs_Console_Serial_Number = "SN-1" : Gs_DGM_Serial_Number = "DGM-2" : Gs_User_Assigned_Console_Name = "Stack 3"
+    End Sub
+
+    Private Shared Sub Reset_Globals()
+        Array.Clear(Gi_Calibration_Val_, 0, Gi_Calibration_Val_.Length)
+        Array.Clear(Gi_Inbound, 0, Gi_Inbound.Length)
+        Gs_Cal_String = "" : Gs_Cal_String_TX = Nothing : Gb_TX_Cal = False
+        Gs_Console_Serial_Number = Nothing : Gs_DGM_Serial_Number = Nothing : Gs_User_Assigned_Console_Name = Nothing
+        Gi_Console_Mode = 0 : Gb_Alive_Calibration = False : Gb_Calibaration_Changed = False
+        Gi_Alive_TX_Cal_n_Audit = 0 : Gi_Audit_Cal_Manual_Control = 0 : Gb_Pump_Cal = False
+        Gb_TX_Heaters = False : Gs_Heaters_String_TX = Nothing
+    End Sub
+
+    <Fact>
+    Public Sub GetControlArrayPutsDirectChildrenAtTheirNumber()
+        UI.Run(Sub()
+                   Dim p As New Panel, inner As New Panel
+                   For Each s In {"Box_3", "Box_1", "Box_x", "Box_1E", "Other_2"}
+                       p.Controls.Add(New TextBox With {.Name = s})
+                   Next
+                   inner.Controls.Add(New TextBox With {.Name = "Box_2"})
+                   p.Controls.Add(inner)
+                   Dim a As TextBox() = _Public.ControlArrayUtils.getControlArray(p, "Box_", "")
+                   Assert.Equal(4, a.Length)
+                   Assert.Equal({Nothing, "Box_1", Nothing, "Box_3"}, a.Select(Function(c) c?.Name).ToArray())
+                   Assert.Null(ControlArrayUtils.getControlArray(p, "None_", ""))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CalibrationsShowsTheTableAndLiveReadingsDrivesValvesAndSavesAnEditToTheConsole()
+        UI.Run(Sub()
+                   Try
+                       Set_Valid_Table()
+                       Gs_Cal_String = Cal_String_TX() & "000000" & "31333030" & "0123456789ABCDEF"
+                       Array.Clear(Gi_Calibration_Val_, 0, Gi_Calibration_Val_.Length)
+                       Gi_Console_Mode = 1
+                       Gi_Inbound(10) = 555 : Gi_Inbound(21) = 1234
+                       Dim f As New Calibrations
+                       Assert.Equal(0, Boxes_Closed(Sub()
+                                                        f.Show()
+                                                        Pump(400)
+                                                        ' filled from the console's table
+                                                        Assert.Equal("1012", f.Button12.Text)
+                                                        Assert.Equal("-40", f.TextBox_Calib_pt_1.Text)
+                                                        Assert.Equal("760", f.TextBox_Baro_mmHg.Text)
+                                                        Assert.Equal("Stack 3", f.TextBox_User_Assigned_Console_Name.Text)
+                                                        ' live readings, captured by a TC button
+                                                        Assert.Equal("555", f.TextBox_TC1.Text)
+                                                        Assert.Equal("1234", f.TextBox_Baro.Text)
+                                                        f.Button1.PerformClick()
+                                                        Assert.Equal("555", f.Button1.Text)
+                                                        ' valves and pump reach Trans_Valves
+                                                        f.TrackBar_Main.Value = 321
+                                                        f.RadioButton_ON.Checked = True
+                                                        f.TextBox_Protect.Text = "Enable"
+                                                        Pump(300)
+                                                        Assert.Equal(321, Gi_PWM_Main_Cal)
+                                                        Assert.True(Gb_Pump_Cal)
+                                                        Assert.True(Gi_Alive_TX_Cal_n_Audit > 0)
+                                                        ' an edit saved to the console
+                                                        f.TextBox_Baro_mmHg.Text = "750.5"
+                                                        Assert.Equal("not saved", f.Label_Msg.Text)
+                                                        f.Button_Save.PerformClick()
+                                                        Assert.True(Gb_TX_Cal)
+                                                        Assert.Equal(994, Len(Gs_Cal_String_TX))
+                                                        Assert.Equal("1D51", Mid(Gs_Cal_String_TX, 4 * 101 + 1, 4))
+                                                        Assert.Equal("022B", Mid(Gs_Cal_String_TX, 4 * 1 + 1, 4))
+                                                        Assert.Equal("26E8", Mid(Gs_Cal_String_TX, 4 * 89 + 1, 4))
+                                                        Assert.Equal("534E2D3120", Mid(Gs_Cal_String_TX, 803, 10))
+                                                        Assert.Equal(Gs_Cal_String_TX & "00000031333030", Strings.Left(Gs_Cal_String, 1008))
+                                                        Assert.Equal("", f.Label_Msg.Text)
+                                                        f.Button_Exit.PerformClick()
+                                                    End Sub))
+                       Assert.True(f.IsDisposed)
+                       Assert.False(Gb_Alive_Calibration)
+                   Finally
+                       Reset_Globals()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CalibrationFileRoundTripsAndAChangedFileIsRefused()
+        UI.Run(Sub()
+                   Dim sFile As String = Path.GetTempFileName()
+                   Try
+                       Dim f As New Calibrations
+                       f.Show()
+                       Set_Valid_Table()
+                       Gi_Calibration_Val_(101) = 7613
+                       Boxes_Closed(Sub() Save_Calibrations(sFile, "SN-9", "DGM-8", "Name 7"))
+                       Array.Clear(Gi_Calibration_Val_, 0, Gi_Calibration_Val_.Length)
+                       f.Restore_From_File(sFile)
+                       Assert.Equal(7613, Gi_Calibration_Val_(101))
+                       Assert.Equal(1088, Gi_Calibration_Val_(88))
+                       Assert.Equal("761.3", f.TextBox_Baro_mmHg.Text)
+                       Assert.Equal("-40", f.TextBox_Calib_pt_1.Text)
+                       Assert.Equal({"SN-9", "DGM-8", "Name 7"}, {f.TextBox_Console_SN.Text, f.TextBox_DGM_A_SN.Text, f.TextBox_User_Assigned_Console_Name.Text})
+                       Assert.Equal("not saved", f.Label_Msg.Text)
+
+                       File.WriteAllText(sFile, File.ReadAllText(sFile).Replace("7613", "7614"))
+                       Gi_Calibration_Val_(101) = 0
+                       Assert.Equal(1, Boxes_Closed(Sub() f.Restore_From_File(sFile)))
+                       Assert.Equal(0, Gi_Calibration_Val_(101))
+                       f.Dispose()
+                   Finally
+                       File.Delete(sFile)
+                       Reset_Globals()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CalibrationsPrintsTheScreenImage()
+        UI.Run(Sub()
+                   Try
+                       Dim f As New Calibrations
+                       f.Show()
+                       Boxes_Closed(Sub() f.Button_Print_Screen.PerformClick())
+                       Dim bmp As Bitmap = GetType(Calibrations).GetField("m_PrintBitmap", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                       Assert.Equal(f.Size, bmp.Size)
+                       f.Dispose()
+                   Finally
+                       Reset_Globals()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Calibrations2LoadsEditsAndUploadsTheHeaterTables()
+        UI.Run(Sub()
+                   Try
+                       For i As Integer = 1 To 8
+                           For Each a As Integer() In {Gi_Probe_Dif, Gi_Oven_Dif, Gi_Filter_Dif} : a(i) = i : Next
+                           For Each a As Integer() In {Gi_Probe_Pwr, Gi_Oven_Pwr, Gi_Filter_Pwr} : a(i) = 10 * i : Next
+                       Next
+                       Dim f As New Calibrations2
+                       f.Show()
+                       Assert.Equal("80", f.TextBox_Oven_Pwr_8.Text)
+                       f.TextBox_Oven_Pwr_8.Text = "90"
+                       f.Button_Save_Oven.PerformClick()
+                       Assert.Equal(90, Gi_Oven_Pwr(8))
+                       Gi_Button_Delay = 0
+                       Assert.Equal(0, Boxes_Closed(Sub() f.Button_Exit.PerformClick()))
+                       Assert.True(Gb_TX_Heaters)
+                       Assert.Equal("5A", Mid(Gs_Heaters_String_TX, 63, 2))
+                       f.Dispose()
+                   Finally
+                       For Each a As Integer() In {Gi_Probe_Dif, Gi_Oven_Dif, Gi_Filter_Dif, Gi_Probe_Pwr, Gi_Oven_Pwr, Gi_Filter_Pwr}
+                           Array.Clear(a, 0, a.Length)
+                       Next
+                       Gi_Button_Delay = 0
+                       Reset_Globals()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GammasSavesGammaAndDeltaHAtOnlyWithEveryRowFilled()
+        UI.Run(Sub()
+                   Try
+                       Dim f As New Gammas_Del_H_abs
+                       f.Show()
+                       Dim aDel_H() As String = {"100", "80", "60", "40", "20"}
+                       Dim aAbs() As String = {"40.1", "40.2", "40.3", "40.4", "0"}
+                       For i As Integer = 1 To 5
+                           f.Controls.Find("TextBox_Del_H_" & i, True)(0).Text = aDel_H(i - 1)
+                           f.Controls.Find("TextBox_Abs_" & i, True)(0).Text = aAbs(i - 1)
+                       Next
+                       f.TextBox_DGM_Gamma.Text = "1.00234"
+                       Assert.Equal(1, Boxes_Closed(Sub() f.Button_Accept.PerformClick()))
+                       Assert.False(Gb_Calibaration_Changed)
+                       f.TextBox_Abs_5.Text = "40.5"
+                       Assert.Equal(0, Boxes_Closed(Sub() f.Button_Accept.PerformClick()))
+                       Assert.True(Gb_Calibaration_Changed)
+                       Assert.Equal({1000, 10, 234, 401, 0}, {124, 125, 126, 127, 128}.Select(Function(i) Gi_Calibration_Val_(i)).ToArray())
+                       Assert.Equal({10, 234, 405, 0}, {145, 146, 147, 148}.Select(Function(i) Gi_Calibration_Val_(i)).ToArray())
+                       Assert.Equal({10, 234}, {118, 119}.Select(Function(i) Gi_Calibration_Val_(i)).ToArray())
+                       Assert.Equal(40.3, Get_Delta_H_Abs_Average(), 6)
+                       f.Dispose()
+                   Finally
+                       Reset_Globals()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub KFactorComputesKAndSavesItToTheProfile()
+        UI.Run(Sub()
+                   Dim aFiles = Directory.GetFiles(UI.RunFolder).ToDictionary(Function(s) s, Function(s) File.ReadAllBytes(s))
+                   Dim sProfile As String = Gs_Default_Profile
+                   Dim aProfile() As String = CType(Gs_Run_Profile.Clone(), String())
+                   Try
+                       Gs_Default_Profile = Path.GetTempFileName()
+                       Gb_English_Unit = False : Gi_Console_Mode = 1
+                       For Each p As String() In {({"78", "760"}), ({"83", "750"}), ({"77", "177"}), ({"84", "20"}), ({"88", "6"}), ({"92", "40"}),
+                                                  ({"76", "0.84"}), ({"86", "0.1"}), ({"10", "30"}), ({"113", ""}), ({"109", "F"}), ({"110", "F"}), ({"108", "Manual"})}
+                           Gs_Run_Profile(CInt(p(0))) = p(1)
+                       Next
+                       Dim dK As Double = 0.00008038 * 6 ^ 4 * 40 * 0.84 ^ 2 * 0.9 ^ 2 * (30 * 293.15 * 760) / (28.8 * 450.15 * 750)
+                       Dim f As New K_Factor_Cal
+                       Assert.Equal(0, Boxes_Closed(Sub()
+                                                        f.Show()
+                                                        Pump(600)
+                                                        Assert.Equal(dK, Val(f.Label_K.Text), 2)
+                                                        f.Button_Accept.PerformClick()
+                                                    End Sub))
+                       Assert.Equal(dK, Val(Gs_Run_Profile(93)), 2)
+                       Assert.Equal(760.0, Gf_Stack_Absolute_Pressure)
+                       Assert.Contains(Gs_Run_Profile(93), File.ReadAllText(Gs_Default_Profile))
+                   Finally
+                       File.Delete(Gs_Default_Profile)
+                       Gs_Default_Profile = sProfile
+                       Array.Copy(aProfile, Gs_Run_Profile, aProfile.Length)
+                       For Each s In Directory.GetFiles(UI.RunFolder).Except(aFiles.Keys) : File.Delete(s) : Next
+                       For Each p In aFiles : File.WriteAllBytes(p.Key, p.Value) : Next
+                       Reset_Globals()
+                   End Try
+               End Sub)
+    End Sub
+End Class
