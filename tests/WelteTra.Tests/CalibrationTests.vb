@@ -162,7 +162,7 @@ Public Class CalibrationTests
                        Dim f As New Calibrations
                        f.Show()
                        Boxes_Closed(Sub() f.Button_Print_Screen.PerformClick())
-                       Dim bmp As Bitmap = GetType(Calibrations).GetField("m_PrintBitmap", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                       Dim bmp As System.Drawing.Bitmap = GetType(Calibrations).GetField("m_PrintBitmap", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                        Assert.Equal(f.Size, bmp.Size)
                        f.Dispose()
                    Finally
