@@ -34,6 +34,34 @@ Public Class Leak_Test_Back
     Dim bPre_Test As Boolean    'Pre/Post leak test
     Dim b_Test_Passed As Boolean = True
     Dim b_Saved_Already_ As Boolean = False
+    ''' <summary>
+    ''' What the screen tests. Leak_Test and Pitot_Leak_Test run the same procedure and set these in
+    ''' their New, with Reading and Set_Valves.
+    ''' </summary>
+    Protected sBlock_Type As String = "BACK_LEAK_CHECK"
+    Protected sMarker As String = "BACK BACK_LEAK_CHECK"
+    Protected sTest_Name As String = "Back Leak Check"
+    Protected sSection_Type As String = Gs_DATA_HEADER_LEAK_TEST
+
+    ''' <summary>
+    ''' The pressure under test, in mm H2O.
+    ''' </summary>
+    Protected Overridable Function Reading() As Double
+        Return Gd_Delta_H
+    End Function
+
+    ''' <summary>
+    ''' Sets the console's valves for the test.
+    ''' </summary>
+    Protected Overridable Sub Set_Valves()
+        Call Set_Leak_Check_Vales_4_Back_Leak_Check()
+    End Sub
+
+    ''' <summary>
+    ''' Runs once a passed test has been saved to the console.
+    ''' </summary>
+    Protected Overridable Sub Test_Saved()
+    End Sub
 
     ''' <summary>
     ''' Do_Stuff runs every third tick. That is 1800 ms at the designer's 600 ms interval and 900 ms
@@ -83,13 +111,13 @@ Public Class Leak_Test_Back
         Else   'Metric Unit is selected
             If Trim(Gs_Run_Profile(113)) = "True" Then      'True = P / False = mm H2O 'Use Pa for delta H.
                 Label_Delta_H_Unit.Text = "(Pa)"
-                sD0 = Format4One(Gd_Delta_H)
+                sD0 = Format4One(d_Delta_H)
                 If sD0 = "-0.0" Then sD0 = "0.0"
                 ' Pa is shown truncated to a whole number, not rounded.
                 Label_Delta_H.Text = CStr(Int(Val(Conv_mmH2O2Pa(sD0))))
             Else        'Use mmH2O for delta H.
                 Label_Delta_H_Unit.Text = "(mm)"
-                sD0 = Format4One(Gd_Delta_H)
+                sD0 = Format4One(d_Delta_H)
                 If sD0 = "-0.0" Then sD0 = "0.0"
                 Label_Delta_H.Text = sD0
             End If
@@ -111,9 +139,9 @@ Public Class Leak_Test_Back
         If iCounter > 4 Then iCounter = 1
         Select Case cStage
             Case STAGE_START
-                Call Update_Values(Gd_Delta_H)      'Update Delta-H while not testing.
+                Call Update_Values(Reading())      'Update Delta-H while not testing.
             Case STAGE_TEST_1   'First test
-                Call Update_Values(Gd_Delta_H)      'Update Delta-H while not testing.
+                Call Update_Values(Reading())      'Update Delta-H while not testing.
 
             Case STAGE_TESTING_1    'Test 1 is Active
                 Call Update_Values(d_Delta_H_Rolling_Avg)
@@ -162,7 +190,7 @@ Public Class Leak_Test_Back
                 End If
 
             Case STAGE_TEST_2   'First manual testing before stopper is on after test 1
-                Call Update_Values(Gd_Delta_H)      'Update Delta-H while not testing.
+                Call Update_Values(Reading())      'Update Delta-H while not testing.
                 PictureBox_CK_2.Visible = True
                 Call Update_Values(d_Delta_H_Rolling_Avg)
                 Call Do_Range_Slider()
@@ -229,7 +257,7 @@ Public Class Leak_Test_Back
         Dim d_Slider As Double = d_Drift_Range / 40
         ' Readings are summed as whole hundredths, rounded half up, so a Long can hold the running
         ' total. For example, 90.456 adds 9046.
-        l_Delta_H_Sum += Int(Val(Gd_Delta_H * 100 + 0.5))
+        l_Delta_H_Sum += Int(Val(Reading() * 100 + 0.5))
         i_Delta_H_Sum_Count += 1
         ' Dividing by 100 turns the mean of the hundredths back into mm. The caller resets the sum
         ' and count before each test, so the count is at least 1 here.
@@ -267,7 +295,7 @@ Public Class Leak_Test_Back
         PictureBox_CK_1.Visible = True
 
 
-        Call Set_Leak_Check_Vales_4_Back_Leak_Check()
+        Call Set_Valves()
         ' This doubles the tick rate, which shortens the Do_Stuff period for the testing stages.
         Timer1.Interval = 300
     End Sub
@@ -281,7 +309,7 @@ Public Class Leak_Test_Back
     Function Validate_User_Input() As Boolean
         Dim d As Double
         'Check Pitot Tube Delta-H Reading
-        If Gd_Delta_H > d_Del_H_Min And Gd_Delta_H < d_Del_H_Max Then   '76 mm ->>> 101.6
+        If Reading() > d_Del_H_Min And Reading() < d_Del_H_Max Then   '76 mm ->>> 101.6
             'Passed
         Else
             MsgBox("Current Delta_H value is out of range. (3 to 4 inch of water, or 750 to 1000 Pa)")
@@ -333,7 +361,7 @@ Public Class Leak_Test_Back
 
         ' The reading at the moment Test is clicked becomes the fixed reference. Lo and Hi are set
         ' symmetrically around it.
-        d_Delta_H_Lock = Gd_Delta_H     'Lock / Copy this number for later use.
+        d_Delta_H_Lock = Reading()     'Lock / Copy this number for later use.
         d_Drift_Pct = CDbl(Val(TextBox_Drift_Allowed.Text))
         ' Example: lock 80.0 mm with 1% drift gives a range of 0.8, so the window is 79.2 to 80.8.
         d_Drift_Range = d_Delta_H_Lock * (d_Drift_Pct / 100)
@@ -365,6 +393,7 @@ Public Class Leak_Test_Back
 
     Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
         ' This closes the form without writing anything to the console.
+        Set_Leak_Check_Vales_4_Normal()
         Me.Dispose()
     End Sub
 
@@ -400,13 +429,13 @@ Public Class Leak_Test_Back
         b_Saved_Already_ = True
         ''''''''''''''SAVING Starts Here.
 
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", " ", False)
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", ".", False)
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", "---[ BACK BACK_LEAK_CHECK START ]---", False)
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", " ", False)
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", "Drift Allowed: " & Trim(TextBox_Drift_Allowed.Text) & " %", False)
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", "Holding Time : " & Trim(TextBox_Holding_Time.Text) & " Seconds", False)
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", " ", False)
+        d &= Save_Data_Pt_(sBlock_Type, " ", False)
+        d &= Save_Data_Pt_(sBlock_Type, ".", False)
+        d &= Save_Data_Pt_(sBlock_Type, "---[ " & sMarker & " START ]---", False)
+        d &= Save_Data_Pt_(sBlock_Type, " ", False)
+        d &= Save_Data_Pt_(sBlock_Type, "Drift Allowed: " & Trim(TextBox_Drift_Allowed.Text) & " %", False)
+        d &= Save_Data_Pt_(sBlock_Type, "Holding Time : " & Trim(TextBox_Holding_Time.Text) & " Seconds", False)
+        d &= Save_Data_Pt_(sBlock_Type, " ", False)
 
         'Save Start pressure
         d1 = "   Pressure Start: "
@@ -415,7 +444,7 @@ Public Class Leak_Test_Back
         Else
             d1 &= Format4One(d_Delta_H_Lock)
         End If
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", d1, False)
+        d &= Save_Data_Pt_(sBlock_Type, d1, False)
 
         'Save ending Pressure
         d1 = "   Pressure End: "
@@ -424,7 +453,7 @@ Public Class Leak_Test_Back
         Else
             d1 &= Format4One(d_Delta_H_Rolling_Avg)
         End If
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", d1, False)
+        d &= Save_Data_Pt_(sBlock_Type, d1, False)
 
         'Save Drift Min/Max range.
         d1 = "   Allow Min/Max: "
@@ -435,19 +464,19 @@ Public Class Leak_Test_Back
             d1 &= Format4One(d_Drift_Lo) & "/"
             d1 &= Format4One(d_Drift_Hi)
         End If
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", d1, False)
+        d &= Save_Data_Pt_(sBlock_Type, d1, False)
 
         'Save Pass/Fail.
 
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", " ", False)
+        d &= Save_Data_Pt_(sBlock_Type, " ", False)
         If b_Test_Passed = True Then
-            d &= Save_Data_Pt_("BACK_LEAK_CHECK", "---> Back Leak Check Reault: PASS <---", False)
+            d &= Save_Data_Pt_(sBlock_Type, "---> " & sTest_Name & " Reault: PASS <---", False)
         Else
-            d &= Save_Data_Pt_("BACK_LEAK_CHECK", "---> Back Leak Check Reault: FAIL <---", False)
+            d &= Save_Data_Pt_(sBlock_Type, "---> " & sTest_Name & " Reault: FAIL <---", False)
         End If
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", ".", False)
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", "---[ /BACK BACK_LEAK_CHECK END ]---", False)
-        d &= Save_Data_Pt_("BACK_LEAK_CHECK", ".", False)
+        d &= Save_Data_Pt_(sBlock_Type, ".", False)
+        d &= Save_Data_Pt_(sBlock_Type, "---[ /" & sMarker & " END ]---", False)
+        d &= Save_Data_Pt_(sBlock_Type, ".", False)
         'Blank spaces for data separation on Console side data.
         d &= Save_Data_Pt_("B~LANK", " ", False)
         d &= Save_Data_Pt_("B~LANK", " ", False)
@@ -455,7 +484,7 @@ Public Class Leak_Test_Back
         'Write data to console.
         Timer2.Enabled = True
 
-        Call Save2Console_Data_Section(d, "L")          'L = Leak Test
+        Call Save2Console_Data_Section(d, sSection_Type)          'L = Leak Test, Q = Pitot Test
         Gb_Busy_Msg_Active = False
         'Test Result Saved! 
         Label_Saving.Visible = True
@@ -466,6 +495,8 @@ Public Class Leak_Test_Back
             Application.DoEvents()
         End While
         Label_Saving.Visible = False
+        Set_Leak_Check_Vales_4_Normal()
+        Test_Saved()
 
         Me.Dispose()
     End Sub

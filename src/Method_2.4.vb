@@ -598,7 +598,7 @@ Partial Public Class Method_2
     End Sub
 
 
-    Private Sub Button_Pitot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_Pitot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Pitot.Click
         With New Pitot_Leak_Test
             .StartPosition = FormStartPosition.CenterScreen
             .ShowDialog()

@@ -735,4 +735,97 @@ Partial Module _Public
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Names of run-profile entries, used as indexes into Gs_Run_Profile. The numbers are the PRO_*
+    ''' constants of _Public.New.vb.
+    ''' </summary>
+    Public Enum Gi_Run_Profile
+        sOTHER_DATA_CO2 = PRO_CO2
+        sOTHER_DATA_O2 = PRO_O2
+        sOTHER_DATA_CO = PRO_CO
+        sOTHER_DATA_N2 = PRO_N2
+        sOTHER_DATA_MW = PRO_STACK_GAS_MOL_WEIGHT_DRY
+        sOTHER_DATA_MOISTURE_FRAC = PRO_NOZZLE_BWS
+        iSET_TEMP_PROBE_IN_F_ = PRO_SET_TEMP_PROBE
+        iSET_TEMP_OVEN_FILTER_IN_F_ = PRO_SET_TEMP_FILTER
+        bOTHER_DATA_INDIVIDUAL_MW_SPECIFIED = PRO_OTHER_DATA_MANUAL_MD
+        bOTHER_DATA_HEATER_CONTROL_BY_FILTER = PRO_OVEN_NOT_USE_FILTER
+        iTEST_METHOD_ = PRO_EPA_METHOD
+        iMETHOD_NUMBER = PRO_NO_CONNECTION_PROGRESS
+    End Enum
+
+    ''' <summary>
+    ''' Dry molecular weight from the profile's gas composition, as Other_Data computes it:
+    ''' Md = 0.44 CO2 + 0.32 O2 + 0.28 (CO + N2). With a user-specified weight, or no composition,
+    ''' the stored weight (entry 10) is used.
+    ''' </summary>
+    Public Function Md_Dry_From_Profile() As String
+        Dim d_Md As Double = 0.44 * Val(Gs_Run_Profile(PRO_CO2)) + 0.32 * Val(Gs_Run_Profile(PRO_O2)) + _
+            0.28 * (Val(Gs_Run_Profile(PRO_CO)) + Val(Gs_Run_Profile(PRO_N2)))
+        If Gs_Run_Profile(PRO_OTHER_DATA_MANUAL_MD) = "TRUE" Or d_Md = 0 Then d_Md = Val(Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY))
+        Return Format4Two(d_Md)
+    End Function
+
+    Public Function Is_Even_Number(ByVal iNumber As Integer) As Boolean
+        Return iNumber Mod 2 = 0
+    End Function
+
+    ''' <summary>
+    ''' Meter pressure from the live barometer and the calibrated Delta H@ average (mm H2O):
+    ''' Pm = Pbar + Delta H@ / 13.6, in the unit the Nozzle Size screen shows (inHg, kPa or mmHg).
+    ''' </summary>
+    Public Function Calculate_Pm() As String
+        Load_All_Cal_Values_From_String(Gs_Cal_String)
+        Dim d_Pm As Double = Gd_Baro + Get_Delta_H_Abs_Average() / 13.6
+        If Gb_English_Unit Then Return Format4Two(Conv_mm2in(d_Pm))
+        If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then Return Format4Two(Conv_mmHg2kPa(d_Pm))
+        Return CStr(Int(d_Pm + 0.5))
+    End Function
+
+    ''' <summary>
+    ''' One row of the run data in the form Save_Data_Pt writes without readings (date and time,
+    ''' type, a dash for each reading column, the quoted note), ending in a new line. The rows are
+    ''' collected into a console data section.
+    ''' </summary>
+    Public Function Save_Data_Pt_(ByVal sBlock_Type As String, ByVal sStr As String, ByVal b_With_Data As Boolean) As String
+        Return Gs_DT_String_ & "," & sBlock_Type & "," & "-,-,-,-,-,-,-,-,-,-,-,-,-,-,-,""" & sStr & """" & sNEWLINE
+    End Function
+
+    ''' <summary>
+    ''' Sends a text section (leak test "L", pitot test "Q", notes "N") to the console's test data
+    ''' area: "u", the type and the text, at most 480 characters of text per command, each command
+    ''' stored by the console as its own sub-block. Gb_Still_Saving_2_Console is up until the last
+    ''' piece has been sent.
+    ''' </summary>
+    Public Sub Save2Console_Data_Section(ByVal sData As String, ByVal sType As String)
+        Dim lTimeOut As Long
+        Gb_Still_Saving_2_Console = True
+        Do While Gb_Connected And Len(sData) > 0
+            Gs_TX_Queue(Gi_Q_CMD_SAVE_UPLOAD_DATA_SECTION) = Gc_CMD_SAVE_UPLOAD_DATA_SECTION & sType & Microsoft.VisualBasic.Left(sData, 480)
+            sData = Mid(sData, 481)
+            lTimeOut = Gl_100ms_Counter + 100
+            Do While Gs_TX_Queue(Gi_Q_CMD_SAVE_UPLOAD_DATA_SECTION) <> "" And Gl_100ms_Counter < lTimeOut
+                Application.DoEvents()
+            Loop
+        Loop
+        Gb_Still_Saving_2_Console = False
+    End Sub
+
+    ' The console's leak-check valves: normal, positive side, negative side, back leak check.
+    Public Sub Set_Leak_Check_Vales_4_Normal()
+        Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES) = Gc_CMD_BACK_LEAK_TEST_VALVES & "000"
+    End Sub
+
+    Public Sub Set_Leak_Check_Vales_4_Pos_Side()
+        Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES) = Gc_CMD_BACK_LEAK_TEST_VALVES & "001"
+    End Sub
+
+    Public Sub Set_Leak_Check_Vales_4_Neg_Side()
+        Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES) = Gc_CMD_BACK_LEAK_TEST_VALVES & "002"
+    End Sub
+
+    Public Sub Set_Leak_Check_Vales_4_Back_Leak_Check()
+        Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES) = Gc_CMD_BACK_LEAK_TEST_VALVES & "003"
+    End Sub
+
 End Module
