@@ -340,7 +340,7 @@ Partial Public Class Delta_H_Target_201a
 
         End Try
 
-        If Is_a_Number(Label_Delta_H_Target.Text) = True Then
+        If Is_a_Number(TextBox_Delta_H_Target_inH2O.Text) = True Then
             Button_Accept2.Enabled = True
         Else
             Button_Accept2.Enabled = False
@@ -515,6 +515,91 @@ Partial Public Class Delta_H_Target_201a
         ' Disposing closes the dialog without writing anything back to the profile.
         Me.Dispose()
 
+    End Sub
+
+    ''' <summary>
+    ''' Stores the inputs and the results that Nozzle_Size_201a and the run read (Delta H target in
+    ''' inH2O, Qs used in cfm, velocity, Ps), marks the step done and saves the profile. During a
+    ''' run the saved target is then sent to the console by the main form's countdown.
+    ''' </summary>
+    Private Sub Button_Accept2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Accept2.Click
+        Gs_Run_Profile(PRO_CO2) = Trim(TextBox_CO2.Text)
+        Gs_Run_Profile(PRO_O2) = Trim(TextBox_O2.Text)
+        Gs_Run_Profile(PRO_NOZZLE_BWS) = Strings.Left(CStr(Val(TextBox_Moisture_Content.Text) / 100), 9)
+        Gs_Run_Profile(PRO_P_BAR) = Trim(TextBox_P_Bar.Text)
+        Gs_Run_Profile(PRO_PG_STATIC) = Trim(TextBox_Pg_Static.Text)
+        Gs_Run_Profile(PRO_CP) = Trim(TextBox_Cp.Text)
+        Gs_Run_Profile(PRO_201A_METER_DEL_H_ABS) = Trim(TextBox_DGM_Del_H_Abs.Text)
+        Gs_Run_Profile(PRO_NATIVE_201A_METER_TEMP_USED) = Trim(TextBox_TM_.Text)
+        Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = Trim(TextBox_TS_.Text)
+        Gs_Run_Profile(PRO_STACK_GAS_VISCOSITY) = TextBox_Viscosity.Text
+        Gs_Run_Profile(PRO_STACK_GAS_VELOCITY_NATIVE) = TextBox_Velocity.Text
+        Gs_Run_Profile(PRO_201A_TARGET_DELTA_H_inH2O) = TextBox_Delta_H_Target_inH2O.Text
+        Gs_Run_Profile(PRO_201A_TARGET_DEL_H_inH2O) = TextBox_Delta_H_Target_inH2O.Text
+        Gs_Run_Profile(149) = TextBox_Abs_Stack_Pressure.Text
+        Gs_Run_Profile(PRO_201A_Qs_CFM) = Format4Five(Gd_201a_Qs_Used)
+        Gs_Run_Profile(PRO_201A_QS_LPM) = Label_Qs_LPM.Text
+        If RadioButton_PM10.Checked Then Gs_Run_Profile(PRO_201A_PM_TYPE) = "PM10" Else Gs_Run_Profile(PRO_201A_PM_TYPE) = "PM2.5"
+
+        If Gs_Console_Mode = "MODE_PAUSED" Or Gs_Console_Mode = "MODE_RUNNING" Then
+            Gi_Update_New_Del_H_2_Console = 3
+        Else
+            Gb_CheckBox_Nozzle_Size_Selection = True
+            Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS) = 6
+        End If
+        Run_Profile_Save(Gs_Default_Profile, "h")
+
+        Main_Focus()
+        Me.Dispose()
+    End Sub
+
+    Private Sub Button_Use_Current_Pbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Use_Current_Pbar.Click
+        If Gb_English_Unit = True Then
+            TextBox_P_Bar.Text = Format4Two(Conv_mm2in(Gd_Baro))
+        Else
+            TextBox_P_Bar.Text = Format4One(Gd_Baro)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The meter's Delta H@ from its calibration (the average of the calibrated points).
+    ''' </summary>
+    Private Sub Button_Use_Current_Delta_H_Abs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Use_Current_Delta_H_Abs.Click
+        If Gb_English_Unit = True Then
+            TextBox_DGM_Del_H_Abs.Text = Format4Four(Conv_mm2in(Get_Delta_H_Abs_Average()))
+        Else
+            TextBox_DGM_Del_H_Abs.Text = Format4Three(Get_Delta_H_Abs_Average())
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills the inputs of section A with typical estimates.
+    ''' </summary>
+    Private Sub Label_Auto_Fillin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Auto_Fillin.Click
+        TextBox_CO2.Text = "12"
+        TextBox_O2.Text = "6"
+        TextBox_Moisture_Content.Text = "10"
+        TextBox_Pg_Static.Text = "0"
+        TextBox_Cp.Text = "0.84"
+        If Gb_English_Unit = True Then
+            TextBox_P_Bar.Text = "29.92"
+            TextBox_DGM_Del_H_Abs.Text = "1.9"
+            TextBox_TM_.Text = "90"
+            TextBox_TS_.Text = "212"
+        Else
+            TextBox_P_Bar.Text = "760"
+            TextBox_DGM_Del_H_Abs.Text = "48.26"
+            TextBox_TM_.Text = "32"
+            TextBox_TS_.Text = "100"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Recomputes Md from the CO2 and O2 on this screen and the profile's CO and N2.
+    ''' </summary>
+    Private Sub Label_Unit_Md_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_Unit_Md.Click
+        TextBox_Md_Dry.Text = Format4Two(0.44 * Val(TextBox_CO2.Text) + 0.32 * Val(TextBox_O2.Text) + _
+            0.28 * (Val(Gs_Run_Profile(PRO_CO)) + Val(Gs_Run_Profile(PRO_N2))))
     End Sub
 
 End Class
