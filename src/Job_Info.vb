@@ -242,7 +242,7 @@ Public Class Job_Info
                     ' Slots 26 to 74 get the same conversion as 24 and 25 but are not passed
                     ' through Format4Two.
                     For j As Integer = 26 To 74
-                        Try : Gs_Run_Profile(j) = Conv_inH202Pa(CType(Val(Gs_Run_Profile(j)), Double)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
+                        Try : Gs_Run_Profile(j) = Point_Entry(Conv_inH202Pa(CType(Val(Gs_Run_Profile(j)), Double)), Gs_Run_Profile(j)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
                     Next
                 Else 'Convert from inches-H2O to cm-H2O
                     If Gb_Not_Connected Then
@@ -255,7 +255,7 @@ Public Class Job_Info
                     Try : Gs_Run_Profile(78) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
                     Try : Gs_Run_Profile(83) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(83)), Double))) : Catch ex As Exception : Gs_Run_Profile(83) = 0 : End Try
                     For j As Integer = 26 To 74
-                        Try : Gs_Run_Profile(j) = Conv_in2mm(CType(Val(Gs_Run_Profile(j)), Double)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
+                        Try : Gs_Run_Profile(j) = Point_Entry(Conv_in2mm(CType(Val(Gs_Run_Profile(j)), Double)), Gs_Run_Profile(j)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
                     Next
                 End If
             Else 'ENGLISH
@@ -279,7 +279,7 @@ Public Class Job_Info
                     Try : Gs_Run_Profile(78) = Format4Two(Conv_kPaHg2in(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
                     Try : Gs_Run_Profile(83) = Format4Two(Conv_kPaHg2in(CType(Val(Gs_Run_Profile(83)), Double))) : Catch ex As Exception : Gs_Run_Profile(83) = 0 : End Try
                     For j As Integer = 26 To 74
-                        Try : Gs_Run_Profile(j) = Conv_PaH202in(CType(Val(Gs_Run_Profile(j)), Double)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
+                        Try : Gs_Run_Profile(j) = Point_Entry(Conv_PaH202in(CType(Val(Gs_Run_Profile(j)), Double)), Gs_Run_Profile(j)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
                     Next
                 Else 'Convert from cm-H2O to inches-H2O
                     If Gb_Not_Connected Then
@@ -292,12 +292,25 @@ Public Class Job_Info
                     Try : Gs_Run_Profile(78) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
                     Try : Gs_Run_Profile(83) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(83)), Double))) : Catch ex As Exception : Gs_Run_Profile(83) = 0 : End Try
                     For j As Integer = 26 To 74
-                        Try : Gs_Run_Profile(j) = Conv_mm2in(CType(Val(Gs_Run_Profile(j)), Double)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
+                        Try : Gs_Run_Profile(j) = Point_Entry(Conv_mm2in(CType(Val(Gs_Run_Profile(j)), Double)), Gs_Run_Profile(j)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
                     Next
                 End If
             End If
         End If
     End Sub
+
+    ''' <summary>
+    ''' A traverse-point entry ("Delta P|temperature", slots 26 to 74) after a change of unit system:
+    ''' the converted Delta P, and the temperature converted to the system now in slot 3.
+    ''' </summary>
+    Private Function Point_Entry(ByVal d_Delta_P As Double, ByVal sEntry As String) As String
+        Dim sTemp As String = Extract_Dp_n_Temperature_Val_(sEntry, 2)
+        If Is_a_Number(sTemp) Then
+            If Gs_Run_Profile(3) = "M" Then sTemp = Format4One(Conv_F2C(Val(sTemp))) Else sTemp = Format4One(Conv_C2F(Val(sTemp)))
+        End If
+        If sTemp = "" Then Return CStr(d_Delta_P)
+        Return CStr(d_Delta_P) & sDP_TEMPERATURE_SEP_CHAR & sTemp
+    End Function
 
     ''' <summary>
     ''' The discard prompt appears only if Accept is enabled and something changed. A read-only

@@ -153,6 +153,7 @@ Public Class Other_Data
             End If
 
             Set_Set_Temperatures(i_probe_temp, i_filter_temp)
+            Run_Profile_Save(Gs_Default_Profile, "i")
 
             ' Do_exit disposes this form, so nothing after it may touch controls.
             Do_exit()

@@ -203,8 +203,8 @@ Partial Public Class Set_Sample_Time_201a
 
 
         ' Another part of the program asks for a reload through this flag; reloading also makes
-        ' the screen active.
-        If Gb_Set_Sample_Time_Reload = True Then
+        ' the screen active. Only a shown instance takes it, so the main form's hidden one does not.
+        If Gb_Set_Sample_Time_Reload = True And Visible Then
             Gb_Set_Sample_Time_Reload = False
             Call Form_Reload()
             Gb_Set_Sample_Time_Active = True

@@ -73,13 +73,12 @@ Public Class Stack_Pressure
             TextBox_Del_P_mb.Text = gd_Stack_Static_Del_P_mb
 
             ' 7.4.2011 QC# 257 
-            TextBox_Baro_mm.Text = gs_Run_Profile(141)
-            TextBox_Del_P_mm.Text = gs_Run_Profile(142)
-
             If gb_English_Unit = True Then
-                gs_Run_Profile(149) = Label_PS_in.Text
+                TextBox_Baro_In.Text = gs_Run_Profile(141)
+                TextBox_Del_P_in.Text = gs_Run_Profile(142)
             Else
-                gs_Run_Profile(149) = Label_PS_mm.Text
+                TextBox_Baro_mm.Text = gs_Run_Profile(141)
+                TextBox_Del_P_mm.Text = gs_Run_Profile(142)
             End If
 
             ' ----------------------------------------------
@@ -112,6 +111,12 @@ Public Class Stack_Pressure
                 Label_PS_mm.Text = ""
                 Label_PS_mb.Text = ""
             End Try
+
+            If gb_English_Unit = True Then
+                gs_Run_Profile(149) = Label_PS_in.Text
+            Else
+                gs_Run_Profile(149) = Label_PS_mm.Text
+            End If
 
             Label_Complete.Text = "Complete: " & gs_Stack_Static_Date_Time
             Label_Complete.Visible = True
@@ -345,11 +350,15 @@ Public Class Stack_Pressure
         PictureBox_CK_4.Visible = True
         Panel4.Enabled = False
 
-        gs_Run_Profile(141) = TextBox_Baro_mm.Text
-        gs_Run_Profile(142) = TextBox_Del_P_mm.Text
+        ' Pbar, Pg and Ps are stored in the unit system of the job (inHg, inH2O; mmHg, mmH2O), as
+        ' the 201a screens read them.
         If gb_English_Unit = True Then
+            gs_Run_Profile(141) = TextBox_Baro_In.Text
+            gs_Run_Profile(142) = TextBox_Del_P_in.Text
             gs_Run_Profile(149) = Label_PS_in.Text
         Else
+            gs_Run_Profile(141) = TextBox_Baro_mm.Text
+            gs_Run_Profile(142) = TextBox_Del_P_mm.Text
             gs_Run_Profile(149) = Label_PS_mm.Text
         End If
 
