@@ -203,6 +203,7 @@ Public Class Job_Info
         If RadioButton_PM10.Checked Then Gs_Run_Profile(156) = "PM10" Else Gs_Run_Profile(156) = "PM2.5"
 
         Take_Care_of_Config_file()
+        Run_Profile_Save(Gs_Default_Profile, "j")
         Reload_n_Clear_Alarms()
         Gb_Flag_Update_method_buttons = True
 
