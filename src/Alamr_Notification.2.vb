@@ -232,7 +232,8 @@ Partial Public Class Alamr_Notification
                 Exit Sub
             End If
         End If
-        Me.Dispose()
+        ' Close, not Dispose: a modal dialog that disposes itself leaves its owner disabled under Mono.
+        Me.Close()
     End Sub
 
     Private Sub Button_Accept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Accept.Click

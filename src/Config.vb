@@ -30,7 +30,7 @@ Public Class Config
     Private Sub Button_Upload_Firmware_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Upload_Firmware.Click
         ' The main form runs the upload (file dialog and progress) on its next task pass.
         Gb_Uploading_Launch = True
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub Button_Set_Clock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Set_Clock.Click
@@ -45,6 +45,7 @@ Public Class Config
     End Sub
 
     Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
-        Me.Dispose()
+        ' Close, not Dispose: a modal dialog that disposes itself leaves its owner disabled under Mono.
+        Me.Close()
     End Sub
 End Class

@@ -95,7 +95,8 @@ Public Class Flow_Control_Adjustment
     End Sub
 
     Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
-        Dispose()
+        ' Close, not Dispose: a modal dialog that disposes itself leaves its owner disabled under Mono.
+        Close()
     End Sub
 
     ''' <summary>

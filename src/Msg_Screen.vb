@@ -6,8 +6,9 @@ Public Class Msg_Screen
     End Sub
 
     Private Sub Button_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Close.Click
-        ' Reset the shared delay before disposing.
+        ' Reset the shared delay before closing.
         Gi_Button_Delay = 0
-        Me.Dispose(True)
+        ' Close, not Dispose: a modal dialog that disposes itself leaves its owner disabled under Mono.
+        Me.Close()
     End Sub
 End Class

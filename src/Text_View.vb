@@ -6,6 +6,7 @@ Public Class Text_View
     End Sub
 
     Private Sub Button_Close_Profile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Close_Profile.Click
-        Me.Dispose()
+        ' Close, not Dispose: a modal dialog that disposes itself leaves its owner disabled under Mono.
+        Me.Close()
     End Sub
 End Class

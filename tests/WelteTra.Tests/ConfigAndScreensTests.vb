@@ -56,6 +56,7 @@ Public Class ConfigAndScreensTests
                                                    c.Button_Exit.PerformClick()
                                                End Sub)
                            f.Button_Config_Util.PerformClick()
+                           Assert.True(f.Enabled)
                            Assert.Equal(sIP & ":" & sPort, sShown)
                            Assert.Equal("5099", Gs_CFG_Target_Port)
                            Assert.Contains("5099", File.ReadAllText("C:\Apex_5\XC5000_Config.txt"))
