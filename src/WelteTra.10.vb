@@ -538,6 +538,7 @@ Partial Public Class WelteTra
 
             Dim FW_Upload As New Firmware_Upload
             FW_Upload.Upload_Firmware()
+            Gb_No_Disconnection_Checking = False
 
             Label_Uploading_Firmware.Visible = False
             TextBox_Upload.Visible = False
