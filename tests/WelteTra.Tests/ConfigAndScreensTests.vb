@@ -9,11 +9,11 @@ Imports System.Threading
 ''' </summary>
 Public Class ConfigAndScreensTests
 
-    ''' <summary>Runs act on the first open form of type T once one shows (a modal dialog).</summary>
+    ''' <summary>Runs act on the first modal dialog of type T once one shows.</summary>
     Private Shared Sub OnDialog(Of T As Form)(ByVal act As Action(Of T))
         Dim tm As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Modal)
                                 If f Is Nothing OrElse Not f.Visible Then Return
                                 tm.Dispose()
                                 act(f)
@@ -227,5 +227,39 @@ Public Class ConfigAndScreensTests
                    Assert.StartsWith("U00000401 D YYY", sSent)
                    Assert.Equal(12 + 508, Len(sSent))
                End Sub))
+    End Sub
+
+    ''' <summary>
+    ''' A hex file goes to the console stand-in as the main form's upload runs it: boot request, then
+    ''' each 64-byte block acknowledged.
+    ''' </summary>
+    <Fact>
+    Public Sub FirmwareUploadsToTheStandIn()
+        Dim oServer As New ConsoleStandIn.StandInServer(0)
+        oServer.Start()
+        Dim sHex = Path.GetTempFileName()
+        File.WriteAllText(sHex, ":10000000000102030405060708090A0B0C0D0E0F78" & vbCrLf & ":00000001FF" & vbCrLf)
+        UI.Run(Sub()
+                   Dim f = Global.WelteTra.My.Forms.WelteTra
+                   f.Show()
+                   Dim sIP = Gs_CFG_Target_IP, sPort = Gs_CFG_Target_Port
+                   Gs_CFG_Target_IP = "127.0.0.1" : Gs_CFG_Target_Port = CStr(oServer.Port)
+                   Comm_Config("") : moComm.TCP_Init("Init")
+                   WaitFor(Function() Gs_TCP_Inbound <> "")
+                   Gs_Firmware_File = sHex
+                   Gb_Not_Connected = False : Gb_No_Disconnection_Checking = True
+                   OnDialog(Of Form)(Sub(m) m.Close())
+                   Dim FW_Upload As New Firmware_Upload
+                   FW_Upload.Upload_Firmware()
+                   Dim sStatus = Gs_Firmware_Upload_Status
+                   moComm.SocketDispost()
+                   Gb_Not_Connected = True : Gb_No_Disconnection_Checking = False
+                   Gs_FW_Uploaded_Re_Connect_Flag = "" : Gs_Firmware_Upload_Status = ""
+                   Gs_CFG_Target_IP = sIP : Gs_CFG_Target_Port = sPort
+                   f.Close()
+                   Assert.StartsWith("Good!", sStatus)
+               End Sub)
+        oServer.Stop()
+        File.Delete(sHex)
     End Sub
 End Class
