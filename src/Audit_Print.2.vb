@@ -442,8 +442,7 @@ Partial Public Class Audit_Print
         ' panel's full scrollable display area.
         Dim bm As New Bitmap(Panel_Main.DisplayRectangle.Width, Panel_Main.DisplayRectangle.Height)
 
-        ' The panel draws itself and its children into the bitmap.
-        Panel_Main.DrawToBitmap(bm, New Rectangle(0, 0, bm.Width, bm.Height))
+        Draw_To_Bitmap(Panel_Main, bm, 0, 0)
 
         Try
             ' A failed save only shows a message, and the caller is not told.
@@ -457,6 +456,17 @@ Partial Public Class Audit_Print
 
     End Sub
 
+
+    ''' <summary>
+    ''' Draws a control, then its visible children in turn (Mono's DrawToBitmap leaves them out),
+    ''' into bm at x, y.
+    ''' </summary>
+    Private Sub Draw_To_Bitmap(ByVal c As Control, ByVal bm As Bitmap, ByVal x As Integer, ByVal y As Integer)
+        c.DrawToBitmap(bm, New Rectangle(x, y, c.Width, c.Height))
+        For i = c.Controls.Count - 1 To 0 Step -1
+            If c.Controls(i).Visible Then Draw_To_Bitmap(c.Controls(i), bm, x + c.Controls(i).Left, y + c.Controls(i).Top)
+        Next
+    End Sub
 
     '' Use a class scoped variable to hang onto the print document
     Private WithEvents m_PrintDocument As System.Drawing.Printing.PrintDocument
