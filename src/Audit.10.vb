@@ -188,8 +188,8 @@ Partial Public Class Audit
     End Function
 
     ''' <summary>
-    ''' Units (English, metric, or metric with Pa/kPa by run profile 113), headers and open reference
-    ''' boxes for a new audit.
+    ''' Units (English, metric, or metric with Pa/kPa by run profile 113), headers, open reference
+    ''' boxes and the first meter for a new audit.
     ''' </summary>
     Private Sub Audit_Init()
         b_Local_English = Gb_English_Unit
@@ -213,6 +213,7 @@ Partial Public Class Audit
             Open_Boxes(Not bRead_ONLY_Mode, Group_Boxes(Btn))
         Next
         Button_Enable.Visible = Gb_Console_Debug_Mode
+        DGM_Init_1()
     End Sub
 
     ''' <summary>
@@ -265,7 +266,6 @@ Partial Public Class Audit
         Label_Final2.Text = ""
         bRead_ONLY_Mode = False
         RadioButton_Enable_1.Checked = True
-        DGM_Init_1()
         Audit_Init()
         bChanged = False
     End Sub
