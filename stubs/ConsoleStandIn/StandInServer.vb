@@ -755,6 +755,9 @@ Public Class StandInServer
         Dim aCal(199) As Integer
         aCal(118) = 10 : aCal(119) = 0          'DGM gamma 1.00000 (H*10000+L)/1e5
         aCal(149) = 720                         'DGM encoder counts per revolution
+        ' A calibrated console (index, value): TC points 89-99 (-40 kept as 9960), baro, delta P/H and vacuum points, cm3/pause 0.5, orifice rows.
+        Dim aSet() As Integer = {89, 9960, 91, 50, 92, 100, 93, 150, 94, 200, 95, 300, 96, 400, 97, 500, 98, 600, 99, 700, 100, 2648, 101, 7600, 102, 3000, 103, 1000, 104, 2048, 106, 1000, 107, 500, 108, 3000, 109, 1000, 110, 2048, 114, 3000, 115, 500, 116, 2048, 120, 5, 124, 1000, 127, 400, 129, 800, 132, 400, 134, 600, 137, 400, 139, 400, 142, 400, 144, 200, 147, 400}
+        For i As Integer = 0 To aSet.Length - 2 Step 2 : aCal(aSet(i)) = aSet(i + 1) : Next
         Dim sb As New StringBuilder()
         For i As Integer = 0 To 199
             sb.Append((aCal(i) And &HFFFF).ToString("X4"))
