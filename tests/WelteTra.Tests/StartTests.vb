@@ -6,7 +6,7 @@ Public Class StartTests
     <Fact>
     Public Sub MainFormLoadsOnItsMainTab()
         UI.Run(Sub()
-                   Dim f = WelteTra.My.Forms.WelteTra
+                   Dim f = Global.WelteTra.My.Forms.WelteTra
                    f.Show()
                    Application.DoEvents()
                    Assert.True(f.Visible)
