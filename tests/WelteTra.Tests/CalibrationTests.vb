@@ -24,9 +24,10 @@ Public Class CalibrationTests
         Return iClosed
     End Function
 
-    Private Shared Sub Pump(ByVal iMs As Integer)
-        Dim tEnd As Date = Now.AddMilliseconds(iMs)
-        Do While Now < tEnd
+    ''' <summary>Lets the screen's timers run until bDone (at most 5 s).</summary>
+    Private Shared Sub Pump(ByVal bDone As Func(Of Boolean))
+        Dim tEnd As Date = Now.AddSeconds(5)
+        Do Until bDone() Or Now > tEnd
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
@@ -83,7 +84,7 @@ Public Class CalibrationTests
                        Dim f As New Calibrations
                        Assert.Equal(0, Boxes_Closed(Sub()
                                                         f.Show()
-                                                        Pump(400)
+                                                        Pump(Function() f.TextBox_TC1.Text = "555")
                                                         ' filled from the console's table
                                                         Assert.Equal("1012", f.Button12.Text)
                                                         Assert.Equal("-40", f.TextBox_Calib_pt_1.Text)
@@ -98,7 +99,7 @@ Public Class CalibrationTests
                                                         f.TrackBar_Main.Value = 321
                                                         f.RadioButton_ON.Checked = True
                                                         f.TextBox_Protect.Text = "Enable"
-                                                        Pump(300)
+                                                        Pump(Function() f.Panel_Enable.Enabled And Gb_Pump_Cal)
                                                         Assert.Equal(321, Gi_PWM_Main_Cal)
                                                         Assert.True(Gb_Pump_Cal)
                                                         Assert.True(Gi_Alive_TX_Cal_n_Audit > 0)
@@ -235,18 +236,23 @@ Public Class CalibrationTests
                    Dim aFiles = Directory.GetFiles(UI.RunFolder).ToDictionary(Function(s) s, Function(s) File.ReadAllBytes(s))
                    Dim sProfile As String = Gs_Default_Profile
                    Dim aProfile() As String = CType(Gs_Run_Profile.Clone(), String())
+                   Dim bNot_Connected As Boolean = Gb_Not_Connected, bEnglish As Boolean = Gb_English_Unit
                    Try
+                       ' Delta H@ 40 mm: the profile's (92) when not connected, the table's average when connected.
+                       For i As Integer = 127 To 147 Step 5 : Gi_Calibration_Val_(i) = 400 : Next
+                       Gs_Cal_String = Cal_String_TX()
                        Gs_Default_Profile = Path.GetTempFileName()
-                       Gb_English_Unit = False : Gi_Console_Mode = 1
+                       Gb_English_Unit = False : Gi_Console_Mode = 1 : Gb_Not_Connected = True
                        For Each p As String() In {({"78", "760"}), ({"83", "750"}), ({"77", "177"}), ({"84", "20"}), ({"88", "6"}), ({"92", "40"}),
                                                   ({"76", "0.84"}), ({"86", "0.1"}), ({"10", "30"}), ({"113", ""}), ({"109", "F"}), ({"110", "F"}), ({"108", "Manual"})}
                            Gs_Run_Profile(CInt(p(0))) = p(1)
                        Next
                        Dim dK As Double = 0.00008038 * 6 ^ 4 * 40 * 0.84 ^ 2 * 0.9 ^ 2 * (30 * 293.15 * 760) / (28.8 * 450.15 * 750)
+                       Application.DoEvents()
                        Dim f As New K_Factor_Cal
                        Assert.Equal(0, Boxes_Closed(Sub()
                                                         f.Show()
-                                                        Pump(600)
+                                                        Pump(Function() f.Label_K.Text <> "" And f.Button_Accept.Enabled)
                                                         Assert.Equal(dK, Val(f.Label_K.Text), 2)
                                                         f.Button_Accept.PerformClick()
                                                     End Sub))
@@ -256,6 +262,7 @@ Public Class CalibrationTests
                    Finally
                        File.Delete(Gs_Default_Profile)
                        Gs_Default_Profile = sProfile
+                       Gb_Not_Connected = bNot_Connected : Gb_English_Unit = bEnglish
                        Array.Copy(aProfile, Gs_Run_Profile, aProfile.Length)
                        For Each s In Directory.GetFiles(UI.RunFolder).Except(aFiles.Keys) : File.Delete(s) : Next
                        For Each p In aFiles : File.WriteAllBytes(p.Key, p.Value) : Next
