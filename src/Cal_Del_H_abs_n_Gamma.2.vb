@@ -216,11 +216,12 @@ Partial Public Class Cal_Del_H_abs_n_Gamma
 
 
     ''' <summary>
-    ''' Exit closes this screen only.
+    ''' Exit closes this screen only (Close, not Dispose: a modal dialog that disposes itself leaves
+    ''' its owner disabled under Mono).
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
      Handles Button2.Click
-        Dispose()
+        Close()
     End Sub
 
     ''' <summary>

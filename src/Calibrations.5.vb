@@ -587,6 +587,7 @@ Partial Public Class Calibrations
         Gi_Alive_TX_Cal_n_Audit = 0
         Gi_Audit_Cal_Manual_Control = 0
         Main_Focus()
-        Dispose()
+        ' Close, not Dispose: a modal dialog that disposes itself leaves its owner disabled under Mono.
+        Close()
     End Sub
 End Class

@@ -353,7 +353,8 @@ Partial Public Class Calibrations2
     ''' </summary>
     Private Sub Button_Return_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Return.Click
 
-        Dispose()
+        ' Close, not Dispose: a modal dialog that disposes itself leaves its owner disabled under Mono.
+        Close()
 
     End Sub
 

@@ -157,7 +157,8 @@ Public Class Gammas_Del_H_abs
     Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
 
         ' Closes the form without saving.
-        Dispose()
+        ' Close, not Dispose: a modal dialog that disposes itself leaves its owner disabled under Mono.
+        Close()
 
     End Sub
 

@@ -322,7 +322,7 @@ Public Class K_Factor_Cal
         End If
         Gs_Run_Profile(112) = Trim(Label_K_Manual.Text)
         Gs_Run_Profile(112) = Strings.Left(Gs_Run_Profile(112), 9)
-        ' The profile is saved before the info file is updated and before Do_exit disposes the
+        ' The profile is saved before the info file is updated and before Do_exit closes the
         ' form.
         Run_Profile_Save(Gs_Default_Profile, "k")
         Update_Info_Config_File()
@@ -530,7 +530,8 @@ Public Class K_Factor_Cal
     Public Sub Do_exit()
         My.Forms.WelteTra.Focus()
         Main_Focus()
-        Me.Dispose()
+        ' Close, not Dispose: a modal dialog that disposes itself leaves its owner disabled under Mono.
+        Me.Close()
         My.Forms.WelteTra.Focus()
     End Sub
     Private Sub TextBox_Ps_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Ps.TextChanged
