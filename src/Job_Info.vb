@@ -304,7 +304,7 @@ Public Class Job_Info
     ''' A traverse-point entry ("Delta P|temperature", slots 26 to 74) after a change of unit system:
     ''' the converted Delta P, and the temperature converted to the system now in slot 3.
     ''' </summary>
-    Private Function Point_Entry(ByVal d_Delta_P As Double, ByVal sEntry As String) As String
+    Private Function Point_Entry(ByVal d_Delta_P As Object, ByVal sEntry As String) As String
         Dim sTemp As String = Extract_Dp_n_Temperature_Val_(sEntry, 2)
         If Is_a_Number(sTemp) Then
             If Gs_Run_Profile(3) = "M" Then sTemp = Format4One(Conv_F2C(Val(sTemp))) Else sTemp = Format4One(Conv_C2F(Val(sTemp)))

@@ -24,6 +24,8 @@ Public Module UI
         Dim t As New Thread(Sub()
                                 Try
                                     Environment.CurrentDirectory = RunFolder
+                                    ' Mono starts a form's designer timer only if its thread has a window already.
+                                    Dim hWindow As IntPtr = (New Control).Handle
                                     body()
                                 Catch ex As Exception
                                     err = ex

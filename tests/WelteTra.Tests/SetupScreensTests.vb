@@ -1,0 +1,208 @@
+Imports System.IO
+
+''' <summary>
+''' The test setup screens and leak tests: a Method 5 and a 201a job through the screens' own
+''' handlers, the leak tests on their readings, and the formulas and unit branches they rest on.
+''' </summary>
+Public Class SetupScreensTests
+
+    ''' <summary>Runs body on the UI thread with a scratch profile file; puts back the globals it touches.</summary>
+    Private Shared Sub Job(ByVal body As Action)
+        UI.Run(Sub()
+                   Dim aProfile = CType(Gs_Run_Profile.Clone(), String())
+                   Dim aQueue = CType(Gs_TX_Queue.Clone(), String())
+                   Dim aCal = CType(Gi_Calibration_Val_.Clone(), Integer())
+                   Dim sDefault = Gs_Default_Profile, sCal = Gs_Cal_String, bEnglish = Gb_English_Unit
+                   Gs_Default_Profile = Path.GetTempFileName()
+                   Try
+                       body()
+                   Finally
+                       File.Delete(Gs_Default_Profile)
+                       Gs_Default_Profile = sDefault : Gs_Cal_String = sCal : Gb_English_Unit = bEnglish
+                       aProfile.CopyTo(Gs_Run_Profile, 0) : aQueue.CopyTo(Gs_TX_Queue, 0) : aCal.CopyTo(Gi_Calibration_Val_, 0)
+                       Gi_Console_Mode = 0 : Gb_Connected = False : Gb_Do_Postleak = False : Gd_Delta_H = 0 : Gd_Delta_P = 0 : Gd_Baro = 0
+                       Gb_CheckBox_Other_Pre_Test_Data = False : Gb_CheckBox_Nozzle_Size_Selection = False
+                       Gb_CheckBox_K_Factor_Calculation = False : Gb_CheckBox_Pre_Leak_Test = False : Gb_CheckBox_Post_Leak_Test = False
+                   End Try
+               End Sub)
+    End Sub
+
+    '''<summary>Lets the screens' timers run until cond holds (at most 5 s).</summary>
+    Private Shared Sub Pump_Until(ByVal cond As Func(Of Boolean))
+        Dim tEnd As Date = Now.AddSeconds(5)
+        Do Until cond() Or Now > tEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>Starts a leak test screen on the reading, locks it with Test and lets the holding time run.</summary>
+    Private Shared Sub Run_Leak_Test(ByVal f As Leak_Test_Back, ByVal dDrift_To As Double)
+        f.Show()
+        f.Do_Stuff()
+        f.Button_Start.PerformClick()
+        f.Do_Stuff()
+        f.Button_Test_1.PerformClick()
+        Gd_Delta_H = dDrift_To : Gd_Delta_P = dDrift_To
+        For i As Integer = 1 To 20
+            Gi_Inbound(47) += 1
+            f.Do_Stuff()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Method5JobThroughOtherDataAndNozzleSize()
+        Job(Sub()
+                Gi_Console_Mode = 1 : Gb_English_Unit = True
+                For Each p In {({3, "E"}), ({138, "A - Method 5"}), ({82, "0.75"}), ({83, "29.92"}), ({84, "90"}), ({76, "0.84"}),
+                               ({85, "0"}), ({77, "250"}), ({78, "29.92"}), ({25, "1.00"}), ({95, "248"}), ({96, "248"})}
+                    Gs_Run_Profile(p(0)) = p(1)
+                Next
+                Dim od As New Other_Data
+                od.Show()
+                od.TextBox_CO2.Text = "12" : od.TextBox_O2.Text = "6" : od.TextBox_CO.Text = "0" : od.TextBox_N2.Text = "82"
+                od.TextBox_Moisture_Content.Text = "10"
+                Pump_Until(Function() od.TextBox_Molecular_Weight.Text = "30.16")
+                od.Button_Accept.PerformClick()
+                Assert.Equal({"30.16", "0.1", "3"}, {Gs_Run_Profile(10), Gs_Run_Profile(86), Gs_Run_Profile(139)})
+                Assert.Equal("H120,120", Gs_TX_Queue(4))
+                Assert.True(Gb_CheckBox_Other_Pre_Test_Data)
+                Assert.Contains(": 30.16", File.ReadAllText(Gs_Default_Profile))
+
+                ' Dn = sqrt(0.03575 Qm Pm / (Tm Cp) / (1 - Bws) sqrt(Ts Ms / (Ps dP))), Ms = 30.16 * 0.9 + 1.8
+                Dim nz As New Nozzle_Size
+                nz.Show()
+                nz.TextBox_Selected_Nozzle_Size.Text = "0.25"
+                Pump_Until(Function() nz.Button_Accept.Enabled)
+                nz.Cal_Nozzle()
+                Assert.Equal("0.2249", nz.Label_Cal_Nozzle.Text)
+                nz.Button_Accept.PerformClick()
+                Assert.Equal({"0.25", "0.2249", "6"}, {Gs_Run_Profile(88), Gs_Run_Profile(87), CStr(Gs_Run_Profile(139))})
+                Assert.True(Gb_CheckBox_Nozzle_Size_Selection)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Method201aJobThroughDeltaHTargetAndNozzle()
+        Job(Sub()
+                Gi_Console_Mode = 1 : Gb_English_Unit = False : Gs_Console_Mode = ""
+                For Each p In {({3, "M"}), ({138, "B - Method 201a"}), ({156, "PM10"}), ({6, "12"}), ({7, "6"}), ({8, "0"}), ({9, "82"}),
+                               ({136, "FALSE"}), ({86, "0.1"}), ({141, "760"}), ({142, "0"}), ({147, "48.26"}), ({148, "32"}), ({77, "121"}),
+                               ({76, "0.84"}), ({24, "3.5"}), ({25, "12.25"}), ({26, "12.25|121"})}
+                    Gs_Run_Profile(p(0)) = p(1)
+                Next
+                Dim dh As New Delta_H_Target_201a
+                dh.Show()
+                Pump_Until(Function() dh.TextBox_Velocity.Text <> "")
+                ' Vs = 34.96 Cp sqrt(dP) sqrt(Ts / (Mw Ps)), Mw = 30.16 * 0.9 + 1.8 = 28.94, Ps = 760 mm, Ts = 394.15 K
+                Assert.Equal("13.76", dh.TextBox_Velocity.Text)
+                Dim sTarget As String = dh.TextBox_Delta_H_Target_inH2O.Text
+                Assert.True(Val(sTarget) > 0)
+                Assert.Equal(Format4One(Conv_in2mm(Val(sTarget))), dh.Label_Delta_H_Target.Text)
+                dh.Button_Accept2.PerformClick()
+                Assert.Equal({sTarget, "13.76", "760.0", "6"}, {Gs_Run_Profile(146), Gs_Run_Profile(144), Gs_Run_Profile(149), CStr(Gs_Run_Profile(139))})
+                Assert.Equal(Format4Five(Gd_201a_Qs_Used), Gs_Run_Profile(157))
+                Assert.True(Gb_CheckBox_Nozzle_Size_Selection)
+
+                ' Ideal nozzle: Dn = sqrt(3.056 Qs / Vs) in inches from cfm and ft/s
+                Dim nz As New Nozzle_Size_201a
+                nz.Show()
+                nz.TextBox_Selected_Nozzle_Size.Text = "6"
+                Pump_Until(Function() nz.TextBox_Ideal_Nozzle_Size.Text <> "")
+                Assert.InRange(Val(nz.TextBox_Ideal_Nozzle_Size.Text) - Conv_in2mm(Math.Sqrt(3.056 * Gd_201a_Qs_Used / Conv_m2ft(13.76))), -0.06, 0.06)
+                nz.Button_Accept.PerformClick()
+                Assert.Equal({"6", "7"}, {Gs_Run_Profile(88), CStr(Gs_Run_Profile(139))})
+                Assert.True(Gb_CheckBox_K_Factor_Calculation)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LeakTestsPassAndFailOnTheReadings()
+        Job(Sub()
+                ' Post-leak test holding steady: passes, saves, marks the step, valves back to normal.
+                Gb_Do_Postleak = True : Gd_Delta_H = 90
+                Dim lt As New Leak_Test
+                Run_Leak_Test(lt, 90.3)
+                Assert.True(lt.Button_Save.Enabled)
+                lt.Button_Save.PerformClick()
+                Assert.True(Gb_CheckBox_Post_Leak_Test)
+                Assert.Equal("L000", Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES))
+                Assert.EndsWith(": T", File.ReadAllLines(Gs_Default_Profile)(PRO_CHECKBOX_POST_LEAK_TEST))
+
+                ' Pre-leak test drifting past the window (90 +- 0.9 mm): fails, nothing to save.
+                Gb_Do_Postleak = False : Gd_Delta_H = 90
+                Dim iBoxes As Integer = 0
+                Dim tm As New Timer With {.Interval = 100}
+                AddHandler tm.Tick, Sub()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                            If f.Modal Then f.Close() : iBoxes += 1
+                                        Next
+                                    End Sub
+                tm.Start()
+                Dim lf As New Leak_Test
+                Run_Leak_Test(lf, 91)
+                tm.Stop()
+                Assert.Equal("L001", Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES))
+                Assert.Equal(1, iBoxes)
+                Assert.False(lf.Button_Save.Enabled)
+                Assert.False(Gb_CheckBox_Pre_Leak_Test)
+                lf.Button_Exit.PerformClick()
+                Assert.Equal("L000", Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES))
+
+                ' Pitot leak test on Delta P: its rows go to the console as "Q" sections of at most 480 characters.
+                Gb_Connected = True : Gd_Delta_P = 88.9
+                Dim aSent As New List(Of String)
+                Dim tx As New Timer With {.Interval = 20}
+                AddHandler tx.Tick, Sub()
+                                        If Gs_TX_Queue(Gi_Q_CMD_SAVE_UPLOAD_DATA_SECTION) <> "" Then aSent.Add(Gs_TX_Queue(Gi_Q_CMD_SAVE_UPLOAD_DATA_SECTION))
+                                        Gs_TX_Queue(Gi_Q_CMD_SAVE_UPLOAD_DATA_SECTION) = ""
+                                    End Sub
+                tx.Start()
+                Dim pt As New Pitot_Leak_Test
+                Run_Leak_Test(pt, 89)
+                pt.Button_Save.PerformClick()
+                tx.Stop()
+                Assert.True(aSent.Count > 1)
+                Assert.All(aSent, Sub(s) Assert.True(s.StartsWith("uQ") And s.Length <= 482))
+                Dim sText As String = String.Concat(aSent.Select(Function(s) s.Substring(2)))
+                Assert.Contains(",PITOT_TEST,-,-,-,-,-,-,-,-,-,-,-,-,-,-,-,""---[ PITOT_TEST START ]---""" & vbCrLf, sText)
+                Assert.Contains("Pitot Leak Test Reault: PASS", sText)
+                Assert.False(Gb_Still_Saving_2_Console)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SetupFormulasAndTheirUnitBranches()
+        Job(Sub()
+                ' Md = 0.44 CO2 + 0.32 O2 + 0.28 (CO + N2); a user-specified Md is taken as stored.
+                For Each p In {({6, "12"}), ({7, "6"}), ({8, "0"}), ({9, "82"}), ({10, "29.5"}), ({136, "FALSE"})}
+                    Gs_Run_Profile(p(0)) = p(1)
+                Next
+                Assert.Equal("30.16", Md_Dry_From_Profile())
+                Gs_Run_Profile(136) = "TRUE"
+                Assert.Equal("29.50", Md_Dry_From_Profile())
+
+                ' Pm = Pbar + Delta H@ / 13.6 (Delta H@ 48.26 mm from the calibration): inHg, kPa or mm.
+                For i As Integer = 127 To 147 Step 5
+                    Gi_Calibration_Val_(i) = 482 : Gi_Calibration_Val_(i + 1) = 6000
+                Next
+                Gs_Cal_String = Cal_String_TX()
+                Gd_Baro = 760
+                Gb_English_Unit = True
+                Assert.Equal("30.06", Calculate_Pm())
+                Gb_English_Unit = False : Gs_Run_Profile(113) = "True"
+                Assert.Equal("101.80", Calculate_Pm())
+                Gs_Run_Profile(113) = "False"
+                Assert.Equal("764", Calculate_Pm())
+
+                ' A change of units converts each traverse point's Delta P and its temperature.
+                Gs_Run_Profile(3) = "E" : Gs_Run_Profile(26) = "1|212" : Gs_Run_Profile(27) = "|"
+                Dim ji As New Job_Info
+                ji.Show()
+                Gs_Run_Profile(3) = "M"
+                ji.ConvertValues()
+                Assert.Equal({"25.4|100.0", "0"}, {Gs_Run_Profile(26), Gs_Run_Profile(27)})
+                ji.Dispose()
+            End Sub)
+    End Sub
+End Class
