@@ -513,7 +513,8 @@ Partial Public Class Delta_H_Target_201a
 
     Private Sub Button_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Cancel.Click
         ' Disposing closes the dialog without writing anything back to the profile.
-        Me.Dispose()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Me.Close() : Me.Dispose()
 
     End Sub
 
@@ -550,7 +551,7 @@ Partial Public Class Delta_H_Target_201a
         Run_Profile_Save(Gs_Default_Profile, "h")
 
         Main_Focus()
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
     End Sub
 
     Private Sub Button_Use_Current_Pbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Use_Current_Pbar.Click

@@ -472,7 +472,8 @@ Public Class Job_Info
         ' The main form is focused both before and after Dispose so that it regains focus once
         ' this form is gone.
         My.Forms.WelteTra.Focus() : Main_Focus()
-        Dispose() : My.Forms.WelteTra.Focus()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Close() : Dispose() : My.Forms.WelteTra.Focus()
     End Sub
     '************************************************************************************************************************************************
     '                    Above for Project Data

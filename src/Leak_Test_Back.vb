@@ -394,7 +394,8 @@ Public Class Leak_Test_Back
     Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
         ' This closes the form without writing anything to the console.
         Set_Leak_Check_Vales_4_Normal()
-        Me.Dispose()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Me.Close() : Me.Dispose()
     End Sub
 
     Private Sub Button_Redo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Redo.Click
@@ -498,7 +499,7 @@ Public Class Leak_Test_Back
         Set_Leak_Check_Vales_4_Normal()
         Test_Saved()
 
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick

@@ -578,7 +578,8 @@ Partial Public Class Method_1
         ' once this form is gone.
         My.Forms.WelteTra.Focus()
         Main_Focus()
-        Me.Dispose()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Me.Close() : Me.Dispose()
         My.Forms.WelteTra.Focus()
     End Sub
     Private Sub RadioButton_Duration_Point_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Duration_Point.CheckedChanged

@@ -506,7 +506,8 @@ Partial Public Class Method_2
         ' Focus is requested both before and after Dispose.
         WelteTra.Focus()
         Main_Focus()
-        Dispose()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Close() : Dispose()
         WelteTra.Focus()
     End Sub
     Private Sub TextBox_Kp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Kp.TextChanged

@@ -472,7 +472,8 @@ Public Class Nozzle_Size
         ' The main form takes focus before this form is disposed.
         My.Forms.WelteTra.Focus()
         Main_Focus()
-        Me.Dispose()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Me.Close() : Me.Dispose()
 
         My.Forms.WelteTra.Focus()
 

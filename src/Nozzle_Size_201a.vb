@@ -185,7 +185,8 @@ Public Class Nozzle_Size_201a
 
     Private Sub Button_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Cancel.Click
 
-        Me.Dispose()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Me.Close() : Me.Dispose()
 
     End Sub
     Sub Do_exit()
@@ -194,7 +195,7 @@ Public Class Nozzle_Size_201a
 
         Main_Focus()
 
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
 
         My.Forms.WelteTra.Focus()
 

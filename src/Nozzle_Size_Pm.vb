@@ -53,7 +53,8 @@ Public Class Nozzle_Size_Pm
 
     Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
         Gb_Nozzle_Screen_Update_Pm = True
-        Me.Dispose()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Me.Close() : Me.Dispose()
     End Sub
 
     ''' <summary>

@@ -364,7 +364,8 @@ Public Class Other_Data
         ' the close finish before the second Focus.
         My.Forms.WelteTra.Focus()
         Main_Focus()
-        Me.Dispose()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Me.Close() : Me.Dispose()
         Application.DoEvents()
         System.Threading.Thread.Sleep(100)
         Application.DoEvents()

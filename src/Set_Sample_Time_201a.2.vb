@@ -377,7 +377,8 @@ Partial Public Class Set_Sample_Time_201a
     Private Sub Button_Accept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Accept.Click
         If Button_Accept.Text = "Close" Then
             Gb_Set_Sample_Time_Active = False
-            Me.Hide()
+            ' Close, not Hide: under Mono a modal dialog that hides itself can leave its owner disabled.
+            Me.Close()
             Exit Sub
         End If
 
@@ -403,7 +404,7 @@ Partial Public Class Set_Sample_Time_201a
         Gs_Run_Profile(150) = Label_Total_Minutes.Text
 
         Gb_Set_Sample_Time_Active = False
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub TextBox_First_PT_Traverse_Time_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox_First_PT_Traverse_Time.TextChanged

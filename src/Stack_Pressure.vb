@@ -243,13 +243,14 @@ Public Class Stack_Pressure
             ' b_Changed_Flag is set at step 1 and cleared only by a successful save, so a failed
             ' save still prompts here.
             If MsgBoxResult.Yes = MsgBox("Do you want to discard the current measurement and EXIT?", MsgBoxStyle.YesNo) Then
-                Me.Dispose()
+                ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+                Me.Close() : Me.Dispose()
             Else
                 Exit Sub
             End If
         End If
 
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
     End Sub
 
     ' --------------------------------------------------
@@ -315,7 +316,7 @@ Public Class Stack_Pressure
 
         '------------------------------------------
         gb_Transfer_Stack_Press_2_Method2 = True
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
     End Sub
 
     Private Sub Button_Accept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Accept.Click
