@@ -153,6 +153,7 @@ Public Class Other_Data
             End If
 
             Set_Set_Temperatures(i_probe_temp, i_filter_temp)
+            Run_Profile_Save(Gs_Default_Profile, "i")
 
             ' Do_exit disposes this form, so nothing after it may touch controls.
             Do_exit()
@@ -363,7 +364,8 @@ Public Class Other_Data
         ' the close finish before the second Focus.
         My.Forms.WelteTra.Focus()
         Main_Focus()
-        Me.Dispose()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Me.Close() : Me.Dispose()
         Application.DoEvents()
         System.Threading.Thread.Sleep(100)
         Application.DoEvents()

@@ -73,13 +73,12 @@ Public Class Stack_Pressure
             TextBox_Del_P_mb.Text = gd_Stack_Static_Del_P_mb
 
             ' 7.4.2011 QC# 257 
-            TextBox_Baro_mm.Text = gs_Run_Profile(141)
-            TextBox_Del_P_mm.Text = gs_Run_Profile(142)
-
             If gb_English_Unit = True Then
-                gs_Run_Profile(149) = Label_PS_in.Text
+                TextBox_Baro_In.Text = gs_Run_Profile(141)
+                TextBox_Del_P_in.Text = gs_Run_Profile(142)
             Else
-                gs_Run_Profile(149) = Label_PS_mm.Text
+                TextBox_Baro_mm.Text = gs_Run_Profile(141)
+                TextBox_Del_P_mm.Text = gs_Run_Profile(142)
             End If
 
             ' ----------------------------------------------
@@ -112,6 +111,12 @@ Public Class Stack_Pressure
                 Label_PS_mm.Text = ""
                 Label_PS_mb.Text = ""
             End Try
+
+            If gb_English_Unit = True Then
+                gs_Run_Profile(149) = Label_PS_in.Text
+            Else
+                gs_Run_Profile(149) = Label_PS_mm.Text
+            End If
 
             Label_Complete.Text = "Complete: " & gs_Stack_Static_Date_Time
             Label_Complete.Visible = True
@@ -238,13 +243,14 @@ Public Class Stack_Pressure
             ' b_Changed_Flag is set at step 1 and cleared only by a successful save, so a failed
             ' save still prompts here.
             If MsgBoxResult.Yes = MsgBox("Do you want to discard the current measurement and EXIT?", MsgBoxStyle.YesNo) Then
-                Me.Dispose()
+                ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+                Me.Close() : Me.Dispose()
             Else
                 Exit Sub
             End If
         End If
 
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
     End Sub
 
     ' --------------------------------------------------
@@ -310,7 +316,7 @@ Public Class Stack_Pressure
 
         '------------------------------------------
         gb_Transfer_Stack_Press_2_Method2 = True
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
     End Sub
 
     Private Sub Button_Accept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Accept.Click
@@ -345,11 +351,15 @@ Public Class Stack_Pressure
         PictureBox_CK_4.Visible = True
         Panel4.Enabled = False
 
-        gs_Run_Profile(141) = TextBox_Baro_mm.Text
-        gs_Run_Profile(142) = TextBox_Del_P_mm.Text
+        ' Pbar, Pg and Ps are stored in the unit system of the job (inHg, inH2O; mmHg, mmH2O), as
+        ' the 201a screens read them.
         If gb_English_Unit = True Then
+            gs_Run_Profile(141) = TextBox_Baro_In.Text
+            gs_Run_Profile(142) = TextBox_Del_P_in.Text
             gs_Run_Profile(149) = Label_PS_in.Text
         Else
+            gs_Run_Profile(141) = TextBox_Baro_mm.Text
+            gs_Run_Profile(142) = TextBox_Del_P_mm.Text
             gs_Run_Profile(149) = Label_PS_mm.Text
         End If
 
