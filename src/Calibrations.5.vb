@@ -556,8 +556,8 @@ Partial Public Class Calibrations
     ''' </summary>
     Private Sub Button_Print_Screen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Print_Screen.Click
         Me.Refresh()
-        m_PrintBitmap = New Bitmap(Me.Width, Me.Height)
-        Me.DrawToBitmap(m_PrintBitmap, New Rectangle(0, 0, Me.Width, Me.Height))
+        m_PrintBitmap = New Bitmap(Me.ClientSize.Width, Me.ClientSize.Height)
+        Draw_To_Bitmap(Me, m_PrintBitmap, 0, 0)
         Try
             m_PrintDocument = New Drawing.Printing.PrintDocument
             m_PrintDocument.DefaultPageSettings.Margins.Left = 50
@@ -566,6 +566,17 @@ Partial Public Class Calibrations
         Catch ex As System.Exception
             MsgBox("Recoverable Error: There is no default printer found. Use Windows to set up default printer, then try to print again.")
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Draws a control, then its visible children in turn (Mono's DrawToBitmap leaves them out),
+    ''' into bm at x, y.
+    ''' </summary>
+    Private Sub Draw_To_Bitmap(ByVal c As Control, ByVal bm As Bitmap, ByVal x As Integer, ByVal y As Integer)
+        c.DrawToBitmap(bm, New Rectangle(x, y, c.Width, c.Height))
+        For i As Integer = c.Controls.Count - 1 To 0 Step -1
+            If c.Controls(i).Visible Then Draw_To_Bitmap(c.Controls(i), bm, x + c.Controls(i).Left, y + c.Controls(i).Top)
+        Next
     End Sub
 
     Private Sub m_PrintDocument_PrintPage(ByVal sender As Object, ByVal e As Drawing.Printing.PrintPageEventArgs) Handles m_PrintDocument.PrintPage

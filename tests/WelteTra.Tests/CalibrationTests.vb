@@ -164,7 +164,9 @@ Public Class CalibrationTests
                        f.Show()
                        Boxes_Closed(Sub() f.Button_Print_Screen.PerformClick())
                        Dim bmp As System.Drawing.Bitmap = GetType(Calibrations).GetField("m_PrintBitmap", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-                       Assert.Equal(f.Size, bmp.Size)
+                       Assert.Equal(f.ClientSize, bmp.Size)
+                       ' the controls are in it, not only the form's background
+                       Assert.NotEqual(bmp.GetPixel(1, 1), bmp.GetPixel(f.TextBox_Protect.Left + 5, f.TextBox_Protect.Top + 5))
                        f.Dispose()
                    Finally
                        Reset_Globals()
