@@ -250,7 +250,6 @@ Public Class CalibrationTests
                            Gs_Run_Profile(CInt(p(0))) = p(1)
                        Next
                        Dim dK As Double = 0.00008038 * 6 ^ 4 * 40 * 0.84 ^ 2 * 0.9 ^ 2 * (30 * 293.15 * 760) / (28.8 * 450.15 * 750)
-                       Application.DoEvents()      ' Mono: the thread's UI queue before the screen's timer
                        Dim f As New K_Factor_Cal
                        Assert.Equal(0, Boxes_Closed(Sub()
                                                         f.Show()
