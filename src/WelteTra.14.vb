@@ -671,7 +671,8 @@ Partial Public Class WelteTra
                     End If
                 End If
 
-                sExp_SvStk = sExp_SvStk & Format4One(Iso) & Data_Dilimeter
+                ' With no Delta P and no volume (a text row) the formula is 0 / 0: no isokinetic column.
+                If Not Double.IsNaN(Iso) Then sExp_SvStk = sExp_SvStk & Format4One(Iso) & Data_Dilimeter
 
                 ' Only D points enter the isokinetic sum, matching d_Sum_Count.
                 If V_Skip_END_TEST Then d_Sum_Iso = d_Sum_Iso + Val(Format4One(Iso))
@@ -799,9 +800,9 @@ Partial Public Class WelteTra
                     ' Leak and pitot checks are text rows, maybe cut over several sub-blocks; they
                     ' are joined again for their own section.
                     sLeak = sLeak & Mid(sSB, 16)
-                ElseIf sRow <> "" Then
-                    sRows = sRows & sRow & vbCrLf
-                    If Mid(sSB, 14, 1) = SUB_BLOCK_NOTE_USER Then sNotes = sNotes & sRow & vbCrLf
+                Else
+                    sRows = sRows & sRow
+                    If Mid(sSB, 14, 1) = SUB_BLOCK_NOTE_USER Then sNotes = sNotes & sRow
                 End If
             Next
 

@@ -1,0 +1,147 @@
+Imports System.IO
+
+''' <summary>
+''' Export To File (issue 8) and the rules it rests on: hex words, the date and time columns, the
+''' pre-test entries and the notes and leak-check text functions.
+''' </summary>
+Public Class ExportTests
+    Private ReadOnly S As String = Gs_Exp_Seperator
+
+    <Fact>
+    Public Sub HexWordsConvertAndBadTextThrows()
+        Assert.Equal(6703, Conv_Hex_String_2Dec("1A2F"))
+        Assert.Equal(65535, Conv_Hex_String_2Dec("FFFF"))
+        Assert.ThrowsAny(Of Exception)(Function() Conv_Hex_String_2Dec("12G4"))
+        Assert.ThrowsAny(Of Exception)(Function() Conv_Hex_String_2Dec(""))
+    End Sub
+
+    <Fact>
+    Public Sub DateAndTimeColumnsFollowTheSettings()
+        Dim bDMY = Gb_dd_mm_yy, b24 = Gb_Military_Time_Format
+        Try
+            Gb_dd_mm_yy = False : Gb_Military_Time_Format = False
+            Assert.Equal("""01/05/2026""" & S & """01:05:09 PM""" & S, Date_Time_String("26", "01", "05", "13", "05", "09", S))
+            Assert.Equal("""01/05/2026""" & S & """12:00:00 AM""" & S, Date_Time_String("26", "01", "05", "00", "00", "00", S))
+            Gb_dd_mm_yy = True : Gb_Military_Time_Format = True
+            Assert.Equal("""05/01/2026""" & S & """13:05:09""" & S, Date_Time_String("26", "01", "05", "13", "05", "09", S))
+            Assert.Equal("Jan 5,13:05:09,x", Correct4Date_Time_Format("Jan 5,01:05:09 PM,x"))
+        Finally
+            Gb_dd_mm_yy = bDMY : Gb_Military_Time_Format = b24
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PreTestEntrySplitsIntoDeltaPAndTemperature()
+        Assert.Equal("1.25", Extract_Dp_n_Temperature_Val_(" 1.25 | 250", 1))
+        Assert.Equal("250", Extract_Dp_n_Temperature_Val_(" 1.25 | 250", 2))
+        Assert.Equal("0.5", Extract_Dp_n_Temperature_Val_("0.5", 1))
+        Assert.Equal("", Extract_Dp_n_Temperature_Val_("0.5", 2))
+    End Sub
+
+    <Fact>
+    Public Sub NotesAndLeakChecksBecomeTheirSections()
+        Dim b24 = Gb_Military_Time_Format
+        Dim sNote = """01/05/2026""" & S & """01:05:09 PM""" & S & "USER_NOTES" & S & """Probe changed""" & vbCrLf
+        Dim sBlank = """01/05/2026""" & S & """01:05:10 PM""" & S & "B~LANK" & S & """ """ & vbCrLf
+        Dim sBadDate = """99/99/2026""" & S & """01:05:11 PM""" & S & "USER_NOTES" & S & """x""" & vbCrLf
+        Dim L = Function(sText As String) "Jan 5,01:05:09 PM,LEAK_CHECK,-,""" & sText & """" & vbCrLf
+        Try
+            Gb_Military_Time_Format = False
+            Assert.Equal("---[ USER NOTES START ]---" & vbCrLf & sNote & "---[ /USER NOTES END ]---" & vbCrLf,
+                         Notes_Parse(Clean_Notes(sNote & sBlank & sBadDate)))
+        Finally
+            Gb_Military_Time_Format = b24
+        End Try
+        ' The quoted "." rows go; a "." line parts the second leak check from the first.
+        Assert.Equal(L("---[ LEAK_CHECK START ]---") & L("PASS") & "." & vbCrLf & L("---[ LEAK_CHECK START ]---"),
+                     Add_Line_Seperator_Between_Leak_Checks(L("---[ LEAK_CHECK START ]---") & L("PASS") & L(".") & L("---[ LEAK_CHECK START ]---")))
+    End Sub
+
+    Private Shared Sub Pump_Until(ByVal bDone As Func(Of Boolean), ByVal iSeconds As Integer)
+        Dim tEnd As Date = Now.AddSeconds(iSeconds)
+        Do Until bDone() Or Now > tEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(bDone())
+    End Sub
+
+    ''' <summary>
+    ''' Export To File on the stand-in: first with its data area empty (the program's message, no
+    ''' file), then after a short run (2 points of 1 s) with a note and a leak check saved after it.
+    ''' A timer answers the save dialog with the file name and closes the message box.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportWritesTheRunTheStandInRecorded()
+        Dim oServer As New ConsoleStandIn.StandInServer(0)
+        Dim sFile As String = Path.Combine(UI.RunFolder, "Export_Test.txt")
+        Dim sProfile As String = Path.Combine(UI.RunFolder, "Export_Test_Profile.txt")
+        Dim sPort As String = Gs_CFG_Target_Port
+        Dim aProfile() As String = CType(Gs_Run_Profile.Clone(), String())
+        Dim bEnglish As Boolean = Gb_English_Unit
+        Dim iBoxes As Integer = 0
+        oServer.Start()
+        Try
+            UI.Run(Sub()
+                       Dim f = Global.WelteTra.My.Forms.WelteTra
+                       Dim tm As New Timer With {.Interval = 200}
+                       AddHandler tm.Tick, Sub()
+                                               For Each d As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                                   Dim c As Control = d.GetNextControl(d, True)
+                                                   Do Until c Is Nothing OrElse TypeOf c Is ComboBox
+                                                       c = d.GetNextControl(c, True)
+                                                   Loop
+                                                   If c Is Nothing Then
+                                                       d.Close() : iBoxes += 1
+                                                   Else
+                                                       c.Text = sFile : CType(d.AcceptButton, Button).PerformClick()
+                                                   End If
+                                               Next
+                                           End Sub
+                       f.Show()
+                       Gs_CFG_Target_Port = CStr(oServer.Port)
+                       f.Connect_2_Console()
+                       Pump_Until(Function() Gb_Connected And Gs_Cal_String <> "" And Not Gb_Busy_Msg_Active And Gi_Console_Mode = 1, 30)
+                       tm.Start()
+                       f.Button_Export.PerformClick()
+                       Assert.Equal(1, iBoxes)
+                       Assert.False(File.Exists(sFile))
+
+                       Gb_CheckBox_Pre_Leak_Test = True
+                       Gs_Run_Profile(18) = "1" : Gs_Run_Profile(19) = "2" : Gs_Run_Profile(20) = "1"
+                       Run_Profile_Save(sProfile, "")
+                       Pump_Until(Function() Not Gb_Still_Saving_2_Console, 30)
+                       Set_Oper_Mode_With_Retries(Gi_MODE_SAMPLING)
+                       Pump_Until(Function() Gi_Console_Mode = Gi_MODE_SAMPLING, 10)
+                       f.TabControl1.SelectedIndex = 1
+                       f.TextBox_Notes.Text = "Probe changed"
+                       f.Button_Save_Current.PerformClick()
+                       Pump_Until(Function() Gi_Console_Mode = Gi_MODE_DONE, 30)
+                       Save2Console_Data_Section(Save_Data_Pt_("LEAK_CHECK", "---[ LEAK_CHECK START ]---", False) &
+                                                 Save_Data_Pt_("LEAK_CHECK", "Leak Rate: 0.002", False), "L")
+                       f.TabControl1.SelectedIndex = 0
+                       f.Button_Export.PerformClick()
+                       tm.Dispose()
+                       f.Close()
+                   End Sub)
+            Dim sOut As String = File.ReadAllText(sFile)
+            Assert.Contains("Stack (F),Probe (F)", sOut)
+            Assert.Matches("""\d\d/\d\d/20\d\d""" & vbTab & ",""\d\d:\d\d:\d\d [AP]M""" & vbTab & ",Data_Point" & vbTab & ",\d+,", sOut)
+            Assert.Contains("Data Points" & S & "2", sOut)
+            Assert.DoesNotContain("DGM Volume (CF)" & S & "0.00000", sOut)
+            Assert.Contains("---[ LEAK_CHECK START ]---", sOut)
+            Assert.Contains("---[ USER NOTES START ]---", sOut)
+            Assert.Contains("""Probe changed""", sOut)
+        Finally
+            oServer.Stop()
+            moComm.SocketDispost()
+            File.Delete(sFile) : File.Delete(sProfile)
+            Gs_CFG_Target_Port = sPort
+            Array.Copy(aProfile, Gs_Run_Profile, aProfile.Length) : Gb_English_Unit = bEnglish
+            Gs_Cal_String = "" : Gi_Main_Version = 0 : Gs_facilitator_What2Do = "INIT"
+            Gb_Not_Connected = True : Gb_Connected = False : b_Trying_To_Connect = False
+            Gb_Busy_Msg_Active = False : Gs_Busy_Msg = "" : Gi_Mode_To_Get_To_Active = 0
+            Gi_Console_Mode = 0 : Gb_CheckBox_Pre_Leak_Test = False
+        End Try
+    End Sub
+End Class
