@@ -364,11 +364,13 @@ Public Class Other_Data
         ' the close finish before the second Focus.
         My.Forms.WelteTra.Focus()
         Main_Focus()
-        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
-        Me.Close() : Me.Dispose()
+        ' Closed first and disposed after the pause: under Mono a modal dialog that only disposes
+        ' itself leaves its owner disabled, and one disposed before DoEvents never ends its dialog.
+        Me.Close()
         Application.DoEvents()
         System.Threading.Thread.Sleep(100)
         Application.DoEvents()
+        Me.Dispose()
         My.Forms.WelteTra.Focus()
     End Sub
 
