@@ -51,7 +51,7 @@ Partial Public Class Delta_H_Target_201a
         Catch ex As Exception
 
         End Try
-        TextBox_Delta_P_1.Text = Gs_Run_Profile(26)                        '26 Delta_P_first
+        TextBox_Delta_P_1.Text = Extract_Dp_n_Temperature_Val_(Gs_Run_Profile(26), 1) '26 Delta_P_first
         TextBox_Delta_P_Avg.Text = Gs_Run_Profile(25)                      '25  Delta_P_Squared_Avg
 
         TextBox_Md_Dry.Text = Md_Dry_From_Profile()

@@ -227,6 +227,9 @@ Public Class Job_Info
                 Try : Gs_Run_Profile(17) = Conv_ft2m(CType(Val(Gs_Run_Profile(17)), Double)) : Catch ex As Exception : Gs_Run_Profile(17) = 0 : End Try
                 Try : Gs_Run_Profile(79) = Conv_ft2m(CType(Val(Gs_Run_Profile(79)), Double)) : Catch ex As Exception : Gs_Run_Profile(79) = 0 : End Try
                 Gs_Run_Profile(82) = 21.2 'Metric: Average velocity
+                For Each j As Integer In {77, 84, 148} ' stack and meter temperatures
+                    If Is_a_Number(Gs_Run_Profile(j)) Then Gs_Run_Profile(j) = Format4One(Conv_F2C(Val(Gs_Run_Profile(j))))
+                Next
                 Try : Gs_Run_Profile(87) = Conv_in2mm(CType(Val(Gs_Run_Profile(87)), Double)) : Catch ex As Exception : Gs_Run_Profile(87) = 0 : End Try
                 Try : Gs_Run_Profile(88) = Conv_in2mm(CType(Val(Gs_Run_Profile(88)), Double)) : Catch ex As Exception : Gs_Run_Profile(88) = 0 : End Try
                 If Trim(Gs_Run_Profile(113)) = "True" Then 'Convert from inches-H2O to kPa
@@ -236,12 +239,12 @@ Public Class Job_Info
                     Else
                         Try : Gs_Run_Profile(92) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
                     End If
-                    Try : Gs_Run_Profile(24) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(24)), Double))) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
+                    Try : Gs_Run_Profile(24) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(24)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
                     Try : Gs_Run_Profile(25) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(25)), Double))) : Catch ex As Exception : Gs_Run_Profile(25) = 0 : End Try
                     Try : Gs_Run_Profile(78) = Format4Two(Conv_inHg2kPa(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
                     Try : Gs_Run_Profile(83) = Format4Two(Conv_inHg2kPa(CType(Val(Gs_Run_Profile(83)), Double))) : Catch ex As Exception : Gs_Run_Profile(83) = 0 : End Try
-                    ' Slots 26 to 74 get the same conversion as 24 and 25 but are not passed
-                    ' through Format4Two.
+                    ' Slot 24 holds a square root, so its square is converted. Slots 26 to 74 get
+                    ' the same conversion as 25 but are not passed through Format4Two.
                     For j As Integer = 26 To 74
                         Try : Gs_Run_Profile(j) = Point_Entry(Conv_inH202Pa(CType(Val(Gs_Run_Profile(j)), Double)), Gs_Run_Profile(j)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
                     Next
@@ -251,7 +254,7 @@ Public Class Job_Info
                     Else
                         Try : Gs_Run_Profile(92) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
                     End If
-                    Try : Gs_Run_Profile(24) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(24)), Double))) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
+                    Try : Gs_Run_Profile(24) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(24)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
                     Try : Gs_Run_Profile(25) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(25)), Double))) : Catch ex As Exception : Gs_Run_Profile(25) = 0 : End Try
                     Try : Gs_Run_Profile(78) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
                     Try : Gs_Run_Profile(83) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(83)), Double))) : Catch ex As Exception : Gs_Run_Profile(83) = 0 : End Try
@@ -267,6 +270,9 @@ Public Class Job_Info
                 Try : Gs_Run_Profile(17) = Conv_m2ft(CType(Val(Gs_Run_Profile(17)), Double)) : Catch ex As Exception : Gs_Run_Profile(17) = 0 : End Try
                 Try : Gs_Run_Profile(79) = Conv_m2ft(CType(Val(Gs_Run_Profile(79)), Double)) : Catch ex As Exception : Gs_Run_Profile(79) = 0 : End Try
                 Gs_Run_Profile(82) = 0.75 'English: Average velocity
+                For Each j As Integer In {77, 84, 148} ' stack and meter temperatures
+                    If Is_a_Number(Gs_Run_Profile(j)) Then Gs_Run_Profile(j) = Format4One(Conv_C2F(Val(Gs_Run_Profile(j))))
+                Next
                 Try : Gs_Run_Profile(87) = Conv_mm2in(CType(Val(Gs_Run_Profile(87)), Double)) : Catch ex As Exception : Gs_Run_Profile(87) = 0 : End Try
                 Try : Gs_Run_Profile(88) = Conv_mm2in(CType(Val(Gs_Run_Profile(88)), Double)) : Catch ex As Exception : Gs_Run_Profile(88) = 0 : End Try
                 If Trim(Gs_Run_Profile(113)) = "True" Then 'Convert from kPa to inches-H2O
@@ -275,7 +281,7 @@ Public Class Job_Info
                     Else
                         Try : Gs_Run_Profile(92) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
                     End If
-                    Try : Gs_Run_Profile(24) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(24)), Double))) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
+                    Try : Gs_Run_Profile(24) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(24)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
                     Try : Gs_Run_Profile(25) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(25)), Double))) : Catch ex As Exception : Gs_Run_Profile(25) = 0 : End Try
                     Try : Gs_Run_Profile(78) = Format4Two(Conv_kPaHg2in(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
                     Try : Gs_Run_Profile(83) = Format4Two(Conv_kPaHg2in(CType(Val(Gs_Run_Profile(83)), Double))) : Catch ex As Exception : Gs_Run_Profile(83) = 0 : End Try
@@ -288,7 +294,7 @@ Public Class Job_Info
                     Else
                         Try : Gs_Run_Profile(92) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
                     End If
-                    Try : Gs_Run_Profile(24) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(24)), Double))) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
+                    Try : Gs_Run_Profile(24) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(24)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
                     Try : Gs_Run_Profile(25) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(25)), Double))) : Catch ex As Exception : Gs_Run_Profile(25) = 0 : End Try
                     Try : Gs_Run_Profile(78) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
                     Try : Gs_Run_Profile(83) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(83)), Double))) : Catch ex As Exception : Gs_Run_Profile(83) = 0 : End Try
@@ -302,9 +308,11 @@ Public Class Job_Info
 
     ''' <summary>
     ''' A traverse-point entry ("Delta P|temperature", slots 26 to 74) after a change of unit system:
-    ''' the converted Delta P, and the temperature converted to the system now in slot 3.
+    ''' the converted Delta P, and the temperature converted to the system now in slot 3. A row
+    ''' without a Delta P stays as it is.
     ''' </summary>
     Private Function Point_Entry(ByVal d_Delta_P As Object, ByVal sEntry As String) As String
+        If Extract_Dp_n_Temperature_Val_(sEntry, 1) = "" Then Return sEntry
         Dim sTemp As String = Extract_Dp_n_Temperature_Val_(sEntry, 2)
         If Is_a_Number(sTemp) Then
             If Gs_Run_Profile(3) = "M" Then sTemp = Format4One(Conv_F2C(Val(sTemp))) Else sTemp = Format4One(Conv_C2F(Val(sTemp)))

@@ -72,6 +72,7 @@ Public Class Nozzle_Size_201a
         Else        'If Not Gb_English_Unit then ---------------------------------------------------------------------
 
             TextBox_Delta_H_Target.Text = Format4One(Conv_in2mm(Val(Gs_Run_Profile(146))))
+            Label_Del_H.Text = TextBox_Delta_H_Target.Text     ' 146 holds inches; the label shows mm here
 
             Label_Unit_Qs.Text = "m3/min"
             Label_Unit_Velocity.Text = "m/sec"

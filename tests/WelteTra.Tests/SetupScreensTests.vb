@@ -195,13 +195,15 @@ Public Class SetupScreensTests
                 Gs_Run_Profile(113) = "False"
                 Assert.Equal("764", Calculate_Pm())
 
-                ' A change of units converts each traverse point's Delta P and its temperature.
+                ' A change of units converts each traverse point's Delta P and its temperature, the
+                ' stack temperature, and the average square root of Delta P by its square.
                 Gs_Run_Profile(3) = "E" : Gs_Run_Profile(26) = "1|212" : Gs_Run_Profile(27) = "|"
+                Gs_Run_Profile(77) = "212" : Gs_Run_Profile(24) = "1"
                 Dim ji As New Job_Info
                 ji.Show()
                 Gs_Run_Profile(3) = "M"
                 ji.ConvertValues()
-                Assert.Equal({"25.4|100.0", "0"}, {Gs_Run_Profile(26), Gs_Run_Profile(27)})
+                Assert.Equal({"25.4|100.0", "|", "100.0", "5.04"}, {Gs_Run_Profile(26), Gs_Run_Profile(27), Gs_Run_Profile(77), Gs_Run_Profile(24)})
                 ji.Dispose()
             End Sub)
     End Sub
