@@ -100,6 +100,7 @@ Public Class ExportTests
                                            End Sub
                        f.Show()
                        Gs_CFG_Target_Port = CStr(oServer.Port)
+                       i_Inbound_Counter = 0
                        f.Connect_2_Console()
                        Pump_Until(Function() Gb_Connected And Gs_Cal_String <> "" And Not Gb_Busy_Msg_Active And Gi_Console_Mode = 1, 30)
                        tm.Start()
@@ -141,7 +142,7 @@ Public Class ExportTests
             Gs_Cal_String = "" : Gi_Main_Version = 0 : Gs_facilitator_What2Do = "INIT"
             Gb_Not_Connected = True : Gb_Connected = False : b_Trying_To_Connect = False
             Gb_Busy_Msg_Active = False : Gs_Busy_Msg = "" : Gi_Mode_To_Get_To_Active = 0
-            Gi_Console_Mode = 0 : Gb_CheckBox_Pre_Leak_Test = False
+            Gi_Console_Mode = 0 : Gb_CheckBox_Pre_Leak_Test = False : i_Inbound_Counter = 0
         End Try
     End Sub
 End Class
