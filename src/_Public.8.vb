@@ -314,6 +314,8 @@ Partial Module _Public
 
             Do While Len(Gs_TX_Queue(Gi.EREAD_512_X)) > 0
                 Application.DoEvents()
+                ' Sent from here as well: the Timer_Main tick that reads may be the one that sends.
+                Tx2_Service_including_the_Queues()
                 Thread.Sleep(50)
                 Application.DoEvents()
                 If lTimeOutCounter < Gl_100ms_Counter Then
@@ -335,6 +337,7 @@ Partial Module _Public
             Do While Gb_EOB_Large_Block = False
 
                 Application.DoEvents()
+                Tx2_Service_including_the_Queues()
                 Thread.Sleep(100)
                 Application.DoEvents()
                 sRX_Block = moComm.GetInbound()
