@@ -53,7 +53,7 @@ Public Class ConsoleLinkTests
                        Assert.True(WaitFor(Function() Not Gb_Still_Saving_2_Console, 20000))
                        Assert.StartsWith(Gs_START_OF_TXT_MARKER & "Audit text" & Gs_END_OF_TXT_MARKER, Read_SD_Blocks(Gi_SD_ADD_PRE_CONS_AUDIT, 1))
 
-                       Set_Oper_Mode_With_Retries(Gi_MODE_PAUSED)
+                       f.Do_Button_Pause_Click()
                        Assert.True(WaitFor(Function() Gs_Console_Mode = "MODE_PAUSED", 10000))
                        f.Close()
                    End Sub)
