@@ -37,7 +37,7 @@ Partial Public Class Audit
     End Sub
 
     ''' <summary>
-    ''' True when an auto accept is due; it then starts the delay to the next one (Audit.vb).
+    ''' True when an auto accept is due; it then starts the delay to the next one.
     ''' </summary>
     Private Function Auto_Accept_Due() As Boolean
         If CheckBox_Auto_Accept.Checked = False Or iAuto_Acceptance_Delay > 0 Or bRead_ONLY_Mode Then Return False
@@ -320,7 +320,8 @@ Partial Public Class Audit
         Manual_Flow(0)
         If GB_Orifice_Vales > 0 Then Set_Leak_Check_Vales_4_Normal()
         Main_Focus()
-        Me.Dispose()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Me.Close() : Me.Dispose()
     End Sub
 
     ''' <summary>

@@ -432,7 +432,8 @@ Partial Public Class Audit_Print
     Private Sub Label_Baro_Click(sender As Object, e As EventArgs) Handles Label_Baro.Click
 
         ' Clicking the barometric heading closes this audit view by disposing the form.
-        Me.Dispose()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Me.Close() : Me.Dispose()
 
     End Sub
 

@@ -113,7 +113,8 @@ Public Class Pre_Console_Audit
   Sub Do_exit()
     WelteTra.Focus()
     _Public.Main_Focus()
-    Me.Dispose()
+    ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+    Me.Close() : Me.Dispose()
     System.Windows.Forms.Application.DoEvents()
     System.Threading.Thread.Sleep(iBAR_FULL_SCALE_TIMER)
     System.Windows.Forms.Application.DoEvents()
