@@ -51,6 +51,7 @@ Public Class AuditTests
         Gd_Delta_P = 0 : Gd_Baro = 0 : Gd_TC_Stack = 0 : Gd_TC_AUX = 0 : Gd_TC_DGM = 0 : Gd_DGM_m3 = 0 : Gd_DGM_in_Litre = 0
         Gi_Del_H_To_Get_To = 0 : Gb_Pump_Audit = False : Gi_Alive_TX_Audit = 0 : Gi_Audit_Cal_Manual_Control = 0
         Gs_Str_2_Print = Nothing : Gs_Pre_Console_Audit = Nothing : Gb_CheckBox_Pre_Console_Audit = False
+        Gs_Run_Profile(113) = Nothing : Gs_Run_Profile(139) = Nothing : Gi_Orifice_Vales_Alive = 0
         Clear_TX_Queues()
     End Sub
 
