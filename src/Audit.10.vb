@@ -405,14 +405,15 @@ Partial Public Class Audit
     ''' goes to the console with the audit's valves (Gi_PWM_*_Audit, sent by Trans_Valves).
     ''' </summary>
     Private Sub Button_Valve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Main_UU.Click, Button_Main_U.Click, Button_Main_STOP.Click, Button_Main_D.Click, Button_Main_DD.Click, Button_Bypass_UU.Click, Button_Bypass_U.Click, Button_Bypass_STOP.Click, Button_Bypass_D.Click, Button_Bypass_DD.Click
-        Dim Bar As TrackBar = IIf(sender Is Button_Main_UU Or sender Is Button_Main_U Or sender Is Button_Main_STOP Or sender Is Button_Main_D Or sender Is Button_Main_DD, TrackBar_Main, TrackBar_Bypass)
+        Dim Bar As TrackBar = TrackBar_Bypass
+        If InStr(sender.Name, "_Main_") > 0 Then Bar = TrackBar_Main
         Dim iStep As Integer
         Select Case Mid(sender.Name, InStrRev(sender.Name, "_") + 1)
             Case "UU" : iStep = 10
             Case "U" : iStep = 1
             Case "D" : iStep = -1
             Case "DD" : iStep = -10
-            Case Else : iStep = -Bar.Value
+            Case Else : iStep = -Bar.Value     ' STOP
         End Select
         Try
             Bar.Value += iStep
@@ -494,7 +495,6 @@ Partial Public Class Audit
         Set_Flow_Control_2_DGM_Audit()
         Delta_H_Abs_Flow_Control("INIT")
         Delta_H_Abs_Flow_Control("Running")
-        Gb_Pump_Audit = True
         b_DGM_Auditing = True
         bChanged = True
         sender.Visible = False
