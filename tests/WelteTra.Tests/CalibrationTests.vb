@@ -164,7 +164,9 @@ Public Class CalibrationTests
                        f.Show()
                        Boxes_Closed(Sub() f.Button_Print_Screen.PerformClick())
                        Dim bmp As System.Drawing.Bitmap = GetType(Calibrations).GetField("m_PrintBitmap", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-                       Assert.Equal(f.Size, bmp.Size)
+                       Assert.Equal(f.ClientSize, bmp.Size)
+                       ' the controls are in it, not only the form's background
+                       Assert.NotEqual(bmp.GetPixel(1, 1), bmp.GetPixel(f.TextBox_Protect.Left + 5, f.TextBox_Protect.Top + 5))
                        f.Dispose()
                    Finally
                        Reset_Globals()
@@ -248,7 +250,6 @@ Public Class CalibrationTests
                            Gs_Run_Profile(CInt(p(0))) = p(1)
                        Next
                        Dim dK As Double = 0.00008038 * 6 ^ 4 * 40 * 0.84 ^ 2 * 0.9 ^ 2 * (30 * 293.15 * 760) / (28.8 * 450.15 * 750)
-                       Application.DoEvents()      ' Mono: the thread's UI queue before the screen's timer
                        Dim f As New K_Factor_Cal
                        Assert.Equal(0, Boxes_Closed(Sub()
                                                         f.Show()
