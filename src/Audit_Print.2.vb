@@ -432,7 +432,8 @@ Partial Public Class Audit_Print
     Private Sub Label_Baro_Click(sender As Object, e As EventArgs) Handles Label_Baro.Click
 
         ' Clicking the barometric heading closes this audit view by disposing the form.
-        Me.Dispose()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Me.Close() : Me.Dispose()
 
     End Sub
 
@@ -442,8 +443,7 @@ Partial Public Class Audit_Print
         ' panel's full scrollable display area.
         Dim bm As New Bitmap(Panel_Main.DisplayRectangle.Width, Panel_Main.DisplayRectangle.Height)
 
-        ' The panel draws itself and its children into the bitmap.
-        Panel_Main.DrawToBitmap(bm, New Rectangle(0, 0, bm.Width, bm.Height))
+        Draw_To_Bitmap(Panel_Main, bm, 0, 0)
 
         Try
             ' A failed save only shows a message, and the caller is not told.
@@ -457,6 +457,17 @@ Partial Public Class Audit_Print
 
     End Sub
 
+
+    ''' <summary>
+    ''' Draws a control, then its visible children in turn (Mono's DrawToBitmap leaves them out),
+    ''' into bm at x, y.
+    ''' </summary>
+    Private Sub Draw_To_Bitmap(ByVal c As Control, ByVal bm As Bitmap, ByVal x As Integer, ByVal y As Integer)
+        c.DrawToBitmap(bm, New Rectangle(x, y, c.Width, c.Height))
+        For i = c.Controls.Count - 1 To 0 Step -1
+            If c.Controls(i).Visible Then Draw_To_Bitmap(c.Controls(i), bm, x + c.Controls(i).Left, y + c.Controls(i).Top)
+        Next
+    End Sub
 
     '' Use a class scoped variable to hang onto the print document
     Private WithEvents m_PrintDocument As System.Drawing.Printing.PrintDocument
