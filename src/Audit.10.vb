@@ -37,7 +37,7 @@ Partial Public Class Audit
     End Sub
 
     ''' <summary>
-    ''' True when an auto accept is due; it then starts the delay to the next one (Audit.vb).
+    ''' True when an auto accept is due; it then starts the delay to the next one.
     ''' </summary>
     Private Function Auto_Accept_Due() As Boolean
         If CheckBox_Auto_Accept.Checked = False Or iAuto_Acceptance_Delay > 0 Or bRead_ONLY_Mode Then Return False
@@ -320,7 +320,8 @@ Partial Public Class Audit
         Manual_Flow(0)
         If GB_Orifice_Vales > 0 Then Set_Leak_Check_Vales_4_Normal()
         Main_Focus()
-        Me.Dispose()
+        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
+        Me.Close() : Me.Dispose()
     End Sub
 
     ''' <summary>
@@ -404,14 +405,15 @@ Partial Public Class Audit
     ''' goes to the console with the audit's valves (Gi_PWM_*_Audit, sent by Trans_Valves).
     ''' </summary>
     Private Sub Button_Valve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Main_UU.Click, Button_Main_U.Click, Button_Main_STOP.Click, Button_Main_D.Click, Button_Main_DD.Click, Button_Bypass_UU.Click, Button_Bypass_U.Click, Button_Bypass_STOP.Click, Button_Bypass_D.Click, Button_Bypass_DD.Click
-        Dim Bar As TrackBar = IIf(sender Is Button_Main_UU Or sender Is Button_Main_U Or sender Is Button_Main_STOP Or sender Is Button_Main_D Or sender Is Button_Main_DD, TrackBar_Main, TrackBar_Bypass)
+        Dim Bar As TrackBar = TrackBar_Bypass
+        If InStr(sender.Name, "_Main_") > 0 Then Bar = TrackBar_Main
         Dim iStep As Integer
         Select Case Mid(sender.Name, InStrRev(sender.Name, "_") + 1)
             Case "UU" : iStep = 10
             Case "U" : iStep = 1
             Case "D" : iStep = -1
             Case "DD" : iStep = -10
-            Case Else : iStep = -Bar.Value
+            Case Else : iStep = -Bar.Value     ' STOP
         End Select
         Try
             Bar.Value += iStep
@@ -493,7 +495,6 @@ Partial Public Class Audit
         Set_Flow_Control_2_DGM_Audit()
         Delta_H_Abs_Flow_Control("INIT")
         Delta_H_Abs_Flow_Control("Running")
-        Gb_Pump_Audit = True
         b_DGM_Auditing = True
         bChanged = True
         sender.Visible = False
