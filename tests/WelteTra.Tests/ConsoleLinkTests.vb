@@ -40,6 +40,7 @@ Public Class ConsoleLinkTests
                        Dim f = Global.WelteTra.My.Forms.WelteTra
                        f.Show()
                        Gs_CFG_Target_Port = CStr(oServer.Port)
+                       i_Inbound_Counter = 0
                        Assert.True(WaitFor(Function() f.Button_Connect.CanSelect, 10000))
                        f.Button_Connect.PerformClick()
                        ' Calibration string and the console's run profile (its unit is E, the settings file's M).
@@ -65,7 +66,7 @@ Public Class ConsoleLinkTests
             Gs_Cal_String = "" : Gi_Main_Version = 0 : Gs_facilitator_What2Do = "INIT"
             Gb_Not_Connected = True : Gb_Connected = False : b_Trying_To_Connect = False
             Gb_Busy_Msg_Active = False : Gs_Busy_Msg = "" : Gi_Mode_To_Get_To_Active = 0
-            Gi_Console_Mode = 0 : Gs_Console_Mode = Nothing
+            Gi_Console_Mode = 0 : Gs_Console_Mode = Nothing : i_Inbound_Counter = 0
         End Try
     End Sub
 
