@@ -541,12 +541,13 @@ Partial Public Class WelteTra
 
 
         ' The main buttons stay disabled while the grayout counter is positive or a save is
-        ' running. The "Initializing" message is cleared only once they are enabled again.
+        ' running. The "Initializing" message is cleared, and its Busy_Msg closed on the next
+        ' Fanboy tick, only once they are enabled again.
         If i_Panel_Buttons_Main_Grayout > 0 Or Gb_Still_Saving_2_Console Then
             Panel_Buttons_Main.Enabled = False
         Else
             Panel_Buttons_Main.Enabled = True
-            If Gs_Busy_Msg = "Initializing" Then Gs_Busy_Msg = "" ' Done with Init Get ready for reloading Disp Buttons.
+            If Gs_Busy_Msg = "Initializing" Then Gs_Busy_Msg = "" : iUpdate_Msg_Timer = 1 ' Done with Init Get ready for reloading Disp Buttons.
         End If
 
         ' Two inbound words form one number in millionths. For example 12 and 3456 give 123456,

@@ -300,7 +300,7 @@ Public Class StandInServer
             Case "P"
                 Set_Mode(2)
             Case "p"
-                bPause_At_Next_Pt = True
+                bPause_At_Next_Pt = (sArg <> "0")
             Case "R"
                 If Not bTest_Started Then Init_Run()
                 bInit_Done = True
@@ -327,6 +327,8 @@ Public Class StandInServer
                 iLeak_Valves = CInt(Val(sArg)) And 3
             Case "h"
                 iManual_DH = CInt(Val(sArg))
+                ' Outside a run (audit, calibration) the console runs its pump to hold the target.
+                If iMode = 1 Then bPump = iManual_DH > 0
             Case "k"
                 iSim_DP = CInt(Val(sArg))
             Case "H"
@@ -470,6 +472,8 @@ Public Class StandInServer
                 iMain = Clamp(600 + Noise(5), 0, 1000)
                 iBypass = 400
                 dFlow = 14 + Noise(0.2)
+            ElseIf iManual_DH > 0 Then
+                dFlow = 14 * Math.Sqrt(iManual_DH / 380.0)
             Else
                 dFlow = 20.0 * iMain / 1000
             End If
@@ -479,7 +483,7 @@ Public Class StandInServer
         End If
         Dim dTarget As Double = If(iManual_DH > 0, iManual_DH / 10.0, dK * Math.Max(dDP, 0))
         If dFlow > 0 Then
-            dDH = If(bAuto, dTarget, 38 * (dFlow / 14) ^ 2) + Noise(0.2)
+            dDH = If(bAuto Or iManual_DH > 0, dTarget, 38 * (dFlow / 14) ^ 2) + Noise(0.2)
             dVac = 40 + dFlow * 1.5 + (1000 - iMain) * 0.15 + Noise(0.5)
         Else
             dDH = 0.2 + Noise(0.2)

@@ -235,6 +235,7 @@ Public Class MainFormTests
                       Assert.NotNull(Opened(Of Flow_Control_Adjustment)(Sub() Click(f.Button_Flow_Control_Adjust)))
                       Assert.NotNull(Opened(Of Debug_Auto_Flow)(Sub() Click(f.Button_Debug_Auto_Flow)))
                       Assert.NotNull(Opened(Of Global.WelteTra.Debug)(Sub() Click(f.Button_Debug)))
+                      IO.File.Delete(Global.WelteTra.Debug.sTX_FILE_NAME)
                       Gi_Debug_Scrn_Alive = 0
                       Click(f.Button_Debug2)
                       Assert.True(Gb_Save_Data_Stream)
