@@ -43,7 +43,8 @@ Public Class ConfigAndScreensTests
     Public Sub ConfigFromMainFormSavesTheConsoleAddress()
         UI.Run(Sub()
                    Dim sIP As String = "", sPort As String = ""
-                   KeepFile("C:\Apex_5\XC5000_Config.txt",
+                   Dim sSettings As String = Directory.GetFiles(".", "*_Config.txt")(0)
+                   KeepFile(sSettings,
                        Sub()
                            Dim f = Global.WelteTra.My.Forms.WelteTra
                            f.Show()
@@ -59,7 +60,7 @@ Public Class ConfigAndScreensTests
                            Assert.True(f.Enabled)
                            Assert.Equal(sIP & ":" & sPort, sShown)
                            Assert.Equal("5099", Gs_CFG_Target_Port)
-                           Assert.Contains("5099", File.ReadAllText("C:\Apex_5\XC5000_Config.txt"))
+                           Assert.Contains("5099", File.ReadAllText(sSettings))
                            f.Close()
                        End Sub)
                    Gs_CFG_Target_IP = sIP : Gs_CFG_Target_Port = sPort
