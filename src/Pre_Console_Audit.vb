@@ -113,11 +113,13 @@ Public Class Pre_Console_Audit
   Sub Do_exit()
     WelteTra.Focus()
     _Public.Main_Focus()
-    ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
-    Me.Close() : Me.Dispose()
+    ' Closed first and disposed after the pause: under Mono a modal dialog that only disposes
+    ' itself leaves its owner disabled, and one disposed before DoEvents never ends its dialog.
+    Me.Close()
     System.Windows.Forms.Application.DoEvents()
     System.Threading.Thread.Sleep(iBAR_FULL_SCALE_TIMER)
     System.Windows.Forms.Application.DoEvents()
+    Me.Dispose()
     WelteTra.Focus()
   End Sub
 

@@ -485,6 +485,10 @@ Public Class StandInServer
         If dFlow > 0 Then
             dDH = If(bAuto Or iManual_DH > 0, dTarget, 38 * (dFlow / 14) ^ 2) + Noise(0.2)
             dVac = 40 + dFlow * 1.5 + (1000 - iMain) * 0.15 + Noise(0.5)
+        ElseIf iLeak_Valves <> 0 Then
+            ' The leak-check valves shut in the pressure put on the train for the test (3.5 in H2O).
+            dDH = 88.9 + Noise(0.2)
+            dVac = Noise(0.3)
         Else
             dDH = 0.2 + Noise(0.2)
             dVac = Noise(0.3)
