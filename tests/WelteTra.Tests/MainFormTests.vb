@@ -61,7 +61,6 @@ Public Class MainFormTests
     <Fact>
     Public Sub NewProject_ClearsProfileAndChecklist_ThenJobInfoForNewProject()
         With_Form(Sub(f)
-                      Dim b_Flag As Boolean
                       Gs_Run_Profile(1) = "Old job"
                       Gb_CheckBox_Job_Info = True
                       f.TextBox_Notes.Text = "old note"
