@@ -6,15 +6,6 @@ Imports System.IO
 ''' </summary>
 Public Class AuditTests
 
-    Private Shared Sub Pump_Until(ByVal bDone As Func(Of Boolean))
-        Dim tEnd As Date = Now.AddSeconds(10)
-        Do Until bDone() Or Now > tEnd
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Assert.True(bDone())
-    End Sub
-
     ''' <summary>Runs body while a timer closes the modal boxes it opens (the "Saved." note).</summary>
     Private Shared Sub Boxes_Closed(ByVal body As Action)
         Dim t As New Timer With {.Interval = 150}
@@ -66,7 +57,7 @@ Public Class AuditTests
                        f.TextBox_Del_P_Ref2.Text = "25.3"      ' 24.80 to 25.80: fails
                        f.TextBox_TC_1_Ref1.Text = "100"        ' Stack
                        f.TextBox_TC_1_Ref6.Text = "50"         ' Aux
-                       Pump_Until(Function() f.Label_TC_1_Result6.Text = "Passed")
+                       Assert.True(WaitFor(Function() f.Label_TC_1_Result6.Text = "Passed", 10000))
                        Assert.Equal({"Passed", "      -", "Passed"}, {f.Label_Del_P_Result1.Text, f.Label_Del_P_Result2.Text, f.Label_Del_P_Result8.Text})
                        Assert.Equal({"25.4", "25.9", "24.9"}, {f.TextBox_Del_P_Ref8.Text, f.Label_Del_P_Max1.Text, f.Label_Del_P_Min1.Text})
                        Assert.Equal("Passed", f.Label_TC_1_Result1.Text)
@@ -93,12 +84,12 @@ Public Class AuditTests
                        Gd_DGM_in_Litre = 3 : Gd_DGM_m3 = 0.003
                        f.Button_DGM1.PerformClick()
                        ' the console is asked to zero its meter until it reads 0, and to hold Delta H
-                       Pump_Until(Function() Gs_TX_Queue(Gi_Q_CMD_ZERO_DGM) = "D0000")
+                       Assert.True(WaitFor(Function() Gs_TX_Queue(Gi_Q_CMD_ZERO_DGM) = "D0000", 10000))
                        Gd_DGM_in_Litre = 0 : Gd_DGM_m3 = 0
-                       Pump_Until(Function() Gs_TX_Queue(Gi_Q_CMD_ZERO_DGM) = "")
+                       Assert.True(WaitFor(Function() Gs_TX_Queue(Gi_Q_CMD_ZERO_DGM) = "", 10000))
                        Assert.Equal("h0050", Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET))
                        Gd_DGM_in_Litre = 10.2 : Gd_DGM_m3 = 0.0102
-                       Pump_Until(Function() f.Button_DGM1.Text = "Compute" And f.Button_DGM1.Visible)
+                       Assert.True(WaitFor(Function() f.Button_DGM1.Text = "Compute" And f.Button_DGM1.Visible, 10000))
                        Assert.Equal({"0.0102", "0"}, {f.Label_Encoder1.Text, CStr(Gi_Del_H_To_Get_To)})
                        f.TextBox_WTM_End1.Text = "0.01" : f.TextBox_TC_End1.Text = "20"
                        f.Button_DGM1.PerformClick()
@@ -121,7 +112,7 @@ Public Class AuditTests
                        f.TextBox_Del_P_Ref3.Text = "12"
                        f.TextBox_Audit_By.Text = "Me"
                        f.TextBox_Audit_Notes.Text = "line 1" & vbCrLf & "a" & vbTab & ",b"
-                       Pump_Until(Function() f.Label_Del_P_Result3.Text = "Passed")
+                       Assert.True(WaitFor(Function() f.Label_Del_P_Result3.Text = "Passed", 10000))
                        Boxes_Closed(Sub() f.Save_Audit(sFile))
                        Assert.Equal("YES", File_Validation_Result(sFile))
 
@@ -129,7 +120,7 @@ Public Class AuditTests
                        Gs_Str_2_Print = f.Assemble_String(sBmp)
                        Dim p As New Audit_Print
                        p.Show()
-                       Pump_Until(Function() File.Exists(sBmp))
+                       Assert.True(WaitFor(Function() File.Exists(sBmp), 10000))
                        Assert.Equal("", Gs_Str_2_Print)
                        Assert.Equal({"Me", "12", "Passed", "line 1" & vbCrLf & "a" & vbTab & ",b"}, {p.TextBox_Name.Text, p.Label_Del_P_Con3.Text, p.Label_Del_P_Result3.Text, p.TextBox_Audit_Notes.Text})
                        Assert.Equal("BM", File.ReadAllText(sBmp).Substring(0, 2))
@@ -140,7 +131,7 @@ Public Class AuditTests
                        Dim g As Audit = New_Audit()
                        g.Load_Audit(sFile)
                        Assert.Equal({"12", "Passed", "Me", "line 1" & vbCrLf & "a ,b"}, {g.Label_Del_P_Con3.Text, g.Label_Del_P_Result3.Text, g.TextBox_Audit_By.Text, g.TextBox_Audit_Notes.Text})
-                       Pump_Until(Function() g.Label_Readonly.Visible)
+                       Assert.True(WaitFor(Function() g.Label_Readonly.Visible, 10000))
                        g.Dispose()
 
                        ' the Pre-Console Audit takes the file (not connected, so it stops there)

@@ -24,15 +24,6 @@ Public Class CalibrationTests
         Return iClosed
     End Function
 
-    ''' <summary>Lets the screen's timers run until bDone (at most 5 s).</summary>
-    Private Shared Sub Pump(ByVal bDone As Func(Of Boolean))
-        Dim tEnd As Date = Now.AddSeconds(5)
-        Do Until bDone() Or Now > tEnd
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-    End Sub
-
     ''' <summary>A calibration table that passes the screen's validation (values as the console keeps them).</summary>
     Private Shared Sub Set_Valid_Table()
         Dim aPts() As Integer = {9960, 0, 50, 100, 150, 200, 300, 400, 500, 600, 700}   ' -40 kept as 9960
@@ -84,7 +75,7 @@ Public Class CalibrationTests
                        Dim f As New Calibrations
                        Assert.Equal(0, Boxes_Closed(Sub()
                                                         f.Show()
-                                                        Pump(Function() f.TextBox_TC1.Text = "555")
+                                                        WaitFor(Function() f.TextBox_TC1.Text = "555")
                                                         ' filled from the console's table
                                                         Assert.Equal("1012", f.Button12.Text)
                                                         Assert.Equal("-40", f.TextBox_Calib_pt_1.Text)
@@ -99,7 +90,7 @@ Public Class CalibrationTests
                                                         f.TrackBar_Main.Value = 321
                                                         f.RadioButton_ON.Checked = True
                                                         f.TextBox_Protect.Text = "Enable"
-                                                        Pump(Function() f.Panel_Enable.Enabled And Gb_Pump_Cal)
+                                                        WaitFor(Function() f.Panel_Enable.Enabled And Gb_Pump_Cal)
                                                         Assert.Equal(321, Gi_PWM_Main_Cal)
                                                         Assert.True(Gb_Pump_Cal)
                                                         Assert.True(Gi_Alive_TX_Cal_n_Audit > 0)
@@ -253,7 +244,7 @@ Public Class CalibrationTests
                        Dim f As New K_Factor_Cal
                        Assert.Equal(0, Boxes_Closed(Sub()
                                                         f.Show()
-                                                        Pump(Function() f.Label_K.Text <> "" And f.Button_Accept.Enabled)
+                                                        WaitFor(Function() f.Label_K.Text <> "" And f.Button_Accept.Enabled)
                                                         Assert.Equal(dK, Val(f.Label_K.Text), 2)
                                                         f.Button_Accept.PerformClick()
                                                     End Sub))

@@ -21,14 +21,6 @@ Public Class ConfigAndScreensTests
         tm.Start()
     End Sub
 
-    Private Shared Function WaitFor(ByVal cond As Func(Of Boolean), Optional ByVal ms As Integer = 5000) As Boolean
-        Dim t0 = Environment.TickCount
-        Do Until cond() OrElse Environment.TickCount - t0 > ms
-            Application.DoEvents() : Thread.Sleep(10)
-        Loop
-        Return cond()
-    End Function
-
     ''' <summary>Runs body, then puts the file back as it was (or removes it).</summary>
     Private Shared Sub KeepFile(ByVal sName As String, ByVal body As Action)
         Dim old As Byte() = If(File.Exists(sName), File.ReadAllBytes(sName), Nothing)

@@ -20,14 +20,6 @@ Public Class ConsoleLinkTests
         End Function
     End Class
 
-    Private Shared Function WaitFor(ByVal cond As Func(Of Boolean), ByVal ms As Integer) As Boolean
-        Dim t0 = Environment.TickCount
-        Do Until cond() OrElse Environment.TickCount - t0 > ms
-            Application.DoEvents() : Thread.Sleep(10)
-        Loop
-        Return cond()
-    End Function
-
     <Fact>
     Public Sub ConnectReadsTheConsoleSavesToItAndAModeChangeComesBack()
         Dim oServer As New ConsoleStandIn.StandInServer(0)

@@ -57,15 +57,6 @@ Public Class ExportTests
                      Add_Line_Seperator_Between_Leak_Checks(L("---[ LEAK_CHECK START ]---") & L("PASS") & L(".") & L("---[ LEAK_CHECK START ]---")))
     End Sub
 
-    Private Shared Sub Pump_Until(ByVal bDone As Func(Of Boolean), ByVal iSeconds As Integer)
-        Dim tEnd As Date = Now.AddSeconds(iSeconds)
-        Do Until bDone() Or Now > tEnd
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Assert.True(bDone())
-    End Sub
-
     ''' <summary>
     ''' Export To File on the stand-in: first with its data area empty (the program's message, no
     ''' file), then after a short run (2 points of 1 s) with a note and a leak check saved after it.
@@ -102,7 +93,7 @@ Public Class ExportTests
                        Gs_CFG_Target_Port = CStr(oServer.Port)
                        i_Inbound_Counter = 0
                        f.Connect_2_Console()
-                       Pump_Until(Function() Gb_Connected And Gs_Cal_String <> "" And Not Gb_Busy_Msg_Active And Gi_Console_Mode = 1, 30)
+                       Assert.True(WaitFor(Function() Gb_Connected And Gs_Cal_String <> "" And Not Gb_Busy_Msg_Active And Gi_Console_Mode = 1, 30000))
                        tm.Start()
                        f.Button_Export.PerformClick()
                        Assert.Equal(1, iBoxes)
@@ -111,13 +102,13 @@ Public Class ExportTests
                        Gb_CheckBox_Pre_Leak_Test = True
                        Gs_Run_Profile(18) = "1" : Gs_Run_Profile(19) = "2" : Gs_Run_Profile(20) = "1"
                        Run_Profile_Save(sProfile, "")
-                       Pump_Until(Function() Not Gb_Still_Saving_2_Console, 30)
+                       Assert.True(WaitFor(Function() Not Gb_Still_Saving_2_Console, 30000))
                        Set_Oper_Mode_With_Retries(Gi_MODE_SAMPLING)
-                       Pump_Until(Function() Gi_Console_Mode = Gi_MODE_SAMPLING, 10)
+                       Assert.True(WaitFor(Function() Gi_Console_Mode = Gi_MODE_SAMPLING, 10000))
                        f.TabControl1.SelectedIndex = 1
                        f.TextBox_Notes.Text = "Probe changed"
                        f.Button_Save_Current.PerformClick()
-                       Pump_Until(Function() Gi_Console_Mode = Gi_MODE_DONE, 30)
+                       Assert.True(WaitFor(Function() Gi_Console_Mode = Gi_MODE_DONE, 30000))
                        Save2Console_Data_Section(Save_Data_Pt_("LEAK_CHECK", "---[ LEAK_CHECK START ]---", False) &
                                                  Save_Data_Pt_("LEAK_CHECK", "Leak Rate: 0.002", False), "L")
                        f.TabControl1.SelectedIndex = 0

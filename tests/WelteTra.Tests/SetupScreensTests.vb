@@ -27,15 +27,6 @@ Public Class SetupScreensTests
                End Sub)
     End Sub
 
-    '''<summary>Lets the screens' timers run until cond holds (at most 5 s).</summary>
-    Private Shared Sub Pump_Until(ByVal cond As Func(Of Boolean))
-        Dim tEnd As Date = Now.AddSeconds(5)
-        Do Until cond() Or Now > tEnd
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-    End Sub
-
     ''' <summary>Starts a leak test screen on the reading, locks it with Test and lets the holding time run.</summary>
     Private Shared Sub Run_Leak_Test(ByVal f As Leak_Test_Back, ByVal dDrift_To As Double)
         f.Show()
@@ -62,7 +53,7 @@ Public Class SetupScreensTests
                 od.Show()
                 od.TextBox_CO2.Text = "12" : od.TextBox_O2.Text = "6" : od.TextBox_CO.Text = "0" : od.TextBox_N2.Text = "82"
                 od.TextBox_Moisture_Content.Text = "10"
-                Pump_Until(Function() od.TextBox_Molecular_Weight.Text = "30.16")
+                WaitFor(Function() od.TextBox_Molecular_Weight.Text = "30.16")
                 od.Button_Accept.PerformClick()
                 Assert.Equal({"30.16", "0.1", "3"}, {Gs_Run_Profile(10), Gs_Run_Profile(86), Gs_Run_Profile(139)})
                 Assert.Equal("H120,120", Gs_TX_Queue(4))
@@ -73,7 +64,7 @@ Public Class SetupScreensTests
                 Dim nz As New Nozzle_Size
                 nz.Show()
                 nz.TextBox_Selected_Nozzle_Size.Text = "0.25"
-                Pump_Until(Function() nz.Button_Accept.Enabled)
+                WaitFor(Function() nz.Button_Accept.Enabled)
                 nz.Cal_Nozzle()
                 Assert.Equal("0.2249", nz.Label_Cal_Nozzle.Text)
                 nz.Button_Accept.PerformClick()
@@ -93,7 +84,7 @@ Public Class SetupScreensTests
                 Next
                 Dim dh As New Delta_H_Target_201a
                 dh.Show()
-                Pump_Until(Function() dh.TextBox_Velocity.Text <> "")
+                WaitFor(Function() dh.TextBox_Velocity.Text <> "")
                 ' Vs = 34.96 Cp sqrt(dP) sqrt(Ts / (Mw Ps)), Mw = 30.16 * 0.9 + 1.8 = 28.94, Ps = 760 mm, Ts = 394.15 K
                 Assert.Equal("13.76", dh.TextBox_Velocity.Text)
                 Dim sTarget As String = dh.TextBox_Delta_H_Target_inH2O.Text
@@ -108,7 +99,7 @@ Public Class SetupScreensTests
                 Dim nz As New Nozzle_Size_201a
                 nz.Show()
                 nz.TextBox_Selected_Nozzle_Size.Text = "6"
-                Pump_Until(Function() nz.TextBox_Ideal_Nozzle_Size.Text <> "")
+                WaitFor(Function() nz.TextBox_Ideal_Nozzle_Size.Text <> "")
                 Assert.InRange(Val(nz.TextBox_Ideal_Nozzle_Size.Text) - Conv_in2mm(Math.Sqrt(3.056 * Gd_201a_Qs_Used / Conv_m2ft(13.76))), -0.06, 0.06)
                 nz.Button_Accept.PerformClick()
                 Assert.Equal({"6", "7"}, {Gs_Run_Profile(88), CStr(Gs_Run_Profile(139))})

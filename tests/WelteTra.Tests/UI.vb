@@ -36,4 +36,13 @@ Public Module UI
         t.Join()
         If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
     End Sub
+
+    ''' <summary>Lets the forms' timers run until cond holds or ms have passed; returns cond.</summary>
+    Public Function WaitFor(ByVal cond As Func(Of Boolean), Optional ByVal ms As Integer = 5000) As Boolean
+        Dim t0 = Environment.TickCount
+        Do Until cond() OrElse Environment.TickCount - t0 > ms
+            Application.DoEvents() : Thread.Sleep(10)
+        Loop
+        Return cond()
+    End Function
 End Module
