@@ -568,17 +568,6 @@ Partial Public Class Calibrations
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Draws a control, then its visible children in turn (Mono's DrawToBitmap leaves them out),
-    ''' into bm at x, y.
-    ''' </summary>
-    Private Sub Draw_To_Bitmap(ByVal c As Control, ByVal bm As Bitmap, ByVal x As Integer, ByVal y As Integer)
-        c.DrawToBitmap(bm, New Rectangle(x, y, c.Width, c.Height))
-        For i As Integer = c.Controls.Count - 1 To 0 Step -1
-            If c.Controls(i).Visible Then Draw_To_Bitmap(c.Controls(i), bm, x + c.Controls(i).Left, y + c.Controls(i).Top)
-        Next
-    End Sub
-
     Private Sub m_PrintDocument_PrintPage(ByVal sender As Object, ByVal e As Drawing.Printing.PrintPageEventArgs) Handles m_PrintDocument.PrintPage
         e.Graphics.DrawImage(m_PrintBitmap, 0, 0)
         e.HasMorePages = False

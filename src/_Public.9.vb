@@ -733,4 +733,15 @@ Partial Module _Public
         Return "NO"
     End Function
 
+    ''' <summary>
+    ''' Draws a control, then its visible children in turn (Mono's DrawToBitmap leaves them out),
+    ''' into bm at x, y.
+    ''' </summary>
+    Public Sub Draw_To_Bitmap(ByVal c As Control, ByVal bm As Bitmap, ByVal x As Integer, ByVal y As Integer)
+        c.DrawToBitmap(bm, New Rectangle(x, y, c.Width, c.Height))
+        For i As Integer = c.Controls.Count - 1 To 0 Step -1
+            If c.Controls(i).Visible Then Draw_To_Bitmap(c.Controls(i), bm, x + c.Controls(i).Left, y + c.Controls(i).Top)
+        Next
+    End Sub
+
 End Module
