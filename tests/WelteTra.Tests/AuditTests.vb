@@ -6,22 +6,6 @@ Imports System.IO
 ''' </summary>
 Public Class AuditTests
 
-    ''' <summary>Runs body while a timer closes the modal boxes it opens (the "Saved." note).</summary>
-    Private Shared Sub Boxes_Closed(ByVal body As Action)
-        Dim t As New Timer With {.Interval = 150}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.Modal Then f.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            body()
-        Finally
-            t.Stop()
-        End Try
-    End Sub
-
     ''' <summary>A metric console in mode 1 with a DGM gamma of 1.0000 and Delta H@ of 4.6 mm.</summary>
     Private Shared Function New_Audit() As Audit
         Gi_Console_Mode = 1 : Gb_English_Unit = False : Gs_Run_Profile(113) = ""

@@ -6,24 +6,6 @@ Imports System.Reflection
 ''' </summary>
 Public Class CalibrationTests
 
-    ''' <summary>Runs body while a timer closes every modal box it opens; returns how many it closed.</summary>
-    Private Shared Function Boxes_Closed(ByVal body As Action) As Integer
-        Dim iClosed As Integer = 0
-        Dim t As New Timer With {.Interval = 150}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.Modal Then f.Close() : iClosed += 1
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            body()
-        Finally
-            t.Stop()
-        End Try
-        Return iClosed
-    End Function
-
     ''' <summary>A calibration table that passes the screen's validation (values as the console keeps them).</summary>
     Private Shared Sub Set_Valid_Table()
         Dim aPts() As Integer = {9960, 0, 50, 100, 150, 200, 300, 400, 500, 600, 700}   ' -40 kept as 9960

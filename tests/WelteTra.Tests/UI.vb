@@ -45,4 +45,22 @@ Public Module UI
         Loop
         Return cond()
     End Function
+
+    ''' <summary>Runs body while a timer closes every modal box it opens; returns how many it closed.</summary>
+    Public Function Boxes_Closed(ByVal body As Action) As Integer
+        Dim iClosed As Integer = 0
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 150}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.Modal Then f.Close() : iClosed += 1
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            body()
+        Finally
+            t.Stop()
+        End Try
+        Return iClosed
+    End Function
 End Module
