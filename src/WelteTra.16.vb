@@ -332,7 +332,7 @@ Partial Public Class WelteTra
     End Sub
 
     Public Sub Task_Group_2()
-        Button_Start.Text = Gs_Lang(52, Gi_Lang)
+        If Gi_Console_Mode = Gi_Mode_Run_Live Or Gi_Console_Mode = Gi_Mode_Run_Paused Then Button_Start.Text = Gs_Lang(52, Gi_Lang) Else Button_Start.Text = Gs_Lang(47, Gi_Lang)
         ' The Saved label stays visible for i_Save_Note_Msg calls. The notes are cleared only
         ' after that countdown ends.
         If i_Save_Note_Msg > 0 Then

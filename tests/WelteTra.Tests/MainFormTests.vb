@@ -320,10 +320,17 @@ Public Class MainFormTests
 
     ''' <summary>
     ''' The run gate: Sample Data starts a test only with the console connected, in setup mode and
-    ''' with valid alarm limits.
+    ''' with valid alarm limits. On the stand-in, with the pre-leak test done, the Monitor tab's run
+    ''' button reads Start Test in setup mode and starts the run, then reads End Test and ends it.
     ''' </summary>
     <Fact>
     Public Sub ReadyToSample_NeedsConnectionSetupModeAndValidAlarms()
+        Dim oServer As New ConsoleStandIn.StandInServer(0)
+        Dim sPort As String = Gs_CFG_Target_Port
+        Dim aProfile() As String = CType(Gs_Run_Profile.Clone(), String())
+        Dim bEnglish As Boolean = Gb_English_Unit
+        oServer.Start()
+        Try
         With_Form(Sub(f)
                       Assert.NotNull(Opened(Of Form)(Sub() Assert.False(f.Ready_2_Sample()), f))
                       Gb_Connected = True
@@ -337,7 +344,28 @@ Public Class MainFormTests
                       Assert.True(f.Ready_2_Sample())
                       Gb_Connected = False
                       Gi_Console_Mode = 0
+                      Gs_CFG_Target_Port = CStr(oServer.Port) : i_Inbound_Counter = 0
+                      f.Connect_2_Console()
+                      Assert.True(WaitFor(Function() Gs_Cal_String <> "" And Not Gb_Busy_Msg_Active And Gi_Console_Mode = Gi_MODE_SETUP, 30000))
+                      Gb_CheckBox_Pre_Leak_Test = True
+                      f.TabControl1.SelectedIndex = 1
+                      Assert.True(WaitFor(Function() f.Button_Start.Text = "Start Test"))
+                      Click(f.Button_Start)
+                      Assert.True(WaitFor(Function() Gi_Console_Mode = Gi_MODE_PAUSED And f.Button_Start.Text = "End Test" And f.Panel_Buttons_Main.Enabled, 10000))
+                      Assert.Equal(1, Boxes_Closed(Sub() Click(f.Button_Start)))
+                      Assert.True(WaitFor(Function() Gi_Console_Mode = Gi_MODE_DONE And f.Button_Start.Text = "Start Test", 10000))
                   End Sub)
+        Finally
+            oServer.Stop()
+            moComm.SocketDispost()
+            Gs_CFG_Target_Port = sPort
+            Array.Copy(aProfile, Gs_Run_Profile, aProfile.Length) : Gb_English_Unit = bEnglish
+            Gs_Cal_String = "" : Gi_Main_Version = 0 : Gs_facilitator_What2Do = "INIT"
+            Gb_Not_Connected = True : Gb_Connected = False : b_Trying_To_Connect = False
+            Gb_Busy_Msg_Active = False : Gs_Busy_Msg = "" : Gi_Mode_To_Get_To_Active = 0
+            Gi_Console_Mode = 0 : Gs_Console_Mode = Nothing : i_Inbound_Counter = 0
+            Gb_CheckBox_Pre_Leak_Test = False : Gb_CheckBox_Sample_Data = False
+        End Try
     End Sub
 
     ''' <summary>
