@@ -211,9 +211,6 @@ Public Class Comm
 
             If Gi_TCP_Inbound_Len > 0 Then
 
-                ' Instanciate an asynchronous read
-                tcpClient.GetStream.BeginRead(bytDataRead, 0, 2048, New AsyncCallback(AddressOf SocketIncomingMsg), tcpClient.GetStream)
-
                 For iRx = 0 To Gi_TCP_Inbound_Len - 1
 
                     ' Build up the final sCh
@@ -222,6 +219,9 @@ Public Class Comm
 
                 ' Text accumulates until GetInbound returns it and clears it.
                 Gs_TCP_Inbound += sCh
+
+                ' Instanciate an asynchronous read
+                tcpClient.GetStream.BeginRead(bytDataRead, 0, 2048, New AsyncCallback(AddressOf SocketIncomingMsg), tcpClient.GetStream)
 
             End If
 

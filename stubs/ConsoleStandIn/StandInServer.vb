@@ -29,7 +29,7 @@ Public Class StandInServer
     ' Link state
     Private sRx As String = ""
     Private ReadOnly qOut As New Queue(Of String)
-    Private lLast_Write, lLast_Frame, lLast_Sim, lQuiet_Until As Long
+    Private lLast_Frame, lLast_Sim, lQuiet_Until As Long
     Private bBoot_Mode As Boolean
     Private iPeriod As Integer = 250
 
@@ -159,13 +159,10 @@ Public Class StandInServer
                 End If
                 If oStream Is Nothing Then Continue Do
                 If qOut.Count > 0 Then
-                    ' Replies go one write each, a little apart (the program's reader re-arms its
-                    ' buffer before copying it); the stream waits a full period after a reply so a
+                    ' Replies go one write each; the stream waits a full period after a reply so a
                     ' large block is the last frame the program's 120 ms tick sees.
-                    If lNow - lLast_Write >= 20 Then
-                        Send(qOut.Dequeue())
-                        lLast_Frame = lNow
-                    End If
+                    Send(qOut.Dequeue())
+                    lLast_Frame = lNow
                 ElseIf Not bBoot_Mode And lNow >= lQuiet_Until And lNow - lLast_Frame >= iPeriod Then
                     iFrame_Count += 1
                     If bRaw_ADC And iFrame_Count Mod 2 = 0 Then
@@ -188,7 +185,6 @@ Public Class StandInServer
             oStream.Write(ab, 0, ab.Length)
         Catch ex As Exception
         End Try
-        lLast_Write = oClock.ElapsedMilliseconds
     End Sub
 
     ''' <summary>

@@ -63,6 +63,40 @@ Public Class ConsoleLinkTests
     End Sub
 
     <Fact>
+    Public Sub CommTakesALargeReplyInOneWriteWhole()
+        Dim oListener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        oListener.Start()
+        Dim sIP As String = Gs_CFG_Target_IP
+        Dim sPort As String = Gs_CFG_Target_Port
+        Dim oComm As Object = moComm
+        Try
+            Gs_CFG_Target_IP = "127.0.0.1"
+            Gs_CFG_Target_Port = CStr(CType(oListener.LocalEndpoint, Net.IPEndPoint).Port)
+            Gs_TCP_Inbound = ""
+            Comm_Config("")
+            moComm.TCP_Init("Init")
+            Dim oConsole As Net.Sockets.TcpClient = oListener.AcceptTcpClient()
+            ' 100 bytes that Comm's first read takes, then a 50,000-byte reply in one write.
+            Dim ab(50099) As Byte
+            For i As Integer = 0 To ab.Length - 1
+                ab(i) = CByte(i Mod 251)
+            Next
+            oConsole.GetStream().Write(ab, 0, 100)
+            Thread.Sleep(200)
+            oConsole.GetStream().Write(ab, 100, ab.Length - 100)
+            WaitFor(Function() Len(Gs_TCP_Inbound) >= ab.Length, 5000)
+            Assert.Equal(Text.Encoding.GetEncoding(28591).GetString(ab), moComm.GetInbound())
+            oConsole.Close()
+        Finally
+            moComm.SocketDispost()
+            oListener.Stop()
+            Gs_CFG_Target_IP = sIP : Gs_CFG_Target_Port = sPort
+            Gs_TCP_Inbound = ""
+            moComm = oComm
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CommandFrameAndStreamAndLargeBlockChecksums()
         Dim oComm As Object = moComm
         Dim w As New Wire
