@@ -34,11 +34,12 @@ Partial Public Class Calibrations2
         Button_Relay_Change.Enabled = False
         Me.Refresh()
 
-        ' The timer shows the capture controls of the mode the relay is in.
+        ' Asks the console to switch both input relays to the other mode; the timer shows the mode
+        ' once the console reports its relays.
         If Label_Ext_Input_Type.Text = "Voltage" Then
-            Gb_Ext_Flow_Relay_Energized = True
+            Gs_TX_Queue(Gi_Q_CMD_SET_RELAYS) = Gc_CMD_SET_RELAYS & "11"
         Else            '4 to 20 mA
-            Gb_Ext_Flow_Relay_Energized = False
+            Gs_TX_Queue(Gi_Q_CMD_SET_RELAYS) = Gc_CMD_SET_RELAYS & "00"
         End If
 
         Button_Relay_Change.Enabled = True

@@ -399,8 +399,11 @@ Partial Public Class Calibrations2
         ' These are the live readings that the calibration buttons copy from.
         TextBox_ADC2.Text = Gi_Ext_ADC_2
 
+        ' The screen's mode is the one the console reports for its flow input relay.
         If Gb_Ext_Input_Relay_1 Then
+            Gb_Ext_Flow_Relay_Energized = True
         Else
+            Gb_Ext_Flow_Relay_Energized = False
         End If
 
         ' Shown as the literal strings "True" and "False".

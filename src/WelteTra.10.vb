@@ -577,6 +577,8 @@ Partial Public Class WelteTra
         End If
         ' Exit waits on this one (5 s) while a save to the console finishes.
         If i_Get_Out_Counter > CONST_0__OFF Then i_Get_Out_Counter -= 1
+        ' B_Delay holds a pressed button off for this many ticks.
+        If Gi_Button_Delay > CONST_0__OFF Then Gi_Button_Delay -= 1
 
         If b_Trying_To_Connect Then
             If i_Connect_Timeout > CONST_0__OFF Then

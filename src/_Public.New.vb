@@ -363,11 +363,12 @@ Partial Module _Public
     Public Const Gi_Q_WARNNING_CLR_ALL_MEMORIES As Integer = 32
     Public Const Gi_Q_CMD_ZERO_TRANSDUCER As Integer = 33
     Public Const Gi_Q_CMD_SAVE_USERS_NOTES As Integer = 34
+    Public Const Gi_Q_CMD_SET_RELAYS As Integer = 35
     ''' <summary>
-    ''' This is one past the highest queue code (34). The codes run from 1 to 34 with no gaps, so a
-    ''' new code takes 35 and this value moves to 36.
+    ''' This is one past the highest queue code (35). The codes run from 1 to 35 with no gaps, so a
+    ''' new code takes 36 and this value moves to 37.
     ''' </summary>
-    Public Const Gi_QUEUE_MAX As Integer = 35
+    Public Const Gi_QUEUE_MAX As Integer = 36
 
 
     Public Gs_Cal_String_TX As String

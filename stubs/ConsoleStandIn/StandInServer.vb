@@ -567,6 +567,10 @@ Public Class StandInServer
         Set_TC(0, dExit) : Set_TC(2, dFilter) : Set_TC(4, dOven) : Set_TC(6, dProbe)
         Set_TC(8, dStack) : Set_TC(12, dDGM_TC)
         aF(10) = 6666 : aF(11) = 6666 : aF(14) = 6666 : aF(15) = 6666   'aux and spare not connected
+        ' External inputs, flow and moisture, in 12-bit counts: 0-10 V, or 4-20 mA while the input's relay is energised.
+        Dim dFlow_In As Double = 0.5 + 0.2 * Math.Sin(dOn_Sec / 20) + Noise(0.002), dMAC_In As Double = 0.3 + 0.1 * Math.Sin(dOn_Sec / 30) + Noise(0.002)
+        aF(16) = CInt(If((iRelays And 64) <> 0, 819 + 3276 * dFlow_In, 4095 * dFlow_In)) : aF(17) = aF(16)
+        aF(18) = CInt(If((iRelays And 32) <> 0, 819 + 3276 * dMAC_In, 4095 * dMAC_In)) : aF(19) = aF(18)
         aF(21) = CInt(dBaro * 10) : aF(22) = aF(21)
         aF(23) = Signed(dDP * 10) : aF(24) = aF(23)
         aF(25) = Signed(dDH * 10) : aF(26) = aF(25)
@@ -773,9 +777,9 @@ Public Class StandInServer
         sb.Append("00")
         sb.Append(Hex_Text("SN 0001", 16)).Append(Hex_Text("DGM 0001", 16)).Append(Hex_Text("Stand-in console", 64))
         sb.Append("000000").Append(Hex_Text("1300", 4)).Append("ROM-ID-000000001")
-        For Each v As Integer In {2, 4, 6, 8, 10, 15, 20, 30, 100, 90, 80, 70, 60, 50, 40, 30,
-                                  2, 4, 6, 8, 10, 15, 20, 30, 100, 90, 80, 70, 60, 50, 40, 30,
-                                  2, 4, 6, 8, 10, 15, 20, 30, 100, 90, 80, 70, 60, 50, 40, 30}
+        For Each v As Integer In {2, 5, 10, 15, 25, 50, 80, 100, 10, 25, 40, 60, 65, 70, 80, 99,
+                                  2, 5, 10, 15, 25, 50, 80, 100, 10, 25, 40, 60, 65, 70, 80, 99,
+                                  2, 5, 10, 15, 25, 50, 80, 100, 10, 25, 40, 60, 65, 70, 80, 99}
             sb.Append(v.ToString("X2"))
         Next
         sb.Append(iMem_Slot.ToString("X2"))

@@ -147,33 +147,75 @@ Public Class CalibrationTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Against the console stand-in: its own heater tables edited and accepted twice, then read back
+    ''' from it; Change Mode twice flips its input relays and the screen's mode follows; a capture
+    ''' button copies the live external input.
+    ''' </summary>
     <Fact>
     Public Sub Calibrations2LoadsEditsAndUploadsTheHeaterTables()
-        UI.Run(Sub()
-                   Try
-                       For i As Integer = 1 To 8
-                           For Each a As Integer() In {Gi_Probe_Dif, Gi_Oven_Dif, Gi_Filter_Dif} : a(i) = i : Next
-                           For Each a As Integer() In {Gi_Probe_Pwr, Gi_Oven_Pwr, Gi_Filter_Pwr} : a(i) = 10 * i : Next
-                       Next
+        Dim oServer As New ConsoleStandIn.StandInServer(0)
+        oServer.Start()
+        Dim sPort As String = Gs_CFG_Target_Port
+        Dim aProfile() As String = CType(Gs_Run_Profile.Clone(), String())
+        Dim bEnglish As Boolean = Gb_English_Unit
+        Dim aTables As Integer()() = {Gi_Probe_Dif, Gi_Oven_Dif, Gi_Filter_Dif, Gi_Probe_Pwr, Gi_Oven_Pwr, Gi_Filter_Pwr}
+        Try
+            UI.Run(Sub()
+                       Dim m = Global.WelteTra.My.Forms.WelteTra
+                       m.Show()
+                       Gs_CFG_Target_Port = CStr(oServer.Port)
+                       i_Inbound_Counter = 0
+                       m.Connect_2_Console()
+                       Assert.True(WaitFor(Function() Gb_Connected And Gs_Cal_String <> "" And Not Gb_Busy_Msg_Active And Gi_Console_Mode = 1, 30000))
                        Dim f As New Calibrations2
                        f.Show()
-                       Assert.Equal("80", f.TextBox_Oven_Pwr_8.Text)
+                       Assert.Equal("99", f.TextBox_Oven_Pwr_8.Text)
                        f.TextBox_Oven_Pwr_8.Text = "90"
                        f.Button_Save_Oven.PerformClick()
                        Assert.Equal(90, Gi_Oven_Pwr(8))
-                       Gi_Button_Delay = 0
                        Assert.Equal(0, Boxes_Closed(Sub() f.Button_Exit.PerformClick()))
                        Assert.True(Gb_TX_Heaters)
                        Assert.Equal("5A", Mid(Gs_Heaters_String_TX, 63, 2))
-                       f.Dispose()
-                   Finally
-                       For Each a As Integer() In {Gi_Probe_Dif, Gi_Oven_Dif, Gi_Filter_Dif, Gi_Probe_Pwr, Gi_Oven_Pwr, Gi_Filter_Pwr}
-                           Array.Clear(a, 0, a.Length)
+                       ' a second edit, accepted once the button's hold has run out
+                       f.TextBox_Probe_Dif_1.Text = "1"
+                       f.Button_Save_Probe.PerformClick()
+                       Assert.True(WaitFor(Function() Gi_Button_Delay = 0 And Not Gb_TX_Heaters))
+                       Assert.Equal(0, Boxes_Closed(Sub() f.Button_Exit.PerformClick()))
+                       Assert.True(WaitFor(Function() Not Gb_TX_Heaters))
+                       ' the console holds both edits
+                       For Each a As Integer() In aTables : Array.Clear(a, 0, a.Length) : Next
+                       Gs_Cal_String = ""
+                       Assert.True(WaitFor(Function() Gs_Cal_String <> "" And Gi_Oven_Pwr(8) > 0, 10000))
+                       Assert.Equal({1, 90}, {Gi_Probe_Dif(1), Gi_Oven_Pwr(8)})
+                       ' Change Mode twice: the console's relays flip and the screen's mode follows them
+                       Assert.Equal("Voltage", f.Label_Ext_Input_Type.Text)
+                       For Each sMode As String In {"Current", "Voltage"}
+                           Assert.True(WaitFor(Function() Gi_Button_Delay = 0))
+                           f.Button_Relay_Change.PerformClick()
+                           Assert.True(WaitFor(Function() f.Label_Ext_Input_Type.Text = sMode))
+                           Assert.Equal(sMode = "Current", Gb_Ext_Input_Relay_2)
                        Next
-                       Gi_Button_Delay = 0
-                       Reset_Globals()
-                   End Try
-               End Sub)
+                       f.Button_Flow_1.PerformClick()
+                       Assert.True(Val(f.TextBox_Flow_Voltage_1.Text) > 0)
+                       f.Dispose()
+                       m.Close()
+                   End Sub)
+        Finally
+            oServer.Stop()
+            moComm.SocketDispost()
+            For Each a As Integer() In aTables
+                Array.Clear(a, 0, a.Length)
+            Next
+            Gi_Button_Delay = 0
+            Reset_Globals()
+            Gs_CFG_Target_Port = sPort
+            Array.Copy(aProfile, Gs_Run_Profile, aProfile.Length) : Gb_English_Unit = bEnglish
+            Gs_Cal_String = "" : Gi_Main_Version = 0 : Gs_facilitator_What2Do = "INIT"
+            Gb_Not_Connected = True : Gb_Connected = False : b_Trying_To_Connect = False
+            Gb_Busy_Msg_Active = False : Gs_Busy_Msg = "" : i_Inbound_Counter = 0
+            Gb_Ext_Input_Relay_1 = False : Gb_Ext_Input_Relay_2 = False
+        End Try
     End Sub
 
     <Fact>
