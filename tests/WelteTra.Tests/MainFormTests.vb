@@ -53,9 +53,44 @@ Public Class MainFormTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Job Info from its button: an English job switched to metric, Method 201a and PM2.5 is
+    ''' accepted into the profile (standard pressure turned to mm) and the default profile file.
+    ''' </summary>
     <Fact>
-    Public Sub JobInfo_Opens()
-        With_Form(Sub(f) Assert.NotNull(Opened(Of Job_Info)(Sub() Click(f.Button_Job_Info))))
+    Public Sub JobInfo_AcceptsTheJobIntoTheProfile()
+        With_Form(Sub(f)
+                      Dim aProfile = CType(Gs_Run_Profile.Clone(), String())
+                      Dim sDefault = Gs_Default_Profile, bEnglish = Gb_English_Unit
+                      Dim sSettings As String = IO.Directory.GetFiles(".", "*_Config.txt")(0)
+                      Dim aSettings = IO.File.ReadAllBytes(sSettings)
+                      Gs_Default_Profile = IO.Path.GetTempFileName()
+                      Gs_Run_Profile(3) = "E" : Gs_Run_Profile(4) = "" : Gs_Run_Profile(138) = ""
+                      Dim tm As New System.Windows.Forms.Timer With {.Interval = 100}
+                      AddHandler tm.Tick, Sub()
+                                              Dim ji = Application.OpenForms.OfType(Of Job_Info)().FirstOrDefault()
+                                              If ji Is Nothing Then Return
+                                              tm.Stop()
+                                              ji.TextBox_Client_Name.Text = "Acme" : ji.TextBox_Plant_Name.Text = "Plant 7" : ji.TextBox_Run_Number.Text = "3"
+                                              ji.RadioButton_Metric.Checked = True : ji.RadioButton_Method_201A.Checked = True : ji.RadioButton_PM25.Checked = True
+                                              WaitFor(Function() ji.Button_Accept.Enabled And ji.TextBox_Std_Pressure.Text = "760")
+                                              ji.Button_Accept.PerformClick()
+                                          End Sub
+                      tm.Start()
+                      Try
+                          Click(f.Button_Job_Info)
+                          Assert.Equal({"Acme", "Plant 7", "M", "760", "B - Method 201a", "3", "PM2.5", "1"},
+                                       {Gs_Run_Profile(0), Gs_Run_Profile(1), Gs_Run_Profile(3), Gs_Run_Profile(4), Gs_Run_Profile(138), Gs_Run_Profile(153), Gs_Run_Profile(156), CStr(Gs_Run_Profile(139))})
+                          Assert.True(Gb_CheckBox_Job_Info)
+                          Assert.False(Gb_English_Unit)
+                          Assert.EndsWith(": Plant 7", IO.File.ReadAllLines(Gs_Default_Profile)(1))
+                      Finally
+                          tm.Dispose()
+                          IO.File.Delete(Gs_Default_Profile) : IO.File.WriteAllBytes(sSettings, aSettings)
+                          Gs_Default_Profile = sDefault : Gb_English_Unit = bEnglish : Gb_CheckBox_Job_Info = False
+                          aProfile.CopyTo(Gs_Run_Profile, 0)
+                      End Try
+                  End Sub)
     End Sub
 
     <Fact>
@@ -70,6 +105,49 @@ Public Class MainFormTests
                       Assert.False(Gb_CheckBox_Job_Info)
                       Assert.Equal("", f.TextBox_Notes.Text)
                       Assert.False(Gb_Job_Info_New_Project_Flag)
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Save Project then Load Project on one file (a timer answers the file dialogs with its name):
+    ''' the values and the checklist level (entry 139, 4 = Method 1 done) come back.
+    ''' </summary>
+    <Fact>
+    Public Sub SaveAndLoadProject_BringTheValuesAndChecklistLevelBack()
+        With_Form(Sub(f)
+                      Dim aProfile = CType(Gs_Run_Profile.Clone(), String())
+                      Dim sDefault = Gs_Default_Profile, sPath = Gs_Working_Path_Name, bEnglish = Gb_English_Unit
+                      Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "Save_Test._5K_Proj.txt")
+                      IO.File.Delete(sFile)
+                      Gs_Default_Profile = IO.Path.GetTempFileName()
+                      Dim tm As New System.Windows.Forms.Timer With {.Interval = 200}
+                      AddHandler tm.Tick, Sub()
+                                              For Each d As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                                  Dim c As Control = d.GetNextControl(d, True)
+                                                  Do Until TypeOf c Is ComboBox
+                                                      c = d.GetNextControl(c, True)
+                                                  Loop
+                                                  c.Text = sFile : CType(d.AcceptButton, Button).PerformClick()
+                                              Next
+                                          End Sub
+                      tm.Start()
+                      Try
+                          Gs_Run_Profile(1) = "Plant 7" : Gs_Run_Profile(3) = "M" : Gs_Run_Profile(13) = "1.52" : Gs_Run_Profile(139) = "4"
+                          Click(f.Button_Save_Project)
+                          Assert.True(IO.File.Exists(sFile))
+                          Gs_Run_Profile(1) = "" : Gs_Run_Profile(3) = "E" : Gs_Run_Profile(13) = "" : Gs_Run_Profile(139) = "1"
+                          Click(f.Button_Load_Project)
+                          Assert.Equal({"Plant 7", "M", "1.52", "4"}, {Gs_Run_Profile(1), Gs_Run_Profile(3), Gs_Run_Profile(13), Gs_Run_Profile(139)})
+                          Assert.False(Gb_English_Unit)
+                          Assert.True(Gb_CheckBox_Other_Pre_Test_Data And Gb_CheckBox_Method_1)
+                          Assert.False(Gb_CheckBox_Method_2)
+                      Finally
+                          tm.Dispose()
+                          IO.File.Delete(sFile) : IO.File.Delete(Gs_Default_Profile)
+                          Gs_Default_Profile = sDefault : Gs_Working_Path_Name = sPath : Gb_English_Unit = bEnglish
+                          aProfile.CopyTo(Gs_Run_Profile, 0) : f.Clear_Check_Boxes()
+                          Gi_Mode_To_Get_To_Active = 0 : Gs_Busy_Msg = "" : Gb_Profile_Was_Loaded = False : Gb_OK_While_Updating = False : Gb_Onetime_Auto_Switch = True
+                      End Try
                   End Sub)
     End Sub
 

@@ -107,6 +107,44 @@ Public Class SetupScreensTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Method 1 from the main form's button: a round duct of 62 in far wall and 2 in nipple, 15 ft
+    ''' downstream and 45 ft upstream of disturbances needs 12 points; on 2 ports of 6 the first
+    ''' three sit at 4.4, 14.6 and 29.6 % of the 60 in diameter.
+    ''' </summary>
+    <Fact>
+    Public Sub Method1TraversePointsFromTheDuct()
+        Job(Sub()
+                Dim f = Global.WelteTra.My.Forms.WelteTra
+                f.Show()
+                Gs_Run_Profile(3) = "E" : Gb_English_Unit = True : Gs_Run_Profile(12) = "C" : Gs_Run_Profile(20) = "60"
+                Gb_CheckBox_Other_Pre_Test_Data = True
+                Dim aShown() As String = Nothing
+                Dim tm As New Timer With {.Interval = 100}
+                AddHandler tm.Tick, Sub()
+                                        Dim m = Application.OpenForms.OfType(Of Method_1)().FirstOrDefault()
+                                        If m Is Nothing Then Return
+                                        tm.Stop()
+                                        m.TextBox_FW.Text = "62" : m.TextBox_NW.Text = "2" : m.TextBox_DN_Dist.Text = "15" : m.TextBox_UP_Dist.Text = "45"
+                                        WaitFor(Function() m.Label_Pts_Required_.Text = "12")
+                                        m.ComboBox_Ports.Text = "2" : m.ComboBox_Points.Text = "6" : m.TextBox_Sample_Duration_Min.Text = "2"
+                                        WaitFor(Function() m.TextBox_DIST3.Text <> "" And m.Button_Accept.Enabled)
+                                        aShown = {m.Label_Pts_Required_.Text, m.Label_TP_Used.Text, m.TextBox_DIST1.Text, m.TextBox_DIST2.Text, m.TextBox_DIST3.Text, m.TextBox_DIST_N1.Text}
+                                        m.Button_Accept.PerformClick()
+                                    End Sub
+                tm.Start()
+                Assert.True(WaitFor(Function() f.Button_Method_1.CanSelect))
+                f.Button_Method_1.PerformClick()
+                f.Close()
+                Assert.Equal({"12", "12", "2.6", "8.8", "17.8", "4.6"}, aShown)
+                Assert.Equal({"C", "62", "2", "15", "45", "2", "6", "120", "4"}, {Gs_Run_Profile(12), Gs_Run_Profile(13), Gs_Run_Profile(14), Gs_Run_Profile(16),
+                             Gs_Run_Profile(17), Gs_Run_Profile(18), Gs_Run_Profile(19), Gs_Run_Profile(20), CStr(Gs_Run_Profile(139))})
+                Assert.True(Gb_CheckBox_Method_1)
+                Assert.EndsWith(": 6", File.ReadAllLines(Gs_Default_Profile)(19))
+                Gb_CheckBox_Method_1 = False
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub LeakTestsPassAndFailOnTheReadings()
         Job(Sub()
