@@ -87,6 +87,10 @@ Partial Public Class Cal_Del_H_abs_n_Gamma
     ''' </summary>
     Private TextBox_Del_H_English() As TextBox
     Private TextBox_Del_H_Metric() As TextBox
+    ''' <summary>
+    ''' The Delta_H column (in-H2O): the run's average Delta H, TextBox5 in row 1 up to TextBox1 in row 5.
+    ''' </summary>
+    Private TextBox_Del_H() As TextBox
 
     ''' <summary>
     ''' Test numbering is 1-based to match the control suffixes. Subtract one before using it as an
@@ -97,6 +101,11 @@ Partial Public Class Cal_Del_H_abs_n_Gamma
     ''' No test point is running when the form opens.
     ''' </summary>
     Private b_Running As Boolean = False
+    ''' <summary>
+    ''' The run under way: zeroing of the meter asked, its start, the sums of the meter temperature
+    ''' and Delta H readings (C, mm H2O) and their count; the minutes it ran, kept from Stop.
+    ''' </summary>
+    Private b_Clear_DGM As Boolean, dt_Time_Start As Date, d_Sum_Temp, d_Sum_Del_H, d_Minutes As Double, i_Readings As Integer
 
     ''' <summary>
     ''' VB array declarations give the upper bound, not the length. This makes seven slots, 0

@@ -206,6 +206,50 @@ Public Class CalibrationTests
     End Sub
 
     <Fact>
+    Public Sub GammaAndDeltaHAtRunZeroesTheMeterRunsThePumpStopsAtTheVolumeAndComputes()
+        UI.Run(Sub()
+                   Try
+                       ' Delta H@ 40 mm in the console's table; its clock at 03/15/26 9:30:07 AM.
+                       Dim aCal(199) As Integer
+                       For i = 127 To 147 Step 5 : aCal(i) = 400 : Next
+                       Gs_Cal_String = String.Concat(aCal.Select(Function(v) Hex(v).PadLeft(4, "0"c)))
+                       Gi_Inbound(45) = 2603 : Gi_Inbound(46) = 1509 : Gi_Inbound(47) = 3007
+                       Gd_Baro = 760 : Gd_TC_DGM = 20 : Gd_Delta_H = 50 : Gd_DGM_in_Litre = 3 : Gd_DGM_m3 = 0.003
+                       Dim f As New Cal_Del_H_abs_n_Gamma
+                       f.Show()
+                       Assert.Equal("03/15/26 9:30:07 AM", f.Label_Date_Time.Text)
+                       f.TextBox_Vol_2_Test.Text = "0.1x"
+                       Assert.False(WaitFor(Function() f.Button_Start_1.Visible, 1000))
+                       f.TextBox_Vol_2_Test.Text = "0.1"
+                       Assert.True(WaitFor(Function() f.Button_Start_1.Visible))
+                       f.Button_Start_1.PerformClick()
+                       ' the meter is zeroed first; then the console holds the Delta H of 1 CFM: 40 * 29.92 * 1^2 / (0.0319 * 527.67) = 71 mm
+                       Assert.Equal({"D0000", "71"}, {Gs_TX_Queue(Gi_Q_CMD_ZERO_DGM), CStr(Gi_Del_H_To_Get_To)})
+                       Assert.False(WaitFor(Function() Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET) <> "", 1000))
+                       Gd_DGM_in_Litre = 0 : Gd_DGM_m3 = 0
+                       Assert.True(WaitFor(Function() Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET) = "h0710"))
+                       ' past the volume to test it stops itself: pump off, the run's readings
+                       Gd_DGM_in_Litre = 3 : Gd_DGM_m3 = 0.003
+                       Assert.True(WaitFor(Function() f.Button_Start_1.Text = "Calculate"))
+                       Assert.Equal({"h0000", "0.10594", "68.0", "1.97"}, {Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET), f.TextBox_DGM_Vol_1.Text, f.TextBox_DGM_Temp_1.Text, f.TextBox5.Text})
+                       f.TextBox_RD_End_1.Text = "0.1"
+                       Assert.True(WaitFor(Function() f.Button_Start_1.Visible))
+                       f.Button_Start_1.PerformClick()
+                       ' gamma = 0.1 * 29.92 * 528 / (0.10594 * (29.92 + 1.97 / 13.6) * 536); run 2 is next
+                       Assert.Equal({"0.1000", "0.9254", "0.9254"}, {f.TextBox_RD_Vol_1.Text, f.TextBox_DGM_Gamma_1.Text, f.TextBox_Avg_DGM_Gamma.Text})
+                       Assert.True(Val(f.TextBox_Del_H_English_1.Text) > 0)
+                       Assert.Equal(Val(f.TextBox_Del_H_English_1.Text) * 25.4, Val(f.TextBox_Del_H_Metric_1.Text), 1)
+                       Assert.True(f.TextBox_Flow_Rate_2.Visible And f.TextBox_Flow_Rate_2.Text = "0.85" And f.Button_Start_2.Text = "Start")
+                       f.Dispose()
+                   Finally
+                       Gd_Baro = 0 : Gd_TC_DGM = 0 : Gd_Delta_H = 0 : Gd_DGM_in_Litre = 0 : Gd_DGM_m3 = 0 : Gi_Del_H_To_Get_To = 0
+                       Clear_TX_Queues()
+                       Reset_Globals()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub KFactorComputesKAndSavesItToTheProfile()
         UI.Run(Sub()
                    Dim aFiles = Directory.GetFiles(UI.RunFolder).ToDictionary(Function(s) s, Function(s) File.ReadAllBytes(s))
