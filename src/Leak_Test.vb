@@ -21,6 +21,10 @@ Public Class Leak_Test
 
     Protected Overrides Sub Test_Saved()
         If Gb_Do_Postleak Then Gb_CheckBox_Post_Leak_Test = True Else Gb_CheckBox_Pre_Leak_Test = True
+        ' The profile save clears the queues: the valves-to-normal command goes out first.
+        While Gb_Connected And Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES) <> ""
+            Application.DoEvents()
+        End While
         Run_Profile_Save(Gs_Default_Profile, "l")
     End Sub
 End Class

@@ -622,7 +622,7 @@ Partial Class Method_1
         Me.Label_AOS3.Name = "Label_AOS3"
         Me.Label_AOS3.Size = New System.Drawing.Size(12, 17)
         Me.Label_AOS3.TabIndex = 731
-        Me.Label_AOS3.Text = "3"
+        Me.Label_AOS3.Text = "2"
         Me.Label_AOS3.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         '
         'Label_AOS1

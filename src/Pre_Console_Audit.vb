@@ -18,8 +18,6 @@ Public Class Pre_Console_Audit
       b_Flashing_Msg = True
     End If
 
-    _Public.Gb_CheckBox_Pre_Console_Audit = True
-    _Public.Gs_Run_Profile(139) = 2
     s_List = ""
     _Public.Gs_Pre_Console_Audit = ""
 
@@ -48,6 +46,8 @@ Public Class Pre_Console_Audit
         While _Public.Gb_Still_Saving_2_Console = True
           System.Windows.Forms.Application.DoEvents()
         End While
+        _Public.Gb_CheckBox_Pre_Console_Audit = True
+        _Public.Gs_Run_Profile(139) = 2
         _Public.Run_Profile_Save(_Public.Gs_Default_Profile, "d")
 
 

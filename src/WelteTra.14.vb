@@ -404,7 +404,7 @@ Partial Public Class WelteTra
                         ' The maximum is tracked in raw units over every numeric block, not only D
                         ' points.
                         If i_Vac_Max_Observed < Int(Val(s_ccc(27))) Then i_Vac_Max_Observed = Int(Val(s_ccc(27)))
-                        sExp_SvStk = sExp_SvStk & Format4One(Conv_mm2in(Int(s_ccc(27))) + 0.5) & Data_Dilimeter
+                        sExp_SvStk = sExp_SvStk & Format4One(Conv_mm2in(Int(s_ccc(27)))) & Data_Dilimeter
 
                         ' Words 21 and 23 pack minutes*100 + seconds. For example, 1234 gives 12
                         ' min and 34 s.

@@ -357,6 +357,7 @@ Public Class StandInServer
                 bRaw_ADC = False
             Case "Q"
                 aF(42) = 0
+                Load_Alarm_Limits()
             Case "d"
                 iMem_Slot = CInt(Val(sArg)) Mod 100
                 sCal = Left(sCal, 1120) & iMem_Slot.ToString("X2")
@@ -450,6 +451,56 @@ Public Class StandInServer
         Return aProfile
     End Function
 
+    ' Alarm limits as the last "Q" loaded them, one per bit of field 42 (1 iso, 2 vacuum, 4 delta P,
+    ' 8 delta H, 16 stack, 32 probe, 64 oven, 128 filter, 256 exit, 512 sample line, 1024 DGM,
+    ' 2048 internal): low, high and delay in seconds, in the units of the reading; Nothing = off.
+    Private ReadOnly aAlarm(11)() As Double
+    Private ReadOnly aOut_Sec(11) As Double
+
+    ''' <summary>
+    ''' "Q" (Clear Alarm, and the alarm reload the program sends after a profile save) loads the
+    ''' limits from the stored profile: slots 115-126 "low,high,delay,reset,action" as the Alerts tab
+    ''' writes them (iso a tolerance in tenths of a %; vacuum a high only; vacuum, delta P and delta
+    ''' H in tenths), 128 the master switch, 133 the units they were typed in ("0,.." English, "1,0,.."
+    ''' metric in mm, "1,1,.." metric in Pa and kPa). A "D" (DISABLE) action leaves that one off.
+    ''' </summary>
+    Private Sub Load_Alarm_Limits()
+        Dim aProfile() As String = Read_Profile()
+        Dim aUnit() As String = (aProfile(133) & ",,").Split(","c)
+        Dim bMetric As Boolean = aUnit(0) = "1"
+        Dim dTo_mmHg As Double = If(Not bMetric, 25.4, If(aUnit(1) = "1", 1 / 0.1333223684, 10))
+        Dim dTo_mmH2O As Double = If(Not bMetric, 25.4, If(aUnit(1) = "1", 1 / 9.80665, 1))
+        Dim bAll_Off As Boolean = Left(Trim((aProfile(128) & ",,,,").Split(","c)(4)), 1) = "D"
+        For i As Integer = 0 To 11
+            Dim a() As String = (aProfile(115 + i) & ",,,,").Split(","c)
+            Dim dLo As Double = Val(a(0)), dHi As Double = Val(a(1))
+            aOut_Sec(i) = 0
+            aAlarm(i) = Nothing
+            If bAll_Off Or Left(Trim(a(4)), 1) = "D" Then Continue For
+            Select Case i
+                Case 0 : dHi = 100 + dLo / 10 : dLo = 100 - dLo / 10
+                Case 1 : dHi = dHi / 10 * dTo_mmHg : dLo = Double.MinValue
+                Case 2, 3 : dLo = dLo / 10 * dTo_mmH2O : dHi = dHi / 10 * dTo_mmH2O
+                Case Else : If Not bMetric Then dLo = (dLo - 32) / 1.8 : dHi = (dHi - 32) / 1.8
+            End Select
+            aAlarm(i) = {dLo, dHi, Val(a(2))}
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Sets the bit of field 42 of each reading that has been out of its limits for its delay; the
+    ''' bits stay until "Q". Iso is read only while sampling, and the sample line TC (aux) is not
+    ''' connected.
+    ''' </summary>
+    Private Sub Check_Alarms(ByVal dt As Double)
+        Dim aReading() As Double = {If(iMode = 3, aF(63) / 10, Double.NaN), dVac, dDP, dDH, dStack, dProbe, dOven,
+                                    dFilter, dExit, Double.NaN, dDGM_TC, aF(31) / 10}
+        For i As Integer = 0 To 11
+            If aAlarm(i) IsNot Nothing AndAlso (aReading(i) < aAlarm(i)(0) Or aReading(i) > aAlarm(i)(1)) Then aOut_Sec(i) += dt Else aOut_Sec(i) = 0
+            If aOut_Sec(i) > 0 AndAlso aOut_Sec(i) >= aAlarm(i)(2) Then aF(42) = aF(42) Or (1 << i)
+        Next
+    End Sub
+
 #End Region
 
 #Region "Simulation and frames"
@@ -535,6 +586,7 @@ Public Class StandInServer
         End If
 
         Fill_Fields()
+        Check_Alarms(dt)
 
         ' Zero counts after "b", each shown for a few frames.
         If iZero_Frames > 0 Then

@@ -109,6 +109,20 @@ Public Class MainFormTests
                       Gs_TX_Queue(25) = ""
                       Click(f.Button_Clr_Alarm_)
                       Assert.Equal("Q", Gs_TX_Queue(25))
+
+                      ' On the console: a stack below its low limit for the delay raises its alarm on the
+                      ' Monitor tab, and Clear Alarm clears it.
+                      On_Stand_In(Sub(g)
+                                      g.TabControl1.SelectedTab = g.Alerts
+                                      g.RadioButton_AL_Enabled.Checked = True
+                                      g.ComboBox_Stack_Action.Text = "Alert"
+                                      g.TextBox_Stack_Lo.Text = "100" : g.TextBox_Stack_Hi.Text = "500" : g.TextBox_Stack_Delay.Text = "4"
+                                      Click(g.Button_Accept)
+                                      g.TabControl1.SelectedTab = g.Tab_Monitor
+                                      Assert.True(WaitFor(Function() g.Label_Stack_.BackColor = Drawing.Color.Red, 20000))
+                                      Click(g.Button_Clr_Alarm)
+                                      Assert.True(WaitFor(Function() g.Label_Stack_.BackColor <> Drawing.Color.Red, 3000))
+                                  End Sub)
                   End Sub)
     End Sub
 

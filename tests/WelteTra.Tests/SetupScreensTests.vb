@@ -120,6 +120,16 @@ Public Class SetupScreensTests
                 Assert.Equal("L000", Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES))
                 Assert.EndsWith(": T", File.ReadAllLines(Gs_Default_Profile)(PRO_CHECKBOX_POST_LEAK_TEST))
 
+                ' On the console: the leak-check valves are back to normal once the profile save is done.
+                On_Stand_In(Sub(f)
+                                Gd_Delta_H = 90
+                                Dim lc As New Leak_Test
+                                Run_Leak_Test(lc, 90.3)
+                                Assert.True(WaitFor(Function() Gi_Inbound(72) = 1))
+                                lc.Button_Save.PerformClick()
+                                Assert.True(WaitFor(Function() Not Gb_Still_Saving_2_Console And Gi_Inbound(72) = 0, 30000))
+                            End Sub)
+
                 ' Pre-leak test drifting past the window (90 +- 0.9 mm): fails, nothing to save.
                 Gb_Do_Postleak = False : Gd_Delta_H = 90
                 Dim iBoxes As Integer = 0

@@ -63,4 +63,37 @@ Public Module UI
         End Try
         Return iClosed
     End Function
+
+    ''' <summary>
+    ''' Runs body with the main form shown and connected, as Connect connects it, to a console
+    ''' stand-in of its own (profile saves go to a scratch file); then drops the link and puts back
+    ''' the globals the link sets.
+    ''' </summary>
+    Public Sub On_Stand_In(ByVal body As Action(Of Global.WelteTra.WelteTra))
+        Dim oServer As New ConsoleStandIn.StandInServer(0)
+        Dim sPort As String = Gs_CFG_Target_Port, sDefault As String = Gs_Default_Profile
+        Dim aProfile() As String = CType(Gs_Run_Profile.Clone(), String())
+        Dim bEnglish As Boolean = Gb_English_Unit
+        Dim f = Global.WelteTra.My.Forms.WelteTra
+        oServer.Start()
+        Try
+            f.Show()
+            Gs_CFG_Target_Port = CStr(oServer.Port) : Gs_Default_Profile = Path.GetTempFileName()
+            i_Inbound_Counter = 0 : Gb_Connected = False
+            f.Connect_2_Console()
+            Assert.True(WaitFor(Function() Gb_Connected And Gs_Cal_String <> "" And Not Gb_Busy_Msg_Active And Gi_Console_Mode = 1, 30000))
+            body(f)
+        Finally
+            f.Close()
+            oServer.Stop()
+            moComm.SocketDispost()
+            File.Delete(Gs_Default_Profile)
+            Gs_CFG_Target_Port = sPort : Gs_Default_Profile = sDefault
+            Array.Copy(aProfile, Gs_Run_Profile, aProfile.Length) : Gb_English_Unit = bEnglish
+            Gs_Cal_String = "" : Gi_Main_Version = 0 : Gs_facilitator_What2Do = "INIT"
+            Gb_Not_Connected = True : Gb_Connected = False : b_Trying_To_Connect = False
+            Gb_Busy_Msg_Active = False : Gs_Busy_Msg = "" : Gi_Mode_To_Get_To_Active = 0
+            Gi_Console_Mode = 0 : Gs_Console_Mode = Nothing : i_Inbound_Counter = 0
+        End Try
+    End Sub
 End Module
