@@ -192,6 +192,7 @@ Partial Public Class Calibrations
         Dim myfrm As New Calibrations2
         myfrm.StartPosition = FormStartPosition.CenterScreen
         myfrm.ShowDialog()
+        myfrm.Dispose()
 
     End Sub
 

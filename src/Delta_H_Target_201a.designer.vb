@@ -1857,6 +1857,7 @@ Partial Class Delta_H_Target_201a
         '
         'Button_Accept2
         '
+        Me.Button_Accept2.Enabled = False
         Me.Button_Accept2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button_Accept2.Location = New System.Drawing.Point(845, 519)
         Me.Button_Accept2.Name = "Button_Accept2"

@@ -506,8 +506,13 @@ Partial Public Class Method_2
         ' Focus is requested both before and after Dispose.
         WelteTra.Focus()
         Main_Focus()
-        ' Closed before it is disposed: under Mono a modal dialog that only disposes itself leaves its owner disabled.
-        Close() : Dispose()
+        ' Closed first and disposed after the pause: under Mono a modal dialog that only disposes
+        ' itself leaves its owner disabled, and one disposed before DoEvents never ends its dialog.
+        Close()
+        Application.DoEvents()
+        System.Threading.Thread.Sleep(100)
+        Application.DoEvents()
+        Dispose()
         WelteTra.Focus()
     End Sub
     Private Sub TextBox_Kp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Kp.TextChanged
@@ -614,6 +619,7 @@ Partial Public Class Method_2
             Gb_Set_Sample_Time_Reload = True
             Set_Sample_Time_201a.StartPosition = FormStartPosition.CenterScreen
             Set_Sample_Time_201a.ShowDialog()
+            Set_Sample_Time_201a.Dispose()
         End If
 
     End Sub

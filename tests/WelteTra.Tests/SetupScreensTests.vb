@@ -107,6 +107,89 @@ Public Class SetupScreensTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Method 2 from the main form's button on the console stand-in: three points of live Delta P
+    ''' and stack temperature, the stack pressure from Stack_Pressure; the average square root of
+    ''' Delta P and the stack velocity go to the profile, and the closed screen leaves the file alone.
+    ''' </summary>
+    <Fact>
+    Public Sub Method2FromTheMainFormOnTheStandIn()
+        Dim oServer As New ConsoleStandIn.StandInServer(0)
+        Dim sPort As String = Gs_CFG_Target_Port
+        oServer.Start()
+        Try
+            Job(Sub()
+                    Dim f = Global.WelteTra.My.Forms.WelteTra
+                    f.Show()
+                    Gs_CFG_Target_Port = CStr(oServer.Port)
+                    f.Connect_2_Console()
+                    Assert.True(WaitFor(Function() Gb_Connected And Gs_Cal_String <> "" And Not Gb_Busy_Msg_Active And Gi_Console_Mode = 1, 30000))
+                    Gb_English_Unit = False : Gb_CheckBox_Other_Pre_Test_Data = True
+                    For Each p In {({3, "M"}), ({138, "A - Method 5"}), ({18, "1"}), ({19, "3"}), ({75, "34.96"}), ({76, "0.84"}),
+                                   ({10, "29.00"}), ({86, "0.1"}), ({113, "False"}), ({24, ""}), ({25, ""}), ({26, ""}), ({27, ""}), ({28, ""})}
+                        Gs_Run_Profile(p(0)) = p(1)
+                    Next
+                    Assert.True(WaitFor(Function() f.Button_Method_2.Enabled))
+                    Dim m As Method_2 = Nothing
+                    Dim tm As New Timer With {.Interval = 300}, tp As New Timer With {.Interval = 300}
+                    AddHandler tp.Tick, Sub()
+                                            Dim sp = Application.OpenForms.OfType(Of Stack_Pressure)().FirstOrDefault(Function(x) x.Visible)
+                                            If sp Is Nothing Then Return
+                                            tp.Stop()
+                                            WaitFor(Function() sp.Label_PS_mm.Text <> "")
+                                            sp.Button_1.PerformClick() : sp.Button_2.PerformClick() : sp.Button_3.PerformClick()
+                                            sp.Button_Accept.PerformClick()
+                                            WaitFor(Function() Not Gb_Still_Saving_2_Console And sp.Button_Exit.Enabled, 20000)
+                                            sp.Button_Exit.PerformClick()
+                                        End Sub
+                    AddHandler tm.Tick, Sub()
+                                            m = Application.OpenForms.OfType(Of Method_2)().FirstOrDefault(Function(x) x.Visible)
+                                            If m Is Nothing Then Return
+                                            tm.Stop()
+                                            For Each b In {m.Button1, m.Button2, m.Button3}
+                                                WaitFor(Function() False, 600)
+                                                b.PerformClick()
+                                            Next
+                                            tp.Start()
+                                            m.Button_More_Ps.PerformClick()
+                                            WaitFor(Function() m.TextBox_Stack_Absolute_Pressure.Text = Format4One(Gd_Stack_Static_mm))
+                                            m.Button_Use_This_Number.PerformClick()
+                                            WaitFor(Function() m.Button_Accept.Enabled And IsNumeric(m.TextBox_Stack_Velocity.Text))
+                                            m.Button_Accept.PerformClick()
+                                        End Sub
+                    tm.Start()
+                    f.Button_Method_2.PerformClick()
+                    tm.Dispose() : tp.Dispose()
+
+                    ' Vs = Kp Cp avg(sqrt dP) sqrt(Ts / (Ps Ms)), Ms = 29 * 0.9 + 18 * 0.1, Ts in K, Ps in mm Hg
+                    Dim aDp = {m.TextBox_POINT1, m.TextBox_POINT2, m.TextBox_POINT3}.Select(Function(t) Val(t.Text)).ToArray()
+                    Dim aTs = {m.TextBox_TEMP1, m.TextBox_TEMP2, m.TextBox_TEMP3}.Select(Function(t) Val(t.Text)).ToArray()
+                    Assert.All(aDp, Sub(d) Assert.InRange(d, 0.05, 0.55))
+                    Assert.All(aTs, Sub(t) Assert.InRange(t, 15.0, 30.0))
+                    Dim sSqrt As String = Format4Two(aDp.Average(Function(d) Math.Sqrt(d)))
+                    Dim dTs As Double = Val(Format4One(aTs.Average())), dPs As Double = Val(Format4One(Gd_Stack_Static_mm))
+                    Assert.InRange(dPs, 740.0, 781.0)
+                    Assert.Equal({sSqrt, Format4One(dTs), Format4One(dPs)}, {Gs_Run_Profile(24), Gs_Run_Profile(77), Gs_Run_Profile(78)})
+                    Assert.Equal(Format4Two(34.96 * 0.84 * Val(sSqrt) * Math.Sqrt((dTs + 273.15) / (dPs * 27.9))), Gs_Run_Profile(79))
+                    Assert.True(Gb_CheckBox_Method_2)
+                    Assert.Contains(": " & Gs_Run_Profile(79), File.ReadAllText(Gs_Default_Profile))
+
+                    ' Closed, the screen saves the profile no more.
+                    File.Delete(Gs_Default_Profile)
+                    Assert.False(WaitFor(Function() File.Exists(Gs_Default_Profile), 4000))
+                    f.Close()
+                End Sub)
+        Finally
+            oServer.Stop()
+            moComm.SocketDispost()
+            Gs_CFG_Target_Port = sPort
+            Gs_Cal_String = "" : Gi_Main_Version = 0 : Gs_facilitator_What2Do = "INIT"
+            Gb_Not_Connected = True : Gb_Connected = False : b_Trying_To_Connect = False
+            Gb_Busy_Msg_Active = False : Gs_Busy_Msg = "" : Gi_Mode_To_Get_To_Active = 0
+            Gb_CheckBox_Method_2 = False : i_Inbound_Counter = 0
+        End Try
+    End Sub
+
     <Fact>
     Public Sub LeakTestsPassAndFailOnTheReadings()
         Job(Sub()
