@@ -154,20 +154,9 @@ Public Class CalibrationTests
     ''' </summary>
     <Fact>
     Public Sub Calibrations2LoadsEditsAndUploadsTheHeaterTables()
-        Dim oServer As New ConsoleStandIn.StandInServer(0)
-        oServer.Start()
-        Dim sPort As String = Gs_CFG_Target_Port
-        Dim aProfile() As String = CType(Gs_Run_Profile.Clone(), String())
-        Dim bEnglish As Boolean = Gb_English_Unit
         Dim aTables As Integer()() = {Gi_Probe_Dif, Gi_Oven_Dif, Gi_Filter_Dif, Gi_Probe_Pwr, Gi_Oven_Pwr, Gi_Filter_Pwr}
         Try
-            UI.Run(Sub()
-                       Dim m = Global.WelteTra.My.Forms.WelteTra
-                       m.Show()
-                       Gs_CFG_Target_Port = CStr(oServer.Port)
-                       i_Inbound_Counter = 0
-                       m.Connect_2_Console()
-                       Assert.True(WaitFor(Function() Gb_Connected And Gs_Cal_String <> "" And Not Gb_Busy_Msg_Active And Gi_Console_Mode = 1, 30000))
+            UI.Run(Sub() On_Stand_In(Sub(m)
                        Dim f As New Calibrations2
                        f.Show()
                        Assert.Equal("99", f.TextBox_Oven_Pwr_8.Text)
@@ -199,21 +188,13 @@ Public Class CalibrationTests
                        f.Button_Flow_1.PerformClick()
                        Assert.True(Val(f.TextBox_Flow_Voltage_1.Text) > 0)
                        f.Dispose()
-                       m.Close()
-                   End Sub)
+                   End Sub))
         Finally
-            oServer.Stop()
-            moComm.SocketDispost()
             For Each a As Integer() In aTables
                 Array.Clear(a, 0, a.Length)
             Next
             Gi_Button_Delay = 0
             Reset_Globals()
-            Gs_CFG_Target_Port = sPort
-            Array.Copy(aProfile, Gs_Run_Profile, aProfile.Length) : Gb_English_Unit = bEnglish
-            Gs_Cal_String = "" : Gi_Main_Version = 0 : Gs_facilitator_What2Do = "INIT"
-            Gb_Not_Connected = True : Gb_Connected = False : b_Trying_To_Connect = False
-            Gb_Busy_Msg_Active = False : Gs_Busy_Msg = "" : i_Inbound_Counter = 0
             Gb_Ext_Input_Relay_1 = False : Gb_Ext_Input_Relay_2 = False
         End Try
     End Sub

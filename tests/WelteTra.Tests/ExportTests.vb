@@ -64,17 +64,11 @@ Public Class ExportTests
     ''' </summary>
     <Fact>
     Public Sub ExportWritesTheRunTheStandInRecorded()
-        Dim oServer As New ConsoleStandIn.StandInServer(0)
         Dim sFile As String = Path.Combine(UI.RunFolder, "Export_Test.txt")
         Dim sProfile As String = Path.Combine(UI.RunFolder, "Export_Test_Profile.txt")
-        Dim sPort As String = Gs_CFG_Target_Port
-        Dim aProfile() As String = CType(Gs_Run_Profile.Clone(), String())
-        Dim bEnglish As Boolean = Gb_English_Unit
         Dim iBoxes As Integer = 0
-        oServer.Start()
         Try
-            UI.Run(Sub()
-                       Dim f = Global.WelteTra.My.Forms.WelteTra
+            UI.Run(Sub() On_Stand_In(Sub(f)
                        Dim tm As New Timer With {.Interval = 200}
                        AddHandler tm.Tick, Sub()
                                                For Each d As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
@@ -89,11 +83,6 @@ Public Class ExportTests
                                                    End If
                                                Next
                                            End Sub
-                       f.Show()
-                       Gs_CFG_Target_Port = CStr(oServer.Port)
-                       i_Inbound_Counter = 0
-                       f.Connect_2_Console()
-                       Assert.True(WaitFor(Function() Gb_Connected And Gs_Cal_String <> "" And Not Gb_Busy_Msg_Active And Gi_Console_Mode = 1, 30000))
                        tm.Start()
                        f.Button_Export.PerformClick()
                        Assert.Equal(1, iBoxes)
@@ -114,8 +103,7 @@ Public Class ExportTests
                        f.TabControl1.SelectedIndex = 0
                        f.Button_Export.PerformClick()
                        tm.Dispose()
-                       f.Close()
-                   End Sub)
+                   End Sub))
             Dim sOut As String = File.ReadAllText(sFile)
             Assert.Contains("Stack (F),Probe (F)", sOut)
             Assert.Matches("""\d\d/\d\d/20\d\d""" & vbTab & ",""\d\d:\d\d:\d\d [AP]M""" & vbTab & ",Data_Point" & vbTab & ",\d+,", sOut)
@@ -125,15 +113,8 @@ Public Class ExportTests
             Assert.Contains("---[ USER NOTES START ]---", sOut)
             Assert.Contains("""Probe changed""", sOut)
         Finally
-            oServer.Stop()
-            moComm.SocketDispost()
             File.Delete(sFile) : File.Delete(sProfile)
-            Gs_CFG_Target_Port = sPort
-            Array.Copy(aProfile, Gs_Run_Profile, aProfile.Length) : Gb_English_Unit = bEnglish
-            Gs_Cal_String = "" : Gi_Main_Version = 0 : Gs_facilitator_What2Do = "INIT"
-            Gb_Not_Connected = True : Gb_Connected = False : b_Trying_To_Connect = False
-            Gb_Busy_Msg_Active = False : Gs_Busy_Msg = "" : Gi_Mode_To_Get_To_Active = 0
-            Gi_Console_Mode = 0 : Gb_CheckBox_Pre_Leak_Test = False : i_Inbound_Counter = 0
+            Gb_CheckBox_Pre_Leak_Test = False
         End Try
     End Sub
 End Class
