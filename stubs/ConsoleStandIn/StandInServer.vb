@@ -3,7 +3,8 @@
 ' and speaks the console's frames as the program's own code writes and reads them: a type-2
 ' status frame about every 250 ms, checksummed command frames acknowledged in fields 44 and 48,
 ' the "C" calibration block, the SD sector store with its dump, a simulated test run that writes
-' test-data sub-blocks from sector 200, and the boot-mode answers of a firmware upload.
+' test-data sub-blocks from sector 200, the alarm word (field 42) from the profile's limits, the
+' input relays and external inputs, and the boot-mode answers of a firmware upload.
 ' Bytes are Latin-1, one char per byte, as the program's Comm class reads and writes them.
 Imports System.Net
 Imports System.Net.Sockets
