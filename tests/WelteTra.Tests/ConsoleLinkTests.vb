@@ -22,19 +22,7 @@ Public Class ConsoleLinkTests
 
     <Fact>
     Public Sub ConnectReadsTheConsoleSavesToItAndAModeChangeComesBack()
-        Dim oServer As New ConsoleStandIn.StandInServer(0)
-        oServer.Start()
-        Dim sPort As String = Gs_CFG_Target_Port
-        Dim aProfile() As String = CType(Gs_Run_Profile.Clone(), String())
-        Dim bEnglish As Boolean = Gb_English_Unit
-        Try
-            UI.Run(Sub()
-                       Dim f = Global.WelteTra.My.Forms.WelteTra
-                       f.Show()
-                       Gs_CFG_Target_Port = CStr(oServer.Port)
-                       i_Inbound_Counter = 0
-                       Assert.True(WaitFor(Function() f.Button_Connect.CanSelect, 10000))
-                       f.Button_Connect.PerformClick()
+        UI.Run(Sub() On_Stand_In(Sub(f)
                        ' Calibration string and the console's run profile (its unit is E, the settings file's M).
                        Assert.True(WaitFor(Function() Gi_Main_Version = 1300 And Gs_Run_Profile(PRO_UNIT_TYPE) = "E" And Not Gb_Busy_Msg_Active, 60000))
                        Load_All_Cal_Values_From_String(Gs_Cal_String)
@@ -48,18 +36,10 @@ Public Class ConsoleLinkTests
 
                        f.Do_Button_Pause_Click()
                        Assert.True(WaitFor(Function() Gs_Console_Mode = "MODE_PAUSED", 10000))
-                       f.Close()
-                   End Sub)
-        Finally
-            oServer.Stop()
-            moComm.SocketDispost()
-            Gs_CFG_Target_Port = sPort
-            Array.Copy(aProfile, Gs_Run_Profile, aProfile.Length) : Gb_English_Unit = bEnglish
-            Gs_Cal_String = "" : Gi_Main_Version = 0 : Gs_facilitator_What2Do = "INIT"
-            Gb_Not_Connected = True : Gb_Connected = False : b_Trying_To_Connect = False
-            Gb_Busy_Msg_Active = False : Gs_Busy_Msg = "" : Gi_Mode_To_Get_To_Active = 0
-            Gi_Console_Mode = 0 : Gs_Console_Mode = Nothing : i_Inbound_Counter = 0
-        End Try
+                   End Sub, Sub(f)
+                                Assert.True(WaitFor(Function() f.Button_Connect.CanSelect, 10000))
+                                f.Button_Connect.PerformClick()
+                            End Sub))
     End Sub
 
     <Fact>

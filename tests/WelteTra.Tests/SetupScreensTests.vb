@@ -236,19 +236,9 @@ Public Class SetupScreensTests
 
                 ' Pre-leak test drifting past the window (90 +- 0.9 mm): fails, nothing to save.
                 Gb_Do_Postleak = False : Gd_Delta_H = 90
-                Dim iBoxes As Integer = 0
-                Dim tm As New Timer With {.Interval = 100}
-                AddHandler tm.Tick, Sub()
-                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                            If f.Modal Then f.Close() : iBoxes += 1
-                                        Next
-                                    End Sub
-                tm.Start()
                 Dim lf As New Leak_Test
-                Run_Leak_Test(lf, 91)
-                tm.Stop()
+                Assert.Equal(1, Boxes_Closed(Sub() Run_Leak_Test(lf, 91)))
                 Assert.Equal("L001", Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES))
-                Assert.Equal(1, iBoxes)
                 Assert.False(lf.Button_Save.Enabled)
                 Assert.False(Gb_CheckBox_Pre_Leak_Test)
                 lf.Button_Exit.PerformClick()

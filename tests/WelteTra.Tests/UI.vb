@@ -66,10 +66,10 @@ Public Module UI
 
     ''' <summary>
     ''' Runs body with the main form shown and connected, as Connect connects it, to a console
-    ''' stand-in of its own (profile saves go to a scratch file); then drops the link and puts back
-    ''' the globals the link sets.
+    ''' stand-in of its own (profile saves go to a scratch file), or as connect connects it; then drops
+    ''' the link and puts back the globals the link sets.
     ''' </summary>
-    Public Sub On_Stand_In(ByVal body As Action(Of Global.WelteTra.WelteTra))
+    Public Sub On_Stand_In(ByVal body As Action(Of Global.WelteTra.WelteTra), Optional ByVal connect As Action(Of Global.WelteTra.WelteTra) = Nothing)
         Dim oServer As New ConsoleStandIn.StandInServer(0)
         Dim sPort As String = Gs_CFG_Target_Port, sDefault As String = Gs_Default_Profile
         Dim aProfile() As String = CType(Gs_Run_Profile.Clone(), String())
@@ -80,7 +80,7 @@ Public Module UI
             f.Show()
             Gs_CFG_Target_Port = CStr(oServer.Port) : Gs_Default_Profile = Path.GetTempFileName()
             i_Inbound_Counter = 0 : Gb_Connected = False
-            f.Connect_2_Console()
+            If connect Is Nothing Then f.Connect_2_Console() Else connect(f)
             Assert.True(WaitFor(Function() Gb_Connected And Gs_Cal_String <> "" And Not Gb_Busy_Msg_Active And Gi_Console_Mode = 1, 30000))
             body(f)
         Finally
