@@ -220,8 +220,9 @@ Partial Public Class Cal_Del_H_abs_n_Gamma
                     '            CLICKED CALCULATE
                     ' Method 5 dry gas meter calibration (in-H2O, in-Hg, F, CF, minutes):
                     ' gamma = Vw * Pb * (td + 460) / (Vd * (Pb + dH / 13.6) * (tw + 460)),
-                    ' Delta H@ = 0.0319 * dH / (Pb * (td + 460)) * ((tw + 460) * theta / Vw)^2.
-                    Dim Vw As Double = Val(TextBox_RD_End(iTest_Number).Text) - Val(TextBox_RD_Start(iTest_Number).Text)
+                    ' Delta H@ = 0.0319 * dH / (Pb * (td + 460)) * ((tw + 460) * theta / Vw)^2,
+                    ' Vw the reference meter's reading (End - Start) times its gamma.
+                    Dim Vw As Double = (Val(TextBox_RD_End(iTest_Number).Text) - Val(TextBox_RD_Start(iTest_Number).Text)) * Val(TextBox_RD_Gamma.Text)
                     Dim Pb As Double = Conv_mm2in(Gd_Baro)
                     Dim dH As Double = Val(TextBox_Del_H(iTest_Number).Text)
                     Dim td As Double = Val(TextBox_DGM_Temp(iTest_Number).Text) + 460

@@ -241,7 +241,7 @@ Public Class CalibrationTests
                        Dim f As New Cal_Del_H_abs_n_Gamma
                        f.Show()
                        Assert.Equal("03/15/26 9:30:07 AM", f.Label_Date_Time.Text)
-                       f.TextBox_Vol_2_Test.Text = "0.1x"
+                       f.TextBox_RD_Gamma.Text = "0.9987" : f.TextBox_Vol_2_Test.Text = "0.1x"
                        Assert.False(WaitFor(Function() f.Button_Start_1.Visible, 1000))
                        f.TextBox_Vol_2_Test.Text = "0.1"
                        Assert.True(WaitFor(Function() f.Button_Start_1.Visible))
@@ -255,12 +255,14 @@ Public Class CalibrationTests
                        Gd_DGM_in_Litre = 3 : Gd_DGM_m3 = 0.003
                        Assert.True(WaitFor(Function() f.Button_Start_1.Text = "Calculate"))
                        Assert.Equal({"h0000", "0.10594", "68.0", "1.97"}, {Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET), f.TextBox_DGM_Vol_1.Text, f.TextBox_DGM_Temp_1.Text, f.TextBox5.Text})
+                       ' the run's minutes as 0.1 CF at 1 CFM would take
+                       GetType(Cal_Del_H_abs_n_Gamma).GetField("d_Minutes", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, 0.1)
                        f.TextBox_RD_End_1.Text = "0.1"
                        Assert.True(WaitFor(Function() f.Button_Start_1.Visible))
                        f.Button_Start_1.PerformClick()
-                       ' gamma = 0.1 * 29.92 * 528 / (0.10594 * (29.92 + 1.97 / 13.6) * 536); run 2 is next
-                       Assert.Equal({"0.1000", "0.9254", "0.9254"}, {f.TextBox_RD_Vol_1.Text, f.TextBox_DGM_Gamma_1.Text, f.TextBox_Avg_DGM_Gamma.Text})
-                       Assert.True(Val(f.TextBox_Del_H_English_1.Text) > 0)
+                       ' Vw = 0.1 * 0.9987; gamma = Vw * 29.92 * 528 / (0.10594 * (29.92 + 1.97 / 13.6) * 536),
+                       ' Delta H@ = 0.0319 * 1.97 / (29.92 * 528) * (536 * 0.1 / Vw)^2; run 2 is next
+                       Assert.Equal({"0.0999", "0.9242", "0.9242", "1.1458"}, {f.TextBox_RD_Vol_1.Text, f.TextBox_DGM_Gamma_1.Text, f.TextBox_Avg_DGM_Gamma.Text, f.TextBox_Del_H_English_1.Text})
                        Assert.Equal(Val(f.TextBox_Del_H_English_1.Text) * 25.4, Val(f.TextBox_Del_H_Metric_1.Text), 1)
                        Assert.True(f.TextBox_Flow_Rate_2.Visible And f.TextBox_Flow_Rate_2.Text = "0.85" And f.Button_Start_2.Text = "Start")
                        f.Dispose()
