@@ -321,6 +321,11 @@ Partial Public Class Alamr_Notification
             s1.Close()
         Catch Ex
             bChanges = True
+            Try
+                If s1 IsNot Nothing Then s1.Close()
+            Catch
+            End Try
+            MsgBox("Unable to save notification settings: " & Ex.Message, MsgBoxStyle.Exclamation)
             Exit Sub
         End Try
 
