@@ -494,8 +494,8 @@ Partial Public Class Audit
 
                     If b_Local_English = True Then
                         sVac_x = Format4One(Conv_mm2in(Gd_Vac))
-                        If sVac_x = "-0.00" Then
-                            sVac_x = "0.00"
+                        If sVac_x = "-0.0" Then
+                            sVac_x = "0.0"
                         End If
                     Else
                         If Trim(Gs_Run_Profile(113)) = "True" Then
@@ -652,7 +652,7 @@ Partial Public Class Audit
                                 ' A reading of 6666 is shown as "-?-". That text cannot be
                                 ' converted to Double, so the comparison below throws and the row
                                 ' does not pass.
-                                If CDbl(sTC_x(k1)) = 6666 Then
+                                If CDbl(sTC_x(k1)) = 6666 Or (b_Local_English = True And sTC_x(k1) = Format4One(Conv_C2F(6666))) Then
                                     Label_TC_1_Con(k1).Text = "-?-"
                                 Else
                                     Label_TC_1_Con(k1).Text = sTC_x(k1)
@@ -769,7 +769,7 @@ Partial Public Class Audit
                             Dim d_Lower As Double = Format4Two(d_Ref_Delta - f_Delta)
                             Label_TC_2_Min(k1).Text = d_Lower
                             If bRead_ONLY_Mode = False Then
-                                If CDbl(sTC_x(k1)) = 6666 Then
+                                If CDbl(sTC_x(k1)) = 6666 Or (b_Local_English = True And sTC_x(k1) = Format4One(Conv_C2F(6666))) Then
                                     Label_TC_2_Con(k1).Text = "-?-"
                                 Else
                                     Label_TC_2_Con(k1).Text = sTC_x(k1)
