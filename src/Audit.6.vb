@@ -122,7 +122,7 @@ Partial Public Class Audit
         r = r + 2
         s(r, i) = "Thermocouple"
         r = r + 1
-        s(r, i) = "Test Point 1 of 2"
+        s(r, i) = "Test Point 2 of 2"
         r = r + 1
         'HEADERS
         s(r, i + 1) = "% Accepted:"
@@ -498,7 +498,7 @@ Partial Public Class Audit
 
                 MsgBox("Audit File: " & sFileName & vbCrLf & "Saved.")
             Catch ex As Exception
-
+                Throw
             End Try
 
 
