@@ -277,7 +277,7 @@ Partial Class Audit
         Me.PictureBox_DGM3.Image = My.Resources.Resources.Check_AliceBlue
         Me.PictureBox_DGM3.Location = New System.Drawing.Point(167, 24)
         Me.PictureBox_DGM3.Name = "PictureBox_DGM3"
-        Me.PictureBox_DGM3.Size = New System.Drawing.Size(iAUTO_ACCEPT_DELAY, 22)
+        Me.PictureBox_DGM3.Size = New System.Drawing.Size(20, 22)
         Me.PictureBox_DGM3.TabIndex = 1267
         Me.PictureBox_DGM3.TabStop = False
         Me.PictureBox_DGM3.Visible = False
@@ -370,7 +370,7 @@ Partial Class Audit
         Me.Label_Flow_Rate_Unit_3.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label_Flow_Rate_Unit_3.Location = New System.Drawing.Point(823, 49)
         Me.Label_Flow_Rate_Unit_3.Name = "Label_Flow_Rate_Unit_3"
-        Me.Label_Flow_Rate_Unit_3.Size = New System.Drawing.Size(47, iAUTO_ACCEPT_DELAY)
+        Me.Label_Flow_Rate_Unit_3.Size = New System.Drawing.Size(47, 20)
         Me.Label_Flow_Rate_Unit_3.TabIndex = 1277
         Me.Label_Flow_Rate_Unit_3.Text = "(LPM)"
         Me.Label_Flow_Rate_Unit_3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -843,7 +843,7 @@ Partial Class Audit
         Me.Label135.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label135.Location = New System.Drawing.Point(1, 1)
         Me.Label135.Name = "Label135"
-        Me.Label135.Size = New System.Drawing.Size(76, iAUTO_ACCEPT_DELAY)
+        Me.Label135.Size = New System.Drawing.Size(76, 20)
         Me.Label135.TabIndex = 1275
         Me.Label135.Text = "Flow Rate"
         Me.Label135.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -855,7 +855,7 @@ Partial Class Audit
         Me.Label_Flow_Rate_Min3.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label_Flow_Rate_Min3.Location = New System.Drawing.Point(30, 21)
         Me.Label_Flow_Rate_Min3.Name = "Label_Flow_Rate_Min3"
-        Me.Label_Flow_Rate_Min3.Size = New System.Drawing.Size(76, iAUTO_ACCEPT_DELAY)
+        Me.Label_Flow_Rate_Min3.Size = New System.Drawing.Size(76, 20)
         Me.Label_Flow_Rate_Min3.TabIndex = 1273
         Me.Label_Flow_Rate_Min3.Text = "0.0"
         Me.Label_Flow_Rate_Min3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -867,7 +867,7 @@ Partial Class Audit
         Me.Label_Flow_Rate_Unit3.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label_Flow_Rate_Unit3.Location = New System.Drawing.Point(68, 0)
         Me.Label_Flow_Rate_Unit3.Name = "Label_Flow_Rate_Unit3"
-        Me.Label_Flow_Rate_Unit3.Size = New System.Drawing.Size(54, iAUTO_ACCEPT_DELAY)
+        Me.Label_Flow_Rate_Unit3.Size = New System.Drawing.Size(54, 20)
         Me.Label_Flow_Rate_Unit3.TabIndex = 1274
         Me.Label_Flow_Rate_Unit3.Text = "(LPM)"
         Me.Label_Flow_Rate_Unit3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -907,7 +907,7 @@ Partial Class Audit
         Me.PictureBox_DGM2.Image = My.Resources.Resources.Check_AliceBlue
         Me.PictureBox_DGM2.Location = New System.Drawing.Point(167, 24)
         Me.PictureBox_DGM2.Name = "PictureBox_DGM2"
-        Me.PictureBox_DGM2.Size = New System.Drawing.Size(iAUTO_ACCEPT_DELAY, 22)
+        Me.PictureBox_DGM2.Size = New System.Drawing.Size(20, 22)
         Me.PictureBox_DGM2.TabIndex = 1267
         Me.PictureBox_DGM2.TabStop = False
         Me.PictureBox_DGM2.Visible = False
