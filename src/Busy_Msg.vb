@@ -98,6 +98,10 @@ Public Class Busy_Msg
     Private Sub Label_Msg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label_Msg.Click
         Dim ex As Exception
 
+        If Not ((_Public.Gs_Busy_Msg = "Connecting") And (_Public.Gi_Display_Connecting_Counter = 0S)) Then
+            Exit Sub
+        End If
+
         _Public.Gb_Busy_Msg_Active = False
 
         ' Any abort failure is ignored, so End still terminates the whole application.
