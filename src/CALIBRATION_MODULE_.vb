@@ -317,6 +317,8 @@ Module Calibration_Module_
             ' The message includes the exception text so the user can see why the path could not
             ' be written.
             MessageBox.Show("Error saving file " & sFileName & vbNewLine & exc.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If sFile IsNot Nothing Then sFile.Close()
         End Try
     End Sub
 
