@@ -155,13 +155,13 @@ Partial Public Class Cal_Del_H_abs_n_Gamma
                     '            CLICKED THE START BUTTON
                     TextBox_By.Text = Trim(TextBox_By.Text)
                     TextBox_By.BackColor = System.Drawing.Color.WhiteSmoke
-                    TextBox_By.Enabled = True
+                    TextBox_By.Enabled = False
                     TextBox_Vol_2_Test.BackColor = System.Drawing.Color.WhiteSmoke
                     TextBox_Vol_2_Test.Enabled = False
                     TextBox_RD_Serial.BackColor = System.Drawing.Color.WhiteSmoke
-                    TextBox_RD_Serial.Enabled = True
+                    TextBox_RD_Serial.Enabled = False
                     TextBox_RD_Gamma.BackColor = System.Drawing.Color.WhiteSmoke
-                    TextBox_RD_Gamma.Enabled = True
+                    TextBox_RD_Gamma.Enabled = False
 
                     TextBox_RD_Serial.Text = Trim(TextBox_RD_Serial.Text)
                     TextBox_RD_Gamma.Text = Trim(TextBox_RD_Gamma.Text)
