@@ -552,7 +552,7 @@ Partial Class Calibrations
         'TrackBar_Bypass
         '
         Me.TrackBar_Bypass.BackColor = System.Drawing.Color.FromArgb(CType(CType(168, Byte), Integer), CType(CType(98, Byte), Integer), CType(CType(98, Byte), Integer))
-        Me.TrackBar_Bypass.Location = New System.Drawing.Point(PW_DELAY, 39)
+        Me.TrackBar_Bypass.Location = New System.Drawing.Point(10, 39)
         Me.TrackBar_Bypass.Maximum = 999
         Me.TrackBar_Bypass.Name = "TrackBar_Bypass"
         Me.TrackBar_Bypass.Orientation = System.Windows.Forms.Orientation.Vertical
