@@ -522,7 +522,7 @@ Partial Public Class Calibrations
         ResultArray1(7) = Val(TextBox_Calib_pt_8.Text)
         ResultArray1(8) = Val(TextBox_Calib_pt_9.Text)
         ResultArray1(9) = Val(TextBox_Calib_pt_10.Text)
-        ResultArray1(PW_DELAY) = Val(TextBox_Calib_pt_11.Text)
+        ResultArray1(10) = Val(TextBox_Calib_pt_11.Text)
 
         ' Strictly ascending, so equal neighbours fail. The message numbers are zero-based: k = 0
         ' compares the pt_1 and pt_2 boxes, so the numbers shown are one less than the box names.
