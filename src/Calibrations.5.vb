@@ -36,7 +36,7 @@ Partial Public Class Calibrations
         TextBox_DGM_A_SN.Enabled = False
         Pump_Trackbar_(False)
         TextBox_Vac_Zero_ADC.Enabled = False
-        TextBox_Vac_Zero_ADC.Enabled = False
+        TextBox_Vac_Zero_mmHg.Enabled = False
         TextBox_Vac_Hi_ADC.Enabled = False
         TextBox_Vac_Hi_mmHg.Enabled = False
         TextBox_User_Assigned_Console_Name.Enabled = False
@@ -231,6 +231,7 @@ Partial Public Class Calibrations
         Dim myfrm As New Gammas_Del_H_abs
         myfrm.StartPosition = FormStartPosition.CenterScreen
         myfrm.ShowDialog()
+        myfrm.Dispose()
     End Sub
 
 
