@@ -299,44 +299,44 @@ Partial Public Class Calibrations2
         For i_Indx = 1 To 8
 
             Try
-                ' Val reads the leading numeric part of the text. The result is converted to
-                ' Integer on assignment to i_Max, so the Catch covers failures of that conversion.
-                i_Max = Val(Probe_Dif(i_Indx).Text)
+                ' CInt converts the whole text to Integer and throws when it is empty or not a
+                ' number, so the Catch covers failures of that conversion.
+                i_Max = CInt(Probe_Dif(i_Indx).Text)
             Catch ex As Exception
                 MsgBox("Error: Probe - [Delta (°C)]" & ControlChars.NewLine & "      Item #" & CInt(Val(i_Indx)) & "is not a valid number.")
                 Return (False)
             End Try
 
             Try
-                i_Max = Val(Probe_Pwr(i_Indx).Text)
+                i_Max = CInt(Probe_Pwr(i_Indx).Text)
             Catch ex As Exception
                 MsgBox("Error: Probe - [Max % Pwr]" & ControlChars.NewLine & "      Item #" & CInt(Val(i_Indx)) & "is not a valid number.")
                 Return (False)
             End Try
 
             Try
-                i_Max = Val(Oven_Dif(i_Indx).Text)
+                i_Max = CInt(Oven_Dif(i_Indx).Text)
             Catch ex As Exception
                 MsgBox("Error: Oven - [Delta (°C)]" & ControlChars.NewLine & "      Item #" & CInt(Val(i_Indx)) & "is not a valid number.")
                 Return (False)
             End Try
 
             Try
-                i_Max = Val(Oven_Pwr(i_Indx).Text)
+                i_Max = CInt(Oven_Pwr(i_Indx).Text)
             Catch ex As Exception
                 MsgBox("Error: Oven - [Max % Pwr]" & ControlChars.NewLine & "      Item #" & CInt(Val(i_Indx)) & "is not a valid number.")
                 Return (False)
             End Try
 
             Try
-                i_Max = Val(Filter_Dif(i_Indx).Text)
+                i_Max = CInt(Filter_Dif(i_Indx).Text)
             Catch ex As Exception
                 MsgBox("Error: Filter - [Delta (°C)]" & ControlChars.NewLine & "      Item #" & CInt(Val(i_Indx)) & "is not a valid number.")
                 Return (False)
             End Try
 
             Try
-                i_Max = Val(Filter_Pwr(i_Indx).Text)
+                i_Max = CInt(Filter_Pwr(i_Indx).Text)
             Catch ex As Exception
                 MsgBox("Error: Filter - [Max % Pwr]" & ControlChars.NewLine & "      Item #" & CInt(Val(i_Indx)) & "is not a valid number.")
                 Return (False)
