@@ -71,8 +71,8 @@ Public Class Del_H_Target_201a_Equations
             Gs_201a_D50LL = Format4Four(d_201a_D50)
         Catch ex As Exception
             Gs_201a_D50LL = "-?-"
-            ' Zeroing D50 makes the F7 guard skip D50T, so d_201a_D50T and Gs_201a_D50T keep their
-            ' values from the previous Cal call.
+            ' Zeroing D50 makes the F7 guard skip D50T, so d_201a_D50T and Gs_201a_D50T are marked
+            ' as unavailable for this Cal call.
             d_201a_D50 = 0
         End Try
 
@@ -81,6 +81,9 @@ Public Class Del_H_Target_201a_Equations
             If d_201a_D50 > 0 Then
                 d_201a_D50T = D50T(d_201a_D50)
                 Gs_201a_D50T = Format4Four(d_201a_D50T)
+            Else
+                d_201a_D50T = Double.NaN
+                Gs_201a_D50T = "-?-"
             End If
         Catch ex As Exception
             Gs_201a_D50T = "-?-"
@@ -88,7 +91,7 @@ Public Class Del_H_Target_201a_Equations
 
         '------ F9 - Qs (cfm) Equation -----------------------------------------------------------------------------------------------
         Try
-            ' Qs depends on D50T, which holds a stale value whenever the F7 guard skipped it.
+            ' Qs depends on D50T, which is NaN whenever the F7 guard skipped it.
             d_201a_Qs = Qs(d_Viscosity, d_Stack_Temp_R, d_201a_Mw, d_201a_Ps, d_201a_D50T)
             Gs_201a_Qs = Format4Five(d_201a_Qs)
         Catch ex As Exception
