@@ -168,7 +168,7 @@ Partial Public Class Delta_H_Target_201a
         Dim c_COLOR_VELOMETER_USED As Color = Color.Black
 
         Dim d_Velocity_Avg As Double
-        Dim d_N As Integer
+        Dim d_N As Double
 
         Dim d_Md_Dry As Double
         Dim d_Md_Wet As Double
@@ -187,8 +187,8 @@ Partial Public Class Delta_H_Target_201a
 
         For i = 0 To i_VALIDATE_MAX - 1
             Try
-                ' d_N is an Integer, so Val's result is rounded. An entry such as 0.3 counts as
-                ' zero and is marked required.
+                ' d_N is a Double, so Val's result is not rounded. An entry such as 0.3 is not
+                ' counted as zero.
                 d_N = Val(Validate_TextBox(i).Text)
             Catch ex As Exception
                 d_N = 0
