@@ -32,9 +32,6 @@ Public Class Flow_Control_Adjustment
             End If
         End If
 
-        ' Shown as the timer shows the console's value, so the wait below can match it.
-        TextBox_Set_Val.Text = Format4One(d_New_Val)
-
         ' Encoding: percent*10+500 plus a mode offset (auto 1000, manual 2000, none 3000), e.g.
         ' manual 12.3 gives 123+500+2000 = 2623, sent as "f2623".
         d_New_Val = d_New_Val * 10
@@ -45,6 +42,8 @@ Public Class Flow_Control_Adjustment
         If CheckBox_Auto.Checked Then d_New_Val = d_New_Val + 1000
 
         s_Check = Int(d_New_Val)
+        ' Shown as the timer shows the console's value for this code, so the wait below can match it.
+        TextBox_Set_Val.Text = Format4One(((Int(d_New_Val) Mod 1000) - 500) / 10)
         Do Until Len(s_Check) >= 4 '4 numbers
             s_Check = "0" & s_Check
         Loop
