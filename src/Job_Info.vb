@@ -51,7 +51,7 @@ Public Class Job_Info
         TextBox_Client_Name.Text = Gs_Run_Profile(0) ' Company Name
         TextBox_Plant_Name.Text = Gs_Run_Profile(1) ' Plant Name
         TextBox_Address.Text = Gs_Run_Profile(2) ' Address
-        s_Original_Unit_Type = Gs_Run_Profile(3) 'E/M
+        If Gs_Run_Profile(3) = "M" Then s_Original_Unit_Type = "M" Else s_Original_Unit_Type = "E" 'E/M
         s_Orginal_Metric_P_Type = Gs_Run_Profile(113) 'True/false: KPa for Metric/in-h2o for metric/inch-Hg
 
         ' Metric defaults for empty fields are 760 mm-Hg and 20 C.
@@ -233,12 +233,7 @@ Public Class Job_Info
                 Try : Gs_Run_Profile(87) = Conv_in2mm(CType(Val(Gs_Run_Profile(87)), Double)) : Catch ex As Exception : Gs_Run_Profile(87) = 0 : End Try
                 Try : Gs_Run_Profile(88) = Conv_in2mm(CType(Val(Gs_Run_Profile(88)), Double)) : Catch ex As Exception : Gs_Run_Profile(88) = 0 : End Try
                 If Trim(Gs_Run_Profile(113)) = "True" Then 'Convert from inches-H2O to kPa
-                    ' When offline, slot 92 keeps its number unconverted.
-                    If Gb_Not_Connected Then
-                        'do nothing
-                    Else
-                        Try : Gs_Run_Profile(92) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
-                    End If
+                    Try : Gs_Run_Profile(92) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
                     Try : Gs_Run_Profile(24) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(24)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
                     Try : Gs_Run_Profile(25) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(25)), Double))) : Catch ex As Exception : Gs_Run_Profile(25) = 0 : End Try
                     Try : Gs_Run_Profile(78) = Format4Two(Conv_inHg2kPa(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
@@ -249,11 +244,7 @@ Public Class Job_Info
                         Try : Gs_Run_Profile(j) = Point_Entry(Conv_inH202Pa(CType(Val(Gs_Run_Profile(j)), Double)), Gs_Run_Profile(j)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
                     Next
                 Else 'Convert from inches-H2O to cm-H2O
-                    If Gb_Not_Connected Then
-                        'do nothing
-                    Else
-                        Try : Gs_Run_Profile(92) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
-                    End If
+                    Try : Gs_Run_Profile(92) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
                     Try : Gs_Run_Profile(24) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(24)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
                     Try : Gs_Run_Profile(25) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(25)), Double))) : Catch ex As Exception : Gs_Run_Profile(25) = 0 : End Try
                     Try : Gs_Run_Profile(78) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
@@ -276,11 +267,7 @@ Public Class Job_Info
                 Try : Gs_Run_Profile(87) = Conv_mm2in(CType(Val(Gs_Run_Profile(87)), Double)) : Catch ex As Exception : Gs_Run_Profile(87) = 0 : End Try
                 Try : Gs_Run_Profile(88) = Conv_mm2in(CType(Val(Gs_Run_Profile(88)), Double)) : Catch ex As Exception : Gs_Run_Profile(88) = 0 : End Try
                 If Trim(Gs_Run_Profile(113)) = "True" Then 'Convert from kPa to inches-H2O
-                    If Gb_Not_Connected Then
-                        'do nothing
-                    Else
-                        Try : Gs_Run_Profile(92) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
-                    End If
+                    Try : Gs_Run_Profile(92) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
                     Try : Gs_Run_Profile(24) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(24)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
                     Try : Gs_Run_Profile(25) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(25)), Double))) : Catch ex As Exception : Gs_Run_Profile(25) = 0 : End Try
                     Try : Gs_Run_Profile(78) = Format4Two(Conv_kPaHg2in(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
@@ -289,11 +276,7 @@ Public Class Job_Info
                         Try : Gs_Run_Profile(j) = Point_Entry(Conv_PaH202in(CType(Val(Gs_Run_Profile(j)), Double)), Gs_Run_Profile(j)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
                     Next
                 Else 'Convert from cm-H2O to inches-H2O
-                    If Gb_Not_Connected Then
-                        'do nothing
-                    Else
-                        Try : Gs_Run_Profile(92) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
-                    End If
+                    Try : Gs_Run_Profile(92) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
                     Try : Gs_Run_Profile(24) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(24)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
                     Try : Gs_Run_Profile(25) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(25)), Double))) : Catch ex As Exception : Gs_Run_Profile(25) = 0 : End Try
                     Try : Gs_Run_Profile(78) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
