@@ -139,14 +139,18 @@ Public Class K_Factor_Cal
         Diff_ab_Press = Get_Delta_H_Abs_Average()
         ' When not connected, the value from profile entry 92 set in Load stays in place. When
         ' connected, it is replaced by the averaged reading in mm, converted to inches for English
-        ' units.
+        ' units and to Pa in kPa mode.
         If Gb_Not_Connected Then
 
         Else
             If (Gb_English_Unit) Then
                 TextBox_Orifice_Coeff.Text = Format4Three(Conv_mm2in(Diff_ab_Press))
             Else
-                TextBox_Orifice_Coeff.Text = CStr(Diff_ab_Press)
+                If (Gs_Run_Profile(113) = "True") Then
+                    TextBox_Orifice_Coeff.Text = CStr(Conv_mmH2O2Pa(Diff_ab_Press))
+                Else
+                    TextBox_Orifice_Coeff.Text = CStr(Diff_ab_Press)
+                End If
             End If
         End If
 
@@ -291,6 +295,7 @@ Public Class K_Factor_Cal
         Gs_Run_Profile(10) = TextBox_Md.Text
         Gs_Run_Profile(10) = Strings.Left(Gs_Run_Profile(10), 9)
         Gs_Run_Profile(93) = Label_K.Text
+        Gs_Run_Profile(88) = TextBox_DN.Text
         Gf_Nozzle_Size_Selected = Gs_Run_Profile(88)
         Gf_Orifice_Coefficient = Gs_Run_Profile(92)
         Gf_Pitot_Tube_Coeff = Gs_Run_Profile(76)
@@ -426,7 +431,7 @@ Public Class K_Factor_Cal
 
             Else
                 If (Trim(Gs_Run_Profile(113)) = "True") Then
-                    Pm = Conv_PaH202mm(Pm)
+                    Pm = Conv_kPaHg2mm(Pm)
                 End If
             End If
             ms_Stack_Molec_Weight = Val(TextBox_Ms.Text)
@@ -441,6 +446,9 @@ Public Class K_Factor_Cal
                 Orifice_Coeff_Kp = Conv_in2mm(Val(TextBox_Orifice_Coeff.Text))
             Else
                 Orifice_Coeff_Kp = Val(TextBox_Orifice_Coeff.Text)
+                If (Gs_Run_Profile(113) = "True") Then
+                    Orifice_Coeff_Kp = Conv_PaH2O2mm(Orifice_Coeff_Kp)
+                End If
             End If
             ' A zero orifice value makes 1 / Orifice_Coeff_Kp infinite rather than throwing, and a
             ' negative product under the square root gives NaN.
