@@ -86,6 +86,7 @@ Module Language
             End While
             Language_File.Close()
         Catch ex As Exception
+            If Language_File IsNot Nothing Then Language_File.Close()
         End Try
     End Sub
 
