@@ -22,6 +22,7 @@ Partial Public Class Method_1
 
     Private Color_Disabled = Color.WhiteSmoke
     Private Color_BG2a = Color.PeachPuff
+    Private o_Time_Inactive_Color As Color = Color.White
     Private Color_BG2b = o_Time_Inactive_Color
     Private Color_Port = Color.Blue
     Private Color_Point = Color.Purple
@@ -39,7 +40,6 @@ Partial Public Class Method_1
     ''' Upper bound 2 gives three elements.
     ''' </summary>
     Private Circular_Items(2) As Integer
-    Private o_Time_Inactive_Color As Color = Color.White
 
     Public Sub New()
         InitializeComponent()
