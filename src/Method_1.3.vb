@@ -9,9 +9,8 @@ Partial Public Class Method_1
 
         If RadioButton_Circular.Checked = True Then
 
-            ' This tests the diameter label, not the inputs. Once the label holds "?", it is
-            ' non-blank, so this branch runs again on the next call.
-            If Not Trim(Label_D.Text) = "" Then
+            ' Both wall distance inputs must be filled in before a diameter is computed.
+            If Not Trim(TextBox_FW.Text) = "" And Not Trim(TextBox_NW.Text) = "" Then
 
                 Try
 
