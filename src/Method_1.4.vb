@@ -265,7 +265,7 @@ Partial Public Class Method_1
     End Sub
 
     Private Sub RadioButton_Circular_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Circular.CheckedChanged
-        Call Select_Circular()
+        If RadioButton_Circular.Checked Then Call Select_Circular()
         b_Changed_Flag = True
     End Sub
     ''' <summary>
