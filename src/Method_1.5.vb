@@ -224,11 +224,16 @@ Partial Public Class Method_1
             End Try
 
             Try
-                ' Both minimums must be met: 0.5 diameters downstream and 2 upstream. This branch
-                ' only shows the panels and never hides them.
+                ' Both minimums must be met: 0.5 diameters downstream and 2 upstream. Otherwise
+                ' the panels are hidden.
                 If Val(Label_Dia_Down.Text) >= 0.5 And Val(Label_Dia_Up.Text) >= 2 Then
                     Panel_TP_Required.Visible = True
                     Panel_Test_Para.Visible = True
+                Else
+                    Panel_TP_Required.Visible = False
+                    Panel_Test_Para.Visible = False
+                    Panel_TP_Points.Visible = False
+                    b_Visible_Flag = False
                 End If
             Catch ex As Exception
             End Try
@@ -316,18 +321,14 @@ Partial Public Class Method_1
                 If dGT12_2 >= 2 Then
                     If Gs_Run_Profile(3) = "M" Then
                         If Val(Label_D.Text) > 0.62 Then
-                            Label_Up_Velocity.Text = 12
                             Label_Dn_Particulate.Text = 12
                         Else
-                            Label_Up_Velocity.Text = 8
                             Label_Dn_Particulate.Text = 8
                         End If
                     Else
                         If Val(Label_D.Text) * 12 > 24 Then
-                            Label_Up_Velocity.Text = 12
                             Label_Dn_Particulate.Text = 12
                         Else
-                            Label_Up_Velocity.Text = 8
                             Label_Dn_Particulate.Text = 8
                         End If
                     End If
@@ -346,18 +347,14 @@ Partial Public Class Method_1
                 If dGT12_2 >= 2 Then
                     If Gs_Run_Profile(3) = "M" Then
                         If Val(Label_D.Text) > 0.62 Then
-                            Label_Up_Velocity.Text = 12
                             Label_Dn_Velocity.Text = 12
                         Else
-                            Label_Up_Velocity.Text = 8
                             Label_Dn_Velocity.Text = 8
                         End If
                     Else
                         If Val(Label_D.Text) * 12 > 24 Then
-                            Label_Up_Velocity.Text = 12
                             Label_Dn_Velocity.Text = 12
                         Else
-                            Label_Up_Velocity.Text = 8
                             Label_Dn_Velocity.Text = 8
                         End If
                     End If
@@ -396,7 +393,8 @@ Partial Public Class Method_1
                     i_Min_Pts_Required = Val(dGT12_2)
                     Label_Pts_Required_.Text = dGT12_2
                 Else
-                    Label_Pts_Required.Text = ""
+                    i_Min_Pts_Required = 0
+                    Label_Pts_Required_.Text = ""
                     Panel_Test_Para.Visible = False
                     Panel_TP_Points.Visible = False
                 End If
