@@ -110,11 +110,19 @@ Partial Public Class Method_2
 
 
         ' The stored fraction is shown as a percent, so 0.05 displays as 5.
-        TextBox_BWS.Text = CDbl(Gs_Run_Profile(86)) * 100.0#
+        Try
+            TextBox_BWS.Text = CDbl(Gs_Run_Profile(86)) * 100.0#
+        Catch error_l As Exception
+            TextBox_BWS.Text = ""
+        End Try
         TextBox_Md.Text = Gs_Run_Profile(10)
         TextBox_Stack_Velocity.Text = Gs_Run_Profile(79)
 
-        Gf_Molecular_Weight = CDbl(Gs_Run_Profile(10))
+        Try
+            Gf_Molecular_Weight = CDbl(Gs_Run_Profile(10))
+        Catch error_l As Exception
+
+        End Try
         Label_Delta_P_Avg_.Text = Gs_Run_Profile(25)
         Label_Delta_P_Avg.Text = Gs_Run_Profile(25)
         ' Per-point entries sit at profile indices 26 to 74; point i maps to 26 + i - 1, so point
@@ -168,14 +176,17 @@ Partial Public Class Method_2
                 T_Button(i).Visible = False
                 TextBox_POINT(i).Visible = False
                 TextBox_POINT(i).Text = ""
+                TextBox_TEMP(i).Visible = False
+                TextBox_TEMP(i).Text = ""
 
             Next
         End If
         ' Row 1 is always made visible with an empty point, so entry can start even when every row
         ' was hidden above.
-        If Not Label_TP1.Visible Then
+        If Trim(Gs_Run_Profile(26)) = "" Then
             Label_TP1.Visible = True
             Button1.Visible = True
+            TextBox_TEMP(1).Visible = True
 
             TextBox_POINT(1).Visible = True
             TextBox_POINT(1).Text = ""
