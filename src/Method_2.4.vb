@@ -94,7 +94,7 @@ Partial Public Class Method_2
             If Gs_Run_Profile(138) = "B - Method 201a" Then         ' EPA Method = 201a
                 Dim iIndex As Integer
                 For iIndex = 1 To iMaxium_Sample_Pts
-                    If (Is_a_Number(TextBox_POINT(iIndex).Text)) And (Trim(TextBox_Stack_Velocity.Text) <> "") And (Is_a_Number(TextBox_TEMP(iIndex).Text)) And (Trim(TextBox_TEMP(iIndex).Text) <> "") Then
+                    If (Is_a_Number(TextBox_POINT(iIndex).Text)) And (Trim(TextBox_POINT(iIndex).Text) <> "") And (Is_a_Number(TextBox_TEMP(iIndex).Text)) And (Trim(TextBox_TEMP(iIndex).Text) <> "") Then
                         'OK
                     Else
                         bError = False
@@ -130,7 +130,7 @@ Partial Public Class Method_2
                     Button_Accept.Enabled = False
                 End If
             Catch ex As Exception
-                Button_Accept.Enabled = True
+                Button_Accept.Enabled = False
             End Try
 
 
@@ -144,7 +144,11 @@ Partial Public Class Method_2
                     Label_SQR_Avg_Del_P.Text = Format4Two(Cal_Avg_SQR_Del_P())
                     Label_Delta_P_Avg_.Text = Format4Two(Cal_Avg_Del_P())
                 End If
-                Label_Avg_Stack_TC.Text = Format4One(Cal_Avg_Stack_TC())
+                If (Is_a_Number(TextBox_TEMP(1).Text)) And (Trim(TextBox_TEMP(1).Text) <> "") Then
+                    Label_Avg_Stack_TC.Text = Format4One(Cal_Avg_Stack_TC())
+                Else
+                    Label_Avg_Stack_TC.Text = ""
+                End If
             End If
 
             If Trim(TextBox_POINT1.Text) = "" Then
@@ -213,7 +217,7 @@ Partial Public Class Method_2
                                 ' In kPa/Pa mode, pressures are converted back to mmHg and mmH2O
                                 ' so the formula always runs in one unit set.
                                 Pa = Conv_kPaHg2mm(Val(TextBox_Stack_Absolute_Pressure.Text))
-                                Delta_P = Conv_PaH2O2mm(Label_Avg_SQR_Delta_P.Text)
+                                Delta_P = Delta_P * Sqrt(Conv_PaH2O2mm(1))
                             Else
                                 Pa = Val(TextBox_Stack_Absolute_Pressure.Text)
                             End If
