@@ -443,7 +443,11 @@ Public Class Nozzle_Size
                         ' The timer is stopped while the question is open so that later ticks
                         ' don't raise it again. It is restarted on every path below.
                         Timer1.Enabled = False
-                        If vbYes = MsgBox("Do you want to convert the ""Selected Nozzle Size"" to a decimal number?", MsgBoxStyle.YesNo) Then
+                        If vbNo = MsgBox("Do you want to convert the ""Selected Nozzle Size"" to a decimal number?", MsgBoxStyle.YesNo) Then
+                            ' Not asked again until the box is edited.
+                            i_Auto_Convert_Delay = Integer.MinValue
+                            Timer1.Enabled = True
+                            Return False
                         End If
                     End If
                     Try
@@ -530,8 +534,14 @@ Public Class Nozzle_Size
         CheckBox_DGM_Temp_Live.Checked = True
         CheckBox_Stack_Temp_Live.Checked = True
 
-        ' Only the integer part of the calculated size is copied, so 6.7 becomes 6.
-        Try : TextBox_Selected_Nozzle_Size.Text = Int(Val(Label_Cal_Nozzle.Text))
+        ' In metric units only the integer part of the calculated size is copied, so 6.7 becomes 6.
+        ' English units copy the size as shown.
+        Try
+            If Gb_English_Unit = True Then
+                TextBox_Selected_Nozzle_Size.Text = Trim(Label_Cal_Nozzle.Text)
+            Else
+                TextBox_Selected_Nozzle_Size.Text = Int(Val(Label_Cal_Nozzle.Text))
+            End If
         Catch exc As Exception
         End Try
 
@@ -545,5 +555,6 @@ Public Class Nozzle_Size
         Dim f_Nozzle_Size_Pm As New Nozzle_Size_Pm
         f_Nozzle_Size_Pm.StartPosition = FormStartPosition.CenterScreen
         f_Nozzle_Size_Pm.ShowDialog()
+        f_Nozzle_Size_Pm.Dispose()
     End Sub
 End Class
