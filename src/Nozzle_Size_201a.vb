@@ -235,7 +235,7 @@ Public Class Nozzle_Size_201a
         Dim d_Pmax As Double
 
         Try
-            d_Test = Val(TextBox_Selected_Nozzle_Size.Text)
+            d_Test = CDbl(TextBox_Selected_Nozzle_Size.Text)
             TextBox_Selected_Nozzle_Size.BackColor = Color.White
         Catch ex As Exception
             TextBox_Selected_Nozzle_Size.BackColor = Color.Yellow
@@ -331,7 +331,7 @@ Public Class Nozzle_Size_201a
 
                     Else ' Must be Metric
                         d_Target_Nozzle_Size = Conv_CF2L(3.056 * d_Qs / (Conv_mm2in(TextBox_Selected_Nozzle_Size.Text) ^ 2))
-                        d_Vt = d_Target_Nozzle_Size / Val(TextBox_Nozzle_Vel.Text) * 100
+                        d_Vt = d_Target_Nozzle_Size / Conv_CF2L(Conv_m2ft(Val(TextBox_Nozzle_Vel.Text))) * 100
 
                     End If
                     TextBox_ISO.Text = Format4One(d_Vt)
@@ -411,7 +411,7 @@ Public Class Nozzle_Size_201a
                     d_Vmin = d_Nozzle_Vel_min * 0.5
                 Else ' Must be Metric
                     Label_Vmin.Text = Conv_ft2m(d_Nozzle_Vel_min * 0.5)
-                    d_Vmin = Conv_ft2m(d_Nozzle_Vel_min * 0.5)
+                    d_Vmin = d_Nozzle_Vel_min * 0.5
                 End If
 
             Else
