@@ -140,13 +140,11 @@ Public Class Other_Data
             ' Accept always records method number "3" in the profile.
             Gs_Run_Profile(Gi_Run_Profile.iMETHOD_NUMBER) = "3"
             Dim i_probe_temp, i_filter_temp As Integer
-            ' Rounding differs between the heaters. The probe adds 0.5 before Int, which rounds to
-            ' the nearest degree. The filter value goes through Int alone in the English branch,
-            ' which drops the fraction.
+            ' Both heaters add 0.5 before Int, which rounds to the nearest degree.
             If Gb_English_Unit Then
                 ' The integer degrees computed here are what Set_Set_Temperatures receives.
                 i_probe_temp = Int(Conv_F2C(Val(TextBox_Temp_Probe.Text)) + 0.5)
-                i_filter_temp = Int(Conv_F2C(Val(TextBox_Temp_Filter.Text)))
+                i_filter_temp = Int(Conv_F2C(Val(TextBox_Temp_Filter.Text)) + 0.5)
             Else
                 i_probe_temp = Int(Val(TextBox_Temp_Probe.Text) + 0.5)
                 i_filter_temp = Int(Val(TextBox_Temp_Filter.Text) + 0.5)
@@ -159,6 +157,7 @@ Public Class Other_Data
             Do_exit()
 
         Catch ex As Exception
+            MsgBox("The values could not be accepted: " & ex.Message)
             TextBox_Moisture_Content.Text = ""
             Exit Sub
         End Try
