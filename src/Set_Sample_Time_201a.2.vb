@@ -241,7 +241,11 @@ Partial Public Class Set_Sample_Time_201a
                     ' first point's root, so point 1 always gets exactly the preferred duration.
                     ' Example: duration 2, first root 0.5, this root 0.6 gives 2 × 0.6 / 0.5 =
                     ' 2.40 minutes.
-                    Label_Pre_Cal_Dwell_Time(i).Text = Format4Two(t_duration * Val(Label_Pre_Dp_Sqrt(i).Text) / t_min)
+                    If t_min = 0 Then
+                        Label_Pre_Cal_Dwell_Time(i).Text = "-?-"
+                    Else
+                        Label_Pre_Cal_Dwell_Time(i).Text = Format4Two(t_duration * Val(Label_Pre_Dp_Sqrt(i).Text) / t_min)
+                    End If
                     t_min_Sum = t_min_Sum + Val(Label_Pre_Cal_Dwell_Time(i).Text)
 
                     ' This sits inside the point loop but runs once per change of active point,
@@ -305,7 +309,11 @@ Partial Public Class Set_Sample_Time_201a
                     End If
                 Next
 
-                Label_Total_Minutes.Text = Format4Two(t_min_Sum)
+                If t_min = 0 Then
+                    Label_Total_Minutes.Text = "-?-"
+                Else
+                    Label_Total_Minutes.Text = Format4Two(t_min_Sum)
+                End If
 
             Catch ex As Exception
 
