@@ -87,9 +87,9 @@ Public Class Stack_Pressure
             ' mb = mm / 0.750062 200 mm = 266.64479838 mb
 
             Try
-                ' A zero or negative value in either reading leaves the result blank, so a
-                ' negative stack gauge pressure shows no Ps here.
-                If gd_Stack_Static_Baro_mm > 0.0 And gd_Stack_Static_Del_P_mm > 0.0 Then
+                ' A zero or negative barometer reading leaves the result blank; a zero or
+                ' negative stack gauge pressure still gives Ps.
+                If gd_Stack_Static_Baro_mm > 0.0 Then
                     ' Ps = Pbar + Pg / 13.6
                     d_Ps = (gd_Stack_Static_Baro_mm + gd_Stack_Static_Del_P_mm / 13.6)
 
@@ -225,7 +225,7 @@ Public Class Stack_Pressure
         ' >>>>>>>>>> Button Transfer 12.7.10
         If b_Transfer_Flag = True Then
             ' After Accept, every tick republishes the current Ps labels for the other method
-            ' while this form stays open.
+            ' while this form stays open, until Redo is pressed.
             gb_Transfer_Stack_Press_2_Method2 = True
 
             gd_Stack_Static_in = Val(Label_PS_in.Text)
@@ -363,7 +363,7 @@ Public Class Stack_Pressure
             gs_Run_Profile(149) = Label_PS_mm.Text
         End If
 
-        sMain_Str = sMain_Str + vbCrLf
+        sMain_Str = vbCrLf
         sMain_Str = sMain_Str + sQ + "---[ STACK_STATIC_PRESSURE START ]---" + sQ + vbCrLf
 
         sMain_Str = sMain_Str + vbCrLf
@@ -416,6 +416,7 @@ Public Class Stack_Pressure
         ' Cleared so that Redo on the fresh screen does not ask again until step 1 is clicked.
         b_Not_Saved_Flag = False
         b_Update = True
+        b_Transfer_Flag = False
         stack_Static_Clear_Values()
         Label_Complete.Visible = False
 
