@@ -408,7 +408,7 @@ Partial Public Class WelteTra
         If fValue = 0 Then
             Return "F" & Number_Str_Add(iAddress) & "000000000+ "
         Else
-            While Int(Val(fValue)) <> CInt(Val(fValue))
+            While CStr(fValue) <> CStr(Math.Round(fValue))
                 fValue *= 10
                 iExp += 1
             End While
