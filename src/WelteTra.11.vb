@@ -226,10 +226,13 @@ Partial Public Class WelteTra
             ' Flow, vacuum, delta P and delta H are stored in tenths and shown divided by 10. For
             ' example, a stored 25 shows as 2.5. For flow, the Lo member is what appears as the
             ' tolerance.
-            TextBox_Flow_Tol.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(115), ALARM_MEMBER_LO)) / 10)
-            TextBox_Flow_Delay.Text = Get_Member(Gs_Run_Profile(115), ALARM_MEMBER_DELAY)
-            TextBox_Flow_Reset.Text = Get_Member(Gs_Run_Profile(115), ALARM_MEMBER_RESET)
-            ComboBox_Flow_Action.Text = Get_Member(Gs_Run_Profile(115), ALARM_MEMBER_ACTION)
+            Try
+                TextBox_Flow_Tol.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(115), ALARM_MEMBER_LO)) / 10)
+                TextBox_Flow_Delay.Text = Get_Member(Gs_Run_Profile(115), ALARM_MEMBER_DELAY)
+                TextBox_Flow_Reset.Text = Get_Member(Gs_Run_Profile(115), ALARM_MEMBER_RESET)
+                ComboBox_Flow_Action.Text = Get_Member(Gs_Run_Profile(115), ALARM_MEMBER_ACTION)
+            Catch ex As Exception
+            End Try
 
             ' English units always show in-Hg. Otherwise profile entry 113, once trimmed, picks
             ' KPa when it is exactly "True" and cm-Hg for anything else.
@@ -243,10 +246,13 @@ Partial Public Class WelteTra
 
             ' Vacuum uses plain CStr instead of Format4One, so whole values show with no decimal.
             ' A stored 150 becomes "15".
-            TextBox_Vac_Hi.Text = CStr(CDbl(Get_Member(Gs_Run_Profile(116), ALARM_MEMBER_HI)) / 10)
-            TextBox_Vac_Delay.Text = Get_Member(Gs_Run_Profile(116), ALARM_MEMBER_DELAY)
-            TextBox_Vac_Reset.Text = Get_Member(Gs_Run_Profile(116), ALARM_MEMBER_RESET)
-            ComboBox_Vac_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(116), ALARM_MEMBER_ACTION))
+            Try
+                TextBox_Vac_Hi.Text = CStr(CDbl(Get_Member(Gs_Run_Profile(116), ALARM_MEMBER_HI)) / 10)
+                TextBox_Vac_Delay.Text = Get_Member(Gs_Run_Profile(116), ALARM_MEMBER_DELAY)
+                TextBox_Vac_Reset.Text = Get_Member(Gs_Run_Profile(116), ALARM_MEMBER_RESET)
+                ComboBox_Vac_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(116), ALARM_MEMBER_ACTION))
+            Catch ex As Exception
+            End Try
 
             If Gb_English_Unit Then
                 Label__Delta_P.Text = "(in-H2O)"
@@ -256,11 +262,14 @@ Partial Public Class WelteTra
                 Label__Delta_P.Text = "(mm-H2O)"
             End If
 
-            TextBox_Delta_P_Lo.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_LO)) / 10)
-            TextBox_Delta_P_Hi.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_HI)) / 10)
-            TextBox_Delta_P_Delay.Text = Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_DELAY)
-            TextBox_Delta_P_Reset.Text = Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_RESET)
-            ComboBox_Delta_P_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_ACTION))
+            Try
+                TextBox_Delta_P_Lo.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_LO)) / 10)
+                TextBox_Delta_P_Hi.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_HI)) / 10)
+                TextBox_Delta_P_Delay.Text = Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_DELAY)
+                TextBox_Delta_P_Reset.Text = Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_RESET)
+                ComboBox_Delta_P_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_ACTION))
+            Catch ex As Exception
+            End Try
 
             If Gb_English_Unit Then
                 Label__Delta_H.Text = "(in-H2O)"
@@ -270,15 +279,18 @@ Partial Public Class WelteTra
                 Label__Delta_H.Text = "(mm-H2O)"
             End If
 
-            TextBox_Delta_H_Lo.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_LO)) / 10)
-            TextBox_Delta_H_Hi.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_HI)) / 10)
-            TextBox_Delta_H_Delay.Text = Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_DELAY)
-            TextBox_Delta_H_Reset.Text = Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_RESET)
-            ComboBox_Delta_H_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_ACTION))
+            Try
+                TextBox_Delta_H_Lo.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_LO)) / 10)
+                TextBox_Delta_H_Hi.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_HI)) / 10)
+                TextBox_Delta_H_Delay.Text = Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_DELAY)
+                TextBox_Delta_H_Reset.Text = Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_RESET)
+                ComboBox_Delta_H_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_ACTION))
+            Catch ex As Exception
+            End Try
 
             ' Each temperature entry from 119 to 126 has its own Try. A malformed entry leaves its
-            ' own boxes unfilled and the rest still load. A failure in entries 115 to 118 above
-            ' reaches the outer Catch and skips everything after it.
+            ' own boxes unfilled and the rest still load. Entries 115 to 118 above also have their
+            ' own Try, so a failure there does not skip the entries after it.
             Try
                 TextBox_Stack_Lo.Text = Get_Member(Gs_Run_Profile(119), ALARM_MEMBER_LO)
                 TextBox_Stack_Hi.Text = Get_Member(Gs_Run_Profile(119), ALARM_MEMBER_HI)
