@@ -92,6 +92,7 @@ Partial Public Class WelteTra
 
                 End If
             Else
+                ErrorScreen("High Vacuum Level: must be a number.")
                 Return False
             End If
 
@@ -218,7 +219,7 @@ Partial Public Class WelteTra
 
             If Is_a_Number(TextBox_Delta_P_Hi.Text) = True Then
 
-                D = CInt(Val(TextBox_Delta_P_Hi.Text))
+                D = Val(TextBox_Delta_P_Hi.Text)
 
                 If Gb_English_Unit = True Then
 
@@ -403,14 +404,15 @@ Partial Public Class WelteTra
             If Is_a_Number(TextBox_Delta_H_Hi.Text) = True Then
 
                 i = Val(TextBox_Delta_H_Hi.Text)
+                D = Val(TextBox_Delta_H_Hi.Text)
                 If Gb_English_Unit = True Then
 
-                    If i < 0.3 Then
+                    If D < 0.3 Then
                         ErrorScreen("Delta_H_HI: must be > .3 inch.")
                         Return False
                     End If
 
-                    If i > 6 Then
+                    If D > 6 Then
                         ErrorScreen("Delta_H_HI: must not exceed 6 inches.")
                         Return False
                     End If
