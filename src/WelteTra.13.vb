@@ -87,8 +87,8 @@ Partial Public Class WelteTra
         b_Changed = False
         ' Flow keeps a tolerance, not a limit pair. The tolerance goes in the first field and the
         ' second is fixed at 0. Val gives 0 for text that is not a number, and CInt rounds half to
-        ' even before the scaling, so "4.6" is stored as 50 and "2.5" as 20.
-        Gs_Run_Profile(115) = CInt(Val(TextBox_Flow_Tol.Text)) * 10 & ",0," & TextBox_Flow_Delay.Text & "," _
+        ' even after the scaling, so "4.6" is stored as 46.
+        Gs_Run_Profile(115) = CInt(Val(TextBox_Flow_Tol.Text) * 10) & ",0," & TextBox_Flow_Delay.Text & "," _
                 & TextBox_Flow_Reset.Text & "," & ComboBox_Flow_Action.Text
 
         ' Vacuum has only a high limit, so the low field is fixed at 0. CDbl throws on empty or
@@ -545,7 +545,7 @@ Partial Public Class WelteTra
         Dim d_Value As Double
         Dim s_Value As String
         Try
-            d_Value = Val(TextBox_Sim_Del_P_Val.Text)
+            d_Value = CDbl(TextBox_Sim_Del_P_Val.Text)
             If (Not Gb_English_Unit) Then d_Value = Conv_mm2in(d_Value)
             ' Int floors, so adding 0.5 rounds half up for positive values. A negative value keeps
             ' its minus sign, and that sign counts toward the three-character length.
