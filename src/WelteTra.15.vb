@@ -162,8 +162,8 @@ Partial Public Class WelteTra
         Dim PM As String
         PM = Trim(Gs_Run_Profile(156))
         ' Drops the first two characters of the trimmed value. If the value is shorter than two
-        ' characters, the length becomes negative and VB.Right throws.
-        PM = VB.Right(PM, Len(PM) - 2)
+        ' characters, the result is empty.
+        PM = VB.Right(PM, Math.Max(0, Len(PM) - 2))
 
         sTempString = sTempString & "->PM:" & vbTab & "," & "S" & vbTab & "," & "48" & vbTab & "," & PM & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
         sTempString = sTempString & "->PM:" & vbTab & "," & "T" & vbTab & "," & "51" & vbTab & "," & PM & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
@@ -198,9 +198,9 @@ Partial Public Class WelteTra
             ' Run-log rows for point n go to row n + 30. Clock, delta and thermocouple arrays are
             ' read from index 1 to N.
             sTempString = sTempString & ("->Run Clock:" & vbTab & "," & "D" & vbTab & ",").Replace(":", n & ":") & n + 30 & SEP & Gs_201a_clk(n) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
-            sTempString = sTempString & ("->Run DGM:" & vbTab & "," & "F" & vbTab & ",").Replace(":", n + 1 & ":") & n + 30 & SEP & Gs_201a_DGM(n - 1) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+            sTempString = sTempString & ("->Run DGM:" & vbTab & "," & "F" & vbTab & ",").Replace(":", n & ":") & n + 30 & SEP & Gs_201a_DGM(n - 1) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
             If n = iNum_of_Pts Then
-                sTempString = sTempString & ("->Run DGM:" & vbTab & "," & "F" & vbTab & ",").Replace(":", n & ":") & n + 30 + 1 & SEP & Gs_201a_DGM(n) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+                sTempString = sTempString & ("->Run DGM:" & vbTab & "," & "F" & vbTab & ",").Replace(":", n + 1 & ":") & n + 30 + 1 & SEP & Gs_201a_DGM(n) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
 
             End If
 
