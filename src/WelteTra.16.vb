@@ -102,6 +102,12 @@ Partial Public Class WelteTra
         Static __iT9 As Integer = 0
         Static __iT11 As Integer = 0
         Static __iTA As Integer = 0
+        Static __fConnect_Regular As System.Drawing.Font = New System.Drawing.Font(
+                    "Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular,
+                    System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Static __fConnect_Bold As System.Drawing.Font = New System.Drawing.Font(
+                    "Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold,
+                    System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         If Gb_Uploading_Launch = True Then
             Gb_Uploading_Launch = False
             Upload_Firmware()
@@ -117,9 +123,7 @@ Partial Public Class WelteTra
                 Gb_Connected = True
                 Button_Connect.Text = "Disconnect"
                 Button_Connect.Visible = False
-                Button_Connect.Font = New System.Drawing.Font(
-                    "Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular,
-                    System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+                Button_Connect.Font = __fConnect_Regular
                 ' Gb_Connected drops only after three checks in a row without inbound data. With a
                 ' check every seventh call, that is about 21 calls of grace. If the console never
                 ' connected, each check without inbound data sets it false.
@@ -128,9 +132,7 @@ Partial Public Class WelteTra
                 If __iTA > 0 Then __iTA -= 1
                 If __iTA = 0 Then
                     Gb_Connected = False
-                    Button_Connect.Font = New System.Drawing.Font(
-                        "Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold,
-                        System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+                    Button_Connect.Font = __fConnect_Bold
                 End If '__iTA = 0
             End If ' iGot_Inbound
         End If ' __iT9
@@ -498,6 +500,8 @@ Partial Public Class WelteTra
         ' Experimenting with reloading Buttons_Main
         Dim l_Double_02 As Double
         Dim Z As Integer
+        Static __fSame_Bold As System.Drawing.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Static __fSame_Regular As System.Drawing.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 
         If Gb_Allow_Delta_P_Sim = False Then ' Re-Set flag
             ' Sends "k0000" once, when simulation is off and RW(78) is positive. Clearing the flag
@@ -518,10 +522,9 @@ Partial Public Class WelteTra
             End If
 
             Gi_201a_Base_Temperature = Gi_Inbound(86) Mod 1000
-            ' Assigning the Double quotient to an Integer rounds half to even rather than
-            ' truncating, so 1499 gives 1 but 1500 and 2500 both give 2. Only 1 and 2 are accepted
-            ' below.
-            Z = Gi_Inbound(86) / 1000
+            ' Integer division truncates, so 1499 and 1500 both give 1, and 2500 gives 2. Only 1
+            ' and 2 are accepted below.
+            Z = Gi_Inbound(86) \ 1000
             If Z = 1 Or Z = 2 Then 'Z = 2 is for 2012 firmware EPA Method 201
                 If Z = 1 Then
                     Label_Mode.Text = Label_Version.Text & ".M5"
@@ -560,10 +563,10 @@ Partial Public Class WelteTra
         End If
 
         If Gi_Console_Mode = 4 Then
-            Button_Same_Test.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+            Button_Same_Test.Font = __fSame_Bold
             Button_Same_Test.ForeColor = Color.SaddleBrown
         Else
-            Button_Same_Test.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+            Button_Same_Test.Font = __fSame_Regular
             Button_Same_Test.ForeColor = Color.Gray
         End If
 
