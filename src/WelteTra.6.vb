@@ -76,6 +76,7 @@ Partial Public Class WelteTra
         Try
             ' Only whether the file opens matters here. If the open fails, debug mode is off.
             filestream = New IO.StreamReader("C:\Apex_5\Auto5_Debug_Enabled.txt")
+            filestream.Close()
             Gb_Console_Debug_Mode = True
         Catch ex As Exception
             Gb_Console_Debug_Mode = False
@@ -83,6 +84,7 @@ Partial Public Class WelteTra
         Try
             ' When this file is present, resuming the Delta P simulation is allowed.
             filestream = New IO.StreamReader("C:\Sim_Delta_P.txt")
+            filestream.Close()
             b_No_Delta_P_Sim_Resume_Allowed = False
         Catch ex As Exception
             b_No_Delta_P_Sim_Resume_Allowed = True
