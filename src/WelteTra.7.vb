@@ -437,9 +437,9 @@ Partial Public Class WelteTra
         Gs_DT_String_ = TempDT2
 
         Try
-            ' Keeps the low two bits of slot 72 mod 1000. CByte fails for results above 255, such
-            ' as 300. The exception is swallowed and the previous value stays.
-            GB_Orifice_Vales = CByte(Val(Gi_Inbound(72) Mod 1000)) And &H3
+            ' Keeps the low two bits of slot 72 mod 1000. The bits are masked before the byte
+            ' conversion, so any result fits.
+            GB_Orifice_Vales = CByte(Val(Gi_Inbound(72) Mod 1000) And &H3)
         Catch Err_Object As Exception
         End Try
 
