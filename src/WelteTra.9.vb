@@ -132,7 +132,7 @@ Partial Public Class WelteTra
                         If i_Waiting_4_Dump_Delay > 25 Then
                             If (Not Gb_CheckBox_Job_Info Or
                                                                 Not Gb_CheckBox_Pre_Console_Audit Or
-                                                                Gb_CheckBox_Method_1 Or
+                                                                Not Gb_CheckBox_Method_1 Or
                                                                 Not Gb_CheckBox_Method_2 Or
                                                                 Not Gb_CheckBox_Other_Pre_Test_Data Or
                                                                 Not Gb_CheckBox_Nozzle_Size_Selection Or
