@@ -21,6 +21,7 @@ Public Module WelteTras
         While (i_Newline_Pos > 0)
             ' Each piece keeps its own trailing vbLf, so joining the kept pieces restores the
             ' original line breaks.
+            If (i_Line > UBound(s_Leak_Check)) Then ReDim Preserve s_Leak_Check(i_Line * 2)
             s_Leak_Check(i_Line) = Left(sTemp, i_Newline_Pos)
             i_Line = i_Line + 1
             sTemp = Right(sTemp, Len(sTemp) - i_Newline_Pos)
@@ -28,6 +29,7 @@ Public Module WelteTras
         End While
         ' A last line without a vbLf is still kept.
         If (sTemp <> "") Then 'load end of file
+            If (i_Line > UBound(s_Leak_Check)) Then ReDim Preserve s_Leak_Check(i_Line)
             s_Leak_Check(i_Line) = sTemp
             i_Line = i_Line + 1
         End If
@@ -290,7 +292,7 @@ Public Module WelteTras
 
         iStart = InStr(sIn, vbCrLf)
         If (iStart = 1) Then
-            sIn = Right$(sIn, Len(sIn) - 1)
+            sIn = Right$(sIn, Len(sIn) - 2)
             iStart = InStr(sIn, vbCrLf)
         End If
         If (iStart = 0) Then
