@@ -562,6 +562,7 @@ Partial Module _Public
 
 
         aReader = New StreamReader(Gs_Default_Cal_Table)
+        Try
         Do Until aReader.EndOfStream
             sTempStr = aReader.ReadLine
 
@@ -574,6 +575,9 @@ Partial Module _Public
                 i_loop += 1
             End If
         Loop
+        Finally
+            aReader.Close()
+        End Try
 
         'slight mod for TC in case unable to monitor a certain TC channel...still have the other channels.
         For i_loop = 77 To 87
