@@ -40,15 +40,10 @@ Partial Module _Public
 
         dNow = Now()
         sYear = CStr(dNow.Year)
-        dNow = Now()
         sMonth = CStr(dNow.Month)
-        dNow = Now()
         sDay = CStr(dNow.Day)
-        dNow = Now()
         sHr = CStr(dNow.Hour)
-        dNow = Now()
         sMin = CStr(dNow.Minute)
-        dNow = Now()
         sSec = CStr(dNow.Second)
 
         sYear = Microsoft.VisualBasic.Right(sYear, 2)
@@ -176,8 +171,9 @@ Partial Module _Public
         sTempStr = ""
         sTempStr2 = ""
         sTempStr3 = ""
+        Dim objWriter As IO.StreamWriter = Nothing
         Try
-            Dim objWriter As New IO.StreamWriter(sProfile_Name)
+            objWriter = New IO.StreamWriter(sProfile_Name)
 
             Application.DoEvents() ' Let's see if this takes care of a few of the run-time crashes in the debugger...
             ' The checkbox flags are copied into the profile before any line is written, so the
@@ -234,8 +230,7 @@ Partial Module _Public
                 Else
                     sCaller = ""
                 End If
-                ' Save2Console returns True on every path, including when Wait_4_Tx fails and
-                ' nothing is queued.
+                ' Save2Console returns False when Wait_4_Tx fails and nothing is queued.
                 If Not Save2Console(101, sTempStr2, sCaller, True) Then MsgBox("ERROR: Unable to save the Profile Info to the console")
                 Reload_n_Clear_Alarms()
             Else
@@ -243,6 +238,9 @@ Partial Module _Public
             End If
 
         Catch ex As Exception
+            MsgBox("ERROR: Unable to save the Profile: " & ex.Message)
+        Finally
+            If objWriter IsNot Nothing Then objWriter.Close()
         End Try
     End Sub
 
@@ -273,6 +271,8 @@ Partial Module _Public
         Else
             If Wait_4_Tx() Then
                 Save_Str_2_Console("Start", iAddress, sFile_Data, sCaller, b_Launch_Busy_msg)
+            Else
+                Return False
             End If
 
         End If
@@ -573,7 +573,11 @@ Partial Module _Public
             If Gs_Run_Profile(110) = "T" Then
                 sTMeter = Format4One(Gd_TC_DGM)
             Else
-                sTMeter = CDbl(Gs_Run_Profile(84)) + d_KELVIN
+                If Gb_English_Unit Then
+                    sTMeter = Conv_F2C(CDbl(Gs_Run_Profile(84))) + d_KELVIN
+                Else
+                    sTMeter = CDbl(Gs_Run_Profile(84)) + d_KELVIN
+                End If
             End If
 
             ' This choice replaces the value read from index 83 above.
