@@ -43,8 +43,9 @@ Partial Module _Public
             Return "ERROR: No Pre-Console_Audit file!"
         End If
 
+        Dim sr As StreamReader = Nothing
         Try
-            Dim sr As StreamReader = New StreamReader(sFileName)
+            sr = New StreamReader(sFileName)
             Do While sr.EndOfStream = False
                 ' sData holds 101 lines. A longer file throws and is reported as unreadable.
                 sData(iLoop) = sr.ReadLine()
@@ -60,6 +61,7 @@ Partial Module _Public
             sr.Close()
 
         Catch ex As Exception
+            If sr IsNot Nothing Then sr.Close()
             MsgBox("ERROR: Unable to read FILE:" & sFileName)
             Return "ERROR: No Pre-Console_Audit file! ERROR: Unable to read FILE:" & sFileName
         End Try
@@ -312,7 +314,7 @@ Partial Module _Public
             ' Allows ten ticks of Gl_100ms_Counter for the transmit slot to empty.
             lTimeOutCounter = Gl_100ms_Counter + 10
 
-            Do While Len(Gs_TX_Queue(Gi.EREAD_512_X)) > 0
+            Do While Len(Gs_TX_Queue(Gi.EREAD_512_X)) > 0 Or Len(Gs_TX_Queue(Gi.EREAD_512_QUICK)) > 0
                 Application.DoEvents()
                 ' Sent from here as well: the Timer_Main tick that reads may be the one that sends.
                 Tx2_Service_including_the_Queues()
@@ -323,11 +325,11 @@ Partial Module _Public
                     Exit Do
                 End If
             Loop
-            ' A timeout skips the counter increment, so only parsed responses count toward the ten
-            ' attempts.
+            ' A timeout also counts toward the ten attempts.
             If lTimeOutCounter < Gl_100ms_Counter Then
                 iTimeOut = iTimeOut + 1
                 bCS_Failure = True
+                iNumber_of_Retries = iNumber_of_Retries + 1
                 Continue Do
             End If
 
@@ -348,7 +350,7 @@ Partial Module _Public
                 End If
                 If lTimeOutCounter < Gl_100ms_Counter Then
                     bCS_Failure = True
-                    Read_SD_Blocks = moComm.GetInbound() 'Magic Word
+                    moComm.GetInbound() 'Magic Word
                     Gs_Large_Block = ""
                     Gi_Err_Large_Block_EOB = Gi_Err_Large_Block_EOB + 1
                     Exit Do
@@ -358,6 +360,7 @@ Partial Module _Public
             Gb_EOB_Large_Block = False
 
             If bCS_Failure = True Then
+                iNumber_of_Retries = iNumber_of_Retries + 1
                 Continue Do
             End If
             If lTimeOutCounter < Gl_100ms_Counter Then
