@@ -128,8 +128,9 @@ Partial Module _Public
         Gd_Stack_Static_Del_P_in = 0
         Gd_Stack_Static_Del_P_mm = 0
         Gd_Stack_Static_Del_P_mb = 0
+        Gd_Stack_Static_mb = 0
         Gs_Stack_Static_Date_Time = ""
-        ' Gs_Run_Profile must reach index 149. Gd_Stack_Static_mb is not reset here.
+        ' Gs_Run_Profile must reach index 149.
         Gs_Run_Profile(PRO_NATIVE_201A_ABS_STACK_PRESSURE_USED) = ""
     End Sub
 
@@ -480,7 +481,7 @@ Partial Module _Public
         End If
 
         Gi_Audit_File_Line_Count = 0
-        Dim objReader As StreamReader
+        Dim objReader As StreamReader = Nothing
         Try
             objReader = New StreamReader(sFileName)
             Do While objReader.EndOfStream <> True
@@ -517,6 +518,7 @@ Partial Module _Public
             objReader.Close()
 
         Catch ex As Exception
+            If objReader IsNot Nothing Then objReader.Close()
             MsgBox("ERROR: Unable to read FILE:" & sFileName)
             Return "0"
         End Try
