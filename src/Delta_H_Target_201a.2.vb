@@ -28,7 +28,7 @@ Partial Public Class Delta_H_Target_201a
         TextBox_CO2.Text = Gs_Run_Profile(6)                             '6	3-pt Dry_CO2 (%)
         TextBox_O2.Text = Gs_Run_Profile(7)                              '7	3-pt_Dry_O2 (%)
         ' The profile holds Bws as a fraction, and the box shows percent, so 0.12 is shown as 12.
-        TextBox_Moisture_Content.Text = Gs_Run_Profile(86) * 100#     '86	Bws_Target 
+        TextBox_Moisture_Content.Text = Val(Gs_Run_Profile(86)) * 100#     '86	Bws_Target 
         TextBox_P_Bar.Text = Gs_Run_Profile(141)                          '141 Pbar_Used
         TextBox_Pg_Static.Text = Gs_Run_Profile(142)                      '142  Pg_Static_U
         TextBox_DGM_Del_H_Abs.Text = Gs_Run_Profile(147)             '147 Delta_H_Abs.
