@@ -302,4 +302,74 @@ Public Class SetupScreensTests
                 ji.Dispose()
             End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Method 1 on a round duct typed in by hand: blank walls show no diameter, a short upstream
+    ''' run hides the point counts, and a change to a rectangular duct keeps what was typed.
+    ''' </summary>
+    <Fact>
+    Public Sub Method1FollowsTheTypedDuct()
+        Job(Sub()
+                Gs_Run_Profile(3) = "E" : Gb_English_Unit = True : Gs_Run_Profile(12) = "C"
+                For i As Integer = 13 To 17
+                    Gs_Run_Profile(i) = ""
+                Next
+                Dim m As New Method_1
+                m.Show()
+                Assert.False(WaitFor(Function() m.Label_D.Text <> "?", 1500))
+                ' 15 ft up and down a 5 ft duct are 3 diameters: 24 particulate and 16 velocity points upstream.
+                m.TextBox_FW.Text = "62" : m.TextBox_NW.Text = "2" : m.TextBox_DN_Dist.Text = "15" : m.TextBox_UP_Dist.Text = "15"
+                Assert.True(WaitFor(Function() m.Label_Pts_Required_.Text = "24"))
+                Assert.Equal("16", m.Label_Up_Velocity.Text)
+                m.TextBox_UP_Dist.Text = "5"
+                Assert.True(WaitFor(Function() Not m.Panel_TP_Required.Visible))
+                m.RadioButton_Rectangular.Checked = True
+                Assert.Equal({"62", "2"}, {m.TextBox_FW.Text, m.TextBox_NW.Text})
+                m.Dispose()
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Method 2 in Pa and kPa with a blank stored moisture: the stored points stay, the velocity
+    ''' takes the average square root of Pa to mm H2O by the root of the factor, and a non-numeric
+    ''' average locks Accept.
+    ''' </summary>
+    <Fact>
+    Public Sub Method2KeepsTheStoredPointsAndWorksInPa()
+        Job(Sub()
+                Gb_English_Unit = False
+                For Each p In {({3, "M"}), ({138, "A - Method 5"}), ({18, "1"}), ({19, "2"}), ({75, "34.96"}), ({76, "0.84"}), ({10, "29.00"}),
+                               ({86, ""}), ({113, "True"}), ({24, ""}), ({26, "9.8|20"}), ({27, "9.8|20"}), ({77, "20"}), ({78, "101.3"}), ({79, ""})}
+                    Gs_Run_Profile(p(0)) = p(1)
+                Next
+                Dim m As New Method_2
+                m.Show()
+                Assert.Equal({"9.8", "20"}, {m.TextBox_POINT1.Text, m.TextBox_TEMP1.Text})
+                m.TextBox_SQR_Delta_P_Avg.Text = "3.13"
+                Assert.True(WaitFor(Function() IsNumeric(m.TextBox_Stack_Velocity.Text)))
+                ' Vs = Kp Cp avg(sqrt dP) sqrt(Ts / (Ps Ms)), sqrt dP in mm H2O = sqrt Pa / sqrt 9.80665, Ms = 29
+                Assert.Equal(Format4Two(34.96 * 0.84 * 3.13 / Math.Sqrt(9.80665) * Math.Sqrt(293.15 / (Conv_kPaHg2mm(101.3) * 29))), m.TextBox_Stack_Velocity.Text)
+                m.TextBox_SQR_Delta_P_Avg.Text = "x"
+                Assert.False(WaitFor(Function() m.Button_Accept.Enabled, 1500))
+                m.Dispose()
+            End Sub)
+    End Sub
+
+    ''' <summary>The 201a Delta H target screen opens on a blank stored moisture and takes a static pressure of a few tenths.</summary>
+    <Fact>
+    Public Sub DeltaHTargetTakesASmallStaticPressure()
+        Job(Sub()
+                Gi_Console_Mode = 1 : Gb_English_Unit = True : Gs_Console_Mode = ""
+                For Each p In {({3, "E"}), ({138, "B - Method 201a"}), ({156, "PM10"}), ({6, "12"}), ({7, "6"}), ({8, "0"}), ({9, "82"}),
+                               ({136, "FALSE"}), ({86, ""}), ({141, "29.92"}), ({142, "0.3"}), ({147, "1.9"}), ({148, "90"}), ({77, "250"}),
+                               ({76, "0.84"}), ({24, "0.7"}), ({25, "0.49"}), ({26, "0.49|250"})}
+                    Gs_Run_Profile(p(0)) = p(1)
+                Next
+                Dim dh As New Delta_H_Target_201a
+                dh.Show()
+                Assert.True(WaitFor(Function() dh.TextBox_Velocity.Text <> ""))
+                Assert.Equal(dh.TextBox_P_Bar.BackColor, dh.TextBox_Pg_Static.BackColor)
+                dh.Dispose()
+            End Sub)
+    End Sub
 End Class
