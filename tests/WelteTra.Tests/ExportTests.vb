@@ -117,4 +117,26 @@ Public Class ExportTests
             Gb_CheckBox_Pre_Leak_Test = False
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The 201a block of an export of 2 points: the meter rows 31 to 33 are labelled 1 to 3, and a
+    ''' profile without a PM size still gives the block.
+    ''' </summary>
+    <Fact>
+    Public Sub Export201a_LabelsTheMeterRowsInOrder()
+        UI.Run(Sub()
+                   Dim f = Global.WelteTra.My.Forms.WelteTra
+                   Dim aProfile = CType(Gs_Run_Profile.Clone(), String())
+                   Try
+                       Gs_Run_Profile(88) = "0.25" : Gs_Run_Profile(156) = ""
+                       Dim sOut As String = f.Get_201a_Values("18:  1" & vbLf & "19:  2" & vbLf)
+                       Assert.Contains("->Run DGM1:" & vbTab & ",F" & vbTab & ",31" & S, sOut)
+                       Assert.Contains("->Run DGM2:" & vbTab & ",F" & vbTab & ",32" & S, sOut)
+                       Assert.Contains("->Run DGM3:" & vbTab & ",F" & vbTab & ",33" & S, sOut)
+                   Finally
+                       aProfile.CopyTo(Gs_Run_Profile, 0)
+                       f.Close()
+                   End Try
+               End Sub)
+    End Sub
 End Class

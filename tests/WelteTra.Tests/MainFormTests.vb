@@ -468,4 +468,44 @@ Public Class MainFormTests
                   End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Accept on the Alerts tab stores the flow tolerance in tenths, so "4.6" keeps its tenths.
+    ''' </summary>
+    <Fact>
+    Public Sub AlertsAccept_StoresTheFlowToleranceInTenths()
+        With_Form(Sub(f)
+                      Dim aProfile = CType(Gs_Run_Profile.Clone(), String())
+                      Dim sDefault = Gs_Default_Profile
+                      Gs_Default_Profile = IO.Path.GetTempFileName()
+                      Try
+                          f.RadioButton_AL_Disabled.Checked = True
+                          f.TextBox_Flow_Tol.Text = "4.6"
+                          Click(f.Button_Accept)
+                          Assert.StartsWith("46,0,", Gs_Run_Profile(115))
+                      Finally
+                          IO.File.Delete(Gs_Default_Profile)
+                          Gs_Default_Profile = sDefault
+                          aProfile.CopyTo(Gs_Run_Profile, 0)
+                      End Try
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Register 86 holds the method in its thousands (1 = M5, 2 = 201a) and the base temperature
+    ''' in its low three digits, which do not change the method the Monitor tab shows.
+    ''' </summary>
+    <Fact>
+    Public Sub ModeLabel_ShowsTheMethodWhateverTheBaseTemperature()
+        With_Form(Sub(f)
+                      Gb_Connected = True
+                      Gi_Inbound(86) = 1500
+                      f.Task_Group_7()
+                      Assert.EndsWith(".M5", f.Label_Mode.Text)
+                      Gi_Inbound(86) = 2750
+                      f.Task_Group_7()
+                      Assert.EndsWith(".201a", f.Label_Mode.Text)
+                      Gb_Connected = False : Gi_Inbound(86) = 0
+                  End Sub)
+    End Sub
+
 End Class
