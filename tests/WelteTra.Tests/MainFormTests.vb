@@ -425,7 +425,8 @@ Public Class MainFormTests
                       f.RadioButton_AL_Enabled.Checked = True
                       f.ComboBox_Vac_Action.Text = "ALARM"
                       f.TextBox_Vac_Hi.Text = "x"
-                      Assert.False(f.Ready_2_Sample())
+                      Dim es = Opened(Of Error_Screen)(Sub() Assert.False(f.Ready_2_Sample()), f)
+                      Assert.Equal("High Vacuum Level: must be a number.", es.Label_Message.Text)
                       Assert.Same(f.Alerts, f.TabControl1.SelectedTab)
                       f.RadioButton_AL_Disabled.Checked = True
                       Assert.True(f.Ready_2_Sample())
