@@ -11,10 +11,16 @@ Public Class ConsoleLinkTests
     Public Class Wire
         Public sSent As String = ""
         Public sArriving As String = ""
+        ''' <summary>Ticks of the 100 ms counter that pass with each read; reads past 100 fail, as a wait that never ends.</summary>
+        Public iTicks_Per_Read As Integer = 0
+        Public iReads As Integer = 0
         Public Sub TCP_Send_Cmd(ByVal s As String)
             sSent &= s
         End Sub
         Public Function GetInbound() As String
+            Gl_100ms_Counter += iTicks_Per_Read
+            iReads += 1
+            If iReads > 100 Then Throw New TimeoutException("Still reading after 100 reads")
             GetInbound = sArriving
             sArriving = ""
         End Function
@@ -124,6 +130,23 @@ Public Class ConsoleLinkTests
             Array.Clear(Gi_Inbound, 0, Gi_Inbound.Length) : Array.Clear(Gi_Inbound_RW, 0, Gi_Inbound_RW.Length)
             Array.Clear(Gi_Calibration_Val_, 0, Gi_Calibration_Val_.Length)
             Gi_Main_Version = 0 : Gs_Cal_String = ""
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SdReadThatIsNeverAnsweredGivesUpAfterTenTriesEachAskingForEveryBlock()
+        Dim oComm As Object = moComm
+        Dim w As New Wire With {.iTicks_Per_Read = 101}
+        moComm = w
+        Try
+            UI.Run(Sub()
+                       ' The console stays silent, so each try waits out its 100 ticks for the end marker.
+                       Assert.Equal(Replace(Space(10), " ", "CRC Fail!"), Read_SD_Blocks(Gi_SD_ADD_TEST_RUN_PROFILE, 10))
+                       Assert.Equal(10, Text.RegularExpressions.Regex.Matches(w.sSent, "úúT").Count)
+                       Assert.Equal(10, Text.RegularExpressions.Regex.Matches(w.sSent, "úúT00000101 010 1111111111\d{8} ù").Count)
+                   End Sub)
+        Finally
+            moComm = oComm
         End Try
     End Sub
 
