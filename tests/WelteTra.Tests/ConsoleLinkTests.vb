@@ -151,6 +151,23 @@ Public Class ConsoleLinkTests
     End Sub
 
     <Fact>
+    Public Sub SaveToConsoleBehindASaveThatNeverEndsReportsThatNothingWasSent()
+        UI.Run(Sub()
+                   ' The 100 ms counter runs fast, so the wait for the earlier save runs out at once.
+                   Dim t As New System.Windows.Forms.Timer With {.Interval = 10}
+                   AddHandler t.Tick, Sub() Gl_100ms_Counter += 100
+                   Gb_Still_Saving_2_Console = True
+                   t.Start()
+                   Try
+                       Assert.False(Save2Console(Gi_SD_ADD_PRE_CONS_AUDIT, "Audit text", "", False))
+                   Finally
+                       t.Stop()
+                       Gb_Still_Saving_2_Console = False : Gb_Launch_Busy_Msg = False
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SdBlockCrc()
         ' CRC-16/CCITT-FALSE through the program's table: "123456789" gives 29B1h.
         Assert.Equal(&H29B1, Calculate_CRC16(Text.Encoding.ASCII.GetBytes("123456789"), 8))
