@@ -266,7 +266,7 @@ Partial Public Class WelteTra
 
                 iTmp = 0 ' must set beginning location of frame for next:
 
-                ' Frame digit picks the base row: 0 fills rows 0-16, 1 fills 17-33, 2 fills 34-50.
+                ' Frame digit picks the base row: 0 fills rows 0-16, 1 fills 17-33, 2 fills 34-49.
                 ' Any other value leaves the base at 0 and iLast_Frame at 0, so only row 0 is
                 ' rewritten.
                 Select Case (sTemp1)
