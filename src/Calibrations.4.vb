@@ -500,7 +500,7 @@ Partial Public Class Calibrations
             Validate_ = False
             Exit Function
         End If
-        If Not TC_Cal_Validation(TextBox_Calib_pt_10.Text, PW_DELAY) Then
+        If Not TC_Cal_Validation(TextBox_Calib_pt_10.Text, 10) Then
             Validate_ = False
             Exit Function
         End If
