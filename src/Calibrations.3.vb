@@ -120,8 +120,7 @@ Partial Public Class Calibrations
         TC_Cal_Pts(8) = Gi_Calibration_Val_(96)
 
         TC_Cal_Pts(9) = Gi_Calibration_Val_(97)
-        ' PW_DELAY is 10, so this fills point 10 from value 98.
-        TC_Cal_Pts(PW_DELAY) = Gi_Calibration_Val_(98)
+        TC_Cal_Pts(10) = Gi_Calibration_Val_(98)
         TC_Cal_Pts(11) = Gi_Calibration_Val_(99)
 
         '**** Now take out the negative sign
@@ -142,7 +141,7 @@ Partial Public Class Calibrations
         TextBox_Calib_pt_7.Text = TC_Cal_Pts(7)
         TextBox_Calib_pt_8.Text = TC_Cal_Pts(8)
         TextBox_Calib_pt_9.Text = TC_Cal_Pts(9)
-        TextBox_Calib_pt_10.Text = TC_Cal_Pts(PW_DELAY)
+        TextBox_Calib_pt_10.Text = TC_Cal_Pts(10)
         TextBox_Calib_pt_11.Text = TC_Cal_Pts(11)
 
     End Sub
