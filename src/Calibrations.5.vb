@@ -117,7 +117,7 @@ Partial Public Class Calibrations
     ''' </summary>
     Private Sub Button_Bypass_UU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Bypass_UU.Click
         Try
-            TrackBar_Bypass.Value += PW_DELAY
+            TrackBar_Bypass.Value += 10
         Catch ex As Exception
 
         End Try
@@ -145,7 +145,7 @@ Partial Public Class Calibrations
 
     Private Sub Button_Bypass_DD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Bypass_DD.Click
         Try
-            TrackBar_Bypass.Value -= PW_DELAY
+            TrackBar_Bypass.Value -= 10
         Catch ex As Exception
 
         End Try
@@ -153,7 +153,7 @@ Partial Public Class Calibrations
 
     Private Sub Button_Main_UU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Main_UU.Click
         Try
-            TrackBar_Main.Value += PW_DELAY
+            TrackBar_Main.Value += 10
         Catch ex As Exception
 
         End Try
@@ -181,7 +181,7 @@ Partial Public Class Calibrations
 
     Private Sub Button_Main_DD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Main_DD.Click
         Try
-            TrackBar_Main.Value -= PW_DELAY
+            TrackBar_Main.Value -= 10
         Catch ex As Exception
 
         End Try
