@@ -138,7 +138,7 @@ Partial Class Calibrations
         Me.Label_By_Pass.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label_By_Pass.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label_By_Pass.ForeColor = System.Drawing.Color.FromArgb(CType(CType(168, Byte), Integer), CType(CType(98, Byte), Integer), CType(CType(98, Byte), Integer))
-        Me.Label_By_Pass.Location = New System.Drawing.Point(PW_DELAY, 15)
+        Me.Label_By_Pass.Location = New System.Drawing.Point(10, 15)
         Me.Label_By_Pass.Name = "Label_By_Pass"
         Me.Label_By_Pass.Size = New System.Drawing.Size(45, 24)
         Me.Label_By_Pass.TabIndex = 1382

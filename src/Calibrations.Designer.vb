@@ -630,7 +630,7 @@ Partial Class Calibrations
         'RadioButton_ON
         '
         Me.RadioButton_ON.AutoSize = True
-        Me.RadioButton_ON.Location = New System.Drawing.Point(3, PW_DELAY)
+        Me.RadioButton_ON.Location = New System.Drawing.Point(3, 10)
         Me.RadioButton_ON.Name = "RadioButton_ON"
         Me.RadioButton_ON.Size = New System.Drawing.Size(14, 13)
         Me.RadioButton_ON.TabIndex = 657
@@ -706,7 +706,7 @@ Partial Class Calibrations
         Me.Panel2.Controls.Add(Me.Label4)
         Me.Panel2.Controls.Add(Me.TextBox_Console_SN)
         Me.Panel2.Controls.Add(Me.TextBox_DGM_A_SN)
-        Me.Panel2.Location = New System.Drawing.Point(PW_DELAY, 410)
+        Me.Panel2.Location = New System.Drawing.Point(10, 410)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(221, 97)
         Me.Panel2.TabIndex = 1486
@@ -871,7 +871,7 @@ Partial Class Calibrations
         Me.TextBox_DGM_cm3_pause.BackColor = System.Drawing.SystemColors.Window
         Me.TextBox_DGM_cm3_pause.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox_DGM_cm3_pause.ForeColor = System.Drawing.Color.DarkGreen
-        Me.TextBox_DGM_cm3_pause.Location = New System.Drawing.Point(101, PW_DELAY)
+        Me.TextBox_DGM_cm3_pause.Location = New System.Drawing.Point(101, 10)
         Me.TextBox_DGM_cm3_pause.Name = "TextBox_DGM_cm3_pause"
         Me.TextBox_DGM_cm3_pause.Size = New System.Drawing.Size(79, 21)
         Me.TextBox_DGM_cm3_pause.TabIndex = 1187
@@ -908,7 +908,7 @@ Partial Class Calibrations
         Me.Label32.BackColor = System.Drawing.Color.Transparent
         Me.Label32.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label32.ForeColor = System.Drawing.Color.Black
-        Me.Label32.Location = New System.Drawing.Point(33, PW_DELAY)
+        Me.Label32.Location = New System.Drawing.Point(33, 10)
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(14, 13)
         Me.Label32.TabIndex = 1193
