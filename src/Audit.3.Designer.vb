@@ -327,7 +327,7 @@ Partial Class Audit
         Me.PictureBox_TC.Image = My.Resources.Resources.Check_Honeydew
         Me.PictureBox_TC.Location = New System.Drawing.Point(262, 3)
         Me.PictureBox_TC.Name = "PictureBox_TC"
-        Me.PictureBox_TC.Size = New System.Drawing.Size(iAUTO_ACCEPT_DELAY, 22)
+        Me.PictureBox_TC.Size = New System.Drawing.Size(20, 22)
         Me.PictureBox_TC.TabIndex = 1255
         Me.PictureBox_TC.TabStop = False
         Me.PictureBox_TC.Visible = False
@@ -348,7 +348,7 @@ Partial Class Audit
         Me.Label_TC_Unit.AutoSize = True
         Me.Label_TC_Unit.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label_TC_Unit.ForeColor = System.Drawing.Color.Blue
-        Me.Label_TC_Unit.Location = New System.Drawing.Point(iWAIT_TEXT_INPUT, 30)
+        Me.Label_TC_Unit.Location = New System.Drawing.Point(10, 30)
         Me.Label_TC_Unit.Name = "Label_TC_Unit"
         Me.Label_TC_Unit.Size = New System.Drawing.Size(38, 17)
         Me.Label_TC_Unit.TabIndex = 1254
@@ -416,7 +416,7 @@ Partial Class Audit
         Me.Label14.ForeColor = System.Drawing.Color.DarkKhaki
         Me.Label14.Location = New System.Drawing.Point(113, 52)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(299, iAUTO_ACCEPT_DELAY)
+        Me.Label14.Size = New System.Drawing.Size(299, 20)
         Me.Label14.TabIndex = 1252
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -428,7 +428,7 @@ Partial Class Audit
         Me.Label15.ForeColor = System.Drawing.Color.DarkKhaki
         Me.Label15.Location = New System.Drawing.Point(113, 52)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(300, iAUTO_ACCEPT_DELAY)
+        Me.Label15.Size = New System.Drawing.Size(300, 20)
         Me.Label15.TabIndex = 1251
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -440,7 +440,7 @@ Partial Class Audit
         Me.Label16.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label16.Location = New System.Drawing.Point(206, 30)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(93, iAUTO_ACCEPT_DELAY)
+        Me.Label16.Size = New System.Drawing.Size(93, 20)
         Me.Label16.TabIndex = 1250
         Me.Label16.Text = "Audit Pt. 1"
         Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -485,7 +485,7 @@ Partial Class Audit
         Me.Label12.ForeColor = System.Drawing.Color.DarkKhaki
         Me.Label12.Location = New System.Drawing.Point(526, 52)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(299, iAUTO_ACCEPT_DELAY)
+        Me.Label12.Size = New System.Drawing.Size(299, 20)
         Me.Label12.TabIndex = 1248
         Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -497,7 +497,7 @@ Partial Class Audit
         Me.Label10.ForeColor = System.Drawing.Color.DarkKhaki
         Me.Label10.Location = New System.Drawing.Point(526, 52)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(300, iAUTO_ACCEPT_DELAY)
+        Me.Label10.Size = New System.Drawing.Size(300, 20)
         Me.Label10.TabIndex = 1247
         Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -509,7 +509,7 @@ Partial Class Audit
         Me.Label9.ForeColor = System.Drawing.Color.Green
         Me.Label9.Location = New System.Drawing.Point(619, 30)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(93, iAUTO_ACCEPT_DELAY)
+        Me.Label9.Size = New System.Drawing.Size(93, 20)
         Me.Label9.TabIndex = 1246
         Me.Label9.Text = "Audit Pt. 2"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -448,7 +448,7 @@ Partial Class Audit
         Me.PictureBox_Del_P.Image = My.Resources.Resources.Check_AntiqueWhite
         Me.PictureBox_Del_P.Location = New System.Drawing.Point(79, 4)
         Me.PictureBox_Del_P.Name = "PictureBox_Del_P"
-        Me.PictureBox_Del_P.Size = New System.Drawing.Size(iAUTO_ACCEPT_DELAY, 22)
+        Me.PictureBox_Del_P.Size = New System.Drawing.Size(20, 22)
         Me.PictureBox_Del_P.TabIndex = 1261
         Me.PictureBox_Del_P.TabStop = False
         Me.PictureBox_Del_P.Visible = False

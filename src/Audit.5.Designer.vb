@@ -503,7 +503,7 @@ Partial Class Audit
         Me.PictureBox_Baro.Image = My.Resources.Resources.Check_LightCyan
         Me.PictureBox_Baro.Location = New System.Drawing.Point(103, 9)
         Me.PictureBox_Baro.Name = "PictureBox_Baro"
-        Me.PictureBox_Baro.Size = New System.Drawing.Size(iAUTO_ACCEPT_DELAY, 22)
+        Me.PictureBox_Baro.Size = New System.Drawing.Size(20, 22)
         Me.PictureBox_Baro.TabIndex = 1262
         Me.PictureBox_Baro.TabStop = False
         Me.PictureBox_Baro.Visible = False
@@ -584,7 +584,7 @@ Partial Class Audit
         Me.CheckBox_Dis_From_Orifice_Neg.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.CheckBox_Dis_From_Orifice_Neg.Location = New System.Drawing.Point(710, 113)
         Me.CheckBox_Dis_From_Orifice_Neg.Name = "CheckBox_Dis_From_Orifice_Neg"
-        Me.CheckBox_Dis_From_Orifice_Neg.Size = New System.Drawing.Size(198, iAUTO_ACCEPT_DELAY)
+        Me.CheckBox_Dis_From_Orifice_Neg.Size = New System.Drawing.Size(198, 20)
         Me.CheckBox_Dis_From_Orifice_Neg.TabIndex = 1281
         Me.CheckBox_Dis_From_Orifice_Neg.Text = "**Disconnect Transducers (-)"
         Me.CheckBox_Dis_From_Orifice_Neg.UseVisualStyleBackColor = True

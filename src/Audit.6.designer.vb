@@ -57,7 +57,7 @@ Partial Class Audit
         Me.CheckBox_Dis_From_Orifice_Pos.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.CheckBox_Dis_From_Orifice_Pos.Location = New System.Drawing.Point(257, 113)
         Me.CheckBox_Dis_From_Orifice_Pos.Name = "CheckBox_Dis_From_Orifice_Pos"
-        Me.CheckBox_Dis_From_Orifice_Pos.Size = New System.Drawing.Size(201, iAUTO_ACCEPT_DELAY)
+        Me.CheckBox_Dis_From_Orifice_Pos.Size = New System.Drawing.Size(201, 20)
         Me.CheckBox_Dis_From_Orifice_Pos.TabIndex = 1269
         Me.CheckBox_Dis_From_Orifice_Pos.Text = "**Disconnect Transducers (+)"
         Me.CheckBox_Dis_From_Orifice_Pos.UseVisualStyleBackColor = True
@@ -643,7 +643,7 @@ Partial Class Audit
         Me.PictureBox_Vac.Image = CType(resources.GetObject("PictureBox_Vac.Image"), System.Drawing.Image)
         Me.PictureBox_Vac.Location = New System.Drawing.Point(84, 291)
         Me.PictureBox_Vac.Name = "PictureBox_Vac"
-        Me.PictureBox_Vac.Size = New System.Drawing.Size(iAUTO_ACCEPT_DELAY, 22)
+        Me.PictureBox_Vac.Size = New System.Drawing.Size(20, 22)
         Me.PictureBox_Vac.TabIndex = 1266
         Me.PictureBox_Vac.TabStop = False
         Me.PictureBox_Vac.Visible = False
@@ -653,7 +653,7 @@ Partial Class Audit
         Me.PictureBox_Del_H.Image = CType(resources.GetObject("PictureBox_Del_H.Image"), System.Drawing.Image)
         Me.PictureBox_Del_H.Location = New System.Drawing.Point(81, 92)
         Me.PictureBox_Del_H.Name = "PictureBox_Del_H"
-        Me.PictureBox_Del_H.Size = New System.Drawing.Size(iAUTO_ACCEPT_DELAY, 22)
+        Me.PictureBox_Del_H.Size = New System.Drawing.Size(20, 22)
         Me.PictureBox_Del_H.TabIndex = 1265
         Me.PictureBox_Del_H.TabStop = False
         Me.PictureBox_Del_H.Visible = False

@@ -94,7 +94,7 @@ Partial Class Audit
         Me.Label_Flow_Rate_Unit_2.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label_Flow_Rate_Unit_2.Location = New System.Drawing.Point(823, 49)
         Me.Label_Flow_Rate_Unit_2.Name = "Label_Flow_Rate_Unit_2"
-        Me.Label_Flow_Rate_Unit_2.Size = New System.Drawing.Size(47, iAUTO_ACCEPT_DELAY)
+        Me.Label_Flow_Rate_Unit_2.Size = New System.Drawing.Size(47, 20)
         Me.Label_Flow_Rate_Unit_2.TabIndex = 1277
         Me.Label_Flow_Rate_Unit_2.Text = "(LPM)"
         Me.Label_Flow_Rate_Unit_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -567,7 +567,7 @@ Partial Class Audit
         Me.Label83.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label83.Location = New System.Drawing.Point(1, 1)
         Me.Label83.Name = "Label83"
-        Me.Label83.Size = New System.Drawing.Size(76, iAUTO_ACCEPT_DELAY)
+        Me.Label83.Size = New System.Drawing.Size(76, 20)
         Me.Label83.TabIndex = 1275
         Me.Label83.Text = "Flow Rate"
         Me.Label83.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -579,7 +579,7 @@ Partial Class Audit
         Me.Label_Flow_Rate_Min2.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label_Flow_Rate_Min2.Location = New System.Drawing.Point(30, 21)
         Me.Label_Flow_Rate_Min2.Name = "Label_Flow_Rate_Min2"
-        Me.Label_Flow_Rate_Min2.Size = New System.Drawing.Size(76, iAUTO_ACCEPT_DELAY)
+        Me.Label_Flow_Rate_Min2.Size = New System.Drawing.Size(76, 20)
         Me.Label_Flow_Rate_Min2.TabIndex = 1273
         Me.Label_Flow_Rate_Min2.Text = "0.0"
         Me.Label_Flow_Rate_Min2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -591,7 +591,7 @@ Partial Class Audit
         Me.Label_Flow_Rate_Unit2.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label_Flow_Rate_Unit2.Location = New System.Drawing.Point(68, 0)
         Me.Label_Flow_Rate_Unit2.Name = "Label_Flow_Rate_Unit2"
-        Me.Label_Flow_Rate_Unit2.Size = New System.Drawing.Size(54, iAUTO_ACCEPT_DELAY)
+        Me.Label_Flow_Rate_Unit2.Size = New System.Drawing.Size(54, 20)
         Me.Label_Flow_Rate_Unit2.TabIndex = 1274
         Me.Label_Flow_Rate_Unit2.Text = "(LPM)"
         Me.Label_Flow_Rate_Unit2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -696,7 +696,7 @@ Partial Class Audit
         Me.Label_Final2.BackColor = System.Drawing.Color.Green
         Me.Label_Final2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label_Final2.ForeColor = System.Drawing.Color.White
-        Me.Label_Final2.Location = New System.Drawing.Point(iWAIT_TEXT_INPUT, 32)
+        Me.Label_Final2.Location = New System.Drawing.Point(10, 32)
         Me.Label_Final2.Name = "Label_Final2"
         Me.Label_Final2.Size = New System.Drawing.Size(249, 28)
         Me.Label_Final2.TabIndex = 561
@@ -709,7 +709,7 @@ Partial Class Audit
         Me.TextBox_Final.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.TextBox_Final.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox_Final.ForeColor = System.Drawing.Color.White
-        Me.TextBox_Final.Location = New System.Drawing.Point(iWAIT_TEXT_INPUT, 8)
+        Me.TextBox_Final.Location = New System.Drawing.Point(10, 8)
         Me.TextBox_Final.Multiline = True
         Me.TextBox_Final.Name = "TextBox_Final"
         Me.TextBox_Final.Size = New System.Drawing.Size(249, 24)
@@ -764,7 +764,7 @@ Partial Class Audit
         Me.Label_Note_DGM_A.BackColor = System.Drawing.Color.Transparent
         Me.Label_Note_DGM_A.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Underline), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label_Note_DGM_A.ForeColor = System.Drawing.Color.Black
-        Me.Label_Note_DGM_A.Location = New System.Drawing.Point(iWAIT_TEXT_INPUT, 63)
+        Me.Label_Note_DGM_A.Location = New System.Drawing.Point(10, 63)
         Me.Label_Note_DGM_A.Name = "Label_Note_DGM_A"
         Me.Label_Note_DGM_A.Size = New System.Drawing.Size(50, 17)
         Me.Label_Note_DGM_A.TabIndex = 133
@@ -901,7 +901,7 @@ Partial Class Audit
         Me.TextBox_Audit_By.Location = New System.Drawing.Point(167, 30)
         Me.TextBox_Audit_By.Multiline = True
         Me.TextBox_Audit_By.Name = "TextBox_Audit_By"
-        Me.TextBox_Audit_By.Size = New System.Drawing.Size(432, iAUTO_ACCEPT_DELAY)
+        Me.TextBox_Audit_By.Size = New System.Drawing.Size(432, 20)
         Me.TextBox_Audit_By.TabIndex = 1
         '
         'Label_By

@@ -46,7 +46,7 @@ Partial Class Audit
         Me.PictureBox_DGM1.Image = Global.WelteTra.My.Resources.Resources.Check_AliceBlue
         Me.PictureBox_DGM1.Location = New System.Drawing.Point(169, 26)
         Me.PictureBox_DGM1.Name = "PictureBox_DGM1"
-        Me.PictureBox_DGM1.Size = New System.Drawing.Size(iAUTO_ACCEPT_DELAY, 22)
+        Me.PictureBox_DGM1.Size = New System.Drawing.Size(20, 22)
         Me.PictureBox_DGM1.TabIndex = 1267
         Me.PictureBox_DGM1.TabStop = False
         Me.PictureBox_DGM1.Visible = False
@@ -152,7 +152,7 @@ Partial Class Audit
         Me.Label_Flow_Rate_Unit_1.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label_Flow_Rate_Unit_1.Location = New System.Drawing.Point(823, 49)
         Me.Label_Flow_Rate_Unit_1.Name = "Label_Flow_Rate_Unit_1"
-        Me.Label_Flow_Rate_Unit_1.Size = New System.Drawing.Size(47, iAUTO_ACCEPT_DELAY)
+        Me.Label_Flow_Rate_Unit_1.Size = New System.Drawing.Size(47, 20)
         Me.Label_Flow_Rate_Unit_1.TabIndex = 1277
         Me.Label_Flow_Rate_Unit_1.Text = "(LPM)"
         Me.Label_Flow_Rate_Unit_1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -693,7 +693,7 @@ Partial Class Audit
         Me.Label6.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label6.Location = New System.Drawing.Point(1, 1)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(76, iAUTO_ACCEPT_DELAY)
+        Me.Label6.Size = New System.Drawing.Size(76, 20)
         Me.Label6.TabIndex = 1275
         Me.Label6.Text = "Flow Rate"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -705,7 +705,7 @@ Partial Class Audit
         Me.Label_Flow_Rate_Min1.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label_Flow_Rate_Min1.Location = New System.Drawing.Point(30, 21)
         Me.Label_Flow_Rate_Min1.Name = "Label_Flow_Rate_Min1"
-        Me.Label_Flow_Rate_Min1.Size = New System.Drawing.Size(76, iAUTO_ACCEPT_DELAY)
+        Me.Label_Flow_Rate_Min1.Size = New System.Drawing.Size(76, 20)
         Me.Label_Flow_Rate_Min1.TabIndex = 1273
         Me.Label_Flow_Rate_Min1.Text = "0.0"
         Me.Label_Flow_Rate_Min1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -717,7 +717,7 @@ Partial Class Audit
         Me.Label_Flow_Rate_Unit1.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label_Flow_Rate_Unit1.Location = New System.Drawing.Point(68, 0)
         Me.Label_Flow_Rate_Unit1.Name = "Label_Flow_Rate_Unit1"
-        Me.Label_Flow_Rate_Unit1.Size = New System.Drawing.Size(54, iAUTO_ACCEPT_DELAY)
+        Me.Label_Flow_Rate_Unit1.Size = New System.Drawing.Size(54, 20)
         Me.Label_Flow_Rate_Unit1.TabIndex = 1274
         Me.Label_Flow_Rate_Unit1.Text = "(LPM)"
         Me.Label_Flow_Rate_Unit1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
