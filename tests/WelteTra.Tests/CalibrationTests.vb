@@ -160,6 +160,11 @@ Public Class CalibrationTests
                        Dim f As New Calibrations2
                        f.Show()
                        Assert.Equal("99", f.TextBox_Oven_Pwr_8.Text)
+                       ' a table field that is not a number stops the page with its message
+                       f.TextBox_Oven_Pwr_8.Text = ""
+                       Assert.Equal(1, Boxes_Closed(Sub() f.Button_Exit.PerformClick()))
+                       Assert.False(Gb_TX_Heaters)
+                       Assert.True(WaitFor(Function() Gi_Button_Delay = 0))
                        f.TextBox_Oven_Pwr_8.Text = "90"
                        f.Button_Save_Oven.PerformClick()
                        Assert.Equal(90, Gi_Oven_Pwr(8))
