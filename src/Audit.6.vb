@@ -438,7 +438,7 @@ Partial Public Class Audit
                 j = j + 1
 
                 'Rest of row
-                For i = 0 To iWAIT_TEXT_INPUT
+                For i = 0 To 10
                     sTemp2 = sTemp2 & s(r, i) & vbTab & ","
                 Next
 

@@ -196,9 +196,7 @@ Partial Public Class Audit
         Label_Diff1.Text = Get_CSV_Member(gs_Audit_File_Line(73), 8)
         ' Only the gamma line of a run is read past column 8.
         Label_DGM_Result1.Text = Get_CSV_Member(gs_Audit_File_Line(73), 9)
-        ' iWAIT_TEXT_INPUT is used here as column number 10 of the gamma line, not as a wait time.
-        ' Changing the constant moves which column is read for all three runs.
-        TextBox_Target_Flowrate1.Text = Get_CSV_Member(gs_Audit_File_Line(73), iWAIT_TEXT_INPUT)
+        TextBox_Target_Flowrate1.Text = Get_CSV_Member(gs_Audit_File_Line(73), 10)
 
         'WTM 2
         Label_1_B2.Text = Get_CSV_Member(gs_Audit_File_Line(79), 3)
@@ -228,7 +226,7 @@ Partial Public Class Audit
         Label_Gammar_Dif2.Text = Get_CSV_Member(gs_Audit_File_Line(82), 7)
         Label_Diff2.Text = Get_CSV_Member(gs_Audit_File_Line(82), 8)
         Label_DGM_Result2.Text = Get_CSV_Member(gs_Audit_File_Line(82), 9)
-        TextBox_Target_Flowrate2.Text = Get_CSV_Member(gs_Audit_File_Line(82), iWAIT_TEXT_INPUT)
+        TextBox_Target_Flowrate2.Text = Get_CSV_Member(gs_Audit_File_Line(82), 10)
 
         'WTM 3
         Label_1_B3.Text = Get_CSV_Member(gs_Audit_File_Line(88), 3)
@@ -258,7 +256,7 @@ Partial Public Class Audit
         Label_Gammar_Dif3.Text = Get_CSV_Member(gs_Audit_File_Line(91), 7)
         Label_Diff3.Text = Get_CSV_Member(gs_Audit_File_Line(91), 8)
         Label_DGM_Result3.Text = Get_CSV_Member(gs_Audit_File_Line(91), 9)
-        TextBox_Target_Flowrate3.Text = Get_CSV_Member(gs_Audit_File_Line(91), iWAIT_TEXT_INPUT)
+        TextBox_Target_Flowrate3.Text = Get_CSV_Member(gs_Audit_File_Line(91), 10)
 
         TextBox_Audit_Notes.Text = Extract_Audit_Notes(gs_Audit_File_Line(94))
 

@@ -255,7 +255,7 @@ Partial Public Class Audit
         Label_Gammar_Dif1.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 73), 7) '0.999629
         Label_Diff1.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 73), 8) '1171328374
         Label_DGM_Result1.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 73), 9) 'Pass Fail
-        TextBox_Target_Flowrate1.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 73), iWAIT_TEXT_INPUT) ''TB
+        TextBox_Target_Flowrate1.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 73), 10) ''TB
 
         '********************* Start the second 1-B2 section
         '89^,1_B2^,SN:1135^,1.0015^,99.65528^,99.6618270698363^,99.6664306443316^,10.11162358521^
@@ -300,7 +300,7 @@ Partial Public Class Audit
         'Row 77.60967^,  1_B2^,1.002636^,1171328374^"
         '(9) .. Label_DGM_Temp_1...
         Label_Calib_Gamma2.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 82), 3)
-        ' Row Temp + 82 = 91. The target flow rate is read from column iWAIT_TEXT_INPUT, as for
+        ' Row Temp + 82 = 91. The target flow rate is read from column 10, as for
         ' meter 1.
         Label_DGM_Gamma2.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 82), 4)
         Label_Audit1_Gamma2.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 82), 5)
@@ -308,7 +308,7 @@ Partial Public Class Audit
         Label_Gammar_Dif2.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 82), 7)
         Label_Diff2.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 82), 8)
         Label_DGM_Result2.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 82), 9) 'Pass Fail
-        TextBox_Target_Flowrate2.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 82), iWAIT_TEXT_INPUT) ''TB
+        TextBox_Target_Flowrate2.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 82), 10) ''TB
 
         '********************* Start the third 1-B3 section
         '****************************************************************
@@ -358,7 +358,7 @@ Partial Public Class Audit
         Label_Gammar_Dif3.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 91), 7)
         Label_Diff3.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 91), 8)
         Label_DGM_Result3.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 91), 9) 'Pass Fail
-        TextBox_Target_Flowrate3.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 91), iWAIT_TEXT_INPUT) ''TB
+        TextBox_Target_Flowrate3.Text = Get_CSV_Member(Gs_Audit_File_Line(Temp + 91), 10) ''TB
 
         'Row  Audit Notes Row 100	102	^,     Failure_Text(See 7A8^	))^ 
         TextBox_Audit_Notes.Text = Extract_Audit_Notes(Gs_Audit_File_Line(Temp + 94))

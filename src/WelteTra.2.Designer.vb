@@ -314,7 +314,7 @@ Partial Class WelteTra
         Me.Label_Oven_Filter_Current.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Label_Oven_Filter_Current.Location = New System.Drawing.Point(89, 37)
         Me.Label_Oven_Filter_Current.Name = "Label_Oven_Filter_Current"
-        Me.Label_Oven_Filter_Current.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 15)
+        Me.Label_Oven_Filter_Current.Size = New System.Drawing.Size(50, 15)
         Me.Label_Oven_Filter_Current.TabIndex = 675
         Me.Label_Oven_Filter_Current.Text = "120.3"
         Me.Label_Oven_Filter_Current.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -326,7 +326,7 @@ Partial Class WelteTra
         Me.Label_Probe_Current.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Label_Probe_Current.Location = New System.Drawing.Point(34, 37)
         Me.Label_Probe_Current.Name = "Label_Probe_Current"
-        Me.Label_Probe_Current.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 15)
+        Me.Label_Probe_Current.Size = New System.Drawing.Size(50, 15)
         Me.Label_Probe_Current.TabIndex = 673
         Me.Label_Probe_Current.Text = "120.3"
         Me.Label_Probe_Current.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -356,7 +356,7 @@ Partial Class WelteTra
         'Button_Debug2
         '
         Me.Button_Debug2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button_Debug2.Location = New System.Drawing.Point(11, iUPDATE_DELAY)
+        Me.Button_Debug2.Location = New System.Drawing.Point(11, 40)
         Me.Button_Debug2.Name = "Button_Debug2"
         Me.Button_Debug2.Size = New System.Drawing.Size(110, 27)
         Me.Button_Debug2.TabIndex = 829
@@ -441,14 +441,14 @@ Partial Class WelteTra
         Me.ProgressBar_Fast_ISO.Name = "ProgressBar_Fast_ISO"
         Me.ProgressBar_Fast_ISO.Size = New System.Drawing.Size(121, 2)
         Me.ProgressBar_Fast_ISO.TabIndex = 845
-        Me.ProgressBar_Fast_ISO.Value = FAST_RANGE_ERR_N_MANUAL_DEL_H
+        Me.ProgressBar_Fast_ISO.Value = 50
         '
         'Button_Debug_Auto_Flow
         '
         Me.Button_Debug_Auto_Flow.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button_Debug_Auto_Flow.Location = New System.Drawing.Point(164, -3)
         Me.Button_Debug_Auto_Flow.Name = "Button_Debug_Auto_Flow"
-        Me.Button_Debug_Auto_Flow.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Me.Button_Debug_Auto_Flow.Size = New System.Drawing.Size(50, 23)
         Me.Button_Debug_Auto_Flow.TabIndex = 845
         Me.Button_Debug_Auto_Flow.Text = "Debug"
         Me.Button_Debug_Auto_Flow.UseVisualStyleBackColor = True
@@ -475,7 +475,7 @@ Partial Class WelteTra
         Me.Button_Flow_Control_Adjust.ForeColor = System.Drawing.Color.SaddleBrown
         Me.Button_Flow_Control_Adjust.Location = New System.Drawing.Point(163, 20)
         Me.Button_Flow_Control_Adjust.Name = "Button_Flow_Control_Adjust"
-        Me.Button_Flow_Control_Adjust.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 80)
+        Me.Button_Flow_Control_Adjust.Size = New System.Drawing.Size(50, 80)
         Me.Button_Flow_Control_Adjust.TabIndex = 832
         Me.Button_Flow_Control_Adjust.Text = "Flow Control Adjust"
         Me.Button_Flow_Control_Adjust.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -521,7 +521,7 @@ Partial Class WelteTra
         Me.Label_Iso_Run.ForeColor = System.Drawing.Color.Yellow
         Me.Label_Iso_Run.Location = New System.Drawing.Point(106, 21)
         Me.Label_Iso_Run.Name = "Label_Iso_Run"
-        Me.Label_Iso_Run.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 20)
+        Me.Label_Iso_Run.Size = New System.Drawing.Size(50, 20)
         Me.Label_Iso_Run.TabIndex = 829
         Me.Label_Iso_Run.Text = "."
         Me.Label_Iso_Run.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -554,7 +554,7 @@ Partial Class WelteTra
         Me.Label_Iso_Current.ForeColor = System.Drawing.Color.Yellow
         Me.Label_Iso_Current.Location = New System.Drawing.Point(106, 68)
         Me.Label_Iso_Current.Name = "Label_Iso_Current"
-        Me.Label_Iso_Current.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 20)
+        Me.Label_Iso_Current.Size = New System.Drawing.Size(50, 20)
         Me.Label_Iso_Current.TabIndex = 828
         Me.Label_Iso_Current.Text = "."
         Me.Label_Iso_Current.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -565,7 +565,7 @@ Partial Class WelteTra
         Me.Label_Iso_Last.ForeColor = System.Drawing.Color.Yellow
         Me.Label_Iso_Last.Location = New System.Drawing.Point(106, 46)
         Me.Label_Iso_Last.Name = "Label_Iso_Last"
-        Me.Label_Iso_Last.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 20)
+        Me.Label_Iso_Last.Size = New System.Drawing.Size(50, 20)
         Me.Label_Iso_Last.TabIndex = 827
         Me.Label_Iso_Last.Text = "."
         Me.Label_Iso_Last.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -659,7 +659,7 @@ Partial Class WelteTra
         Me.Label_Vac_Unit.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label_Vac_Unit.Location = New System.Drawing.Point(583, 263)
         Me.Label_Vac_Unit.Name = "Label_Vac_Unit"
-        Me.Label_Vac_Unit.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 20)
+        Me.Label_Vac_Unit.Size = New System.Drawing.Size(50, 20)
         Me.Label_Vac_Unit.TabIndex = 642
         Me.Label_Vac_Unit.Text = "(Inch)"
         Me.Label_Vac_Unit.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -7,7 +7,7 @@ Partial Class WelteTra
         '
         'Label_Current_Port
         '
-        Label_Current_Port.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 33)
+        Label_Current_Port.Size = New System.Drawing.Size(50, 33)
         Label_Current_Port.TabIndex = 662
         Label_Current_Port.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -18,7 +18,7 @@ Partial Class WelteTra
         Label_Current_Point.ForeColor = System.Drawing.Color.SaddleBrown
         Label_Current_Point.Location = New System.Drawing.Point(167, 66)
         Label_Current_Point.Name = "Label_Current_Point"
-        Label_Current_Point.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 33)
+        Label_Current_Point.Size = New System.Drawing.Size(50, 33)
         Label_Current_Point.TabIndex = 663
         Label_Current_Point.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -53,7 +53,7 @@ Partial Class WelteTra
         Label_Next_Port.ForeColor = System.Drawing.Color.RoyalBlue
         Label_Next_Port.Location = New System.Drawing.Point(93, 99)
         Label_Next_Port.Name = "Label_Next_Port"
-        Label_Next_Port.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 33)
+        Label_Next_Port.Size = New System.Drawing.Size(50, 33)
         Label_Next_Port.TabIndex = 688
         Label_Next_Port.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -64,7 +64,7 @@ Partial Class WelteTra
         Label_Next_Point.ForeColor = System.Drawing.Color.RoyalBlue
         Label_Next_Point.Location = New System.Drawing.Point(167, 99)
         Label_Next_Point.Name = "Label_Next_Point"
-        Label_Next_Point.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 33)
+        Label_Next_Point.Size = New System.Drawing.Size(50, 33)
         Label_Next_Point.TabIndex = 689
         Label_Next_Point.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -901,7 +901,7 @@ Partial Class WelteTra
         Me.Label20.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label20.ForeColor = System.Drawing.Color.DarkGreen
         Me.Label20.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label20.Location = New System.Drawing.Point(700, iUPDATE_DELAY)
+        Me.Label20.Location = New System.Drawing.Point(700, 40)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(250, 59)
         Me.Label20.TabIndex = 694

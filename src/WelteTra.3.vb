@@ -237,7 +237,7 @@ Partial Public Class WelteTra
         Me.Panel_Pump_Cntl.Controls.Add(Me.RadioButton_ON)
         Me.Panel_Pump_Cntl.Location = New System.Drawing.Point(639, 411)
         Me.Panel_Pump_Cntl.Name = "Panel_Pump_Cntl"
-        Me.Panel_Pump_Cntl.Size = New System.Drawing.Size(63, FAST_RANGE_ERR_N_MANUAL_DEL_H)
+        Me.Panel_Pump_Cntl.Size = New System.Drawing.Size(63, 50)
         Me.Panel_Pump_Cntl.TabIndex = 683
         '
         'Label_Pump_OFF
@@ -481,7 +481,7 @@ Partial Public Class WelteTra
         Me.TrackBar_Bypass.Orientation = System.Windows.Forms.Orientation.Vertical
         Me.TrackBar_Bypass.Size = New System.Drawing.Size(45, 146)
         Me.TrackBar_Bypass.TabIndex = 608
-        Me.TrackBar_Bypass.TickFrequency = FAST_RANGE_ERR_N_MANUAL_DEL_H
+        Me.TrackBar_Bypass.TickFrequency = 50
         Me.TrackBar_Bypass.Value = 300
         '
         'Label_By_Pass
@@ -861,7 +861,7 @@ Partial Public Class WelteTra
         Me.Label_Current_Pt.ForeColor = System.Drawing.Color.Green
         Me.Label_Current_Pt.Location = New System.Drawing.Point(91, 135)
         Me.Label_Current_Pt.Name = "Label_Current_Pt"
-        Me.Label_Current_Pt.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 33)
+        Me.Label_Current_Pt.Size = New System.Drawing.Size(50, 33)
         Me.Label_Current_Pt.TabIndex = 712
         Me.Label_Current_Pt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -895,7 +895,7 @@ Partial Public Class WelteTra
         Me.Label_Current_Pt_Total.ForeColor = System.Drawing.Color.Green
         Me.Label_Current_Pt_Total.Location = New System.Drawing.Point(167, 135)
         Me.Label_Current_Pt_Total.Name = "Label_Current_Pt_Total"
-        Me.Label_Current_Pt_Total.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 33)
+        Me.Label_Current_Pt_Total.Size = New System.Drawing.Size(50, 33)
         Me.Label_Current_Pt_Total.TabIndex = 713
         Me.Label_Current_Pt_Total.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '

@@ -76,7 +76,7 @@ Partial Class WelteTra
         TextBox_Flow_Delay.ForeColor = System.Drawing.Color.DarkGreen
         TextBox_Flow_Delay.Location = New System.Drawing.Point(405, 57)
         TextBox_Flow_Delay.Name = "TextBox_Flow_Delay"
-        TextBox_Flow_Delay.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Flow_Delay.Size = New System.Drawing.Size(40, 23)
         TextBox_Flow_Delay.TabIndex = 666
         TextBox_Flow_Delay.Text = "10"
         TextBox_Flow_Delay.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -90,7 +90,7 @@ Partial Class WelteTra
         Label_Curr_Delta_H.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Label_Curr_Delta_H.Location = New System.Drawing.Point(218, 179)
         Label_Curr_Delta_H.Name = "Label_Curr_Delta_H"
-        Label_Curr_Delta_H.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Label_Curr_Delta_H.Size = New System.Drawing.Size(50, 23)
         Label_Curr_Delta_H.TabIndex = 692
         Label_Curr_Delta_H.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -103,7 +103,7 @@ Partial Class WelteTra
         Label_Curr_Delta_P.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Label_Curr_Delta_P.Location = New System.Drawing.Point(218, 152)
         Label_Curr_Delta_P.Name = "Label_Curr_Delta_P"
-        Label_Curr_Delta_P.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Label_Curr_Delta_P.Size = New System.Drawing.Size(50, 23)
         Label_Curr_Delta_P.TabIndex = 691
         Label_Curr_Delta_P.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -116,7 +116,7 @@ Partial Class WelteTra
         Label_Curr_Hi_Vac.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Label_Curr_Hi_Vac.Location = New System.Drawing.Point(218, 86)
         Label_Curr_Hi_Vac.Name = "Label_Curr_Hi_Vac"
-        Label_Curr_Hi_Vac.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Label_Curr_Hi_Vac.Size = New System.Drawing.Size(50, 23)
         Label_Curr_Hi_Vac.TabIndex = 690
         Label_Curr_Hi_Vac.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -129,7 +129,7 @@ Partial Class WelteTra
         Label_Curr_Flow_Tol.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Label_Curr_Flow_Tol.Location = New System.Drawing.Point(218, 56)
         Label_Curr_Flow_Tol.Name = "Label_Curr_Flow_Tol"
-        Label_Curr_Flow_Tol.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Label_Curr_Flow_Tol.Size = New System.Drawing.Size(50, 23)
         Label_Curr_Flow_Tol.TabIndex = 689
         Label_Curr_Flow_Tol.Text = "N/A"
         Label_Curr_Flow_Tol.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -209,7 +209,7 @@ Partial Class WelteTra
         TextBox_Vac_Hi.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         TextBox_Vac_Hi.Location = New System.Drawing.Point(284, 86)
         TextBox_Vac_Hi.Name = "TextBox_Vac_Hi"
-        TextBox_Vac_Hi.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Vac_Hi.Size = New System.Drawing.Size(40, 23)
         TextBox_Vac_Hi.TabIndex = 654
         TextBox_Vac_Hi.Text = "18"
         TextBox_Vac_Hi.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -360,7 +360,7 @@ Partial Class WelteTra
         TextBox_Delta_H_Reset.ForeColor = System.Drawing.Color.DarkViolet
         TextBox_Delta_H_Reset.Location = New System.Drawing.Point(466, 180)
         TextBox_Delta_H_Reset.Name = "TextBox_Delta_H_Reset"
-        TextBox_Delta_H_Reset.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Delta_H_Reset.Size = New System.Drawing.Size(40, 23)
         TextBox_Delta_H_Reset.TabIndex = 678
         TextBox_Delta_H_Reset.Text = "10"
         TextBox_Delta_H_Reset.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -384,7 +384,7 @@ Partial Class WelteTra
         TextBox_Delta_H_Delay.ForeColor = System.Drawing.Color.DarkGreen
         TextBox_Delta_H_Delay.Location = New System.Drawing.Point(406, 180)
         TextBox_Delta_H_Delay.Name = "TextBox_Delta_H_Delay"
-        TextBox_Delta_H_Delay.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Delta_H_Delay.Size = New System.Drawing.Size(40, 23)
         TextBox_Delta_H_Delay.TabIndex = 677
         TextBox_Delta_H_Delay.Text = "10"
         TextBox_Delta_H_Delay.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -440,7 +440,7 @@ Partial Class WelteTra
         TextBox_Vac_Delay.ForeColor = System.Drawing.Color.DarkGreen
         TextBox_Vac_Delay.Location = New System.Drawing.Point(406, 86)
         TextBox_Vac_Delay.Name = "TextBox_Vac_Delay"
-        TextBox_Vac_Delay.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Vac_Delay.Size = New System.Drawing.Size(40, 23)
         TextBox_Vac_Delay.TabIndex = 658
         TextBox_Vac_Delay.Text = "10"
         TextBox_Vac_Delay.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -451,7 +451,7 @@ Partial Class WelteTra
         TextBox_Delta_P_Reset.ForeColor = System.Drawing.Color.DarkViolet
         TextBox_Delta_P_Reset.Location = New System.Drawing.Point(466, 153)
         TextBox_Delta_P_Reset.Name = "TextBox_Delta_P_Reset"
-        TextBox_Delta_P_Reset.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Delta_P_Reset.Size = New System.Drawing.Size(40, 23)
         TextBox_Delta_P_Reset.TabIndex = 672
         TextBox_Delta_P_Reset.Text = "10"
         TextBox_Delta_P_Reset.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -462,7 +462,7 @@ Partial Class WelteTra
         TextBox_Vac_Reset.ForeColor = System.Drawing.Color.DarkViolet
         TextBox_Vac_Reset.Location = New System.Drawing.Point(466, 86)
         TextBox_Vac_Reset.Name = "TextBox_Vac_Reset"
-        TextBox_Vac_Reset.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Vac_Reset.Size = New System.Drawing.Size(40, 23)
         TextBox_Vac_Reset.TabIndex = 659
         TextBox_Vac_Reset.Text = "10"
         TextBox_Vac_Reset.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -473,7 +473,7 @@ Partial Class WelteTra
         TextBox_Delta_P_Delay.ForeColor = System.Drawing.Color.DarkGreen
         TextBox_Delta_P_Delay.Location = New System.Drawing.Point(406, 153)
         TextBox_Delta_P_Delay.Name = "TextBox_Delta_P_Delay"
-        TextBox_Delta_P_Delay.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Delta_P_Delay.Size = New System.Drawing.Size(40, 23)
         TextBox_Delta_P_Delay.TabIndex = 671
         TextBox_Delta_P_Delay.Text = "10"
         TextBox_Delta_P_Delay.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -517,7 +517,7 @@ Partial Class WelteTra
         TextBox_Flow_Tol.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         TextBox_Flow_Tol.Location = New System.Drawing.Point(283, 57)
         TextBox_Flow_Tol.Name = "TextBox_Flow_Tol"
-        TextBox_Flow_Tol.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Flow_Tol.Size = New System.Drawing.Size(40, 23)
         TextBox_Flow_Tol.TabIndex = 661
         TextBox_Flow_Tol.Text = "10"
         TextBox_Flow_Tol.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -528,7 +528,7 @@ Partial Class WelteTra
         TextBox_Flow_Reset.ForeColor = System.Drawing.Color.DarkViolet
         TextBox_Flow_Reset.Location = New System.Drawing.Point(465, 57)
         TextBox_Flow_Reset.Name = "TextBox_Flow_Reset"
-        TextBox_Flow_Reset.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Flow_Reset.Size = New System.Drawing.Size(40, 23)
         TextBox_Flow_Reset.TabIndex = 667
         TextBox_Flow_Reset.Text = "10"
         TextBox_Flow_Reset.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -549,7 +549,7 @@ Partial Class WelteTra
         '
         RadioButton_AL_Disabled.AutoSize = True
         RadioButton_AL_Disabled.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        RadioButton_AL_Disabled.Location = New System.Drawing.Point(12, FAST_RANGE_ERR_N_MANUAL_DEL_H)
+        RadioButton_AL_Disabled.Location = New System.Drawing.Point(12, 50)
         RadioButton_AL_Disabled.Name = "RadioButton_AL_Disabled"
         RadioButton_AL_Disabled.Size = New System.Drawing.Size(87, 24)
         RadioButton_AL_Disabled.TabIndex = 686
@@ -685,7 +685,7 @@ Partial Class WelteTra
         TextBox1.ForeColor = System.Drawing.Color.DarkGreen
         TextBox1.Location = New System.Drawing.Point(408, 230)
         TextBox1.Name = "TextBox1"
-        TextBox1.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox1.Size = New System.Drawing.Size(40, 23)
         TextBox1.TabIndex = 702
         TextBox1.Text = "0"
         TextBox1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -699,7 +699,7 @@ Partial Class WelteTra
         Label_Water_Detected.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Label_Water_Detected.Location = New System.Drawing.Point(218, 231)
         Label_Water_Detected.Name = "Label_Water_Detected"
-        Label_Water_Detected.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Label_Water_Detected.Size = New System.Drawing.Size(50, 23)
         Label_Water_Detected.TabIndex = 701
         Label_Water_Detected.Text = "False"
         Label_Water_Detected.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -713,7 +713,7 @@ Partial Class WelteTra
         Label_Curr_TC_Console_Internal.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Label_Curr_TC_Console_Internal.Location = New System.Drawing.Point(218, 203)
         Label_Curr_TC_Console_Internal.Name = "Label_Curr_TC_Console_Internal"
-        Label_Curr_TC_Console_Internal.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Label_Curr_TC_Console_Internal.Size = New System.Drawing.Size(50, 23)
         Label_Curr_TC_Console_Internal.TabIndex = 700
         Label_Curr_TC_Console_Internal.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -726,7 +726,7 @@ Partial Class WelteTra
         Label_Curr_TC_DGM.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Label_Curr_TC_DGM.Location = New System.Drawing.Point(218, 176)
         Label_Curr_TC_DGM.Name = "Label_Curr_TC_DGM"
-        Label_Curr_TC_DGM.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Label_Curr_TC_DGM.Size = New System.Drawing.Size(50, 23)
         Label_Curr_TC_DGM.TabIndex = 699
         Label_Curr_TC_DGM.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -739,7 +739,7 @@ Partial Class WelteTra
         Label_Curr_TC_Sample_Line.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Label_Curr_TC_Sample_Line.Location = New System.Drawing.Point(218, 146)
         Label_Curr_TC_Sample_Line.Name = "Label_Curr_TC_Sample_Line"
-        Label_Curr_TC_Sample_Line.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Label_Curr_TC_Sample_Line.Size = New System.Drawing.Size(50, 23)
         Label_Curr_TC_Sample_Line.TabIndex = 698
         Label_Curr_TC_Sample_Line.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -752,7 +752,7 @@ Partial Class WelteTra
         Label_Curr_TC_Impinger.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Label_Curr_TC_Impinger.Location = New System.Drawing.Point(218, 118)
         Label_Curr_TC_Impinger.Name = "Label_Curr_TC_Impinger"
-        Label_Curr_TC_Impinger.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Label_Curr_TC_Impinger.Size = New System.Drawing.Size(50, 23)
         Label_Curr_TC_Impinger.TabIndex = 697
         Label_Curr_TC_Impinger.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -765,7 +765,7 @@ Partial Class WelteTra
         Label_Curr_TC_Filter.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Label_Curr_TC_Filter.Location = New System.Drawing.Point(218, 90)
         Label_Curr_TC_Filter.Name = "Label_Curr_TC_Filter"
-        Label_Curr_TC_Filter.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Label_Curr_TC_Filter.Size = New System.Drawing.Size(50, 23)
         Label_Curr_TC_Filter.TabIndex = 696
         Label_Curr_TC_Filter.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -778,7 +778,7 @@ Partial Class WelteTra
         Label_Curr_TC_Oven.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Label_Curr_TC_Oven.Location = New System.Drawing.Point(218, 64)
         Label_Curr_TC_Oven.Name = "Label_Curr_TC_Oven"
-        Label_Curr_TC_Oven.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Label_Curr_TC_Oven.Size = New System.Drawing.Size(50, 23)
         Label_Curr_TC_Oven.TabIndex = 695
         Label_Curr_TC_Oven.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -791,7 +791,7 @@ Partial Class WelteTra
         Label_Curr_TC_Probe.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Label_Curr_TC_Probe.Location = New System.Drawing.Point(218, 36)
         Label_Curr_TC_Probe.Name = "Label_Curr_TC_Probe"
-        Label_Curr_TC_Probe.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Label_Curr_TC_Probe.Size = New System.Drawing.Size(50, 23)
         Label_Curr_TC_Probe.TabIndex = 694
         Label_Curr_TC_Probe.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -804,7 +804,7 @@ Partial Class WelteTra
         Label_Curr_TC_Stack.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Label_Curr_TC_Stack.Location = New System.Drawing.Point(218, 8)
         Label_Curr_TC_Stack.Name = "Label_Curr_TC_Stack"
-        Label_Curr_TC_Stack.Size = New System.Drawing.Size(FAST_RANGE_ERR_N_MANUAL_DEL_H, 23)
+        Label_Curr_TC_Stack.Size = New System.Drawing.Size(50, 23)
         Label_Curr_TC_Stack.TabIndex = 693
         Label_Curr_TC_Stack.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -826,7 +826,7 @@ Partial Class WelteTra
         TextBox_Returned_Reset.ForeColor = System.Drawing.Color.DarkViolet
         TextBox_Returned_Reset.Location = New System.Drawing.Point(468, 230)
         TextBox_Returned_Reset.Name = "TextBox_Returned_Reset"
-        TextBox_Returned_Reset.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Returned_Reset.Size = New System.Drawing.Size(40, 23)
         TextBox_Returned_Reset.TabIndex = 585
         TextBox_Returned_Reset.Text = "0"
         TextBox_Returned_Reset.TextAlign = System.Windows.Forms.HorizontalAlignment.Right

@@ -9,7 +9,7 @@ Partial Class WelteTra
         '
         TextBox_Probe_Delay.Location = New System.Drawing.Point(408, 36)
         TextBox_Probe_Delay.Name = "TextBox_Probe_Delay"
-        TextBox_Probe_Delay.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Probe_Delay.Size = New System.Drawing.Size(40, 23)
         TextBox_Probe_Delay.TabIndex = 609
         TextBox_Probe_Delay.Text = "10"
         TextBox_Probe_Delay.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -81,7 +81,7 @@ Partial Class WelteTra
         TextBox_Hotbox_Delay.ForeColor = System.Drawing.Color.DarkGreen
         TextBox_Hotbox_Delay.Location = New System.Drawing.Point(408, 63)
         TextBox_Hotbox_Delay.Name = "TextBox_Hotbox_Delay"
-        TextBox_Hotbox_Delay.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Hotbox_Delay.Size = New System.Drawing.Size(40, 23)
         TextBox_Hotbox_Delay.TabIndex = 603
         TextBox_Hotbox_Delay.Text = "60"
         TextBox_Hotbox_Delay.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -92,7 +92,7 @@ Partial Class WelteTra
         TextBox_Stack_Delay.ForeColor = System.Drawing.Color.DarkGreen
         TextBox_Stack_Delay.Location = New System.Drawing.Point(408, 8)
         TextBox_Stack_Delay.Name = "TextBox_Stack_Delay"
-        TextBox_Stack_Delay.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Stack_Delay.Size = New System.Drawing.Size(40, 23)
         TextBox_Stack_Delay.TabIndex = 605
         TextBox_Stack_Delay.Text = "10"
         TextBox_Stack_Delay.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -103,7 +103,7 @@ Partial Class WelteTra
         TextBox_Stack_Reset.ForeColor = System.Drawing.Color.DarkViolet
         TextBox_Stack_Reset.Location = New System.Drawing.Point(468, 8)
         TextBox_Stack_Reset.Name = "TextBox_Stack_Reset"
-        TextBox_Stack_Reset.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Stack_Reset.Size = New System.Drawing.Size(40, 23)
         TextBox_Stack_Reset.TabIndex = 608
         TextBox_Stack_Reset.Text = "10"
         TextBox_Stack_Reset.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -114,7 +114,7 @@ Partial Class WelteTra
         TextBox_Probe_Reset.ForeColor = System.Drawing.Color.DarkViolet
         TextBox_Probe_Reset.Location = New System.Drawing.Point(468, 36)
         TextBox_Probe_Reset.Name = "TextBox_Probe_Reset"
-        TextBox_Probe_Reset.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Probe_Reset.Size = New System.Drawing.Size(40, 23)
         TextBox_Probe_Reset.TabIndex = 610
         TextBox_Probe_Reset.Text = "10"
         TextBox_Probe_Reset.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -125,7 +125,7 @@ Partial Class WelteTra
         TextBox_Hotbox_Reset.ForeColor = System.Drawing.Color.DarkViolet
         TextBox_Hotbox_Reset.Location = New System.Drawing.Point(468, 64)
         TextBox_Hotbox_Reset.Name = "TextBox_Hotbox_Reset"
-        TextBox_Hotbox_Reset.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Hotbox_Reset.Size = New System.Drawing.Size(40, 23)
         TextBox_Hotbox_Reset.TabIndex = 613
         TextBox_Hotbox_Reset.Text = "10"
         TextBox_Hotbox_Reset.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -136,7 +136,7 @@ Partial Class WelteTra
         TextBox_Filter_Delay.ForeColor = System.Drawing.Color.DarkGreen
         TextBox_Filter_Delay.Location = New System.Drawing.Point(408, 90)
         TextBox_Filter_Delay.Name = "TextBox_Filter_Delay"
-        TextBox_Filter_Delay.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Filter_Delay.Size = New System.Drawing.Size(40, 23)
         TextBox_Filter_Delay.TabIndex = 614
         TextBox_Filter_Delay.Text = "10"
         TextBox_Filter_Delay.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -147,7 +147,7 @@ Partial Class WelteTra
         TextBox_Filter_Reset.ForeColor = System.Drawing.Color.DarkViolet
         TextBox_Filter_Reset.Location = New System.Drawing.Point(468, 90)
         TextBox_Filter_Reset.Name = "TextBox_Filter_Reset"
-        TextBox_Filter_Reset.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Filter_Reset.Size = New System.Drawing.Size(40, 23)
         TextBox_Filter_Reset.TabIndex = 615
         TextBox_Filter_Reset.Text = "10"
         TextBox_Filter_Reset.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -202,7 +202,7 @@ Partial Class WelteTra
         TextBox_Impinger_Delay.ForeColor = System.Drawing.Color.DarkGreen
         TextBox_Impinger_Delay.Location = New System.Drawing.Point(408, 118)
         TextBox_Impinger_Delay.Name = "TextBox_Impinger_Delay"
-        TextBox_Impinger_Delay.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Impinger_Delay.Size = New System.Drawing.Size(40, 23)
         TextBox_Impinger_Delay.TabIndex = 621
         TextBox_Impinger_Delay.Text = "10"
         TextBox_Impinger_Delay.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -213,7 +213,7 @@ Partial Class WelteTra
         TextBox_Impinger_Reset.ForeColor = System.Drawing.Color.DarkViolet
         TextBox_Impinger_Reset.Location = New System.Drawing.Point(468, 118)
         TextBox_Impinger_Reset.Name = "TextBox_Impinger_Reset"
-        TextBox_Impinger_Reset.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Impinger_Reset.Size = New System.Drawing.Size(40, 23)
         TextBox_Impinger_Reset.TabIndex = 622
         TextBox_Impinger_Reset.Text = "10"
         TextBox_Impinger_Reset.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -224,7 +224,7 @@ Partial Class WelteTra
         TextBox_Hotbox_Lo.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_Hotbox_Lo.Location = New System.Drawing.Point(287, 63)
         TextBox_Hotbox_Lo.Name = "TextBox_Hotbox_Lo"
-        TextBox_Hotbox_Lo.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Hotbox_Lo.Size = New System.Drawing.Size(40, 23)
         TextBox_Hotbox_Lo.TabIndex = 632
         TextBox_Hotbox_Lo.Text = "60"
         TextBox_Hotbox_Lo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -235,7 +235,7 @@ Partial Class WelteTra
         TextBox_Stack_Lo.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_Stack_Lo.Location = New System.Drawing.Point(287, 8)
         TextBox_Stack_Lo.Name = "TextBox_Stack_Lo"
-        TextBox_Stack_Lo.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Stack_Lo.Size = New System.Drawing.Size(40, 23)
         TextBox_Stack_Lo.TabIndex = 633
         TextBox_Stack_Lo.Text = "10"
         TextBox_Stack_Lo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -246,7 +246,7 @@ Partial Class WelteTra
         TextBox_Stack_Hi.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_Stack_Hi.Location = New System.Drawing.Point(347, 8)
         TextBox_Stack_Hi.Name = "TextBox_Stack_Hi"
-        TextBox_Stack_Hi.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Stack_Hi.Size = New System.Drawing.Size(40, 23)
         TextBox_Stack_Hi.TabIndex = 634
         TextBox_Stack_Hi.Text = "10"
         TextBox_Stack_Hi.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -257,7 +257,7 @@ Partial Class WelteTra
         TextBox_Probe_Lo.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_Probe_Lo.Location = New System.Drawing.Point(287, 36)
         TextBox_Probe_Lo.Name = "TextBox_Probe_Lo"
-        TextBox_Probe_Lo.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Probe_Lo.Size = New System.Drawing.Size(40, 23)
         TextBox_Probe_Lo.TabIndex = 635
         TextBox_Probe_Lo.Text = "10"
         TextBox_Probe_Lo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -268,7 +268,7 @@ Partial Class WelteTra
         TextBox_Probe_Hi.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_Probe_Hi.Location = New System.Drawing.Point(347, 36)
         TextBox_Probe_Hi.Name = "TextBox_Probe_Hi"
-        TextBox_Probe_Hi.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Probe_Hi.Size = New System.Drawing.Size(40, 23)
         TextBox_Probe_Hi.TabIndex = 636
         TextBox_Probe_Hi.Text = "10"
         TextBox_Probe_Hi.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -279,7 +279,7 @@ Partial Class WelteTra
         TextBox_Hotbox_Hi.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_Hotbox_Hi.Location = New System.Drawing.Point(347, 64)
         TextBox_Hotbox_Hi.Name = "TextBox_Hotbox_Hi"
-        TextBox_Hotbox_Hi.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Hotbox_Hi.Size = New System.Drawing.Size(40, 23)
         TextBox_Hotbox_Hi.TabIndex = 637
         TextBox_Hotbox_Hi.Text = "10"
         TextBox_Hotbox_Hi.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -290,7 +290,7 @@ Partial Class WelteTra
         TextBox_Filter_Lo.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_Filter_Lo.Location = New System.Drawing.Point(287, 90)
         TextBox_Filter_Lo.Name = "TextBox_Filter_Lo"
-        TextBox_Filter_Lo.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Filter_Lo.Size = New System.Drawing.Size(40, 23)
         TextBox_Filter_Lo.TabIndex = 638
         TextBox_Filter_Lo.Text = "10"
         TextBox_Filter_Lo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -301,7 +301,7 @@ Partial Class WelteTra
         TextBox_Filter_Hi.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_Filter_Hi.Location = New System.Drawing.Point(347, 90)
         TextBox_Filter_Hi.Name = "TextBox_Filter_Hi"
-        TextBox_Filter_Hi.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Filter_Hi.Size = New System.Drawing.Size(40, 23)
         TextBox_Filter_Hi.TabIndex = 639
         TextBox_Filter_Hi.Text = "10"
         TextBox_Filter_Hi.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -312,7 +312,7 @@ Partial Class WelteTra
         TextBox_Impinger_Lo.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_Impinger_Lo.Location = New System.Drawing.Point(287, 118)
         TextBox_Impinger_Lo.Name = "TextBox_Impinger_Lo"
-        TextBox_Impinger_Lo.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Impinger_Lo.Size = New System.Drawing.Size(40, 23)
         TextBox_Impinger_Lo.TabIndex = 641
         TextBox_Impinger_Lo.Text = "10"
         TextBox_Impinger_Lo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -323,7 +323,7 @@ Partial Class WelteTra
         TextBox_Impinger_Hi.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_Impinger_Hi.Location = New System.Drawing.Point(347, 118)
         TextBox_Impinger_Hi.Name = "TextBox_Impinger_Hi"
-        TextBox_Impinger_Hi.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Impinger_Hi.Size = New System.Drawing.Size(40, 23)
         TextBox_Impinger_Hi.TabIndex = 642
         TextBox_Impinger_Hi.Text = "68"
         TextBox_Impinger_Hi.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -365,7 +365,7 @@ Partial Class WelteTra
         TextBox_Internal_Hi.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_Internal_Hi.Location = New System.Drawing.Point(347, 203)
         TextBox_Internal_Hi.Name = "TextBox_Internal_Hi"
-        TextBox_Internal_Hi.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Internal_Hi.Size = New System.Drawing.Size(40, 23)
         TextBox_Internal_Hi.TabIndex = 647
         TextBox_Internal_Hi.Text = "130"
         TextBox_Internal_Hi.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -376,7 +376,7 @@ Partial Class WelteTra
         TextBox_DGM_Delay.ForeColor = System.Drawing.Color.DarkGreen
         TextBox_DGM_Delay.Location = New System.Drawing.Point(408, 174)
         TextBox_DGM_Delay.Name = "TextBox_DGM_Delay"
-        TextBox_DGM_Delay.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_DGM_Delay.Size = New System.Drawing.Size(40, 23)
         TextBox_DGM_Delay.TabIndex = 620
         TextBox_DGM_Delay.Text = "60"
         TextBox_DGM_Delay.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -387,7 +387,7 @@ Partial Class WelteTra
         TextBox_Internal_Lo.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_Internal_Lo.Location = New System.Drawing.Point(287, 203)
         TextBox_Internal_Lo.Name = "TextBox_Internal_Lo"
-        TextBox_Internal_Lo.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Internal_Lo.Size = New System.Drawing.Size(40, 23)
         TextBox_Internal_Lo.TabIndex = 646
         TextBox_Internal_Lo.Text = "75"
         TextBox_Internal_Lo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -398,7 +398,7 @@ Partial Class WelteTra
         TextBox_SampleLine_Delay.ForeColor = System.Drawing.Color.DarkGreen
         TextBox_SampleLine_Delay.Location = New System.Drawing.Point(408, 146)
         TextBox_SampleLine_Delay.Name = "TextBox_SampleLine_Delay"
-        TextBox_SampleLine_Delay.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_SampleLine_Delay.Size = New System.Drawing.Size(40, 23)
         TextBox_SampleLine_Delay.TabIndex = 623
         TextBox_SampleLine_Delay.Text = "10"
         TextBox_SampleLine_Delay.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -409,7 +409,7 @@ Partial Class WelteTra
         TextBox_DGM_Hi.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_DGM_Hi.Location = New System.Drawing.Point(347, 176)
         TextBox_DGM_Hi.Name = "TextBox_DGM_Hi"
-        TextBox_DGM_Hi.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_DGM_Hi.Size = New System.Drawing.Size(40, 23)
         TextBox_DGM_Hi.TabIndex = 645
         TextBox_DGM_Hi.Text = "10"
         TextBox_DGM_Hi.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -420,7 +420,7 @@ Partial Class WelteTra
         TextBox_SampleLine_Reset.ForeColor = System.Drawing.Color.DarkViolet
         TextBox_SampleLine_Reset.Location = New System.Drawing.Point(468, 146)
         TextBox_SampleLine_Reset.Name = "TextBox_SampleLine_Reset"
-        TextBox_SampleLine_Reset.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_SampleLine_Reset.Size = New System.Drawing.Size(40, 23)
         TextBox_SampleLine_Reset.TabIndex = 624
         TextBox_SampleLine_Reset.Text = "10"
         TextBox_SampleLine_Reset.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -431,7 +431,7 @@ Partial Class WelteTra
         TextBox_SampleLine_Hi.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_SampleLine_Hi.Location = New System.Drawing.Point(347, 146)
         TextBox_SampleLine_Hi.Name = "TextBox_SampleLine_Hi"
-        TextBox_SampleLine_Hi.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_SampleLine_Hi.Size = New System.Drawing.Size(40, 23)
         TextBox_SampleLine_Hi.TabIndex = 644
         TextBox_SampleLine_Hi.Text = "10"
         TextBox_SampleLine_Hi.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -442,7 +442,7 @@ Partial Class WelteTra
         TextBox_DGM_Reset.ForeColor = System.Drawing.Color.DarkViolet
         TextBox_DGM_Reset.Location = New System.Drawing.Point(468, 176)
         TextBox_DGM_Reset.Name = "TextBox_DGM_Reset"
-        TextBox_DGM_Reset.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_DGM_Reset.Size = New System.Drawing.Size(40, 23)
         TextBox_DGM_Reset.TabIndex = 625
         TextBox_DGM_Reset.Text = "10"
         TextBox_DGM_Reset.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -453,7 +453,7 @@ Partial Class WelteTra
         TextBox_SampleLine_Lo.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_SampleLine_Lo.Location = New System.Drawing.Point(287, 146)
         TextBox_SampleLine_Lo.Name = "TextBox_SampleLine_Lo"
-        TextBox_SampleLine_Lo.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_SampleLine_Lo.Size = New System.Drawing.Size(40, 23)
         TextBox_SampleLine_Lo.TabIndex = 643
         TextBox_SampleLine_Lo.Text = "10"
         TextBox_SampleLine_Lo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -464,7 +464,7 @@ Partial Class WelteTra
         TextBox_Internal_Delay.ForeColor = System.Drawing.Color.DarkGreen
         TextBox_Internal_Delay.Location = New System.Drawing.Point(408, 203)
         TextBox_Internal_Delay.Name = "TextBox_Internal_Delay"
-        TextBox_Internal_Delay.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Internal_Delay.Size = New System.Drawing.Size(40, 23)
         TextBox_Internal_Delay.TabIndex = 626
         TextBox_Internal_Delay.Text = "10"
         TextBox_Internal_Delay.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -475,7 +475,7 @@ Partial Class WelteTra
         TextBox_DGM_Lo.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         TextBox_DGM_Lo.Location = New System.Drawing.Point(287, 174)
         TextBox_DGM_Lo.Name = "TextBox_DGM_Lo"
-        TextBox_DGM_Lo.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_DGM_Lo.Size = New System.Drawing.Size(40, 23)
         TextBox_DGM_Lo.TabIndex = 640
         TextBox_DGM_Lo.Text = "60"
         TextBox_DGM_Lo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -486,7 +486,7 @@ Partial Class WelteTra
         TextBox_Internal_Reset.ForeColor = System.Drawing.Color.DarkViolet
         TextBox_Internal_Reset.Location = New System.Drawing.Point(468, 203)
         TextBox_Internal_Reset.Name = "TextBox_Internal_Reset"
-        TextBox_Internal_Reset.Size = New System.Drawing.Size(iUPDATE_DELAY, 23)
+        TextBox_Internal_Reset.Size = New System.Drawing.Size(40, 23)
         TextBox_Internal_Reset.TabIndex = 627
         TextBox_Internal_Reset.Text = "10"
         TextBox_Internal_Reset.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -531,7 +531,7 @@ Partial Class WelteTra
         AlarmInfo.ForeColor = System.Drawing.Color.Black
         AlarmInfo.Location = New System.Drawing.Point(280, -8)
         AlarmInfo.Name = "AlarmInfo"
-        AlarmInfo.Size = New System.Drawing.Size(146, iUPDATE_DELAY)
+        AlarmInfo.Size = New System.Drawing.Size(146, 40)
         AlarmInfo.TabIndex = 652
         AlarmInfo.Text = "Alarm Actions"
         AlarmInfo.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

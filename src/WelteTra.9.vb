@@ -485,7 +485,7 @@ Partial Public Class WelteTra
         s_Valves &= " B"
 
 
-        If Not Gi_PWM_Bypass = Gi_Inbound_RW(iUPDATE_DELAY) Then
+        If Not Gi_PWM_Bypass = Gi_Inbound_RW(IB_VAL_BYPASS) Then
             but_is_diff = True
         End If
 
