@@ -372,4 +372,114 @@ Public Class SetupScreensTests
                 dh.Dispose()
             End Sub)
     End Sub
+
+    ''' <summary>
+    ''' A profile without a unit type opens as English; accepted as English, nothing is converted.
+    ''' </summary>
+    <Fact>
+    Public Sub JobInfoWithoutAUnitTypeKeepsEnglishValues()
+        Job(Sub()
+                Gs_Run_Profile(3) = "" : Gs_Run_Profile(13) = "62" : Gs_Run_Profile(77) = "212"
+                Dim ji As New Job_Info
+                ji.Show()
+                Gs_Run_Profile(3) = "E"
+                ji.ConvertValues()
+                Assert.Equal({"62", "212"}, {Gs_Run_Profile(13), Gs_Run_Profile(77)})
+                ji.Dispose()
+            End Sub)
+    End Sub
+
+    ''' <summary>A nozzle diameter typed on the K factor screen is the one Accept keeps.</summary>
+    <Fact>
+    Public Sub KFactorAcceptKeepsTheTypedNozzleDiameter()
+        Job(Sub()
+                Dim sSettings As String = Directory.GetFiles(".", "*_Config.txt")(0)
+                Dim aSettings As Byte() = File.ReadAllBytes(sSettings)
+                Try
+                    Gi_Console_Mode = 1 : Gb_English_Unit = True : Gs_Run_Profile(88) = "0.25" : Gs_Run_Profile(92) = "1.9"
+                    Dim kf As New K_Factor_Cal
+                    kf.Show()
+                    kf.TextBox_DN.Text = "0.3125"
+                    Assert.True(WaitFor(Function() kf.Button_Accept.Enabled And kf.Label_K.Text <> ""))
+                    kf.Button_Accept.PerformClick()
+                    Assert.Equal("0.3125", Gs_Run_Profile(88))
+                    Assert.Equal(0.3125, CDbl(Gf_Nozzle_Size_Selected), 4)
+                Finally
+                    File.WriteAllBytes(sSettings, aSettings)
+                End Try
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' In English units the label copies the calculated nozzle size as shown; a fraction the user
+    ''' declines to convert stays, and the question comes once.
+    ''' </summary>
+    <Fact>
+    Public Sub NozzleSizeKeepsEnglishSizesAsGiven()
+        Job(Sub()
+                Gi_Console_Mode = 1 : Gb_English_Unit = True
+                Dim nz As New Nozzle_Size
+                nz.Show()
+                nz.Label_Cal_Nozzle.Text = "0.2249"
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(nz.Label14, {EventArgs.Empty})
+                Assert.Equal("0.2249", nz.TextBox_Selected_Nozzle_Size.Text)
+
+                Dim iAsked As Integer = 0
+                Dim tm As New Timer With {.Interval = 100}
+                AddHandler tm.Tick, Sub()
+                                        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                            iAsked += 1
+                                            f.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "No").PerformClick()
+                                        Next
+                                    End Sub
+                tm.Start()
+                nz.TextBox_Selected_Nozzle_Size.Text = "1/4"
+                WaitFor(Function() False, 4000)
+                tm.Dispose()
+                Assert.Equal(1, iAsked)
+                Assert.Equal("1/4", nz.TextBox_Selected_Nozzle_Size.Text)
+                nz.Dispose()
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' 201a nozzle in metric: the Delta H target shows in mm, and the selected nozzle at its own
+    ''' nozzle velocity is about 100 % isokinetic.
+    ''' </summary>
+    <Fact>
+    Public Sub Nozzle201aMetricTargetAndIsokinetic()
+        Job(Sub()
+                Gb_English_Unit = False
+                For Each p In {({3, "M"}), ({157, "0.75"}), ({144, "13.76"}), ({77, "121"}), ({148, "32"}), ({149, "760"}), ({141, "760"}),
+                               ({86, "0.1"}), ({76, "0.84"}), ({146, "1.9"}), ({88, "6"})}
+                    Gs_Run_Profile(p(0)) = p(1)
+                Next
+                Dim nz As New Nozzle_Size_201a
+                nz.Show()
+                Assert.Equal(Format4One(Conv_in2mm(1.9)), nz.TextBox_Delta_H_Target.Text)
+                Assert.True(WaitFor(Function() nz.TextBox_ISO.Text <> "" And nz.TextBox_Nozzle_Vel.Text <> ""))
+                WaitFor(Function() False, 1000)
+                Assert.InRange(Val(nz.TextBox_ISO.Text), 95.0, 105.0)
+                nz.Dispose()
+            End Sub)
+    End Sub
+
+    ''' <summary>A saved stack pressure reopened with a negative gauge pressure shows Ps = Pbar + Pg / 13.6.</summary>
+    <Fact>
+    Public Sub StackPressureReopensANegativeGaugeResult()
+        Job(Sub()
+                Dim aOld = {Gd_Stack_Static_Baro_inches, Gd_Stack_Static_Baro_mm, Gd_Stack_Static_Del_P_mm}
+                Try
+                    Gb_English_Unit = False : Gb_New_Static_Stack_Pressure = False
+                    Gd_Stack_Static_Baro_inches = 29.92 : Gd_Stack_Static_Baro_mm = 760 : Gd_Stack_Static_Del_P_mm = -13.6
+                    Gs_Run_Profile(141) = "760" : Gs_Run_Profile(142) = "-13.6"
+                    Dim sp As New Stack_Pressure
+                    sp.Show()
+                    Assert.Equal({"759.0", "759.0"}, {sp.Label_PS_mm.Text, Gs_Run_Profile(149)})
+                    sp.Dispose()
+                Finally
+                    Gd_Stack_Static_Baro_inches = aOld(0) : Gd_Stack_Static_Baro_mm = aOld(1) : Gd_Stack_Static_Del_P_mm = aOld(2)
+                End Try
+            End Sub)
+    End Sub
 End Class
