@@ -255,4 +255,23 @@ Public Class ConfigAndScreensTests
         oServer.Stop()
         File.Delete(sHex)
     End Sub
+    ''' <summary>
+    ''' Flow control on the console stand-in: a manual value of two decimals is sent as the console
+    ''' takes it, and the screen shows it as the console echoes it back.
+    ''' </summary>
+    <Fact>
+    Public Sub FlowControlSetsAManualValueOnTheStandIn()
+        UI.Run(Sub()
+                   On_Stand_In(Sub(f)
+                                   Dim fc As New Flow_Control_Adjustment
+                                   fc.Show()
+                                   fc.CheckBox_Manual.Checked = True
+                                   Assert.True(WaitFor(Function() fc.Panel1.Enabled))
+                                   fc.TextBox_Set_Val.Text = "12.36"
+                                   fc.Button_Set.PerformClick()
+                                   Assert.Equal({"12.3", "12.3"}, {fc.TextBox_Set_Val.Text, fc.Label_Current.Text})
+                                   fc.Dispose()
+                               End Sub)
+               End Sub)
+    End Sub
 End Class
