@@ -338,6 +338,7 @@ Partial Public Class Audit
         Dim f As New Cal_Del_H_abs_n_Gamma
         f.StartPosition = FormStartPosition.CenterScreen
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
 #End Region

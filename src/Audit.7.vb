@@ -454,6 +454,7 @@ Partial Public Class Audit
             newForm = New Audit_Print
             newForm.StartPosition = FormStartPosition.CenterScreen
             newForm.ShowDialog()
+            newForm.Dispose()
         End If
 
     End Sub

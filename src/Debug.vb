@@ -441,6 +441,7 @@ Public Class Debug
                 Dim sMyViewTx1 As New Text_View
                 sMyViewTx1.StartPosition = FormStartPosition.CenterScreen
                 sMyViewTx1.ShowDialog()
+                sMyViewTx1.Dispose()
 
             Catch ex As Exception
 

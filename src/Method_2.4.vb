@@ -604,6 +604,7 @@ Partial Public Class Method_2
         With New Stack_Pressure
             .StartPosition = FormStartPosition.CenterScreen
             .ShowDialog()
+            .Dispose()
         End With
     End Sub
 
@@ -612,6 +613,7 @@ Partial Public Class Method_2
         With New Pitot_Leak_Test
             .StartPosition = FormStartPosition.CenterScreen
             .ShowDialog()
+            .Dispose()
         End With
     End Sub
 
