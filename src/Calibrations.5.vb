@@ -36,7 +36,7 @@ Partial Public Class Calibrations
         TextBox_DGM_A_SN.Enabled = False
         Pump_Trackbar_(False)
         TextBox_Vac_Zero_ADC.Enabled = False
-        TextBox_Vac_Zero_ADC.Enabled = False
+        TextBox_Vac_Zero_mmHg.Enabled = False
         TextBox_Vac_Hi_ADC.Enabled = False
         TextBox_Vac_Hi_mmHg.Enabled = False
         TextBox_User_Assigned_Console_Name.Enabled = False
@@ -117,7 +117,7 @@ Partial Public Class Calibrations
     ''' </summary>
     Private Sub Button_Bypass_UU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Bypass_UU.Click
         Try
-            TrackBar_Bypass.Value += PW_DELAY
+            TrackBar_Bypass.Value += 10
         Catch ex As Exception
 
         End Try
@@ -145,7 +145,7 @@ Partial Public Class Calibrations
 
     Private Sub Button_Bypass_DD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Bypass_DD.Click
         Try
-            TrackBar_Bypass.Value -= PW_DELAY
+            TrackBar_Bypass.Value -= 10
         Catch ex As Exception
 
         End Try
@@ -153,7 +153,7 @@ Partial Public Class Calibrations
 
     Private Sub Button_Main_UU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Main_UU.Click
         Try
-            TrackBar_Main.Value += PW_DELAY
+            TrackBar_Main.Value += 10
         Catch ex As Exception
 
         End Try
@@ -181,7 +181,7 @@ Partial Public Class Calibrations
 
     Private Sub Button_Main_DD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Main_DD.Click
         Try
-            TrackBar_Main.Value -= PW_DELAY
+            TrackBar_Main.Value -= 10
         Catch ex As Exception
 
         End Try
@@ -231,6 +231,7 @@ Partial Public Class Calibrations
         Dim myfrm As New Gammas_Del_H_abs
         myfrm.StartPosition = FormStartPosition.CenterScreen
         myfrm.ShowDialog()
+        myfrm.Dispose()
     End Sub
 
 

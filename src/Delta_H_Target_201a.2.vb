@@ -28,7 +28,7 @@ Partial Public Class Delta_H_Target_201a
         TextBox_CO2.Text = Gs_Run_Profile(6)                             '6	3-pt Dry_CO2 (%)
         TextBox_O2.Text = Gs_Run_Profile(7)                              '7	3-pt_Dry_O2 (%)
         ' The profile holds Bws as a fraction, and the box shows percent, so 0.12 is shown as 12.
-        TextBox_Moisture_Content.Text = Gs_Run_Profile(86) * 100#     '86	Bws_Target 
+        TextBox_Moisture_Content.Text = Val(Gs_Run_Profile(86)) * 100#     '86	Bws_Target 
         TextBox_P_Bar.Text = Gs_Run_Profile(141)                          '141 Pbar_Used
         TextBox_Pg_Static.Text = Gs_Run_Profile(142)                      '142  Pg_Static_U
         TextBox_DGM_Del_H_Abs.Text = Gs_Run_Profile(147)             '147 Delta_H_Abs.
@@ -168,7 +168,7 @@ Partial Public Class Delta_H_Target_201a
         Dim c_COLOR_VELOMETER_USED As Color = Color.Black
 
         Dim d_Velocity_Avg As Double
-        Dim d_N As Integer
+        Dim d_N As Double
 
         Dim d_Md_Dry As Double
         Dim d_Md_Wet As Double
@@ -187,8 +187,8 @@ Partial Public Class Delta_H_Target_201a
 
         For i = 0 To i_VALIDATE_MAX - 1
             Try
-                ' d_N is an Integer, so Val's result is rounded. An entry such as 0.3 counts as
-                ' zero and is marked required.
+                ' d_N is a Double, so Val's result is not rounded. An entry such as 0.3 is not
+                ' counted as zero.
                 d_N = Val(Validate_TextBox(i).Text)
             Catch ex As Exception
                 d_N = 0

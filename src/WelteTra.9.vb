@@ -132,7 +132,7 @@ Partial Public Class WelteTra
                         If i_Waiting_4_Dump_Delay > 25 Then
                             If (Not Gb_CheckBox_Job_Info Or
                                                                 Not Gb_CheckBox_Pre_Console_Audit Or
-                                                                Gb_CheckBox_Method_1 Or
+                                                                Not Gb_CheckBox_Method_1 Or
                                                                 Not Gb_CheckBox_Method_2 Or
                                                                 Not Gb_CheckBox_Other_Pre_Test_Data Or
                                                                 Not Gb_CheckBox_Nozzle_Size_Selection Or
@@ -485,7 +485,7 @@ Partial Public Class WelteTra
         s_Valves &= " B"
 
 
-        If Not Gi_PWM_Bypass = Gi_Inbound_RW(iUPDATE_DELAY) Then
+        If Not Gi_PWM_Bypass = Gi_Inbound_RW(IB_VAL_BYPASS) Then
             but_is_diff = True
         End If
 

@@ -425,7 +425,8 @@ Public Class MainFormTests
                       f.RadioButton_AL_Enabled.Checked = True
                       f.ComboBox_Vac_Action.Text = "ALARM"
                       f.TextBox_Vac_Hi.Text = "x"
-                      Assert.False(f.Ready_2_Sample())
+                      Dim es = Opened(Of Error_Screen)(Sub() Assert.False(f.Ready_2_Sample()), f)
+                      Assert.Equal("High Vacuum Level: must be a number.", es.Label_Message.Text)
                       Assert.Same(f.Alerts, f.TabControl1.SelectedTab)
                       f.RadioButton_AL_Disabled.Checked = True
                       Assert.True(f.Ready_2_Sample())
@@ -465,6 +466,46 @@ Public Class MainFormTests
                       Assert.Equal("38.1", f.Label_Del_H_Target.Text)
                       Gb_English_Unit = b_Was
                       Gi_Inbound_RW(43) = 0
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Accept on the Alerts tab stores the flow tolerance in tenths, so "4.6" keeps its tenths.
+    ''' </summary>
+    <Fact>
+    Public Sub AlertsAccept_StoresTheFlowToleranceInTenths()
+        With_Form(Sub(f)
+                      Dim aProfile = CType(Gs_Run_Profile.Clone(), String())
+                      Dim sDefault = Gs_Default_Profile
+                      Gs_Default_Profile = IO.Path.GetTempFileName()
+                      Try
+                          f.RadioButton_AL_Disabled.Checked = True
+                          f.TextBox_Flow_Tol.Text = "4.6"
+                          Click(f.Button_Accept)
+                          Assert.StartsWith("46,0,", Gs_Run_Profile(115))
+                      Finally
+                          IO.File.Delete(Gs_Default_Profile)
+                          Gs_Default_Profile = sDefault
+                          aProfile.CopyTo(Gs_Run_Profile, 0)
+                      End Try
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Register 86 holds the method in its thousands (1 = M5, 2 = 201a) and the base temperature
+    ''' in its low three digits, which do not change the method the Monitor tab shows.
+    ''' </summary>
+    <Fact>
+    Public Sub ModeLabel_ShowsTheMethodWhateverTheBaseTemperature()
+        With_Form(Sub(f)
+                      Gb_Connected = True
+                      Gi_Inbound(86) = 1500
+                      f.Task_Group_7()
+                      Assert.EndsWith(".M5", f.Label_Mode.Text)
+                      Gi_Inbound(86) = 2750
+                      f.Task_Group_7()
+                      Assert.EndsWith(".201a", f.Label_Mode.Text)
+                      Gb_Connected = False : Gi_Inbound(86) = 0
                   End Sub)
     End Sub
 
