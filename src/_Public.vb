@@ -582,7 +582,7 @@ Partial Module _Public
         If sWhat2Do = "" Then
 
             'Initialize the console comm class...
-            moComm = New Console_Comm.Comm
+            moComm = New Comm
 
         Else
 
@@ -590,7 +590,7 @@ Partial Module _Public
             moComm.SocketDispost()
 
             'Re-creating the socket again...
-            moComm = New Console_Comm.Comm
+            moComm = New Comm
 
         End If
 
