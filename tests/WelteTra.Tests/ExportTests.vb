@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Export To File (issue 8) and the rules it rests on: hex words, the date and time columns, the
+''' Export To File and the rules it rests on: hex words, the date and time columns, the
 ''' pre-test entries and the notes and leak-check text functions.
 ''' </summary>
 Public Class ExportTests
