@@ -78,7 +78,7 @@ Public Class Gammas_Del_H_abs
 
         ' Read the calibration Delta_H and the Absorbence from the form text boxes
         ' and save them into the global array
-        Gi_Calibration_Val_(124) = Val(CDbl(Val(TextBox_Del_H_1.Text)) * 10) ' One digit after decimal point
+        Gi_Calibration_Val_(124) = Val(Val(TextBox_Del_H_1.Text) * 10) ' One digit after decimal point
 
         Gi_Calibration_Val_(125) = Int(Val(K_Gamma / 10000))
         Gi_Calibration_Val_(126) = K_Gamma Mod 10000
@@ -86,43 +86,43 @@ Public Class Gammas_Del_H_abs
 
         ' Each Delta_H@ value is stored times 100000 and split across two slots, high part and
         ' remainder of 10000. For example, 95.12345 becomes 9512345, stored as 951 and 2345.
-        K = CInt(Val(CDbl(Val(TextBox_Abs_1.Text)) * 100000))
+        K = CInt(Val(Val(TextBox_Abs_1.Text) * 100000))
         Gi_Calibration_Val_(127) = Int(Val(K / 10000))
         Gi_Calibration_Val_(128) = K Mod 10000
 
         ' -----Delta_H 2nd Calibration Point------
 
-        Gi_Calibration_Val_(129) = Val(CDbl(Val(TextBox_Del_H_2.Text)) * 10)
+        Gi_Calibration_Val_(129) = Val(Val(TextBox_Del_H_2.Text) * 10)
         Gi_Calibration_Val_(130) = Int(Val(K_Gamma / 10000))
         Gi_Calibration_Val_(131) = K_Gamma Mod 10000
 
-        K = CInt(Val(CDbl(Val(TextBox_Abs_2.Text)) * 100000))
+        K = CInt(Val(Val(TextBox_Abs_2.Text) * 100000))
         Gi_Calibration_Val_(132) = Int(Val(K / 10000))
         Gi_Calibration_Val_(133) = K Mod 10000
 
         ' -----Delta_H 3th Calibration Point---------------------------------
-        Gi_Calibration_Val_(134) = Val(CDbl(Val(TextBox_Del_H_3.Text)) * 10)
+        Gi_Calibration_Val_(134) = Val(Val(TextBox_Del_H_3.Text) * 10)
         Gi_Calibration_Val_(135) = Int(Val(K_Gamma / 10000))
         Gi_Calibration_Val_(136) = K_Gamma Mod 10000
 
-        K = CInt(Val(CDbl(Val(TextBox_Abs_3.Text)) * 100000))
+        K = CInt(Val(Val(TextBox_Abs_3.Text) * 100000))
         Gi_Calibration_Val_(137) = Int(Val(K / 10000))
         Gi_Calibration_Val_(138) = K Mod 10000
         ' -----Delta_H 4th Calibration Point-----------------------------------------
-        Gi_Calibration_Val_(139) = Val(CDbl(Val(TextBox_Del_H_4.Text)) * 10)
+        Gi_Calibration_Val_(139) = Val(Val(TextBox_Del_H_4.Text) * 10)
         Gi_Calibration_Val_(140) = Int(Val(K_Gamma / 10000))
         Gi_Calibration_Val_(141) = K_Gamma Mod 10000
 
-        K = CInt(Val(CDbl(Val(TextBox_Abs_4.Text)) * 100000))
+        K = CInt(Val(Val(TextBox_Abs_4.Text) * 100000))
         Gi_Calibration_Val_(142) = Int(Val(K / 10000))
         Gi_Calibration_Val_(143) = K Mod 10000
 
         ' -----Delta_H 5th Calibration Point-------------------------------------
-        Gi_Calibration_Val_(144) = Val(CDbl(Val(TextBox_Del_H_5.Text)) * 10)
+        Gi_Calibration_Val_(144) = Val(Val(TextBox_Del_H_5.Text) * 10)
         Gi_Calibration_Val_(145) = Int(Val(K_Gamma / 10000))
         Gi_Calibration_Val_(146) = K_Gamma Mod 10000
 
-        K = CInt(Val(CDbl(Val(TextBox_Abs_5.Text)) * 100000))
+        K = CInt(Val(Val(TextBox_Abs_5.Text) * 100000))
         Gi_Calibration_Val_(147) = Int(Val(K / 10000))
         Gi_Calibration_Val_(148) = K Mod 10000
 
@@ -134,7 +134,7 @@ Public Class Gammas_Del_H_abs
             ' Gamma uses the same split. For example, 1.00234 becomes 100234, stored as 10 and
             ' 234.
             Gi_Calibration_Val_(118) = Val(Int(Val(TextBox_DGM_Gamma.Text) * 100000 / 10000))
-            Gi_Calibration_Val_(119) = Val(CLng(Val(CDbl(Val(TextBox_DGM_Gamma.Text)) * 100000)) Mod 10000)
+            Gi_Calibration_Val_(119) = Val(CLng(Val(Val(TextBox_DGM_Gamma.Text) * 100000)) Mod 10000)
         Catch ex As Exception
             Gi_Calibration_Val_(118) = 0
             Gi_Calibration_Val_(119) = 0

@@ -319,7 +319,7 @@ Public Class Leak_Test_Back
         Try
             ' Val does not throw: non-numeric text reads as 0 and is rejected by the range check
             ' below.
-            d = CDbl(Val(TextBox_Drift_Allowed.Text))
+            d = Val(TextBox_Drift_Allowed.Text)
         Catch ex As Exception
             MsgBox("'Drift Allowed:' must be a number.")
             Return False
@@ -362,7 +362,7 @@ Public Class Leak_Test_Back
         ' The reading at the moment Test is clicked becomes the fixed reference. Lo and Hi are set
         ' symmetrically around it.
         d_Delta_H_Lock = Reading()     'Lock / Copy this number for later use.
-        d_Drift_Pct = CDbl(Val(TextBox_Drift_Allowed.Text))
+        d_Drift_Pct = Val(TextBox_Drift_Allowed.Text)
         ' Example: lock 80.0 mm with 1% drift gives a range of 0.8, so the window is 79.2 to 80.8.
         d_Drift_Range = d_Delta_H_Lock * (d_Drift_Pct / 100)
 

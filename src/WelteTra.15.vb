@@ -39,11 +39,11 @@ Partial Public Class WelteTra
         ' Each gamma is stored as a whole part and a fractional part in two calibration slots, and
         ' the sum is scaled by 100000. For example, slots 1 and 234 give (10000 + 234) / 100000 =
         ' 0.10234.
-        dGamma_AVG += (CDbl(Val(Gi_Calibration_Val_(127) * 10000)) + CDbl(Val(Gi_Calibration_Val_(128)))) / 100000     'Gamma 1
-        dGamma_AVG += (CDbl(Val(Gi_Calibration_Val_(132) * 10000)) + CDbl(Val(Gi_Calibration_Val_(133)))) / 100000     'Gamma 2
-        dGamma_AVG += (CDbl(Val(Gi_Calibration_Val_(137) * 10000)) + CDbl(Val(Gi_Calibration_Val_(138)))) / 100000     'Gamma 3
-        dGamma_AVG += (CDbl(Val(Gi_Calibration_Val_(142) * 10000)) + CDbl(Val(Gi_Calibration_Val_(143)))) / 100000     'Gamma 4
-        dGamma_AVG += (CDbl(Val(Gi_Calibration_Val_(147) * 10000)) + CDbl(Val(Gi_Calibration_Val_(148)))) / 100000     'Gamma 5
+        dGamma_AVG += (Val(Gi_Calibration_Val_(127) * 10000) + Val(Gi_Calibration_Val_(128))) / 100000     'Gamma 1
+        dGamma_AVG += (Val(Gi_Calibration_Val_(132) * 10000) + Val(Gi_Calibration_Val_(133))) / 100000     'Gamma 2
+        dGamma_AVG += (Val(Gi_Calibration_Val_(137) * 10000) + Val(Gi_Calibration_Val_(138))) / 100000     'Gamma 3
+        dGamma_AVG += (Val(Gi_Calibration_Val_(142) * 10000) + Val(Gi_Calibration_Val_(143))) / 100000     'Gamma 4
+        dGamma_AVG += (Val(Gi_Calibration_Val_(147) * 10000) + Val(Gi_Calibration_Val_(148))) / 100000     'Gamma 5
         ' All five pairs always enter the average. An empty pair counts as zero and pulls the
         ' average down.
         dGamma_AVG = dGamma_AVG / 5
@@ -123,9 +123,9 @@ Partial Public Class WelteTra
                     ' Raw temperature is in tenths with an offset of 40. Adding 0.5 before Int
                     ' rounds half up. For example, 652 gives 65.2 - 40 = 25.2, and 25.7 truncates
                     ' to 25.
-                    sTempString = sTempString & ("->Actual Temperature:" & vbTab & "," & "J" & vbTab & ",").Replace(":", l & ":") & l + 74 & SEP & Int(Val(Conv_C2F(CDbl(CDbl(Val(sSD_Data(l - 1, 2))) / 10 - 40)) + 0.5)) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+                    sTempString = sTempString & ("->Actual Temperature:" & vbTab & "," & "J" & vbTab & ",").Replace(":", l & ":") & l + 74 & SEP & Int(Val(Conv_C2F(Val(sSD_Data(l - 1, 2)) / 10 - 40) + 0.5)) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
                 Else
-                    sTempString = sTempString & ("->Actual Temperature:" & vbTab & "," & "J" & vbTab & ",").Replace(":", l & ":") & l + 74 & SEP & Int(Val(CDbl(CDbl(Val(sSD_Data(l - 1, 2))) / 10 - 40 + 0.5))) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+                    sTempString = sTempString & ("->Actual Temperature:" & vbTab & "," & "J" & vbTab & ",").Replace(":", l & ":") & l + 74 & SEP & Int(Val(Val(sSD_Data(l - 1, 2)) / 10 - 40 + 0.5)) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
                 End If
             Catch ex As Exception
 

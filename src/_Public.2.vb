@@ -645,7 +645,7 @@ Partial Module _Public
     Public Function Get_Content_In_Profile(ByVal iIndex As Integer, ByVal sRun_Profile As Object) As String
         Dim sLine As String
 
-        For Each sLine In Split(Replace(CStr(sRun_Profile & ""), Gs_START_OF_TXT_MARKER, ""), vbLf)
+        For Each sLine In Split(Replace(sRun_Profile & "", Gs_START_OF_TXT_MARKER, ""), vbLf)
             If Trim(VB.Left(sLine, PROFILE_LINE_HEADER_LEN)) = CStr(iIndex) & ":" Then
                 Return Replace(Replace(Mid(sLine, PROFILE_LINE_HEADER_LEN + 1), vbCr, ""), Gs_END_OF_TXT_MARKER, "")
             End If
