@@ -12,7 +12,7 @@ Public Class Debug
             Dim sSim_Del_P_Val As String = CStr(CSng(Val(TextBox_Sim_Del_P_Val.Text)) * 100)
             Do While Len(sSim_Del_P_Val) < 3 : sSim_Del_P_Val = "0" & sSim_Del_P_Val : Loop
             ' Assigning a slot replaces any command still waiting in it.
-            Gs_TX_Queue(13) = "k" & sSim_Del_P_Val
+            Gs_TX_Queue(Gi_Q_CMD_SIM_DEL_P) = "k" & sSim_Del_P_Val
         Catch ex As Exception
 
         End Try
@@ -21,7 +21,7 @@ Public Class Debug
     End Sub
 
     Private Sub Button_Clr_DGM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Clr_DGM.Click
-        Gs_TX_Queue(8) = "D0000"
+        Gs_TX_Queue(Gi_Q_CMD_ZERO_DGM) = "D0000"
     End Sub
 
     ''' <summary>
@@ -310,7 +310,7 @@ Public Class Debug
     End Sub
 
     Private Sub Button_Debug_Cmd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Debug_Cmd.Click
-        Gs_TX_Queue(9) = "Z3"
+        Gs_TX_Queue(Gi_Q_CMD_DEBUG_CMD) = "Z3"
     End Sub
 
     Private Sub Button_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Save.Click
@@ -322,8 +322,8 @@ Public Class Debug
         Next iL1
 
         Gs_Large_Block = "" ' clear this before we read from little block
-        Gs_TX_Queue(18) = "U" & Format4Long(iAddress) & " D " & sTemp
-        Do While Len(Gs_TX_Queue(18)) > 0
+        Gs_TX_Queue(Gi_Q_CMD_SAVE_UPLOAD_508) = "U" & Format4Long(iAddress) & " D " & sTemp
+        Do While Len(Gs_TX_Queue(Gi_Q_CMD_SAVE_UPLOAD_508)) > 0
             System.Windows.Forms.Application.DoEvents()
         Loop
     End Sub
@@ -342,8 +342,8 @@ Public Class Debug
         ' waits loop on DoEvents with no limit. The handler returns only once the slot has been
         ' emptied and a reply has arrived, and the timer keeps ticking meanwhile.
         Gs_Mem_Block_Str = ""
-        Gs_TX_Queue(20) = "v" & Format4Long(iBlock_of_512) & " S"
-        Do While Len(Gs_TX_Queue(20)) > 0 : System.Windows.Forms.Application.DoEvents() : Loop
+        Gs_TX_Queue(Gi_Q_CMD_READ_BLOCK) = "v" & Format4Long(iBlock_of_512) & " S"
+        Do While Len(Gs_TX_Queue(Gi_Q_CMD_READ_BLOCK)) > 0 : System.Windows.Forms.Application.DoEvents() : Loop
         Do While Gs_Mem_Block_Str = "" : System.Windows.Forms.Application.DoEvents() : Loop
         iT2 = 0
         For iB1 = 1 To 512
@@ -354,8 +354,8 @@ Public Class Debug
         Dim sAll_512x2 As String = Gs_Mem_Block_Str
         Gs_Mem_Block_Str = ""
         ' Block 9 is read after block 8, and the two replies are joined in that order.
-        Gs_TX_Queue(20) = "v" & Format4Long(iBlock_of_512 + 1) & " S"
-        Do While Len(Gs_TX_Queue(20)) > 0 : System.Windows.Forms.Application.DoEvents() : Loop
+        Gs_TX_Queue(Gi_Q_CMD_READ_BLOCK) = "v" & Format4Long(iBlock_of_512 + 1) & " S"
+        Do While Len(Gs_TX_Queue(Gi_Q_CMD_READ_BLOCK)) > 0 : System.Windows.Forms.Application.DoEvents() : Loop
         Do While Gs_Mem_Block_Str = "" : System.Windows.Forms.Application.DoEvents() : Loop
         iT2 = 0
         For iB1 = 1 To 512
@@ -457,19 +457,19 @@ Public Class Debug
     End Sub
 
     Private Sub Button_0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_0.Click
-        Gs_TX_Queue(27) = "L000"
+        Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES) = "L000"
     End Sub
 
     Private Sub Button_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_1.Click
-        Gs_TX_Queue(27) = "L001"
+        Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES) = "L001"
     End Sub
 
     Private Sub Button_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_2.Click
-        Gs_TX_Queue(27) = "L002"
+        Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES) = "L002"
     End Sub
 
     Private Sub Button_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_3.Click
-        Gs_TX_Queue(27) = "L003"
+        Gs_TX_Queue(Gi_Q_CMD_BACK_LEAK_TEST_VALVES) = "L003"
     End Sub
 
     Private Sub Button_Test_Sim_H_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Test_Sim_H.Click
@@ -478,7 +478,7 @@ Public Class Debug
             ' Unlike Delta_P, the text is sent unscaled, left-padded to four characters: 1 becomes
             ' h0001.
             Do While Len(sSim_Del_P_Val) < 4 : sSim_Del_P_Val = "0" & sSim_Del_P_Val : Loop
-            Gs_TX_Queue(28) = "h" & sSim_Del_P_Val
+            Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET) = "h" & sSim_Del_P_Val
         Catch ex As Exception
 
         End Try
@@ -519,8 +519,8 @@ Public Class Debug
         Console_Slow_TX()
         ' Cleared before queueing so the wait below sees only the reply to this request.
         Gs_Mem_Block_Str = ""
-        Gs_TX_Queue(20) = "v" & Format4Long(iBlock_of_512) & " S"
-        Do While Len(Gs_TX_Queue(20)) > 0 : System.Windows.Forms.Application.DoEvents() : Loop
+        Gs_TX_Queue(Gi_Q_CMD_READ_BLOCK) = "v" & Format4Long(iBlock_of_512) & " S"
+        Do While Len(Gs_TX_Queue(Gi_Q_CMD_READ_BLOCK)) > 0 : System.Windows.Forms.Application.DoEvents() : Loop
         Do While Gs_Mem_Block_Str = "" : System.Windows.Forms.Application.DoEvents() : Loop
 
         iT2 = 0
@@ -530,8 +530,8 @@ Public Class Debug
         Gs_Mem_Block_Str = Gs_Mem_Block_Str
         Dim sAll_512x2 As String = Gs_Mem_Block_Str
         Gs_Mem_Block_Str = ""
-        Gs_TX_Queue(20) = "v" & Format4Long(iBlock_of_512 + 1) & " S"
-        Do While Len(Gs_TX_Queue(20)) > 0 : System.Windows.Forms.Application.DoEvents() : Loop
+        Gs_TX_Queue(Gi_Q_CMD_READ_BLOCK) = "v" & Format4Long(iBlock_of_512 + 1) & " S"
+        Do While Len(Gs_TX_Queue(Gi_Q_CMD_READ_BLOCK)) > 0 : System.Windows.Forms.Application.DoEvents() : Loop
         Do While Gs_Mem_Block_Str = "" : System.Windows.Forms.Application.DoEvents() : Loop
         iT2 = 0
         For iB1 = 1 To 512
@@ -557,7 +557,7 @@ Public Class Debug
         Do While Len(stemp1) < 4 : stemp1 = "0" & stemp1 : Loop
         ' Shares slot 31 with the clear-STATs command, so either click replaces the other if it is
         ' still pending.
-        Gs_TX_Queue(31) = "O" & stemp1
+        Gs_TX_Queue(Gi_Q_TEST_CMD) = "O" & stemp1
     End Sub
 
     Private Sub Button_Clear_Everything_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Clear_Everything.Click
@@ -566,7 +566,7 @@ Public Class Debug
             Exit Sub
         Else
             ' Shares slot 32 with the reset command y, so the later click replaces a pending one.
-            Gs_TX_Queue(32) = "x"
+            Gs_TX_Queue(Gi_Q_WARNNING_CLR_ALL_MEMORIES) = "x"
         End If
     End Sub
 

@@ -47,7 +47,7 @@ Public Class Flow_Control_Adjustment
         Do Until Len(s_Check) >= 4 '4 numbers
             s_Check = "0" & s_Check
         Loop
-        Gs_TX_Queue(30) = "f" & s_Check 'seems to reject if number less than 4 characters
+        Gs_TX_Queue(Gi_Q_FLOW_CONTROL_TYPE) = "f" & s_Check 'seems to reject if number less than 4 characters
         i_Sent_Cnt = 0
         i_TX_Timeout = 5
 
@@ -62,7 +62,7 @@ Public Class Flow_Control_Adjustment
             ' The loop gives up after 6 resends.
             If i_TX_Timeout = 0 Then
                 i_TX_Timeout = 3
-                Gs_TX_Queue(30) = "f" & s_Check
+                Gs_TX_Queue(Gi_Q_FLOW_CONTROL_TYPE) = "f" & s_Check
                 i_Sent_Cnt = i_Sent_Cnt + 1
                 If i_Sent_Cnt > 5 Then Exit Do
             End If

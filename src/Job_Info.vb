@@ -512,7 +512,7 @@ Public Class Job_Info
         Dim s_Temp As String : If CheckBox_Delta_P.Checked Then s_Temp = "1" Else s_Temp = "0"
         If CheckBox_Delta_H.Checked Then s_Temp = s_Temp & "1" Else s_Temp = s_Temp & "0"
         If CheckBox_Vacuum.Checked Then s_Temp = s_Temp & "1" Else s_Temp = s_Temp & "0"
-        Gs_TX_Queue(33) = "b" & s_Temp
+        Gs_TX_Queue(Gi_Q_CMD_ZERO_TRANSDUCER) = "b" & s_Temp
     End Sub
 
     ''' <summary>

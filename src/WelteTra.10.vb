@@ -127,7 +127,7 @@ Partial Public Class WelteTra
         Dim sTemp As String = ""
 
         sTemp = "G"
-        Gs_TX_Queue(2) = sTemp
+        Gs_TX_Queue(Gi_Q_GET_CAL_STRING) = sTemp
     End Sub
 
     Public Sub Update_Port_Point_Display()
@@ -279,7 +279,7 @@ Partial Public Class WelteTra
     End Sub
 
     Public Sub Set_Console_Oper_Mode(ByVal cTemp As Object)
-        Gs_TX_Queue(11) = "J" & cTemp
+        Gs_TX_Queue(Gi_Q_JOB_ACTIVE) = "J" & cTemp
     End Sub
 
     ''' <summary>

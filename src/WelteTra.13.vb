@@ -553,7 +553,7 @@ Partial Public Class WelteTra
             Do While (Len(s_Value) < 3)
                 s_Value = "0" & s_Value
             Loop
-            Gs_TX_Queue(13) = "k" & s_Value
+            Gs_TX_Queue(Gi_Q_CMD_SIM_DEL_P) = "k" & s_Value
             TextBox_Sim_Del_P_Val.BackColor = System.Drawing.Color.White
         Catch ex As Exception
             MsgBox("Value for the Delta_P is NOT a number", MsgBoxStyle.OkOnly)
@@ -575,8 +575,8 @@ Partial Public Class WelteTra
     ''' handler never returns. Other clicks can run during the wait because of DoEvents.
     ''' </summary>
     Private Sub Button_Test_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Gs_TX_Queue(16) = "s" & CStr(Now)
-        Do While (Len(Gs_TX_Queue(16)) > 0)
+        Gs_TX_Queue(Gi_Q_CMD_SAVE_SUB_BLOCK_TO_SD) = "s" & CStr(Now)
+        Do While (Len(Gs_TX_Queue(Gi_Q_CMD_SAVE_SUB_BLOCK_TO_SD)) > 0)
             Application.DoEvents()
         Loop
     End Sub
@@ -588,11 +588,11 @@ Partial Public Class WelteTra
     Private Sub Button_Test_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Gs_Large_Block = ""
         Gb_Large_Block_Mode = True
-        Gs_TX_Queue(14) = "t" & Format4Long(100L) & " 100"
+        Gs_TX_Queue(Gi_Q_CMD_READ_FROM_SD) = "t" & Format4Long(100L) & " 100"
         ' The first wait ends when queue slot 14 has been emptied. The second ends when
         ' Gb_EOB_Large_Block is set. Gb_EOB_Large_Block is not cleared here, so it must be False
         ' before the request is queued, or the second wait returns at once.
-        Do While (Len(Gs_TX_Queue(14)) > 0)
+        Do While (Len(Gs_TX_Queue(Gi_Q_CMD_READ_FROM_SD)) > 0)
             Application.DoEvents()
         Loop
         Do While (Not Gb_EOB_Large_Block)
@@ -613,8 +613,8 @@ Partial Public Class WelteTra
     ''' not emptied.
     ''' </summary>
     Private Sub Button_Test_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Gs_TX_Queue(17) = "S"
-        Do While (Len(Gs_TX_Queue(17)) > 0)
+        Gs_TX_Queue(Gi_Q_CMD_SAVE_DATA_NOW) = "S"
+        Do While (Len(Gs_TX_Queue(Gi_Q_CMD_SAVE_DATA_NOW)) > 0)
             Application.DoEvents()
         Loop
     End Sub

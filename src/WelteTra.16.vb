@@ -85,7 +85,7 @@ Partial Public Class WelteTra
         If CheckBox_Delta_H.Checked = True Then stTemp = stTemp & "1" Else stTemp = stTemp & "0"
         If CheckBox_Vacuum.Checked = True Then stTemp = stTemp & "1" Else stTemp = stTemp & "0"
 
-        Gs_TX_Queue(33) = "b" & stTemp
+        Gs_TX_Queue(Gi_Q_CMD_ZERO_TRANSDUCER) = "b" & stTemp
 
     End Sub
 
@@ -304,7 +304,7 @@ Partial Public Class WelteTra
                 Do While Len(sys) < 4
                     sys = "0" & sys
                 Loop
-                Gs_TX_Queue(28) = "h" & sys
+                Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET) = "h" & sys
                 Label_Re_Cal_Target_Del_H.Enabled = True
                 CheckBox_ReCal_Tar_Del_H.Enabled = True
             End If
@@ -508,7 +508,7 @@ Partial Public Class WelteTra
             ' stops repeats.
             If b_No_Delta_P_Sim_Resume_Allowed = True And Gi_Inbound_RW(78) > 0 Then
                 b_No_Delta_P_Sim_Resume_Allowed = False
-                Gs_TX_Queue(13) = "k0000"
+                Gs_TX_Queue(Gi_Q_CMD_SIM_DEL_P) = "k0000"
             End If
         End If
         If Gb_Connected Then

@@ -208,7 +208,7 @@ Partial Public Class WelteTra
 
             If i_Message = 0 Then
                 i_Message = 10
-                Gs_TX_Queue(10) = "R"
+                Gs_TX_Queue(Gi_Q_CMD_RUN_INIT) = "R"
             Else
                 i_Message -= 1
             End If
@@ -267,7 +267,7 @@ Partial Public Class WelteTra
                             If sTemp <> "" Then
                                 ' A valve command is queued only when slot 22 is empty, so a
                                 ' command still pending is not replaced.
-                                If Gs_TX_Queue(22) = "" Then Gs_TX_Queue(22) = sTemp
+                                If Gs_TX_Queue(Gi_Q_CMD_INTER_DEVICES) = "" Then Gs_TX_Queue(Gi_Q_CMD_INTER_DEVICES) = sTemp
                             End If
                         End If
                         i_Disconnection_Delay = 0

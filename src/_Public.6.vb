@@ -72,7 +72,7 @@ Partial Module _Public
         sTStamp = "c" & sYear & sMonth & sDay & sHr & sMin & sSec
 
         ' Queue slot 6 carries the clock command.
-        Gs_TX_Queue(6) = sTStamp
+        Gs_TX_Queue(Gi_Q_SET_RTC) = sTStamp
 
         Gs_Msg_Screen_Text = "The XC-5000 Internal Realtime Clock is now" & vbNewLine & _
             "set according to the PC Clock." & vbNewLine & vbNewLine
@@ -353,7 +353,7 @@ Partial Module _Public
                 Clear_TX_Queues()
 
                 iLast_Good_PC_Block = Gi_Last_Good_PC_Block
-                Gs_TX_Queue(18) = "U" & Format4Long(iAddress) & " D " & sData_Chunk_Save_Str
+                Gs_TX_Queue(Gi_Q_CMD_SAVE_UPLOAD_508) = "U" & Format4Long(iAddress) & " D " & sData_Chunk_Save_Str
                 State = State + 1
 
             Case 3

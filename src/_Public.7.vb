@@ -354,7 +354,7 @@ Partial Module _Public
         s_Ans = "H" & s_Temp & "," & s_Ans
 
         ' This overwrites whatever slot 4 held.
-        Gs_TX_Queue(4) = s_Ans
+        Gs_TX_Queue(Gi_Q_SET_TEMPERATURE) = s_Ans
 
     End Sub
 

@@ -188,7 +188,7 @@ Partial Module _Public
         System.Windows.Forms.Application.DoEvents()
         ' This always writes slot 24, replacing whatever it held. DoEvents first lets pending
         ' window messages and their handlers run.
-        Gs_TX_Queue(24) = "N" + sStr
+        Gs_TX_Queue(Gi_Q_CMD_NEW_PROJECT) = "N" + sStr
     End Sub
     ''' <summary>
     ''' Line feeds become " | " and double quotes become single quotes, so the text fits one console

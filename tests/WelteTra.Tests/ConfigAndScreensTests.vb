@@ -83,8 +83,8 @@ Public Class ConfigAndScreensTests
                                                m.Button_Close.PerformClick()
                                            End Sub)
                    c.Button_Set_Clock.PerformClick()
-                   Dim sCmd = Gs_TX_Queue(6)
-                   Gs_TX_Queue(6) = ""
+                   Dim sCmd = Gs_TX_Queue(Gi_Q_SET_RTC)
+                   Gs_TX_Queue(Gi_Q_SET_RTC) = ""
                    c.Dispose()
                    Assert.Contains("PC Clock", sMsg)
                    Dim dSent = Date.ParseExact(Mid(sCmd, 2), "yyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
@@ -212,7 +212,7 @@ Public Class ConfigAndScreensTests
                    Dim tm As New System.Windows.Forms.Timer With {.Interval = 200}
                    AddHandler tm.Tick, Sub()
                                            tm.Dispose()
-                                           sSent = Gs_TX_Queue(18) : Gs_TX_Queue(18) = ""
+                                           sSent = Gs_TX_Queue(Gi_Q_CMD_SAVE_UPLOAD_508) : Gs_TX_Queue(Gi_Q_CMD_SAVE_UPLOAD_508) = ""
                                        End Sub
                    tm.Start()
                    d.Button_Save.PerformClick()

@@ -183,10 +183,10 @@ Public Class MainFormTests
     Public Sub ClearAlarm_SendsQFromBothTabs()
         With_Form(Sub(f)
                       Click(f.Button_Clr_Alarm)
-                      Assert.Equal("Q", Gs_TX_Queue(25))
-                      Gs_TX_Queue(25) = ""
+                      Assert.Equal("Q", Gs_TX_Queue(Gi_Q_CMD_ALARM_RELOAD))
+                      Gs_TX_Queue(Gi_Q_CMD_ALARM_RELOAD) = ""
                       Click(f.Button_Clr_Alarm_)
-                      Assert.Equal("Q", Gs_TX_Queue(25))
+                      Assert.Equal("Q", Gs_TX_Queue(Gi_Q_CMD_ALARM_RELOAD))
 
                       ' On the console: a stack below its low limit for the delay raises its alarm on the
                       ' Monitor tab, and Clear Alarm clears it.
@@ -219,8 +219,8 @@ Public Class MainFormTests
         With_Form(Sub(f)
                       f.TextBox_Notes.Text = "Port ""A"" swapped" & vbCrLf & "ok"
                       Click(f.Button_Save_Current)
-                      Assert.Equal("S", Gs_TX_Queue(17))
-                      Assert.Equal("uNPort 'A' swapped | ok", Gs_TX_Queue(34))
+                      Assert.Equal("S", Gs_TX_Queue(Gi_Q_CMD_SAVE_DATA_NOW))
+                      Assert.Equal("uNPort 'A' swapped | ok", Gs_TX_Queue(Gi_Q_CMD_SAVE_USERS_NOTES))
                       Assert.False(f.Button_Save_Current.Enabled)
                       Dim until As Date = Now.AddSeconds(3)
                       Do While f.TextBox_Notes.Text <> "" And Now < until
@@ -235,9 +235,9 @@ Public Class MainFormTests
     Public Sub PauseAtEndOfPoint_SendsOnAndOff()
         With_Form(Sub(f)
                       f.CheckBox_Pause_at_End_Pt.Checked = True
-                      Assert.Equal("p1", Gs_TX_Queue(23))
+                      Assert.Equal("p1", Gs_TX_Queue(Gi_Q_CMD_PAUSE_AT_NEXT_PT))
                       f.CheckBox_Pause_at_End_Pt.Checked = False
-                      Assert.Equal("p0", Gs_TX_Queue(23))
+                      Assert.Equal("p0", Gs_TX_Queue(Gi_Q_CMD_PAUSE_AT_NEXT_PT))
                   End Sub)
     End Sub
 
@@ -250,7 +250,7 @@ Public Class MainFormTests
                       For i As Integer = 1 To 3
                           f.Task_Group_1()
                       Next
-                      Assert.Equal("h0381", Gs_TX_Queue(28))
+                      Assert.Equal("h0381", Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET))
                       Assert.True(f.CheckBox_ReCal_Tar_Del_H.Enabled)
                       Gs_Run_Profile(146) = ""
                   End Sub)
@@ -281,7 +281,7 @@ Public Class MainFormTests
                       f.TextBox_Probe_Target.Text = "248"
                       f.TextBox_Oven_Filter_Target.Text = "250"
                       Click(f.Button_Change_Temp)
-                      Assert.Equal("H120,121", Gs_TX_Queue(4))
+                      Assert.Equal("H120,121", Gs_TX_Queue(Gi_Q_SET_TEMPERATURE))
                       Assert.Equal("Change", f.Button_Change_Temp.Text)
                       Click(f.Button_Temp_Done)
                       Assert.False(f.Panel_Change_Temp.Visible)
@@ -302,16 +302,16 @@ Public Class MainFormTests
                       Assert.True(f.Panel_Del_H.Visible)
                       f.TextBox_Set_Del_H.Text = "38.14"
                       Click(f.Button_Del_H_Set)
-                      Assert.Equal("h0381", Gs_TX_Queue(28))
+                      Assert.Equal("h0381", Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET))
                       Assert.True(f.Label_User_Selected1.Visible)
                       ' Twice the flow needs four times the Delta H.
                       Gd_Delta_H = 20
                       f.Label_Flow_Rate_Min.Text = "14.0"
                       f.TextBox_Man_Flow_Rate.Text = "28"
                       Click(f.Button_Manual_Flow_Rate)
-                      Assert.Equal("h0800", Gs_TX_Queue(28))
+                      Assert.Equal("h0800", Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET))
                       Click(f.Button_Del_H_Cancel)
-                      Assert.Equal("h0000", Gs_TX_Queue(28))
+                      Assert.Equal("h0000", Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET))
                       Assert.False(f.Label_User_Selected1.Visible)
                       Click(f.Button_Del_H_Done)
                       Assert.False(f.Panel_Del_H.Visible)
@@ -402,9 +402,9 @@ Public Class MainFormTests
                       Gb_CON_Pump_Current = True
                       f.Fanboy_Housekeeping()
                       Dim o_Image = f.PictureBox_Fan1.Image
-                      Assert.Equal("", Gs_TX_Queue(25))
+                      Assert.Equal("", Gs_TX_Queue(Gi_Q_CMD_ALARM_RELOAD))
                       f.Fanboy_Housekeeping()
-                      Assert.Equal("Q", Gs_TX_Queue(25))
+                      Assert.Equal("Q", Gs_TX_Queue(Gi_Q_CMD_ALARM_RELOAD))
                       Assert.NotSame(o_Image, f.PictureBox_Fan1.Image)
                       Gb_CON_Pump_Current = False
                   End Sub)

@@ -57,7 +57,7 @@ Public Class SetupScreensTests
                 WaitFor(Function() od.TextBox_Molecular_Weight.Text = "30.16")
                 od.Button_Accept.PerformClick()
                 Assert.Equal({"30.16", "0.1", "3"}, {Gs_Run_Profile(10), Gs_Run_Profile(86), Gs_Run_Profile(139)})
-                Assert.Equal("H120,120", Gs_TX_Queue(4))
+                Assert.Equal("H120,120", Gs_TX_Queue(Gi_Q_SET_TEMPERATURE))
                 Assert.True(Gb_CheckBox_Other_Pre_Test_Data)
                 Assert.Contains(": 30.16", File.ReadAllText(Gs_Default_Profile))
 
