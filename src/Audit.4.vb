@@ -113,8 +113,8 @@ Partial Public Class Audit
             Manual_Flow(Gi_Del_H_To_Get_To)
         End If
         ' Raw readings are in tenths, so 523 is shown as 52.3.
-        Label_Main.Text = Format4One(Gi_Inbound_RW(39) / 10)
-        Label_By_Pass.Text = Format4One(Gi_Inbound_RW(40) / 10)
+        Label_Main.Text = Format4One(Gi_Inbound_RW(IB_VAL_MAIN) / 10)
+        Label_By_Pass.Text = Format4One(Gi_Inbound_RW(IB_VAL_BYPASS) / 10)
 
         ' The pump follows the radio button only while no ΔH target is set. Otherwise the pump
         ' state is left unchanged here.

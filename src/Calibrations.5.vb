@@ -410,10 +410,10 @@ Partial Public Class Calibrations
         For i As Integer = 1 To 8
             TextBox_TC(i).Text = Gi_Inbound(aTC_Word(i))
         Next
-        TextBox_Baro.Text = Gi_Inbound(21)
-        TextBox_Delta_P.Text = Gi_Inbound(23)
-        TextBox_Delta_H.Text = Gi_Inbound(25)
-        TextBox_Vac_A.Text = Gi_Inbound(27)
+        TextBox_Baro.Text = Gi_Inbound(IB_ADC_BARO)
+        TextBox_Delta_P.Text = Gi_Inbound(IB_ADC_DELTA_P)
+        TextBox_Delta_H.Text = Gi_Inbound(IB_ADC_DELTA_H)
+        TextBox_Vac_A.Text = Gi_Inbound(IB_ADC_VAC)
         Label_Del_H_in.Text = Format4Two(Conv_mm2in(Gd_Delta_H))
         Label_Main.Text = TrackBar_Main.Value
         Label_By_Pass.Text = TrackBar_Bypass.Value

@@ -57,8 +57,8 @@ Public Class Debug
         Dim bPump As Boolean = Not Gb_CON_Pump_Current
         If CheckBox_Display_STATs.Checked = True Then Label_Dbl.Text = Debug_Stats()
         ' Raw values are in tenths, so 1001 is formatted from 100.1.
-        Label_Main_Valve.Text = Format4One(Gi_Inbound_RW(39) / 10.0)
-        Label_By_Pass.Text = Format4One(Gi_Inbound_RW(40) / 10.0)
+        Label_Main_Valve.Text = Format4One(Gi_Inbound_RW(IB_VAL_MAIN) / 10.0)
+        Label_By_Pass.Text = Format4One(Gi_Inbound_RW(IB_VAL_BYPASS) / 10.0)
         Label_Gi_201a_Base_Temperature.Text = CStr(Gi_201a_Base_Temperature)
 
         If bPump <> Gb_CON_Pump_Current Then

@@ -73,7 +73,7 @@ Public Class Flow_Control_Adjustment
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim i_New_Value As Integer = Gi_Inbound_RW(79)
+        Dim i_New_Value As Integer = Gi_Inbound_RW(IB_FC_PERCENT_OFFSET)
 
         ' Counts down the resend wait used by Button_Set_Click.
         If i_TX_Timeout > 0 Then i_TX_Timeout = i_TX_Timeout - 1
@@ -127,7 +127,7 @@ Public Class Flow_Control_Adjustment
     End Sub
 
     Private Sub Flow_Control_Adjustment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim i_New_Value As Integer = Gi_Inbound_RW(79)
+        Dim i_New_Value As Integer = Gi_Inbound_RW(IB_FC_PERCENT_OFFSET)
 
         i_Flow_Control_Type = 1000 * Int(i_New_Value / 1000)
 

@@ -148,10 +148,10 @@ Public Class Leak_Test_Back
                 b_Test_Started = True
                 Call Do_Range_Slider()
                 Label_Time.Text = "Time: " & i_Sec_Remained
-                ' The countdown moves only when Gi_Inbound(47) changes value, not on every call,
+                ' The countdown moves only when Gi_Inbound(IB_RTC_MMSS) changes value, not on every call,
                 ' so the holding time follows the pace of that input.
-                If iLast_2_sec <> Gi_Inbound(47) Then
-                    iLast_2_sec = Gi_Inbound(47)
+                If iLast_2_sec <> Gi_Inbound(IB_RTC_MMSS) Then
+                    iLast_2_sec = Gi_Inbound(IB_RTC_MMSS)
                     ' The pass check runs on the change after the count reaches 0, not on the
                     ' change that brings it to 0.
                     If i_Sec_Remained > 0 Then
@@ -195,8 +195,8 @@ Public Class Leak_Test_Back
                 Call Update_Values(d_Delta_H_Rolling_Avg)
                 Call Do_Range_Slider()
                 Label_Time.Text = "Time: " & i_Sec_Remained
-                If iLast_2_sec <> Gi_Inbound(47) Then
-                    iLast_2_sec = Gi_Inbound(47)
+                If iLast_2_sec <> Gi_Inbound(IB_RTC_MMSS) Then
+                    iLast_2_sec = Gi_Inbound(IB_RTC_MMSS)
                     If i_Sec_Remained > 0 Then
                         i_Sec_Remained -= 1
                     Else    'Test 2 is Done, Check Pass or Fail here

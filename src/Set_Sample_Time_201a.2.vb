@@ -367,11 +367,11 @@ Partial Public Class Set_Sample_Time_201a
                     Else
                         ' In metric units only, the current row's pressure is replaced by the live
                         ' register value in tenths.
-                        Label_Actual_Dp(Gi_Current_Sample_Pt).Text = Format4One(Gi_Inbound_RW(80) / 10.0)
+                        Label_Actual_Dp(Gi_Current_Sample_Pt).Text = Format4One(Gi_Inbound_RW(IB_DELTA_P_RUNNING_AVERAGE) / 10.0)
                     End If
                     ' Elapsed seconds come split over two inbound registers as high × 10000 + low.
                     ' Example: 1 and 234 give 10234 s, shown as 170 min 34 s.
-                    t_sec = (Gi_Inbound_RW(82) * 10000) + Gi_Inbound_RW(83)
+                    t_sec = (Gi_Inbound_RW(IB_CURRENT_TRAVERSE_ELAPSE_H) * 10000) + Gi_Inbound_RW(IB_CURRENT_TRAVERSE_ELAPSE_L)
 
                     Label_Actual_Dwell_Min(Gi_Current_Sample_Pt).Text = Int(Val(t_sec / 60))
                     Label_Actual_Dwell_Sec(Gi_Current_Sample_Pt).Text = Int(Val(t_sec Mod 60))

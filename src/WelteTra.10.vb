@@ -27,7 +27,7 @@ Partial Public Class WelteTra
         ' Modes 2 and 3 are paused and sampling, as shown by Display_Stat.
         If Gi_Console_Mode = 3 Or Gi_Console_Mode = 2 Then
             ProgressBar_Fast_ISO.Visible = True
-            If Gi_Inbound(73) = 0 Then      ' manual adj pos DH 
+            If Gi_Inbound(IB_MANUAL_DEL_H_TARGET) = 0 Then      ' manual adj pos DH 
                 Label_Adjust.Visible = True
             Else
                 Label_Adjust.Visible = False
@@ -42,7 +42,7 @@ Partial Public Class WelteTra
             End If
 
             'Delta H target
-            If Gi_Inbound_RW(43) / 10 > 130 And Gb_Connected = True And Gi_Inbound(73) = 0 Then  ' enough switch to Auto mode
+            If Gi_Inbound_RW(IB_DEL_H_TARGET) / 10 > 130 And Gb_Connected = True And Gi_Inbound(IB_MANUAL_DEL_H_TARGET) = 0 Then  ' enough switch to Auto mode
                 Label_Del_H_Target_Error.Visible = True
                 If b_Flag_Blink_RED Then
                     Label_Del_H_Target_.ForeColor = Color.Red
@@ -65,7 +65,7 @@ Partial Public Class WelteTra
             Label_Del_H_Target.ForeColor = Color.Blue
 
             ProgressBar_Fast_ISO.Visible = False
-            If Gi_Inbound(73) > CONST_0__OFF Or _
+            If Gi_Inbound(IB_MANUAL_DEL_H_TARGET) > CONST_0__OFF Or _
                 Gi_Console_Mode = CONST_0_MODE_INIT Or _
                 Gi_Console_Mode = CONST_1_MODE_SETUP Or _
                 Gi_Console_Mode = CONST_4_MODE_DONE Then

@@ -33,11 +33,11 @@ Partial Public Class WelteTra
             ' This wait and the job re-send are skipped on the first point of the first port. They
             ' happen only when the run moves past point 1 or port 1.
             If Gi_Current_Point > 1 Or Gi_Current_Port > 1 Then  'delay a tick
-                i_Last_RW_Count = Gi_Inbound_RW(20)
+                i_Last_RW_Count = Gi_Inbound_RW(IB_MEM_SLOT_N_MUX_BLOCK_NUM)
 
                 ' Spins until slot 20 of Gi_Inbound_RW changes, which means a new inbound exchange
                 ' has been counted. DoEvents keeps the form responsive while it waits.
-                Do While i_Last_RW_Count = Gi_Inbound_RW(20)
+                Do While i_Last_RW_Count = Gi_Inbound_RW(IB_MEM_SLOT_N_MUX_BLOCK_NUM)
                     Application.DoEvents()
                 Loop
 

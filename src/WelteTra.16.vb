@@ -373,13 +373,13 @@ Partial Public Class WelteTra
             If f_Iso_Data_Pt > 0 And f_Iso_Data_Pt < 999 Then Label_Iso_Last.Text = Format4One(f_Iso_Data_Pt) Else Label_Iso_Last.Text = "-?-"
 
             'Doing 'ug' this way clears up the Roundoff errors
-            If Gi_Inbound(69) = 8880 Or Gi_Inbound(69) = 8881 Then Label_Iso_Current.Text = "-?-" Else Label_Iso_Current.Text = Format4One(Gi_Inbound(69) / 10)
+            If Gi_Inbound(IB_LAST_FAST_ISO_CAL) = 8880 Or Gi_Inbound(IB_LAST_FAST_ISO_CAL) = 8881 Then Label_Iso_Current.Text = "-?-" Else Label_Iso_Current.Text = Format4One(Gi_Inbound(IB_LAST_FAST_ISO_CAL) / 10)
 
             ' Only values strictly between 0 and 999 are shown. Any other value shows "-?-".
             If f_Iso_Run > 0 And f_Iso_Run < 999 Then Label_Iso_Run.Text = Format4One(f_Iso_Run) Else Label_Iso_Run.Text = "-?-"
 
             ' Keeps only the last two digits; for example 1234 shows as 34.
-            ProgressBar_Fast_ISO.Value = Gi_Inbound(74) Mod 100
+            ProgressBar_Fast_ISO.Value = Gi_Inbound(IB_FAST_ISO_PERCENT) Mod 100
         End If
     End Sub
 
@@ -421,7 +421,7 @@ Partial Public Class WelteTra
         Do_Alarms_Ind()
 
         ' Any nonzero value shows both clear-alarm buttons.
-        If Gi_Inbound_RW(42) = 0 Then ' backoff(<>1) or fault (<>0)
+        If Gi_Inbound_RW(IB_ALARM_VALUES) = 0 Then ' backoff(<>1) or fault (<>0)
             Button_Clr_Alarm_.Visible = False
             Button_Clr_Alarm.Visible = False
         Else
@@ -462,11 +462,11 @@ Partial Public Class WelteTra
                     Label_Time_Remained.Text = ""
                 Else ' during the RUNNING and ADJUSTING modesof sampling
                     Try
-                        ' Gi_Inbound(62) packs two values. For example 312 gives iTenths_Minute_Pt
+                        ' Gi_Inbound(IB_CURRENT_TOTAL_SAMPLE_PTS) packs two values. For example 312 gives iTenths_Minute_Pt
                         ' 3 and iPoint 12. With 300 s per point and 120 s remaining, the sample
                         ' time is 780 s and the time remaining is 2820 s.
-                        iTenths_Minute_Pt = Int(Val(Gi_Inbound(62) / 100))
-                        iPoint = Gi_Inbound(62) Mod 100
+                        iTenths_Minute_Pt = Int(Val(Gi_Inbound(IB_CURRENT_TOTAL_SAMPLE_PTS) / 100))
+                        iPoint = Gi_Inbound(IB_CURRENT_TOTAL_SAMPLE_PTS) Mod 100
                         iSample_Time = Gi_Seconds_At_Each_Pt * iTenths_Minute_Pt - Gi_Seconds_Remained
                         Label_Sample_Time.Text = Format4HHMM(iSample_Time)
                         Label_Time_Remained.Text = Format4HHMM(Gi_Seconds_At_Each_Pt * iPoint - iSample_Time)
@@ -476,10 +476,10 @@ Partial Public Class WelteTra
 
                 ' 9998, 9999 and 0 show "?". Any other value is in hundredths of a percent, so
                 ' 9850 shows as 98.5%.
-                If Gi_Inbound(67) > 9997 Or Gi_Inbound(67) = 0 Then 'Max quantity returned by the DGM is 9999
+                If Gi_Inbound(IB_DGM_VS_DEL_H_AUDIT) > 9997 Or Gi_Inbound(IB_DGM_VS_DEL_H_AUDIT) = 0 Then 'Max quantity returned by the DGM is 9999
                     Label_DGM_vs_Delta_H.Text = "?"
                 Else
-                    Label_DGM_vs_Delta_H.Text = Format4One(Gi_Inbound(67) / 100) & "%"
+                    Label_DGM_vs_Delta_H.Text = Format4One(Gi_Inbound(IB_DGM_VS_DEL_H_AUDIT) / 100) & "%"
                 End If
 
                 If CheckBox_Enable_Manual.Checked = False Then
@@ -506,7 +506,7 @@ Partial Public Class WelteTra
         If Gb_Allow_Delta_P_Sim = False Then ' Re-Set flag
             ' Sends "k0000" once, when simulation is off and RW(78) is positive. Clearing the flag
             ' stops repeats.
-            If b_No_Delta_P_Sim_Resume_Allowed = True And Gi_Inbound_RW(78) > 0 Then
+            If b_No_Delta_P_Sim_Resume_Allowed = True And Gi_Inbound_RW(IB_SIMULATED_DELTA_P) > 0 Then
                 b_No_Delta_P_Sim_Resume_Allowed = False
                 Gs_TX_Queue(Gi_Q_CMD_SIM_DEL_P) = "k0000"
             End If
@@ -521,10 +521,10 @@ Partial Public Class WelteTra
                 End If
             End If
 
-            Gi_201a_Base_Temperature = Gi_Inbound(86) Mod 1000
+            Gi_201a_Base_Temperature = Gi_Inbound(IB_CONSOLE_MODE_N_B_TEMP) Mod 1000
             ' Integer division truncates, so 1499 and 1500 both give 1, and 2500 gives 2. Only 1
             ' and 2 are accepted below.
-            Z = Gi_Inbound(86) \ 1000
+            Z = Gi_Inbound(IB_CONSOLE_MODE_N_B_TEMP) \ 1000
             If Z = 1 Or Z = 2 Then 'Z = 2 is for 2012 firmware EPA Method 201
                 If Z = 1 Then
                     Label_Mode.Text = Label_Version.Text & ".M5"
@@ -555,7 +555,7 @@ Partial Public Class WelteTra
 
         ' Two inbound words form one number in millionths. For example 12 and 3456 give 123456,
         ' which shows as 0.12. This holds only while the second word stays below 10000.
-        l_Double_02 = Val(Gi_Inbound(59) * 10000 + Gi_Inbound(60)) / 1000000
+        l_Double_02 = Val(Gi_Inbound(IB_K_FACTOR_HI) * 10000 + Gi_Inbound(IB_K_FACTOR_LO)) / 1000000
         If l_Double_02 < 0 Then
             Label_K_Factor.Text = "?"
         Else
@@ -590,7 +590,7 @@ Partial Public Class WelteTra
     ''' The console's Delta H target (register 43, tenths of a mm H2O) in the display unit.
     ''' </summary>
     Public Sub Update_Target_Flow()
-        Dim d_Target As Double = Gi_Inbound_RW(43) / 10
+        Dim d_Target As Double = Gi_Inbound_RW(IB_DEL_H_TARGET) / 10
         If Gb_English_Unit Then
             Label_Del_H_Target.Text = Format4Two(Conv_mm2in(d_Target))
         ElseIf Trim(Gs_Run_Profile(113)) = "True" Then

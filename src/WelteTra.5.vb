@@ -86,7 +86,7 @@ Partial Public Class WelteTra
     'Bit 10 = HOLD_VALVES_POS_RUN
     Public Sub Update_Alarm_Value()
         Dim Gs_Conv2B As String
-        Gs_Conv2B = _Public.Conv2Binary(_Public.Gi_Inbound_RW(42))
+        Gs_Conv2B = _Public.Conv2Binary(_Public.Gi_Inbound_RW(IB_ALARM_VALUES))
         ' Mid is 1-based, so position 13 is the 13th character of the converted string and
         ' position 1 is never read. If the string is shorter than a position, Mid returns "" and
         ' that alarm reads as False.

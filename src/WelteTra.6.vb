@@ -168,16 +168,16 @@ Partial Public Class WelteTra
 
     Public Sub Update_TrackBars_n_Pump()
         ' -------------------------------------------------- Valves, etc.   -----------------
-        Label_Main_Valve.Text = Valve_Value(Gi_Inbound_RW(39))
-        Label_By_Pass.Text = Valve_Value(Gi_Inbound_RW(40))
+        Label_Main_Valve.Text = Valve_Value(Gi_Inbound_RW(IB_VAL_MAIN))
+        Label_By_Pass.Text = Valve_Value(Gi_Inbound_RW(IB_VAL_BYPASS))
         ' A reading outside the TrackBar range makes the setter throw. The bar then shows 1000.
         Try
-            TrackBar_Main.Value = Gi_Inbound_RW(39)
+            TrackBar_Main.Value = Gi_Inbound_RW(IB_VAL_MAIN)
         Catch ex As Exception
             TrackBar_Main.Value = 1000
         End Try
         Try
-            TrackBar_Bypass.Value = Gi_Inbound_RW(40)
+            TrackBar_Bypass.Value = Gi_Inbound_RW(IB_VAL_BYPASS)
         Catch ex As Exception
             TrackBar_Bypass.Value = 1000
         End Try
@@ -292,15 +292,15 @@ Partial Public Class WelteTra
                         '--------------------------------------------------------------- ActiveAlarm indices -----------------------
                         Update_Alarm_Value()
                         ' Isokinetic values arrive in tenths, so 1023 is shown as 102.3.
-                        f_Iso_Data_Pt = CSng(Val(Gi_Inbound(63))) / 10
-                        f_Iso_1min = CSng(Val(Gi_Inbound(64))) / 10
-                        f_Iso_Run = CSng(Val(Gi_Inbound(65))) / 10
+                        f_Iso_Data_Pt = CSng(Val(Gi_Inbound(IB_PERCENT_ISO_POINT))) / 10
+                        f_Iso_1min = CSng(Val(Gi_Inbound(IB_PERCENT_ISO_1MIN))) / 10
+                        f_Iso_Run = CSng(Val(Gi_Inbound(IB_PERCENT_ISO_RUN))) / 10
                         b_Got_Inbound = True
                         ' Word 62 packs the current point times 100 plus the total. 1520 reads as
                         ' point 15 of 20.
-                        Gi_Total_Sample_Pt = Gi_Inbound(62) Mod 100
+                        Gi_Total_Sample_Pt = Gi_Inbound(IB_CURRENT_TOTAL_SAMPLE_PTS) Mod 100
                         If Gi_Console_Mode = 2 Or Gi_Console_Mode = 3 Or Gi_Console_Mode = 4 Then
-                            Gi_Current_Sample_Pt = Int(Val(Gi_Inbound(62) / 100))
+                            Gi_Current_Sample_Pt = Int(Val(Gi_Inbound(IB_CURRENT_TOTAL_SAMPLE_PTS) / 100))
                             Label_Current_Pt.Text = CStr(Gi_Current_Sample_Pt)
                             Label_Current_Traverse.Text = "of"
                             Label_Current_Pt_Total.Text = CStr(Gi_Total_Sample_Pt)
@@ -316,19 +316,19 @@ Partial Public Class WelteTra
                         End If
                         ' Words 56, 57 and 58 pack port times 100 plus point. 307 means port 3,
                         ' point 7.
-                        Gi_Current_Port = Int(Val(Gi_Inbound(57) / 100))
-                        Gi_Current_Point = Gi_Inbound(57) Mod 100
+                        Gi_Current_Port = Int(Val(Gi_Inbound(IB_PORT_POINT_CURRENT) / 100))
+                        Gi_Current_Point = Gi_Inbound(IB_PORT_POINT_CURRENT) Mod 100
 
-                        Gi_Port_Next = Int(Val(Gi_Inbound(58) / 100))
-                        Gi_Point_Next = Gi_Inbound(58) Mod 100
+                        Gi_Port_Next = Int(Val(Gi_Inbound(IB_PORT_POINT_NEXT) / 100))
+                        Gi_Point_Next = Gi_Inbound(IB_PORT_POINT_NEXT) Mod 100
 
-                        Gi_Ports_Max = Int(Val(Gi_Inbound(56) / 100))
-                        Gi_Points_Max = Gi_Inbound(56) Mod 100
+                        Gi_Ports_Max = Int(Val(Gi_Inbound(IB_PORT_POINT_4_RUN) / 100))
+                        Gi_Points_Max = Gi_Inbound(IB_PORT_POINT_4_RUN) Mod 100
 
                         ' Each value arrives as two words, high times 10000 plus low. A high of 1
                         ' and a low of 2345 give 12345 seconds.
-                        Gi_Seconds_At_Each_Pt = (Gi_Inbound(33) * 10000) + Gi_Inbound(34)
-                        Gi_Seconds_Remained = (Gi_Inbound(35) * 10000) + Gi_Inbound(36)
+                        Gi_Seconds_At_Each_Pt = (Gi_Inbound(IB_RUN_PT_SAMPLE_IN_SEC_H) * 10000) + Gi_Inbound(IB_RUN_PT_SAMPLE_IN_SEC_L)
+                        Gi_Seconds_Remained = (Gi_Inbound(IB_RUN_CURR_SAMPLE_IN_SEC_H) * 10000) + Gi_Inbound(IB_RUN_CURR_SAMPLE_IN_SEC_L)
                         If Gb_First_Rcvd_Block Then
                             If Gi_Console_Mode = 2 Then
                                 Button_Pause.Text = Gs_Lang(53, Gi_Lang)

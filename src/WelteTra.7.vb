@@ -140,7 +140,7 @@ Partial Public Class WelteTra
             'English inch-Hg
             Dim Temp_String_In_Vac_Max As String
             ' Slot 52 is converted from mm to inches the same way as the live vacuum.
-            Temp_String_In_Vac_Max = Format4One(Conv_mm2in(Gi_Inbound(52)))
+            Temp_String_In_Vac_Max = Format4One(Conv_mm2in(Gi_Inbound(IB_VAC_MAX)))
             If Temp_String_In_Vac_Max = "-0.0" Then Temp_String_In_Vac_Max = "0.0"
             Label_Vac_Max.Text = Temp_String_In_Vac_Max
             'English inch water
@@ -254,7 +254,7 @@ Partial Public Class WelteTra
                 'metric mm Hg to metric kPa
                 Label_Baro.Text = Format4One(Conv_mmHg2kPa(Gd_Baro))
                 'metric mm Hg to metric kPa
-                Label_Vac_Max.Text = Format4One(Conv_mmHg2kPa(Gi_Inbound(52)))
+                Label_Vac_Max.Text = Format4One(Conv_mmHg2kPa(Gi_Inbound(IB_VAC_MAX)))
             Else
 
                 Label_Delta_P_Unit.Text = "(mm)"
@@ -286,7 +286,7 @@ Partial Public Class WelteTra
                 Label_Baro.Text = Format4One(Gd_Baro)
                 ' In mm mode the vacuum maximum is truncated to a whole number, while the live
                 ' vacuum keeps one decimal.
-                Label_Vac_Max.Text = Int(Val(Gi_Inbound(52)))
+                Label_Vac_Max.Text = Int(Val(Gi_Inbound(IB_VAC_MAX)))
             End If
         End If
 
@@ -352,7 +352,7 @@ Partial Public Class WelteTra
         'initial programm setup of common date
         'Gs_Time_Str, Gs_Date_Str, Gs_DT_String
         'Set Time (-1/3) 
-        Dim Temp_Hour As Integer = Gi_Inbound(46) Mod 100
+        Dim Temp_Hour As Integer = Gi_Inbound(IB_RTC_DDHH) Mod 100
         Dim Temp_Hour_12, Temp_AM_PM, Temp_Min, Temp_Sec As String
         'AM
         If Temp_Hour > 12 Then
@@ -371,44 +371,44 @@ Partial Public Class WelteTra
         End If
 
         'ser Time (-1/3) cont.
-        Temp_Min = Int(Gi_Inbound(47) / 100) 'minutes
+        Temp_Min = Int(Gi_Inbound(IB_RTC_MMSS) / 100) 'minutes
         ' Minutes and seconds are padded to two digits, so 47 = 512 gives "05" and "12".
         If Len(Temp_Min) < 2 Then
             Temp_Min = "0" + Temp_Min
         End If
-        Temp_Sec = Gi_Inbound(47) Mod 100 'seconds
+        Temp_Sec = Gi_Inbound(IB_RTC_MMSS) Mod 100 'seconds
         If Len(Temp_Sec) < 2 Then
             Temp_Sec = "0" + Temp_Sec
         End If
 
         Dim TempDT, TempDT2, TempDT3 As String
-        TempDT = Month2Text(Gi_Inbound(45) Mod 100) & " " & _
-                    Int(Gi_Inbound(46) / 100) & ", 20" & _
-                    Int(Gi_Inbound(45) / 100) & "    " & _
+        TempDT = Month2Text(Gi_Inbound(IB_RTC_YYMM) Mod 100) & " " & _
+                    Int(Gi_Inbound(IB_RTC_DDHH) / 100) & ", 20" & _
+                    Int(Gi_Inbound(IB_RTC_YYMM) / 100) & "    " & _
                     Temp_Hour_12 & _
                     ":" & Temp_Min & ":" & Temp_Sec & " " & Temp_AM_PM
 
         'Set Time (-2/3)
-        Gs_Date_Str = Gi_Inbound(45) Mod 100 & "/" & _
-            Int(Gi_Inbound(46) / 100) & "/" & _
-            Int(Gi_Inbound(45) / 100)
+        Gs_Date_Str = Gi_Inbound(IB_RTC_YYMM) Mod 100 & "/" & _
+            Int(Gi_Inbound(IB_RTC_DDHH) / 100) & "/" & _
+            Int(Gi_Inbound(IB_RTC_YYMM) / 100)
         'modified date like mmm/dd/yy for computer clock setup
         'used in Run Setup -1
-        If (Gi_Inbound(45) Mod 100 < 10) Then
+        If (Gi_Inbound(IB_RTC_YYMM) Mod 100 < 10) Then
             Gs_Date_Str = "0" & Gs_Date_Str
         End If
         Gs_Date_Str = """" & Gs_Date_Str & """"
 
         'Set Time (-3/3) hh:mm:ss
-        Gs_Time_Str = Gi_Inbound(46) Mod 100 & ":" & Temp_Min & ":" & Temp_Sec
+        Gs_Time_Str = Gi_Inbound(IB_RTC_DDHH) Mod 100 & ":" & Temp_Min & ":" & Temp_Sec
         'modified time like hh for computer clock setup
-        If (Gi_Inbound(46) Mod 100 < 10) Then
+        If (Gi_Inbound(IB_RTC_DDHH) Mod 100 < 10) Then
             Gs_Time_Str = "0" & Gs_Time_Str
         End If
         Gs_Time_Str = """" & Gs_Time_Str & """"
 
         ' Shows only the hundreds part of slot 20, so 1234 gives 12.
-        Label_Mem_Slot.Text = Int(Gi_Inbound_RW(20) / 100)
+        Label_Mem_Slot.Text = Int(Gi_Inbound_RW(IB_MEM_SLOT_N_MUX_BLOCK_NUM) / 100)
         Label_Now_Hidden.Text = TempDT
         ' The clock label is blanked while saving to the console.
         If Gb_Still_Saving_2_Console Then
@@ -419,19 +419,19 @@ Partial Public Class WelteTra
 
         Gs_DT_String = TempDT
 
-        TempDT3 = Trim(Month2Text(Gi_Inbound(45) Mod 100)) & ", " & _
-                    Int(Gi_Inbound(46) / 100) & " 20" & _
-                    Int(Gi_Inbound(45) / 100) & "    " & _
+        TempDT3 = Trim(Month2Text(Gi_Inbound(IB_RTC_YYMM) Mod 100)) & ", " & _
+                    Int(Gi_Inbound(IB_RTC_DDHH) / 100) & " 20" & _
+                    Int(Gi_Inbound(IB_RTC_YYMM) / 100) & "    " & _
                     Temp_Hour_12 & ":" & Temp_Min & ":" & Temp_Sec & " " & Temp_AM_PM
 
         Gs_DT_String2 = TempDT3
-        Gi_Sec = Gi_Inbound(47) Mod 100  'set BCD time (456)
+        Gi_Sec = Gi_Inbound(IB_RTC_MMSS) Mod 100  'set BCD time (456)
 
         'Y2K5 format
-        Gs_DATE_String = Month2Text(Gi_Inbound(45) Mod 100) & Int(Gi_Inbound(46) / 100) & ", 20" & Int(Gi_Inbound(45) / 100)
+        Gs_DATE_String = Month2Text(Gi_Inbound(IB_RTC_YYMM) Mod 100) & Int(Gi_Inbound(IB_RTC_DDHH) / 100) & ", 20" & Int(Gi_Inbound(IB_RTC_YYMM) / 100)
         'Y2K3 format
-        TempDT2 = Month2Text(Gi_Inbound(45) Mod 100) & _
-                 Int(Gi_Inbound(46) / 100) & "," & _
+        TempDT2 = Month2Text(Gi_Inbound(IB_RTC_YYMM) Mod 100) & _
+                 Int(Gi_Inbound(IB_RTC_DDHH) / 100) & "," & _
                  Temp_Hour_12 & _
                  ":" & Temp_Min & ":" & Temp_Sec & " " & Temp_AM_PM
         Gs_DT_String_ = TempDT2
@@ -439,7 +439,7 @@ Partial Public Class WelteTra
         Try
             ' Keeps the low two bits of slot 72 mod 1000. The bits are masked before the byte
             ' conversion, so any result fits.
-            GB_Orifice_Vales = CByte(Val(Gi_Inbound(72) Mod 1000) And &H3)
+            GB_Orifice_Vales = CByte(Val(Gi_Inbound(IB_SD_SUBBLOCK_N_OUTPUT_VAL) Mod 1000) And &H3)
         Catch Err_Object As Exception
         End Try
 

@@ -222,13 +222,13 @@ Partial Public Class WelteTra
         Loop
         ' Read before this block's values are copied in below, so it holds the value from an
         ' earlier block.
-        Gi_Rx_Block_ID = Gi_Inbound(48)
+        Gi_Rx_Block_ID = Gi_Inbound(IB_RCVED_ID)
 
         Gi_Log_Stream_Data_Good = Gi_Log_Stream_Data_Good + 1
         Gi_CS_Good_Counter = Gi_CS_Good_Counter + 1
 
         ' Like Gi_Rx_Block_ID, this is taken from the previous block's values.
-        Gi_Last_Good_PC_Block = Gi_Inbound_RW(44)
+        Gi_Last_Good_PC_Block = Gi_Inbound_RW(IB_LAST_PC_COMMAND)
 
         iTmp = ai_Temp(0)
         ' First field carries the block type in its thousands digit, e.g. 1234 is type 1.

@@ -238,7 +238,7 @@ Partial Public Class WelteTra
                     ' Register 79 packs two values: the thousands are the flow-adjust mode and the
                     ' remainder, offset by 500, is a signed adjustment in tenths of a percent. For
                     ' example, 1523 gives mode 1000 and +2.3%, and 1480 gives mode 1000 and -2.0%.
-                    i_val_79 = Gi_Inbound_RW(79)
+                    i_val_79 = Gi_Inbound_RW(IB_FC_PERCENT_OFFSET)
                     i_val_79_Push = 1000 * Int(i_val_79 / 1000)
                     i_val_79_sign = i_val_79 Mod 1000
                     i_val_79_sign -= 500
@@ -469,7 +469,7 @@ Partial Public Class WelteTra
         '11Oct14 REPLACED 4-CHAR WITH 3-CHAR
         s_Valves &= " Val. M"
 
-        If Not Gi_PWM_Main = Gi_Inbound_RW(39) Then
+        If Not Gi_PWM_Main = Gi_Inbound_RW(IB_VAL_MAIN) Then
             but_is_diff = True
         End If
 
@@ -635,7 +635,7 @@ Partial Public Class WelteTra
 
         ' This is a ring buffer of flow counts. The index wraps at iUPDATE_DELAY, so only slots
         ' below that value are refreshed, while the sum below always covers slots 0 to 39.
-        lo_Count_Rate_Stuffer(lo_count_rate_ndx) = Gi_Inbound(68)
+        lo_Count_Rate_Stuffer(lo_count_rate_ndx) = Gi_Inbound(IB_LPM_USING_DEL_H_X10)
         lo_count_rate_ndx += 1
         If lo_count_rate_ndx = iUPDATE_DELAY Then lo_count_rate_ndx = 0
 

@@ -683,14 +683,14 @@ Partial Module _Public
         Dim iTemp As Integer
         Dim b_str32 As Byte
 
-        Gi_Ext_ADC_1 = Gi_Inbound_RW(16)
-        Gi_Ext_ADC_1_A = Gi_Inbound_RW(17)
+        Gi_Ext_ADC_1 = Gi_Inbound_RW(IB_EXT_ADC_1)
+        Gi_Ext_ADC_1_A = Gi_Inbound_RW(IB_EXT_ADC_1_A)
 
-        Gi_Ext_ADC_2 = Gi_Inbound_RW(18)
-        Gi_Ext_ADC_2_A = Gi_Inbound_RW(19)
+        Gi_Ext_ADC_2 = Gi_Inbound_RW(IB_EXT_ADC_2)
+        Gi_Ext_ADC_2_A = Gi_Inbound_RW(IB_EXT_ADC_2_A)
 
         'Gi_Mixed_Stat_Word is actually now being used as a byte so, convert.
-        iTemp = Gi_Inbound_RW(32)
+        iTemp = Gi_Inbound_RW(IB_STATUS_0)
         ' Only the low byte of word 32 carries flags.
         b_str32 = iTemp Mod 256
         If (b_str32 And 1) <> 0 Then
@@ -741,7 +741,7 @@ Partial Module _Public
     Public Sub Get_Delta_P()
         Dim iTemp As Integer
 
-        iTemp = Gi_Inbound_RW(23)
+        iTemp = Gi_Inbound_RW(IB_ADC_DELTA_P)
         ' Raw words above iSAVED_SMALLEST_NEGATIVE are negative values held with an offset, and
         ' subtracting iSAVED_LARGEST_NEGATIVE restores the sign. Dividing by 10 then gives one
         ' decimal place, so 25 becomes 2.5.
@@ -751,7 +751,7 @@ Partial Module _Public
 
         Gd_Delta_P = iTemp / 10
 
-        iTemp = Gi_Inbound_RW(24)
+        iTemp = Gi_Inbound_RW(IB_ADC_DELTA_P_A)
         If iTemp > (iSAVED_SMALLEST_NEGATIVE) Then
             iTemp -= iSAVED_LARGEST_NEGATIVE
         End If
@@ -763,20 +763,20 @@ Partial Module _Public
     Public Sub Get_Delta_H()
         Dim iTemp As Integer
 
-        iTemp = Gi_Inbound_RW(25)
+        iTemp = Gi_Inbound_RW(IB_ADC_DELTA_H)
         If iTemp > (iSAVED_SMALLEST_NEGATIVE) Then
             iTemp -= iSAVED_LARGEST_NEGATIVE
         End If
 
         Gd_Delta_H = iTemp / 10
 
-        iTemp = Gi_Inbound_RW(26)
+        iTemp = Gi_Inbound_RW(IB_ADC_DELTA_H_A)
         If iTemp > (iSAVED_SMALLEST_NEGATIVE) Then
             iTemp -= iSAVED_LARGEST_NEGATIVE
         End If
         Gd_Delta_H_A = iTemp / 10
 
-        Gd_Target_Delta_H = Gi_Inbound_RW(85) / 10
+        Gd_Target_Delta_H = Gi_Inbound_RW(IB_TARGET_DELTA_H) / 10
 
     End Sub
 
@@ -784,12 +784,12 @@ Partial Module _Public
     Public Sub Get_Stats()
         Dim iLoop, iTemp As Integer
 
-        iLoop = Int(Gi_Inbound_RW(89) / 100)
+        iLoop = Int(Gi_Inbound_RW(IB_STAT_ADD_10n9) / 100)
         ' Word 89 packs the statistic id in its hundreds and the top digits of the value in its
         ' last two digits. For example, 203 selects id 2 (running time) with 3 * 100000000 added
         ' to the low words. iTemp is an Integer, so the combined value must fit in Int32.
-        iTemp = (Gi_Inbound_RW(89) Mod 100) * 100000000
-        iTemp += ((Gi_Inbound_RW(90) * iSAVED_LARGEST_NEGATIVE) + Gi_Inbound_RW(91))
+        iTemp = (Gi_Inbound_RW(IB_STAT_ADD_10n9) Mod 100) * 100000000
+        iTemp += ((Gi_Inbound_RW(IB_STAT_DATA_H) * iSAVED_LARGEST_NEGATIVE) + Gi_Inbound_RW(IB_STAT_DATA_L))
         ' Ids outside 1 to 10 are ignored and leave every statistic unchanged.
         Select Case iLoop
             Case 1
@@ -818,21 +818,21 @@ Partial Module _Public
     '-------------------------------------------------------------------------------
     Public Sub Get_Baro()
 
-        Gd_Baro = Gi_Inbound_RW(21) / 10
+        Gd_Baro = Gi_Inbound_RW(IB_ADC_BARO) / 10
 
-        Gd_Baro_A = Gi_Inbound_RW(22) / 10
+        Gd_Baro_A = Gi_Inbound_RW(IB_ADC_BARO_A) / 10
 
     End Sub
     '-------------------------------------------------------------------------------
     Public Sub Get_Vac()
 
-        Gd_Vac = Gi_Inbound_RW(27)
+        Gd_Vac = Gi_Inbound_RW(IB_ADC_VAC)
         ' Raw readings above 5000 stand for negative vacuum. For example, 9950 becomes -50.
         If Gd_Vac > 5000 Then
             Gd_Vac = Gd_Vac - 10000
         End If
 
-        Gd_Vac_A = Gi_Inbound_RW(28)
+        Gd_Vac_A = Gi_Inbound_RW(IB_ADC_VAC_A)
         If Gd_Vac_A > 5000 Then
             Gd_Vac_A = Gd_Vac_A - 10000
         End If
@@ -844,8 +844,8 @@ Partial Module _Public
         Dim iZero, iTransducer As Integer
 
         Try
-            iZero = Gi_Inbound_RW(87)
-            iTransducer = Gi_Inbound_RW(88)
+            iZero = Gi_Inbound_RW(IB_CAL_ZEROES_UPDATE_ADD)
+            iTransducer = Gi_Inbound_RW(IB_CAL_ZEROES_UPDATE_VAL)
             ' Word 87 holds a slot number minus one, so a raw 0 means nothing is ready. A raw n is
             ' stored in Gi_Calibration_Val_(n + 1). A slot outside the array is dropped silently
             ' by the Catch.
@@ -863,9 +863,9 @@ Partial Module _Public
     Public Sub Get_Test_Duration()
 
         ' Each duration is a high word times iSAVED_LARGEST_NEGATIVE plus a low word.
-        Gl_Test_Duration = Gi_Inbound_RW(29) * iSAVED_LARGEST_NEGATIVE + Gi_Inbound_RW(30)
+        Gl_Test_Duration = Gi_Inbound_RW(IB_TEST_DURATION_HI) * iSAVED_LARGEST_NEGATIVE + Gi_Inbound_RW(IB_TEST_DURATION_LO)
 
-        Gl_Sample_Duration = Gi_Inbound_RW(75) * iSAVED_LARGEST_NEGATIVE + Gi_Inbound_RW(76)
+        Gl_Sample_Duration = Gi_Inbound_RW(IB_SAMPLE_DURATION_HI) * iSAVED_LARGEST_NEGATIVE + Gi_Inbound_RW(IB_SAMPLE_DURATION_LO)
 
     End Sub
 
@@ -875,9 +875,9 @@ Partial Module _Public
         Dim uLLongVar As ULong 'UP TO 2^64
         ' Words 77, 37 and 38 are decimal chunks, so 37 and 38 each hold 0 to 9999. For example,
         ' 0, 12, 3456 gives 123456, which divides to 123.456 L and 0.123456 m3.
-        uLLongVar = Gi_Inbound_RW(77) * 100000000L
-        uLLongVar += Gi_Inbound_RW(37) * 10000L
-        uLLongVar += Gi_Inbound_RW(38)
+        uLLongVar = Gi_Inbound_RW(IB_DGM_HI_8) * 100000000L
+        uLLongVar += Gi_Inbound_RW(IB_DGM_HI) * 10000L
+        uLLongVar += Gi_Inbound_RW(IB_DGM_LO)
 
         Gd_DGM_in_Litre = uLLongVar
         Gd_DGM_in_Litre = Gd_DGM_in_Litre / 1000

@@ -29,7 +29,7 @@ Partial Module _Public
     ''' Revised: 31-03-15
     ''' </remarks>
     Public Sub Get_Internal_Temperature()
-        Dim t As Double = Gi_Inbound_RW(31)
+        Dim t As Double = Gi_Inbound_RW(IB_INTERNAL_TEMPERATURE)
 
         ' Raw values of 800 or more are ignored and the previous temperature is kept. Raw 253
         ' gives 25.3.
@@ -51,7 +51,7 @@ Partial Module _Public
 
         ' Character 1 here is bit 12 (value 4096) and character 9 is bit 4 (value 16). This relies
         ' on Conv2Binary's fixed 13-character width.
-        stmp = Conv2Binary(Gi_Inbound_RW(41))
+        stmp = Conv2Binary(Gi_Inbound_RW(IB_STATUS_1))
         '--------Modification start from here on 09-10-14-------------------
         If Gi_Mode_Update_Delay = 0 Then
             bval = (Mid(stmp, 1, 1) = "1")
@@ -174,9 +174,9 @@ Partial Module _Public
     ''' </remarks>
     Public Sub Send_String(sOut_Going As String, bIncrement_Block_Number As Boolean)
         Dim t, stemp As String
-        ' A static initializer runs once, so Gi_Inbound(48) is copied on the first call only, and
+        ' A static initializer runs once, so Gi_Inbound(IB_RCVED_ID) is copied on the first call only, and
         ' Gi_Inbound must already be allocated by then.
-        Static Po As Integer = Gi_Inbound(48)
+        Static Po As Integer = Gi_Inbound(IB_RCVED_ID)
 
         Static Next_Log_File_ID As Integer = 0
 
@@ -189,7 +189,7 @@ Partial Module _Public
         ' Without increment the previous block number is sent again. With it, the number is the
         ' inbound counter plus one, wrapping from 999 back to 1.
         If bIncrement_Block_Number Then
-            Po = Gi_Inbound(48)
+            Po = Gi_Inbound(IB_RCVED_ID)
             Po += 1
             If Po > 999 Then Po = 1
         End If

@@ -127,7 +127,7 @@ Partial Module _Public
                         ' Gs_DT_String_ must fill both the Date and Time columns, because the
                         ' header has two columns there and this row gives one field. Temperatures
                         ' are converted to F and rounded half up, so 21.5 C is 70.7 F and prints
-                        ' 71. Gi_Inbound_RW(43) is in tenths and is rounded to whole mm before
+                        ' 71. Gi_Inbound_RW(IB_DEL_H_TARGET) is in tenths and is rounded to whole mm before
                         ' conversion, so 253 becomes 26 mm.
                         sTemp = Gs_DT_String_ & "," &
                             sBlock_Type & "," &
@@ -143,7 +143,7 @@ Partial Module _Public
                             CStr(Int(Conv_C2F(Gd_TC_DGM_A) + 0.5)) & "," &
                             Format4Two(Conv_mm2in(Gd_Delta_P_A)) & "," &
                             Format4Two(Conv_mm2in(Gd_Delta_H_A)) & "," &
-                            Format4Two(Conv_mm2in(CInt((Gi_Inbound_RW(43) / 10) + 0.5))) & "," &
+                            Format4Two(Conv_mm2in(CInt((Gi_Inbound_RW(IB_DEL_H_TARGET) / 10) + 0.5))) & "," &
                             Format4One(Conv_mm2in(Gd_Vac_A)) & "," &
                             Format4Two(Conv_mm2in(Gd_Baro_A)) & "," & _
                             """" & sStr & """" & "," & _
@@ -165,7 +165,7 @@ Partial Module _Public
                             CStr(Int(Gd_TC_DGM_A + 0.5)) & "," &
                             Format4One(Gd_Delta_P_A) & "," &
                             Format4One(Gd_Delta_H_A) & "," &
-                            Format4One(Gi_Inbound_RW(43) / 10) & "," &
+                            Format4One(Gi_Inbound_RW(IB_DEL_H_TARGET) / 10) & "," &
                             CStr(Int(Gd_Vac_A)) & "," &
                             CStr(Int(Gd_Baro_A)) & "," & _
                             """" & sStr & """" & "," & _
@@ -658,10 +658,10 @@ Partial Module _Public
         Dim iYY As Integer = dNow.Year Mod 100, iMo As Integer = dNow.Month, iDD As Integer = dNow.Day
         Dim iHH As Integer = dNow.Hour, iMi As Integer = dNow.Minute, iSS As Integer = dNow.Second
 
-        If Gi_Inbound(45) Mod 100 <> 0 Then
-            iYY = Int(Gi_Inbound(45) / 100) : iMo = Gi_Inbound(45) Mod 100
-            iDD = Int(Gi_Inbound(46) / 100) : iHH = Gi_Inbound(46) Mod 100
-            iMi = Int(Gi_Inbound(47) / 100) : iSS = Gi_Inbound(47) Mod 100
+        If Gi_Inbound(IB_RTC_YYMM) Mod 100 <> 0 Then
+            iYY = Int(Gi_Inbound(IB_RTC_YYMM) / 100) : iMo = Gi_Inbound(IB_RTC_YYMM) Mod 100
+            iDD = Int(Gi_Inbound(IB_RTC_DDHH) / 100) : iHH = Gi_Inbound(IB_RTC_DDHH) Mod 100
+            iMi = Int(Gi_Inbound(IB_RTC_MMSS) / 100) : iSS = Gi_Inbound(IB_RTC_MMSS) Mod 100
         End If
 
         Dim sDate As String = Format(iMo, "00") & "/" & Format(iDD, "00")

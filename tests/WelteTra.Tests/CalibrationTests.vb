@@ -53,7 +53,7 @@ Public Class CalibrationTests
                        Gs_Cal_String = Cal_String_TX() & "000000" & "31333030" & "0123456789ABCDEF"
                        Array.Clear(Gi_Calibration_Val_, 0, Gi_Calibration_Val_.Length)
                        Gi_Console_Mode = 1
-                       Gi_Inbound(10) = 555 : Gi_Inbound(21) = 1234
+                       Gi_Inbound(IB_TC_AUX) = 555 : Gi_Inbound(IB_ADC_BARO) = 1234
                        Dim f As New Calibrations
                        Assert.Equal(0, Boxes_Closed(Sub()
                                                         f.Show()
@@ -241,7 +241,7 @@ Public Class CalibrationTests
                        Dim aCal(199) As Integer
                        For i = 127 To 147 Step 5 : aCal(i) = 400 : Next
                        Gs_Cal_String = String.Concat(aCal.Select(Function(v) Hex(v).PadLeft(4, "0"c)))
-                       Gi_Inbound(45) = 2603 : Gi_Inbound(46) = 1509 : Gi_Inbound(47) = 3007
+                       Gi_Inbound(IB_RTC_YYMM) = 2603 : Gi_Inbound(IB_RTC_DDHH) = 1509 : Gi_Inbound(IB_RTC_MMSS) = 3007
                        Gd_Baro = 760 : Gd_TC_DGM = 20 : Gd_Delta_H = 50 : Gd_DGM_in_Litre = 3 : Gd_DGM_m3 = 0.003
                        Dim f As New Cal_Del_H_abs_n_Gamma
                        f.Show()

@@ -120,19 +120,19 @@ Public Class ConfigAndScreensTests
     ''' </summary>
     <Fact>
     Public Sub DateTimeStringFollowsTheConsoleClockAndFormats()
-        Dim iOld = {Gi_Inbound(45), Gi_Inbound(46), Gi_Inbound(47)}
+        Dim iOld = {Gi_Inbound(IB_RTC_YYMM), Gi_Inbound(IB_RTC_DDHH), Gi_Inbound(IB_RTC_MMSS)}
         Dim bEng = Gb_English_Unit
         Try
-            Gi_Inbound(45) = 1103 : Gi_Inbound(46) = 2115 : Gi_Inbound(47) = 315
+            Gi_Inbound(IB_RTC_YYMM) = 1103 : Gi_Inbound(IB_RTC_DDHH) = 2115 : Gi_Inbound(IB_RTC_MMSS) = 315
             Gb_English_Unit = False
             Assert.Equal("03/21/11 3:03:15 PM", Get_Proper_Date_Time_String())
             Assert.Equal("3:03:15 PM - 03/21/11", Trim(Get_Display_DT()))
             Gb_dd_mm_yy = True : Gb_Military_Time_Format = True
-            Gi_Inbound(46) = 2100
+            Gi_Inbound(IB_RTC_DDHH) = 2100
             Assert.Equal("21/03/11 00:03:15", Get_Proper_Date_Time_String())
         Finally
             Gb_dd_mm_yy = False : Gb_Military_Time_Format = False : Gb_English_Unit = bEng
-            Gi_Inbound(45) = iOld(0) : Gi_Inbound(46) = iOld(1) : Gi_Inbound(47) = iOld(2)
+            Gi_Inbound(IB_RTC_YYMM) = iOld(0) : Gi_Inbound(IB_RTC_DDHH) = iOld(1) : Gi_Inbound(IB_RTC_MMSS) = iOld(2)
         End Try
     End Sub
 

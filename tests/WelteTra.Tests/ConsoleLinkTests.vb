@@ -99,7 +99,7 @@ Public Class ConsoleLinkTests
                        ' Stream frame: the fields, then 10000 less the sum of the chars after ú.
                        w.sArriving = "ú2000,0650,0651,7600,0000,0000,0000,0000,0000,7838 ù" & vbCrLf
                        Assert.True(f.Got_Inbounds(""))
-                       Assert.Equal(7600, Gi_Inbound_RW(2))
+                       Assert.Equal(7600, Gi_Inbound_RW(IB_TC_FILTER))
                        Dim iErr As Integer = Gi_Err_Stream_Data_CS
                        w.sArriving = "ú2000,0650,0651,7601,0000,0000,0000,0000,0000,7838 ù" & vbCrLf
                        Assert.False(f.Got_Inbounds(""))

@@ -453,7 +453,7 @@ Public Class MainFormTests
     Public Sub DeltaHTarget_IsShownInTheDisplayUnit()
         With_Form(Sub(f)
                       Dim b_Was As Boolean = Gb_English_Unit
-                      Gi_Inbound_RW(43) = 381
+                      Gi_Inbound_RW(IB_DEL_H_TARGET) = 381
                       Gb_English_Unit = True
                       f.Update_Target_Flow()
                       Assert.Equal("1.50", f.Label_Del_H_Target.Text)
@@ -465,7 +465,7 @@ Public Class MainFormTests
                       f.Update_Target_Flow()
                       Assert.Equal("38.1", f.Label_Del_H_Target.Text)
                       Gb_English_Unit = b_Was
-                      Gi_Inbound_RW(43) = 0
+                      Gi_Inbound_RW(IB_DEL_H_TARGET) = 0
                   End Sub)
     End Sub
 

@@ -37,7 +37,7 @@ Public Class SetupScreensTests
         f.Button_Test_1.PerformClick()
         Gd_Delta_H = dDrift_To : Gd_Delta_P = dDrift_To
         For i As Integer = 1 To 20
-            Gi_Inbound(47) += 1
+            Gi_Inbound(IB_RTC_MMSS) += 1
             f.Do_Stuff()
         Next
     End Sub
@@ -229,9 +229,9 @@ Public Class SetupScreensTests
                                 Gd_Delta_H = 90
                                 Dim lc As New Leak_Test
                                 Run_Leak_Test(lc, 90.3)
-                                Assert.True(WaitFor(Function() Gi_Inbound(72) = 1))
+                                Assert.True(WaitFor(Function() Gi_Inbound(IB_SD_SUBBLOCK_N_OUTPUT_VAL) = 1))
                                 lc.Button_Save.PerformClick()
-                                Assert.True(WaitFor(Function() Not Gb_Still_Saving_2_Console And Gi_Inbound(72) = 0, 30000))
+                                Assert.True(WaitFor(Function() Not Gb_Still_Saving_2_Console And Gi_Inbound(IB_SD_SUBBLOCK_N_OUTPUT_VAL) = 0, 30000))
                             End Sub)
 
                 ' Pre-leak test drifting past the window (90 +- 0.9 mm): fails, nothing to save.
