@@ -35,7 +35,7 @@ Partial Public Class WelteTra
 
             ' Exact string match, so an empty or other profile value shows the flow control
             ' button.
-            If Gs_Run_Profile(138) = "B - Method 201a" Then
+            If Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a" Then
                 Button_Flow_Control_Adjust.Visible = False
             Else
                 Button_Flow_Control_Adjust.Visible = True
@@ -249,7 +249,7 @@ Partial Public Class WelteTra
 
         ' Anything other than exactly "A - Method 5", including an empty profile entry, opens the
         ' 201a dialog.
-        If Gs_Run_Profile(138) = "A - Method 5" Then
+        If Gs_Run_Profile(PRO_EPA_METHOD) = "A - Method 5" Then
             Dim Nozzle_Size As New Nozzle_Size
             Nozzle_Size.StartPosition = FormStartPosition.CenterScreen
             Nozzle_Size.ShowDialog()
@@ -263,7 +263,7 @@ Partial Public Class WelteTra
     Private Sub Button_K_Factor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_K_Factor.Click
         If Gb_Busy_Msg_Active Then Exit Sub
 
-        If Gs_Run_Profile(138) = "A - Method 5" Then
+        If Gs_Run_Profile(PRO_EPA_METHOD) = "A - Method 5" Then
             ' Alarm values are written to the profile before the K-factor dialog reads it; Config
             ' clears the one-time auto switch again.
             Update_Alarms_Values_2_Profile()
@@ -444,13 +444,13 @@ Partial Public Class WelteTra
     ''' </summary>
     Public Sub New_Project()
         Dim iLoop As Integer
-        Dim sTemp As String = Gs_Run_Profile(113)
+        Dim sTemp As String = Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)
 
         For iLoop = 1 To 173
             If iLoop < 114 Or iLoop > 135 Then Gs_Run_Profile(iLoop) = ""
         Next
 
-        Gs_Run_Profile(113) = sTemp
+        Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = sTemp
         Default_Profile()
     End Sub
 
@@ -549,7 +549,7 @@ Partial Public Class WelteTra
 
     Public Sub Update_K_Factor()
         ' Other methods leave the label text as it was.
-        If Gs_Run_Profile(138) = "A - Method 5" Then
+        If Gs_Run_Profile(PRO_EPA_METHOD) = "A - Method 5" Then
             If Gb_K_Factor_Dynamic Then
                 Label_K_Type.Text = "K-Factor (Dynamic):"
             Else

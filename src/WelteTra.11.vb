@@ -153,7 +153,7 @@ Partial Public Class WelteTra
             Button_Job_Info.Enabled = True
 
             ' Entry 105 is always forced to "False" after a load, whatever the file held.
-            Gs_Run_Profile(105) = CStr(False)
+            Gs_Run_Profile(PRO_CHECKBOX_SAMPLE_DATA) = CStr(False)
 
             Clear_Check_Boxes()
 
@@ -164,23 +164,23 @@ Partial Public Class WelteTra
             ' Other_Pre_Test_Data. A non-numeric value is rewritten to "1", so the checks below
             ' always parse. These lines only ever set flags to True.
             Try
-                If CDbl(Gs_Run_Profile(139)) >= 1 Then Gb_CheckBox_Job_Info = True
+                If CDbl(Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS)) >= 1 Then Gb_CheckBox_Job_Info = True
             Catch ex As Exception
-                Gs_Run_Profile(139) = CStr(1)
+                Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS) = CStr(1)
                 Gb_CheckBox_Job_Info = True
             End Try
-            If CDbl(Gs_Run_Profile(139)) >= 2 Then Gb_CheckBox_Pre_Console_Audit = True
-            If CDbl(Gs_Run_Profile(139)) >= 3 Then Gb_CheckBox_Other_Pre_Test_Data = True
-            If CDbl(Gs_Run_Profile(139)) >= 4 Then Gb_CheckBox_Method_1 = True
-            If CDbl(Gs_Run_Profile(139)) >= 5 Then Gb_CheckBox_Method_2 = True
-            If CDbl(Gs_Run_Profile(139)) >= 6 Then Gb_CheckBox_Nozzle_Size_Selection = True
-            If CDbl(Gs_Run_Profile(139)) >= 7 Then Gb_CheckBox_K_Factor_Calculation = True
+            If CDbl(Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS)) >= 2 Then Gb_CheckBox_Pre_Console_Audit = True
+            If CDbl(Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS)) >= 3 Then Gb_CheckBox_Other_Pre_Test_Data = True
+            If CDbl(Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS)) >= 4 Then Gb_CheckBox_Method_1 = True
+            If CDbl(Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS)) >= 5 Then Gb_CheckBox_Method_2 = True
+            If CDbl(Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS)) >= 6 Then Gb_CheckBox_Nozzle_Size_Selection = True
+            If CDbl(Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS)) >= 7 Then Gb_CheckBox_K_Factor_Calculation = True
 
             Clear_Current_PCs_Side_Stuff()
 
             ' Only "M" selects metric. Any other value, including an empty one, selects English
             ' units.
-            If Gs_Run_Profile(3) = "M" Then
+            If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
                 Gb_English_Unit = False
             Else
                 Gb_English_Unit = True
@@ -227,10 +227,10 @@ Partial Public Class WelteTra
             ' example, a stored 25 shows as 2.5. For flow, the Lo member is what appears as the
             ' tolerance.
             Try
-                TextBox_Flow_Tol.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(115), ALARM_MEMBER_LO)) / 10)
-                TextBox_Flow_Delay.Text = Get_Member(Gs_Run_Profile(115), ALARM_MEMBER_DELAY)
-                TextBox_Flow_Reset.Text = Get_Member(Gs_Run_Profile(115), ALARM_MEMBER_RESET)
-                ComboBox_Flow_Action.Text = Get_Member(Gs_Run_Profile(115), ALARM_MEMBER_ACTION)
+                TextBox_Flow_Tol.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(PRO_ALARM_FLOW), ALARM_MEMBER_LO)) / 10)
+                TextBox_Flow_Delay.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_FLOW), ALARM_MEMBER_DELAY)
+                TextBox_Flow_Reset.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_FLOW), ALARM_MEMBER_RESET)
+                ComboBox_Flow_Action.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_FLOW), ALARM_MEMBER_ACTION)
             Catch ex As Exception
             End Try
 
@@ -238,7 +238,7 @@ Partial Public Class WelteTra
             ' KPa when it is exactly "True" and cm-Hg for anything else.
             If Gb_English_Unit Then
                 Label_Hi_Vac.Text = "(in-Hg)"
-            ElseIf Trim(Gs_Run_Profile(113)) = "True" Then
+            ElseIf Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                 Label_Hi_Vac.Text = "(KPa-Hg)"
             Else
                 Label_Hi_Vac.Text = "(cm-Hg)"
@@ -247,44 +247,44 @@ Partial Public Class WelteTra
             ' Vacuum uses plain CStr instead of Format4One, so whole values show with no decimal.
             ' A stored 150 becomes "15".
             Try
-                TextBox_Vac_Hi.Text = CStr(CDbl(Get_Member(Gs_Run_Profile(116), ALARM_MEMBER_HI)) / 10)
-                TextBox_Vac_Delay.Text = Get_Member(Gs_Run_Profile(116), ALARM_MEMBER_DELAY)
-                TextBox_Vac_Reset.Text = Get_Member(Gs_Run_Profile(116), ALARM_MEMBER_RESET)
-                ComboBox_Vac_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(116), ALARM_MEMBER_ACTION))
+                TextBox_Vac_Hi.Text = CStr(CDbl(Get_Member(Gs_Run_Profile(PRO_ALARM_VAC), ALARM_MEMBER_HI)) / 10)
+                TextBox_Vac_Delay.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_VAC), ALARM_MEMBER_DELAY)
+                TextBox_Vac_Reset.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_VAC), ALARM_MEMBER_RESET)
+                ComboBox_Vac_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(PRO_ALARM_VAC), ALARM_MEMBER_ACTION))
             Catch ex As Exception
             End Try
 
             If Gb_English_Unit Then
                 Label__Delta_P.Text = "(in-H2O)"
-            ElseIf Trim(Gs_Run_Profile(113)) = "True" Then
+            ElseIf Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                 Label__Delta_P.Text = "(Pa-H2O)"
             Else
                 Label__Delta_P.Text = "(mm-H2O)"
             End If
 
             Try
-                TextBox_Delta_P_Lo.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_LO)) / 10)
-                TextBox_Delta_P_Hi.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_HI)) / 10)
-                TextBox_Delta_P_Delay.Text = Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_DELAY)
-                TextBox_Delta_P_Reset.Text = Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_RESET)
-                ComboBox_Delta_P_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(117), ALARM_MEMBER_ACTION))
+                TextBox_Delta_P_Lo.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(PRO_ALARM_DELTA_P), ALARM_MEMBER_LO)) / 10)
+                TextBox_Delta_P_Hi.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(PRO_ALARM_DELTA_P), ALARM_MEMBER_HI)) / 10)
+                TextBox_Delta_P_Delay.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_DELTA_P), ALARM_MEMBER_DELAY)
+                TextBox_Delta_P_Reset.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_DELTA_P), ALARM_MEMBER_RESET)
+                ComboBox_Delta_P_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(PRO_ALARM_DELTA_P), ALARM_MEMBER_ACTION))
             Catch ex As Exception
             End Try
 
             If Gb_English_Unit Then
                 Label__Delta_H.Text = "(in-H2O)"
-            ElseIf Trim(Gs_Run_Profile(113)) = "True" Then
+            ElseIf Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                 Label__Delta_H.Text = "(Pa-H2O)"
             Else
                 Label__Delta_H.Text = "(mm-H2O)"
             End If
 
             Try
-                TextBox_Delta_H_Lo.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_LO)) / 10)
-                TextBox_Delta_H_Hi.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_HI)) / 10)
-                TextBox_Delta_H_Delay.Text = Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_DELAY)
-                TextBox_Delta_H_Reset.Text = Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_RESET)
-                ComboBox_Delta_H_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(118), ALARM_MEMBER_ACTION))
+                TextBox_Delta_H_Lo.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(PRO_ALARM_DELTA_H), ALARM_MEMBER_LO)) / 10)
+                TextBox_Delta_H_Hi.Text = Format4One(CDbl(Get_Member(Gs_Run_Profile(PRO_ALARM_DELTA_H), ALARM_MEMBER_HI)) / 10)
+                TextBox_Delta_H_Delay.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_DELTA_H), ALARM_MEMBER_DELAY)
+                TextBox_Delta_H_Reset.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_DELTA_H), ALARM_MEMBER_RESET)
+                ComboBox_Delta_H_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(PRO_ALARM_DELTA_H), ALARM_MEMBER_ACTION))
             Catch ex As Exception
             End Try
 
@@ -292,80 +292,80 @@ Partial Public Class WelteTra
             ' own boxes unfilled and the rest still load. Entries 115 to 118 above also have their
             ' own Try, so a failure there does not skip the entries after it.
             Try
-                TextBox_Stack_Lo.Text = Get_Member(Gs_Run_Profile(119), ALARM_MEMBER_LO)
-                TextBox_Stack_Hi.Text = Get_Member(Gs_Run_Profile(119), ALARM_MEMBER_HI)
-                TextBox_Stack_Delay.Text = Get_Member(Gs_Run_Profile(119), ALARM_MEMBER_DELAY)
-                TextBox_Stack_Reset.Text = Get_Member(Gs_Run_Profile(119), ALARM_MEMBER_RESET)
-                ComboBox_Stack_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(119), ALARM_MEMBER_ACTION))
+                TextBox_Stack_Lo.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_STACK), ALARM_MEMBER_LO)
+                TextBox_Stack_Hi.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_STACK), ALARM_MEMBER_HI)
+                TextBox_Stack_Delay.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_STACK), ALARM_MEMBER_DELAY)
+                TextBox_Stack_Reset.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_STACK), ALARM_MEMBER_RESET)
+                ComboBox_Stack_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(PRO_ALARM_TC_STACK), ALARM_MEMBER_ACTION))
             Catch ex As Exception
             End Try
 
             Try
-                TextBox_Probe_Lo.Text = Get_Member(Gs_Run_Profile(120), ALARM_MEMBER_LO)
-                TextBox_Probe_Hi.Text = Get_Member(Gs_Run_Profile(120), ALARM_MEMBER_HI)
-                TextBox_Probe_Delay.Text = Get_Member(Gs_Run_Profile(120), ALARM_MEMBER_DELAY)
-                TextBox_Probe_Reset.Text = Get_Member(Gs_Run_Profile(120), ALARM_MEMBER_RESET)
-                ComboBox_Probe_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(120), ALARM_MEMBER_ACTION))
+                TextBox_Probe_Lo.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_PROBE), ALARM_MEMBER_LO)
+                TextBox_Probe_Hi.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_PROBE), ALARM_MEMBER_HI)
+                TextBox_Probe_Delay.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_PROBE), ALARM_MEMBER_DELAY)
+                TextBox_Probe_Reset.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_PROBE), ALARM_MEMBER_RESET)
+                ComboBox_Probe_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(PRO_ALARM_TC_PROBE), ALARM_MEMBER_ACTION))
             Catch ex As Exception
             End Try
 
             Try
-                TextBox_Hotbox_Lo.Text = Get_Member(Gs_Run_Profile(121), ALARM_MEMBER_LO)
-                TextBox_Hotbox_Hi.Text = Get_Member(Gs_Run_Profile(121), ALARM_MEMBER_HI)
-                TextBox_Hotbox_Delay.Text = Get_Member(Gs_Run_Profile(121), ALARM_MEMBER_DELAY)
-                TextBox_Hotbox_Reset.Text = Get_Member(Gs_Run_Profile(121), ALARM_MEMBER_RESET)
-                ComboBox_Hotbox_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(121), ALARM_MEMBER_ACTION))
+                TextBox_Hotbox_Lo.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_HOTBOX), ALARM_MEMBER_LO)
+                TextBox_Hotbox_Hi.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_HOTBOX), ALARM_MEMBER_HI)
+                TextBox_Hotbox_Delay.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_HOTBOX), ALARM_MEMBER_DELAY)
+                TextBox_Hotbox_Reset.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_HOTBOX), ALARM_MEMBER_RESET)
+                ComboBox_Hotbox_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(PRO_ALARM_TC_HOTBOX), ALARM_MEMBER_ACTION))
             Catch ex As Exception
             End Try
 
             Try
-                TextBox_Filter_Lo.Text = Get_Member(Gs_Run_Profile(122), ALARM_MEMBER_LO)
-                TextBox_Filter_Hi.Text = Get_Member(Gs_Run_Profile(122), ALARM_MEMBER_HI)
-                TextBox_Filter_Delay.Text = Get_Member(Gs_Run_Profile(122), ALARM_MEMBER_DELAY)
-                TextBox_Filter_Reset.Text = Get_Member(Gs_Run_Profile(122), ALARM_MEMBER_RESET)
-                ComboBox_Filter_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(122), ALARM_MEMBER_ACTION))
+                TextBox_Filter_Lo.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_FILTER), ALARM_MEMBER_LO)
+                TextBox_Filter_Hi.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_FILTER), ALARM_MEMBER_HI)
+                TextBox_Filter_Delay.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_FILTER), ALARM_MEMBER_DELAY)
+                TextBox_Filter_Reset.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_FILTER), ALARM_MEMBER_RESET)
+                ComboBox_Filter_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(PRO_ALARM_TC_FILTER), ALARM_MEMBER_ACTION))
             Catch ex As Exception
             End Try
 
             Try
-                TextBox_Impinger_Lo.Text = Get_Member(Gs_Run_Profile(123), ALARM_MEMBER_LO)
-                TextBox_Impinger_Hi.Text = Get_Member(Gs_Run_Profile(123), ALARM_MEMBER_HI)
-                TextBox_Impinger_Delay.Text = Get_Member(Gs_Run_Profile(123), ALARM_MEMBER_DELAY)
-                TextBox_Impinger_Reset.Text = Get_Member(Gs_Run_Profile(123), ALARM_MEMBER_RESET)
-                ComboBox_Impinger_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(123), ALARM_MEMBER_ACTION))
+                TextBox_Impinger_Lo.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_IMPINGER), ALARM_MEMBER_LO)
+                TextBox_Impinger_Hi.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_IMPINGER), ALARM_MEMBER_HI)
+                TextBox_Impinger_Delay.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_IMPINGER), ALARM_MEMBER_DELAY)
+                TextBox_Impinger_Reset.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_IMPINGER), ALARM_MEMBER_RESET)
+                ComboBox_Impinger_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(PRO_ALARM_TC_IMPINGER), ALARM_MEMBER_ACTION))
             Catch ex As Exception
             End Try
 
             Try
-                TextBox_SampleLine_Lo.Text = Get_Member(Gs_Run_Profile(124), ALARM_MEMBER_LO)
-                TextBox_SampleLine_Hi.Text = Get_Member(Gs_Run_Profile(124), ALARM_MEMBER_HI)
-                TextBox_SampleLine_Delay.Text = Get_Member(Gs_Run_Profile(124), ALARM_MEMBER_DELAY)
-                TextBox_SampleLine_Reset.Text = Get_Member(Gs_Run_Profile(124), ALARM_MEMBER_RESET)
-                ComboBox_SampleLine_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(124), ALARM_MEMBER_ACTION))
+                TextBox_SampleLine_Lo.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_SAMPLELINE), ALARM_MEMBER_LO)
+                TextBox_SampleLine_Hi.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_SAMPLELINE), ALARM_MEMBER_HI)
+                TextBox_SampleLine_Delay.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_SAMPLELINE), ALARM_MEMBER_DELAY)
+                TextBox_SampleLine_Reset.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_SAMPLELINE), ALARM_MEMBER_RESET)
+                ComboBox_SampleLine_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(PRO_ALARM_TC_SAMPLELINE), ALARM_MEMBER_ACTION))
             Catch ex As Exception
             End Try
 
             Try
-                TextBox_DGM_Lo.Text = Get_Member(Gs_Run_Profile(125), ALARM_MEMBER_LO)
-                TextBox_DGM_Hi.Text = Get_Member(Gs_Run_Profile(125), ALARM_MEMBER_HI)
-                TextBox_DGM_Delay.Text = Get_Member(Gs_Run_Profile(125), ALARM_MEMBER_DELAY)
-                TextBox_DGM_Reset.Text = Get_Member(Gs_Run_Profile(125), ALARM_MEMBER_RESET)
-                ComboBox_DGM_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(125), ALARM_MEMBER_ACTION))
+                TextBox_DGM_Lo.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_DGM), ALARM_MEMBER_LO)
+                TextBox_DGM_Hi.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_DGM), ALARM_MEMBER_HI)
+                TextBox_DGM_Delay.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_DGM), ALARM_MEMBER_DELAY)
+                TextBox_DGM_Reset.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_TC_DGM), ALARM_MEMBER_RESET)
+                ComboBox_DGM_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(PRO_ALARM_TC_DGM), ALARM_MEMBER_ACTION))
             Catch ex As Exception
             End Try
 
             Try
-                TextBox_Internal_Lo.Text = Get_Member(Gs_Run_Profile(126), ALARM_MEMBER_LO)
-                TextBox_Internal_Hi.Text = Get_Member(Gs_Run_Profile(126), ALARM_MEMBER_HI)
-                TextBox_Internal_Delay.Text = Get_Member(Gs_Run_Profile(126), ALARM_MEMBER_DELAY)
-                TextBox_Internal_Reset.Text = Get_Member(Gs_Run_Profile(126), ALARM_MEMBER_RESET)
-                ComboBox_Internal_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(126), ALARM_MEMBER_ACTION))
+                TextBox_Internal_Lo.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_INTERNAL), ALARM_MEMBER_LO)
+                TextBox_Internal_Hi.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_INTERNAL), ALARM_MEMBER_HI)
+                TextBox_Internal_Delay.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_INTERNAL), ALARM_MEMBER_DELAY)
+                TextBox_Internal_Reset.Text = Get_Member(Gs_Run_Profile(PRO_ALARM_INTERNAL), ALARM_MEMBER_RESET)
+                ComboBox_Internal_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(PRO_ALARM_INTERNAL), ALARM_MEMBER_ACTION))
             Catch ex As Exception
             End Try
 
             ' Only the exact, case-sensitive text "DISABLE" turns the audible alarm off. Any other
             ' value, including an empty one, leaves it on.
-            If Get_Member(Gs_Run_Profile(134), ALARM_MEMBER_ACTION) = "DISABLE" Then
+            If Get_Member(Gs_Run_Profile(PRO_ALARMS_AUDIBLE_ENABLE), ALARM_MEMBER_ACTION) = "DISABLE" Then
                 CheckBox_Enable_Audible.Checked = False
             Else
                 CheckBox_Enable_Audible.Checked = True
@@ -373,7 +373,7 @@ Partial Public Class WelteTra
 
             ' Both radio buttons are set explicitly, so the pair stays consistent even if they are
             ' not grouped.
-            If Get_Member(Gs_Run_Profile(128), ALARM_MEMBER_ACTION) = "DISABLE" Then
+            If Get_Member(Gs_Run_Profile(PRO_ALARMS_MASTER), ALARM_MEMBER_ACTION) = "DISABLE" Then
                 RadioButton_AL_Enabled.Checked = False
                 RadioButton_AL_Disabled.Checked = True
             Else
@@ -381,7 +381,7 @@ Partial Public Class WelteTra
                 RadioButton_AL_Disabled.Checked = False
             End If
 
-            ComboBox_Water_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(127), ALARM_MEMBER_ACTION))
+            ComboBox_Water_Action.Text = Put_Back_APED(Get_Member(Gs_Run_Profile(PRO_ALARM_WATER), ALARM_MEMBER_ACTION))
         Catch ex As Exception
             Exit Sub
         End Try

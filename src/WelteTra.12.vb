@@ -59,7 +59,7 @@ Partial Public Class WelteTra
                     ' Only the trimmed text "True" selects kPa. Any other profile value, including
                     ' an empty one, falls through to the cm limits. The same flag chooses Pa over
                     ' mm for the delta P and delta H ranges further down.
-                    If Trim(Gs_Run_Profile(113)) = "True" Then
+                    If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                         'kPa
 
                         If i > 85 Then
@@ -179,7 +179,7 @@ Partial Public Class WelteTra
 
                     ' The Pa window for the low setting is 20 through 50. The mm branch allows 2
                     ' through 127.
-                    If Trim(Gs_Run_Profile(113)) = "True" Then
+                    If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                         'Pa
 
                         If D < 20 Then
@@ -234,7 +234,7 @@ Partial Public Class WelteTra
                     End If
 
                 Else 'if metric
-                    If Trim(Gs_Run_Profile(113)) = "True" Then
+                    If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                         'Pa
 
                         If D < 30 Then
@@ -362,7 +362,7 @@ Partial Public Class WelteTra
 
                     ' Only the trimmed text "True" selects Pa, with a window of 20 through 50.
                     ' Anything else uses the mm window of 2 through 127.
-                    If Trim(Gs_Run_Profile(113)) = "True" Then
+                    If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                         'Pa
 
                         If D < 20 Then
@@ -418,7 +418,7 @@ Partial Public Class WelteTra
                     End If
 
                 Else 'if metric
-                    If Trim(Gs_Run_Profile(113)) = "True" Then
+                    If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                         'Pa
 
                         If i < 30 Then

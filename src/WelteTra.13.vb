@@ -88,83 +88,83 @@ Partial Public Class WelteTra
         ' Flow keeps a tolerance, not a limit pair. The tolerance goes in the first field and the
         ' second is fixed at 0. Val gives 0 for text that is not a number, and CInt rounds half to
         ' even after the scaling, so "4.6" is stored as 46.
-        Gs_Run_Profile(115) = CInt(Val(TextBox_Flow_Tol.Text) * 10) & ",0," & TextBox_Flow_Delay.Text & "," _
+        Gs_Run_Profile(PRO_ALARM_FLOW) = CInt(Val(TextBox_Flow_Tol.Text) * 10) & ",0," & TextBox_Flow_Delay.Text & "," _
                 & TextBox_Flow_Reset.Text & "," & ComboBox_Flow_Action.Text
 
         ' Vacuum has only a high limit, so the low field is fixed at 0. CDbl throws on empty or
         ' non-numeric text, and nothing here catches it, so the screen must pass validation first.
         ' Example: "7.5" is stored as 75.
-        Gs_Run_Profile(116) = "0," & CDbl(TextBox_Vac_Hi.Text) * 10 & "," & TextBox_Vac_Delay.Text & "," _
+        Gs_Run_Profile(PRO_ALARM_VAC) = "0," & CDbl(TextBox_Vac_Hi.Text) * 10 & "," & TextBox_Vac_Delay.Text & "," _
                 & TextBox_Vac_Reset.Text & "," & ComboBox_Vac_Action.Text
 
         ' Both delta P limits are stored as tenths: "0.35" low and "1.2" high become 3.5 and 12.
-        Gs_Run_Profile(117) = CDbl(TextBox_Delta_P_Lo.Text) * 10 & "," & CDbl(TextBox_Delta_P_Hi.Text) * 10 & "," _
+        Gs_Run_Profile(PRO_ALARM_DELTA_P) = CDbl(TextBox_Delta_P_Lo.Text) * 10 & "," & CDbl(TextBox_Delta_P_Hi.Text) * 10 & "," _
                 & TextBox_Delta_P_Delay.Text & "," & TextBox_Delta_P_Reset.Text & "," & ComboBox_Delta_P_Action.Text
 
         ' Delta H uses the same x10 scaling as delta P, so the two slots have the same units in
         ' the profile.
-        Gs_Run_Profile(118) = CDbl(TextBox_Delta_H_Lo.Text) * 10 & "," & CDbl(TextBox_Delta_H_Hi.Text) * 10 & "," _
+        Gs_Run_Profile(PRO_ALARM_DELTA_H) = CDbl(TextBox_Delta_H_Lo.Text) * 10 & "," & CDbl(TextBox_Delta_H_Hi.Text) * 10 & "," _
                 & TextBox_Delta_H_Delay.Text & "," & TextBox_Delta_H_Reset.Text & "," & ComboBox_Delta_H_Action.Text
 
         ' From here to slot 126, the limits are written exactly as typed, with no scaling. Each
         ' slot is read back as comma-separated fields, so a comma typed into any box would shift
         ' every field after it.
-        Gs_Run_Profile(119) = TextBox_Stack_Lo.Text & "," & TextBox_Stack_Hi.Text & "," & TextBox_Stack_Delay.Text & "," _
+        Gs_Run_Profile(PRO_ALARM_TC_STACK) = TextBox_Stack_Lo.Text & "," & TextBox_Stack_Hi.Text & "," & TextBox_Stack_Delay.Text & "," _
                 & TextBox_Stack_Reset.Text & "," & ComboBox_Stack_Action.Text
 
-        Gs_Run_Profile(120) = TextBox_Probe_Lo.Text & "," & TextBox_Probe_Hi.Text & "," & TextBox_Probe_Delay.Text & "," _
+        Gs_Run_Profile(PRO_ALARM_TC_PROBE) = TextBox_Probe_Lo.Text & "," & TextBox_Probe_Hi.Text & "," & TextBox_Probe_Delay.Text & "," _
                 & TextBox_Probe_Reset.Text & "," & ComboBox_Probe_Action.Text
 
-        Gs_Run_Profile(121) = TextBox_Hotbox_Lo.Text & "," & TextBox_Hotbox_Hi.Text & "," & TextBox_Hotbox_Delay.Text & "," _
+        Gs_Run_Profile(PRO_ALARM_TC_HOTBOX) = TextBox_Hotbox_Lo.Text & "," & TextBox_Hotbox_Hi.Text & "," & TextBox_Hotbox_Delay.Text & "," _
                 & TextBox_Hotbox_Reset.Text & "," & ComboBox_Hotbox_Action.Text
 
-        Gs_Run_Profile(122) = TextBox_Filter_Lo.Text & "," & TextBox_Filter_Hi.Text & "," & TextBox_Filter_Delay.Text & "," _
+        Gs_Run_Profile(PRO_ALARM_TC_FILTER) = TextBox_Filter_Lo.Text & "," & TextBox_Filter_Hi.Text & "," & TextBox_Filter_Delay.Text & "," _
                 & TextBox_Filter_Reset.Text & "," & ComboBox_Filter_Action.Text
 
-        Gs_Run_Profile(123) = TextBox_Impinger_Lo.Text & "," & TextBox_Impinger_Hi.Text & "," & TextBox_Impinger_Delay.Text & "," _
+        Gs_Run_Profile(PRO_ALARM_TC_IMPINGER) = TextBox_Impinger_Lo.Text & "," & TextBox_Impinger_Hi.Text & "," & TextBox_Impinger_Delay.Text & "," _
                 & TextBox_Impinger_Reset.Text & "," & ComboBox_Impinger_Action.Text
 
-        Gs_Run_Profile(124) = TextBox_SampleLine_Lo.Text & "," & TextBox_SampleLine_Hi.Text & "," _
+        Gs_Run_Profile(PRO_ALARM_TC_SAMPLELINE) = TextBox_SampleLine_Lo.Text & "," & TextBox_SampleLine_Hi.Text & "," _
                 & TextBox_SampleLine_Delay.Text & "," & TextBox_SampleLine_Reset.Text & "," & ComboBox_SampleLine_Action.Text
 
-        Gs_Run_Profile(125) = TextBox_DGM_Lo.Text & "," & TextBox_DGM_Hi.Text & "," & TextBox_DGM_Delay.Text & "," _
+        Gs_Run_Profile(PRO_ALARM_TC_DGM) = TextBox_DGM_Lo.Text & "," & TextBox_DGM_Hi.Text & "," & TextBox_DGM_Delay.Text & "," _
                 & TextBox_DGM_Reset.Text & "," & ComboBox_DGM_Action.Text
 
-        Gs_Run_Profile(126) = TextBox_Internal_Lo.Text & "," & TextBox_Internal_Hi.Text & "," & TextBox_Internal_Delay.Text & "," _
+        Gs_Run_Profile(PRO_ALARM_INTERNAL) = TextBox_Internal_Lo.Text & "," & TextBox_Internal_Hi.Text & "," & TextBox_Internal_Delay.Text & "," _
                 & TextBox_Internal_Reset.Text & "," & ComboBox_Internal_Action.Text
 
         ' Water has only an action. Its limit, delay and reset fields are always written as zeros.
-        Gs_Run_Profile(127) = "0,0,0,0," & ComboBox_Water_Action.Text
+        Gs_Run_Profile(PRO_ALARM_WATER) = "0,0,0,0," & ComboBox_Water_Action.Text
 
         ' The master enable is stored in the action field of slot 128, as either "Alert" or
         ' "DISABLE". Its numeric fields are always zero.
         If (RadioButton_AL_Enabled.Checked = True) Then
-            Gs_Run_Profile(128) = "0,0,0,0,Alert"
+            Gs_Run_Profile(PRO_ALARMS_MASTER) = "0,0,0,0,Alert"
         Else
-            Gs_Run_Profile(128) = "0,0,0,0,DISABLE"
+            Gs_Run_Profile(PRO_ALARMS_MASTER) = "0,0,0,0,DISABLE"
         End If
         ' Slots 129 to 131 are always written as five zeros, whatever is on the screen.
-        Gs_Run_Profile(129) = "0,0,0,0,0"
-        Gs_Run_Profile(130) = "0,0,0,0,0"
-        Gs_Run_Profile(131) = "0,0,0,0,0"
-        Gs_Run_Profile(132) = "0,0,0,0,0"  'Returned
+        Gs_Run_Profile(PRO_ALARMS_TBD_1) = "0,0,0,0,0"
+        Gs_Run_Profile(PRO_ALARMS_TBD_2) = "0,0,0,0,0"
+        Gs_Run_Profile(PRO_ALARMS_TBD_3) = "0,0,0,0,0"
+        Gs_Run_Profile(PRO_ALARMS_TBD_4) = "0,0,0,0,0"  'Returned
         ' Slot 133 holds unit flags. English units give all zeros. Metric sets the first field to
         ' 1, and the second field to 1 only when slot 113 trims to exactly "True", which is
         ' case-sensitive.
         If (Gb_English_Unit = True) Then
-            Gs_Run_Profile(133) = "0,0,0,0,0"
+            Gs_Run_Profile(PRO_ALARMS_TC_UNIT) = "0,0,0,0,0"
         Else
-            If (Trim(Gs_Run_Profile(113)) = "True") Then
-                Gs_Run_Profile(133) = "1,1,0,0,0"
+            If (Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True") Then
+                Gs_Run_Profile(PRO_ALARMS_TC_UNIT) = "1,1,0,0,0"
             Else
-                Gs_Run_Profile(133) = "1,0,0,0,0"
+                Gs_Run_Profile(PRO_ALARMS_TC_UNIT) = "1,0,0,0,0"
             End If
         End If
         ' The audible setting uses the same "Alert"/"DISABLE" form as slot 128, in slot 134.
         If (CheckBox_Enable_Audible.Checked = True) Then
-            Gs_Run_Profile(134) = "0,0,0,0,Alert"
+            Gs_Run_Profile(PRO_ALARMS_AUDIBLE_ENABLE) = "0,0,0,0,Alert"
         Else
-            Gs_Run_Profile(134) = "0,0,0,0,DISABLE"
+            Gs_Run_Profile(PRO_ALARMS_AUDIBLE_ENABLE) = "0,0,0,0,DISABLE"
         End If
         Return True
     End Function

@@ -16,17 +16,17 @@ Partial Public Class WelteTra
     Function Par_Sub_Blocks(ByVal sSB) As String
         Dim iDELTA_P, iTC_STACK, CF_std_Vol As Double
         Dim So_a, iaStack_H2O_per As Double
-        Dim iPitot_K_Factor As Double = CType(Gs_Run_Profile(76), Double)
+        Dim iPitot_K_Factor As Double = CType(Gs_Run_Profile(PRO_CP), Double)
         Dim So_j, So_k_Ave, iNozzle_Area_CM2, Iso As Double
-        Dim ao_a As Double = CType(Gs_Run_Profile(10), Double) * (1 - CType(Gs_Run_Profile(86), Double)) + 18 * CType(Gs_Run_Profile(86), Double)
+        Dim ao_a As Double = CType(Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY), Double) * (1 - CType(Gs_Run_Profile(PRO_NOZZLE_BWS), Double)) + 18 * CType(Gs_Run_Profile(PRO_NOZZLE_BWS), Double)
         Dim iStack_X_Area_M2 As Double
-        Dim iStack_Press As Double = CType(Gs_Run_Profile(78), Double)
+        Dim iStack_Press As Double = CType(Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE), Double)
         Dim dThis04SegTime, iSqrtT As Double
         ' For example, a profile 20 of 300 gives 5. Only D blocks use this as the time term in the
         ' isokinetic formula; every other type uses 1.
-        Dim d_AVG_sampling_time As Double = CType(Gs_Run_Profile(20), Double) / 60
-        iNozzle_Area_CM2 = CType(Gs_Run_Profile(88), Double)
-        iaStack_H2O_per = CType(Gs_Run_Profile(86), Double) * 100
+        Dim d_AVG_sampling_time As Double = CType(Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS), Double) / 60
+        iNozzle_Area_CM2 = CType(Gs_Run_Profile(PRO_NOZZLE_USED), Double)
+        iaStack_H2O_per = CType(Gs_Run_Profile(PRO_NOZZLE_BWS), Double) * 100
         Dim a_sV_cal_std, iDGM_Acc, C_FACTOR_new As Double
         Dim Hh As Date
         Dim iDGM_Flow, ao_V2, ao_o As Double
@@ -46,11 +46,11 @@ Partial Public Class WelteTra
 
         Try
             If Gb_English_Unit Then
-                dThis04SegTime = Conv_in2mm(CType(Gs_Run_Profile(4), Double))
-                iSqrtT = Conv_F2C(CType(Gs_Run_Profile(5), Double)) + 273.15 ' K=273+C   'english
+                dThis04SegTime = Conv_in2mm(CType(Gs_Run_Profile(PRO_STANDARD_PRESSURE), Double))
+                iSqrtT = Conv_F2C(CType(Gs_Run_Profile(PRO_STANDARD_TEMPERATURE), Double)) + 273.15 ' K=273+C   'english
             Else
-                dThis04SegTime = CType(Gs_Run_Profile(4), Double)
-                iSqrtT = CType(Gs_Run_Profile(5), Double) + 273.15 ' K=273+C   'metric
+                dThis04SegTime = CType(Gs_Run_Profile(PRO_STANDARD_PRESSURE), Double)
+                iSqrtT = CType(Gs_Run_Profile(PRO_STANDARD_TEMPERATURE), Double) + 273.15 ' K=273+C   'metric
             End If
             iStack_X_Area_M2 = (iSqrtT / dThis04SegTime)
             ' The stop block is checked before any counter moves, so it is not counted as
@@ -519,7 +519,7 @@ Partial Public Class WelteTra
 
                         ' Profile 113 switches metric pressures to kPa and Pa. iDELTA_P keeps mm
                         ' of water for the velocity formula even when Pa is exported.
-                        If Trim(Gs_Run_Profile(113)) = "True" Then
+                        If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                             Tmp_Str = CStr(Val(Format4One(Conv_mmHg2kPa((Val(s_ccc(11))) / CType(10, Double)))))
                             sExp_SvStk = sExp_SvStk & Tmp_Str & Data_Dilimeter
                             If V_Skip_END_TEST Then d_Sum_Baro = d_Sum_Baro + Val(Tmp_Str)
@@ -662,7 +662,7 @@ Partial Public Class WelteTra
                     a_sV_cal_std = 34.96 * iPitot_K_Factor * Math.Sqrt(iDELTA_P) * Math.Sqrt((iTC_STACK + 273.15) / (iStack_Press * ao_a))
                     Iso = 5.496 * (10 ^ 8) * (iTC_STACK + 273.15) * (CF_std_Vol) / (ao_o * a_sV_cal_std * iStack_Press * iNozzle_Area_CM2 * iNozzle_Area_CM2 * (100 - iaStack_H2O_per))
                 End If
-                If Trim(Gs_Run_Profile(138) = Trim("B - Method 201a")) Then
+                If Trim(Gs_Run_Profile(PRO_EPA_METHOD) = Trim("B - Method 201a")) Then
                     ' In the Method 201a profile, the console's own value in word 22 replaces the
                     ' computed one when it lies in 1-9998, read as tenths. For example, 1003 gives
                     ' 100.3.
@@ -750,7 +750,7 @@ Partial Public Class WelteTra
         sT = "(C)" : sHg = "(mm Hg)" : sH2O = "(mm H2O)" : sVol = "(m3)" : sVac_Max = "(mm Hg)"
         If Gb_English_Unit Then
             sT = "(F)" : sHg = "(in. Hg)" : sH2O = "(in. H2O)" : sVol = "(CF)" : sVac_Max = "(in. Hg)"
-        ElseIf Trim(Gs_Run_Profile(113)) = "True" Then
+        ElseIf Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
             sHg = "(kPa)" : sH2O = "(Pa)"
         End If
         sExport_Header = "Date" & Gs_Exp_Seperator & "Time" & Gs_Exp_Seperator & "Data_Type" & Gs_Exp_Seperator &

@@ -146,8 +146,8 @@ Partial Public Class WelteTra
         ' Port/point rows start at 24, one per point, port-major. This lines them up with the
         ' pre-test rows 24 onward when both use the same counts.
         r = 24
-        For n = 1 To Val(Gs_Run_Profile(18))
-            For j = 1 To Val(Gs_Run_Profile(19))
+        For n = 1 To Val(Gs_Run_Profile(PRO_PORTS_USE))
+            For j = 1 To Val(Gs_Run_Profile(PRO_POINTS_USE))
                 sTempString = sTempString & ("->Port_Number:" & vbTab & "," & "B" & vbTab & ",").Replace(":", n & ":") & r & SEP & n & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
                 sTempString = sTempString & ("->Point_Number:" & vbTab & "," & "C" & vbTab & ",").Replace(":", j & ":") & r & SEP & j & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
                 r = r + 1
@@ -155,12 +155,12 @@ Partial Public Class WelteTra
             Next
         Next
 
-        sTempString = sTempString & "->Nozzle Size:" & vbTab & "," & "H" & vbTab & "," & "140" & vbTab & "," & Format4Three(Gs_Run_Profile(88)) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+        sTempString = sTempString & "->Nozzle Size:" & vbTab & "," & "H" & vbTab & "," & "140" & vbTab & "," & Format4Three(Gs_Run_Profile(PRO_NOZZLE_USED)) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
         sTempString = sTempString & "->Nozzle Title:" & vbTab & "," & "J" & vbTab & "," & "140" & vbTab & "," & "Nozzle Used:" & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
-        sTempString = sTempString & "->Nozzle Used:" & vbTab & "," & "K" & vbTab & "," & "140" & vbTab & "," & Format4Three(Gs_Run_Profile(88)) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+        sTempString = sTempString & "->Nozzle Used:" & vbTab & "," & "K" & vbTab & "," & "140" & vbTab & "," & Format4Three(Gs_Run_Profile(PRO_NOZZLE_USED)) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
 
         Dim PM As String
-        PM = Trim(Gs_Run_Profile(156))
+        PM = Trim(Gs_Run_Profile(PRO_201A_PM_TYPE))
         ' Drops the first two characters of the trimmed value. If the value is shorter than two
         ' characters, the result is empty.
         PM = VB.Right(PM, Math.Max(0, Len(PM) - 2))
@@ -219,21 +219,21 @@ Partial Public Class WelteTra
         Next
 
         sTempString = sTempString & "->Pbar:" & vbTab & "," & "I" & vbTab & "," & "10" & vbTab & "," & d_Baro_Average & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
-        sTempString = sTempString & "->Pstatic:" & vbTab & "," & "I" & vbTab & "," & "11" & vbTab & "," & Gs_Run_Profile(142) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
-        sTempString = sTempString & "->Standard_Temperature:" & vbTab & "," & "I" & vbTab & "," & "12" & vbTab & "," & Gs_Run_Profile(5) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
-        sTempString = sTempString & "->Standard_Pressure:" & vbTab & "," & "I" & vbTab & "," & "13" & vbTab & "," & Gs_Run_Profile(4) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Pstatic:" & vbTab & "," & "I" & vbTab & "," & "11" & vbTab & "," & Gs_Run_Profile(PRO_PG_STATIC) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Standard_Temperature:" & vbTab & "," & "I" & vbTab & "," & "12" & vbTab & "," & Gs_Run_Profile(PRO_STANDARD_TEMPERATURE) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Standard_Pressure:" & vbTab & "," & "I" & vbTab & "," & "13" & vbTab & "," & Gs_Run_Profile(PRO_STANDARD_PRESSURE) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
         sTempString = sTempString & "->Del_H_abs:" & vbTab & "," & "G" & vbTab & "," & "10" & vbTab & "," & Format4Four(dGamma_AVG) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
 
         ' Gamma is always exported as 1.0000 and does not depend on the calibration values.
         sTempString = sTempString & "->Gamma:" & vbTab & "," & "G" & vbTab & "," & "11" & vbTab & "," & Format4Four(1) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
 
-        sTempString = sTempString & "->Pitot_Coef:" & vbTab & "," & "G" & vbTab & "," & "12" & vbTab & "," & Gs_Run_Profile(76) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Pitot_Coef:" & vbTab & "," & "G" & vbTab & "," & "12" & vbTab & "," & Gs_Run_Profile(PRO_CP) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
 
         sTempString = sTempString & "->Bws:" & vbTab & "," & "G" & vbTab & "," & "16" & vbTab & "," & (Val(Get_Content_In_Profile(86, sRun_Profile)) * 100) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
 
-        sTempString = sTempString & "->CO2:" & vbTab & "," & "P" & vbTab & "," & "11" & vbTab & "," & Gs_Run_Profile(6) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
-        sTempString = sTempString & "->O2:" & vbTab & "," & "P" & vbTab & "," & "13" & vbTab & "," & Gs_Run_Profile(7) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
-        sTempString = sTempString & "->CO:" & vbTab & "," & "P" & vbTab & "," & "15" & vbTab & "," & Gs_Run_Profile(8) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->CO2:" & vbTab & "," & "P" & vbTab & "," & "11" & vbTab & "," & Gs_Run_Profile(PRO_CO2) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->O2:" & vbTab & "," & "P" & vbTab & "," & "13" & vbTab & "," & Gs_Run_Profile(PRO_O2) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->CO:" & vbTab & "," & "P" & vbTab & "," & "15" & vbTab & "," & Gs_Run_Profile(PRO_CO) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
 
         sTempString = sTempString & "->User Assigned Console Name_:" & vbTab & "," & "R" & vbTab & "," & "9" & vbTab & "," & "User Assigned Console Name:" & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
         sTempString = sTempString & "->User Assigned Console Name:" & vbTab & "," & "U" & vbTab & "," & "9" & vbTab & "," & Trim(Gs_User_Assigned_Console_Name) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf

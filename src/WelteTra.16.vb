@@ -42,7 +42,7 @@ Partial Public Class WelteTra
             Label_Zero_Unit.Text = "Pa"
             ' Only the exact text "True", after trimming, selects pascals. Anything else,
             ' including an empty entry, falls back to mm-H2O.
-            If Trim(Gs_Run_Profile(113)) = "True" Then
+            If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                 sttemp = Format4One(Gd_Delta_P)
                 If (sttemp = "-0.0") Then sttemp = "0.0"
                 ' The conversion uses the already rounded one-decimal text, and Int floors. A
@@ -170,8 +170,8 @@ Partial Public Class WelteTra
             If Gd_Flow_Rate_LPM_Via_Del_H >= 0 And Gd_Flow_Rate_LPM_Via_Del_H < 100 Then
                 If Gb_DGM_English_Unit = True Then
                     If CheckBox_Actual.Checked = True Then 'ACFM
-                        d_Stack = Val(Gs_Run_Profile(5)) + 459.67
-                        d_DGM = Val(Gs_Run_Profile(4))
+                        d_Stack = Val(Gs_Run_Profile(PRO_STANDARD_TEMPERATURE)) + 459.67
+                        d_DGM = Val(Gs_Run_Profile(PRO_STANDARD_PRESSURE))
                         Try
                             ' 0.035314456 is cubic feet per litre. The actual-flow value scales by
                             ' profile entry 4 over the barometer, and by DGM over stack absolute
@@ -191,8 +191,8 @@ Partial Public Class WelteTra
                 Else
                     '' Latest ALPM Flow_Rate_Min calculation.
                     If CheckBox_Actual.Checked = True Then ' Actual liters per minute.
-                        d_Stack = Val(Gs_Run_Profile(5)) + 273.15
-                        d_DGM = Val(Gs_Run_Profile(4))
+                        d_Stack = Val(Gs_Run_Profile(PRO_STANDARD_TEMPERATURE)) + 273.15
+                        d_DGM = Val(Gs_Run_Profile(PRO_STANDARD_PRESSURE))
                         Try
                             ' This is the same correction as the ACFM path, with temperatures in
                             ' Kelvin.
@@ -224,7 +224,7 @@ Partial Public Class WelteTra
         Update_Monitor()
 
         Try
-            If Gs_Run_Profile(138) = "B - Method 201a" Then
+            If Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a" Then
                 If b_Recal_Flash = False Then
                     If Label_Base_Temperature.Visible = False Then
                         Label_Base_Temperature.Visible = True
@@ -235,7 +235,7 @@ Partial Public Class WelteTra
 
                 ' stTemp holds the number as text and is compared numerically under Option Strict
                 ' Off. For example 120.6 shows as 120, and 68.4 shows as 68.4.
-                stTemp = Val(Gs_Run_Profile(77)) 'Base temperature
+                stTemp = Val(Gs_Run_Profile(PRO_NATIVE_STACK_TEMP)) 'Base temperature
                 If stTemp > 100 Then
                     Label_Base_Temperature_.Text = Int(Val(stTemp))
                 Else
@@ -300,7 +300,7 @@ Partial Public Class WelteTra
                 ' 5 * 1 / 10 is 0.5, so this rounds the millimetre value to tenths. For example
                 ' 38.14 mm gives 381.9, Int gives 381, and the padded text is "h0381". Values of
                 ' five or more digits are sent as they are.
-                sys = Int(Conv_in2mm(Gs_Run_Profile(146)) * (10) + 5 * 1 / 10)
+                sys = Int(Conv_in2mm(Gs_Run_Profile(PRO_201A_TARGET_DELTA_H_inH2O)) * (10) + 5 * 1 / 10)
                 Do While Len(sys) < 4
                     sys = "0" & sys
                 Loop
@@ -593,7 +593,7 @@ Partial Public Class WelteTra
         Dim d_Target As Double = Gi_Inbound_RW(IB_DEL_H_TARGET) / 10
         If Gb_English_Unit Then
             Label_Del_H_Target.Text = Format4Two(Conv_mm2in(d_Target))
-        ElseIf Trim(Gs_Run_Profile(113)) = "True" Then
+        ElseIf Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
             Label_Del_H_Target.Text = Int(Conv_mmH2O2Pa(d_Target))
         Else
             Label_Del_H_Target.Text = Format4One(d_Target)
@@ -731,7 +731,7 @@ Partial Public Class WelteTra
 
         If Gb_English_Unit Then
             d_Del_H = Conv_in2mm(d_Del_H)
-        ElseIf Trim(Gs_Run_Profile(113)) = "True" Then
+        ElseIf Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
             d_Del_H = Conv_PaH2O2mm(d_Del_H)
         End If
         Set_Manual_Del_H_Target(d_Del_H)

@@ -29,7 +29,7 @@ Partial Public Class WelteTra
                     ' With profile entry 113 set, pressures are first rounded to 0.1 mm, then
                     ' converted to Pa and truncated to whole numbers. Vacuum is converted from
                     ' mmHg to kPa.
-                    If Trim(Gs_Run_Profile(113)) = "True" Then
+                    If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                         Tmp = Format4One(Gd_Delta_P)
                         If Tmp = "-0.0" Then Tmp = "0.0"
                         Label_Z_Delta_P.Text = Int(Val(Conv_mmH2O2Pa(Tmp)))

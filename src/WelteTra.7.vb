@@ -226,7 +226,7 @@ Partial Public Class WelteTra
             Label_Curr_TC_Console_Internal.Text = Format4One(Gd_Internal_Temp_C)
 
             'Metric/Celsius/kPa/Pascal
-            If Trim(Gs_Run_Profile(113)) = "True" Then
+            If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                 Label_Delta_P_Unit.Text = "(Pa)"
                 Label_Delta_H_Unit.Text = "(Pa)"
                 Label_Vac_Unit.Text = "(kPa)"
@@ -291,7 +291,7 @@ Partial Public Class WelteTra
         End If
 
         '2011-04-29
-        If Gb_CON_Pump_Current = False Or (Gs_Run_Profile(137) = "TRUE") Then '20080501
+        If Gb_CON_Pump_Current = False Or (Gs_Run_Profile(PRO_OVEN_NOT_USE_FILTER) = "TRUE") Then '20080501
             ' This copies text already written to the oven or filter label, so it must follow the
             ' temperature block. Setting 137 is compared to "TRUE" with no trim.
             Label_Oven_Filter_Current.Text = Label_Oven.Text

@@ -153,7 +153,7 @@ Partial Module _Public
         End Try
 
         ' Units are derived even if the read failed; anything other than "M" means English.
-        If Gs_Run_Profile(3) = "M" Then
+        If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
             Gb_English_Unit = False
         Else
             Gb_English_Unit = True
@@ -396,9 +396,9 @@ Partial Module _Public
         If Gb_CheckBox_Pre_Console_Audit Then
             ' Indices 98, 100 and 101 must stay the same as in Parse_Check_Boxes, or a box will
             ' not survive a save and reload.
-            Gs_Run_Profile(98) = "T"
+            Gs_Run_Profile(PRO_CHECKBOX_PRE_CONSOLE_AUDIT) = "T"
         Else
-            Gs_Run_Profile(98) = "F"
+            Gs_Run_Profile(PRO_CHECKBOX_PRE_CONSOLE_AUDIT) = "F"
         End If
 
         If Gb_CheckBox_Method_1 Then
@@ -408,15 +408,15 @@ Partial Module _Public
         End If
 
         If Gb_CheckBox_Method_2 Then
-            Gs_Run_Profile(100) = "T"
+            Gs_Run_Profile(PRO_CHECKBOX_METHOD_2) = "T"
         Else
-            Gs_Run_Profile(100) = "F"
+            Gs_Run_Profile(PRO_CHECKBOX_METHOD_2) = "F"
         End If
 
         If Gb_CheckBox_Other_Pre_Test_Data Then
-            Gs_Run_Profile(101) = "T"
+            Gs_Run_Profile(PRO_CHECKBOX_OTHER_PRE_TEST_DATA) = "T"
         Else
-            Gs_Run_Profile(101) = "F"
+            Gs_Run_Profile(PRO_CHECKBOX_OTHER_PRE_TEST_DATA) = "F"
         End If
 
         If Gb_CheckBox_Nozzle_Size_Selection Then
@@ -464,7 +464,7 @@ Partial Module _Public
             Gb_CheckBox_Job_Info = False
         End If
 
-        If Gs_Run_Profile(98) = "T" Then
+        If Gs_Run_Profile(PRO_CHECKBOX_PRE_CONSOLE_AUDIT) = "T" Then
             Gb_CheckBox_Pre_Console_Audit = True
         Else
             Gb_CheckBox_Pre_Console_Audit = False
@@ -476,13 +476,13 @@ Partial Module _Public
             Gb_CheckBox_Method_1 = False
         End If
 
-        If Gs_Run_Profile(100) = "T" Then
+        If Gs_Run_Profile(PRO_CHECKBOX_METHOD_2) = "T" Then
             Gb_CheckBox_Method_2 = True
         Else
             Gb_CheckBox_Method_2 = False
         End If
 
-        If Gs_Run_Profile(101) = "T" Then
+        If Gs_Run_Profile(PRO_CHECKBOX_OTHER_PRE_TEST_DATA) = "T" Then
             Gb_CheckBox_Other_Pre_Test_Data = True
         Else
             Gb_CheckBox_Other_Pre_Test_Data = False
@@ -548,43 +548,43 @@ Partial Module _Public
 
         Try
             dKp = Gs_Run_Profile(PRO_K_ORIF_COEF)
-            dDstack = Gs_Run_Profile(76)
-            dDdk = Gs_Run_Profile(10)
-            dK_Baro = Gs_Run_Profile(78)
+            dDstack = Gs_Run_Profile(PRO_CP)
+            dDdk = Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY)
+            dK_Baro = Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE)
 
-            Df = Gs_Run_Profile(86)
+            Df = Gs_Run_Profile(PRO_NOZZLE_BWS)
             ' With index 10 = 29 and index 86 = 0.01 (Default_Profile values), 29 * 0.99 + 18 *
             ' 0.01 = 28.89. 18 is the molecular weight of water.
-            dMD = Format4Two(CDbl(Gs_Run_Profile(10)) * (1 - CDbl(Gs_Run_Profile(86))) + 18 * CDbl(Gs_Run_Profile(86)))
+            dMD = Format4Two(CDbl(Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY)) * (1 - CDbl(Gs_Run_Profile(PRO_NOZZLE_BWS))) + 18 * CDbl(Gs_Run_Profile(PRO_NOZZLE_BWS)))
             ds = 0.00008038
-            dDn = Gs_Run_Profile(88)
-            dPs = Gs_Run_Profile(83)
+            dDn = Gs_Run_Profile(PRO_NOZZLE_USED)
+            dPs = Gs_Run_Profile(PRO_NOZZLE_PM)
 
             If Gs_Run_Profile(PRO_LIVE_K_TS_BOOLEAN) = "T" Then
                 sTStack = Format4One(Gd_TC_Stack)
             Else
                 If Gb_English_Unit Then
-                    sTStack = Conv_F2C(CDbl(Gs_Run_Profile(77))) + d_KELVIN
+                    sTStack = Conv_F2C(CDbl(Gs_Run_Profile(PRO_NATIVE_STACK_TEMP))) + d_KELVIN
                 Else
-                    sTStack = CDbl(Gs_Run_Profile(77)) + d_KELVIN
+                    sTStack = CDbl(Gs_Run_Profile(PRO_NATIVE_STACK_TEMP)) + d_KELVIN
                 End If
             End If
 
-            If Gs_Run_Profile(110) = "T" Then
+            If Gs_Run_Profile(PRO_LIVE_K_TM_BOOLEAN) = "T" Then
                 sTMeter = Format4One(Gd_TC_DGM)
             Else
                 If Gb_English_Unit Then
-                    sTMeter = Conv_F2C(CDbl(Gs_Run_Profile(84))) + d_KELVIN
+                    sTMeter = Conv_F2C(CDbl(Gs_Run_Profile(PRO_NOZZLE_TM))) + d_KELVIN
                 Else
-                    sTMeter = CDbl(Gs_Run_Profile(84)) + d_KELVIN
+                    sTMeter = CDbl(Gs_Run_Profile(PRO_NOZZLE_TM)) + d_KELVIN
                 End If
             End If
 
             ' This choice replaces the value read from index 83 above.
-            If Gs_Run_Profile(111) = "T" Then
+            If Gs_Run_Profile(PRO_LIVE_K_PM_BOOLEAN) = "T" Then
                 dPs = Gd_Baro
             Else
-                dPs = CDbl(Gs_Run_Profile(83))
+                dPs = CDbl(Gs_Run_Profile(PRO_NOZZLE_PM))
             End If
 
         Catch ex As Exception
@@ -602,45 +602,45 @@ Partial Module _Public
     Public Sub Default_Profile()
         ' Only the indices listed here are reset; all others keep their values.
         Get_Program_Config_From_File()
-        Gs_Run_Profile(0) = ""
-        Gs_Run_Profile(1) = ""
-        Gs_Run_Profile(2) = ""
-        Gs_Run_Profile(13) = ""
-        Gs_Run_Profile(14) = ""
-        Gs_Run_Profile(15) = ""
-        Gs_Run_Profile(16) = ""
-        Gs_Run_Profile(17) = ""
+        Gs_Run_Profile(PRO_CLIENT_NAME) = ""
+        Gs_Run_Profile(PRO_PLANT_NAME) = ""
+        Gs_Run_Profile(PRO_PROJECT_ADDRESS) = ""
+        Gs_Run_Profile(PRO_DIST_LFW) = ""
+        Gs_Run_Profile(PRO_DIST_LNW) = ""
+        Gs_Run_Profile(PRO_DIST_LW) = ""
+        Gs_Run_Profile(PRO_DIST_DOWNSTREAM) = ""
+        Gs_Run_Profile(PRO_DIST_UPSTREAM) = ""
         Gs_Run_Profile(PRO_MANUAL_K_VAL) = "1.0"
-        Gs_Run_Profile(4) = "760"
-        Gs_Run_Profile(5) = "20"
-        Gs_Run_Profile(10) = "29"
+        Gs_Run_Profile(PRO_STANDARD_PRESSURE) = "760"
+        Gs_Run_Profile(PRO_STANDARD_TEMPERATURE) = "20"
+        Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY) = "29"
         Gs_Run_Profile(PRO_SET_TEMP_PROBE) = "0"
         Gs_Run_Profile(PRO_SET_TEMP_FILTER) = "0"
-        Gs_Run_Profile(75) = "85.48"
-        Gs_Run_Profile(76) = ".84"
-        Gs_Run_Profile(86) = ".01"
+        Gs_Run_Profile(PRO_KP) = "85.48"
+        Gs_Run_Profile(PRO_CP) = ".84"
+        Gs_Run_Profile(PRO_NOZZLE_BWS) = ".01"
 
-        If Gs_Run_Profile(3) = "M" Then
-            Gs_Run_Profile(75) = KP_CONST_METRIC
+        If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
+            Gs_Run_Profile(PRO_KP) = KP_CONST_METRIC
         Else
-            Gs_Run_Profile(75) = KP_CONST_ENGLISH
+            Gs_Run_Profile(PRO_KP) = KP_CONST_ENGLISH
         End If
 
-        If Gs_Run_Profile(3) = "M" Then
-            Gs_Run_Profile(82) = QM_CONST_METRIC
-            Gs_Run_Profile(84) = "32"
-            Gs_Run_Profile(77) = ""
+        If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
+            Gs_Run_Profile(PRO_NOZZLE_QM) = QM_CONST_METRIC
+            Gs_Run_Profile(PRO_NOZZLE_TM) = "32"
+            Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = ""
         Else
-            Gs_Run_Profile(82) = QM_CONST_ENGLISH
-            Gs_Run_Profile(84) = "90"
-            Gs_Run_Profile(77) = ""
+            Gs_Run_Profile(PRO_NOZZLE_QM) = QM_CONST_ENGLISH
+            Gs_Run_Profile(PRO_NOZZLE_TM) = "90"
+            Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = ""
 
         End If
-        Gs_Run_Profile(76) = "0.84"
-        Gs_Run_Profile(85) = "0"
-        Gs_Run_Profile(21) = "10" 'Number of pts minimum.
-        Gs_Run_Profile(20) = "60"
-        Gs_Run_Profile(78) = ""
+        Gs_Run_Profile(PRO_CP) = "0.84"
+        Gs_Run_Profile(PRO_NOZZLE_BWM) = "0"
+        Gs_Run_Profile(PRO_SEC_2_NOTIFY) = "10" 'Number of pts minimum.
+        Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS) = "60"
+        Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = ""
         Stack_Static_Clear_Values()
 
     End Sub
@@ -654,36 +654,36 @@ Partial Module _Public
 
         If Not Gb_Not_Connected Then Set_Oper_Mode(1) ' New added 2016_10_09
 
-        Gs_Run_Profile(0) = ""
-        Gs_Run_Profile(1) = ""
-        Gs_Run_Profile(2) = ""
+        Gs_Run_Profile(PRO_CLIENT_NAME) = ""
+        Gs_Run_Profile(PRO_PLANT_NAME) = ""
+        Gs_Run_Profile(PRO_PROJECT_ADDRESS) = ""
         Gs_Run_Profile(PRO_NOTES) = ""  ' Notes
-        Gs_Run_Profile(13) = ""
-        Gs_Run_Profile(14) = ""
-        Gs_Run_Profile(15) = ""
-        Gs_Run_Profile(16) = ""
-        Gs_Run_Profile(17) = ""
-        Gs_Run_Profile(18) = ""
-        Gs_Run_Profile(19) = ""
-        Gs_Run_Profile(20) = "60"
-        Gs_Run_Profile(21) = "10"
-        Gs_Run_Profile(4) = ""
-        Gs_Run_Profile(5) = ""
-        Gs_Run_Profile(23) = "N"
-        Gs_Run_Profile(22) = "0"
+        Gs_Run_Profile(PRO_DIST_LFW) = ""
+        Gs_Run_Profile(PRO_DIST_LNW) = ""
+        Gs_Run_Profile(PRO_DIST_LW) = ""
+        Gs_Run_Profile(PRO_DIST_DOWNSTREAM) = ""
+        Gs_Run_Profile(PRO_DIST_UPSTREAM) = ""
+        Gs_Run_Profile(PRO_PORTS_USE) = ""
+        Gs_Run_Profile(PRO_POINTS_USE) = ""
+        Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS) = "60"
+        Gs_Run_Profile(PRO_SEC_2_NOTIFY) = "10"
+        Gs_Run_Profile(PRO_STANDARD_PRESSURE) = ""
+        Gs_Run_Profile(PRO_STANDARD_TEMPERATURE) = ""
+        Gs_Run_Profile(PRO_OVERRIDE_MIN) = "N"
+        Gs_Run_Profile(PRO_AUTO_PAUSE) = "0"
         Gs_Run_Profile(PRO_SET_TEMP_PROBE) = "0"
         Gs_Run_Profile(PRO_SET_TEMP_FILTER) = "0"
-        Gs_Run_Profile(76) = ".84"
-        Gs_Run_Profile(6) = ""
-        Gs_Run_Profile(7) = ""
-        Gs_Run_Profile(8) = ""
-        Gs_Run_Profile(9) = ""
+        Gs_Run_Profile(PRO_CP) = ".84"
+        Gs_Run_Profile(PRO_CO2) = ""
+        Gs_Run_Profile(PRO_O2) = ""
+        Gs_Run_Profile(PRO_CO) = ""
+        Gs_Run_Profile(PRO_N2) = ""
 
-        Gs_Run_Profile(86) = ".01"
-        Gs_Run_Profile(10) = "30"
-        Gs_Run_Profile(85) = "0"
-        Gs_Run_Profile(77) = ""
-        Gs_Run_Profile(78) = "29.92"
+        Gs_Run_Profile(PRO_NOZZLE_BWS) = ".01"
+        Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY) = "30"
+        Gs_Run_Profile(PRO_NOZZLE_BWM) = "0"
+        Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = ""
+        Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = "29.92"
         Gs_Run_Profile(PRO_P_BAR) = ""
         Gs_Run_Profile(PRO_PG_STATIC) = ""
         Gs_Run_Profile(PRO_201A_METER_DEL_H_ABS) = ""
@@ -699,22 +699,22 @@ Partial Module _Public
         Gs_Run_Profile(PRO_K_K) = ""
         Gs_Run_Profile(PRO_MANUAL_K_VAL) = "1.0"
         ' This later write wins, so index 20 ends as 120, not 60.
-        Gs_Run_Profile(20) = "120"
+        Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS) = "120"
         Gs_Run_Profile(PRO_LIVE_K_TS_BOOLEAN) = "T"
-        Gs_Run_Profile(110) = "T"
-        Gs_Run_Profile(90) = "T"
-        Gs_Run_Profile(90) = "T"
-        Gs_Run_Profile(89) = "T"
+        Gs_Run_Profile(PRO_LIVE_K_TM_BOOLEAN) = "T"
+        Gs_Run_Profile(PRO_NOZZLE_DGM_TEMP_LIVE_BOOLEAN) = "T"
+        Gs_Run_Profile(PRO_NOZZLE_DGM_TEMP_LIVE_BOOLEAN) = "T"
+        Gs_Run_Profile(PRO_NOZZLE_PRESSURE_LIVE_BOOLEAN) = "T"
 
         If Gb_English_Unit Then
-            Gs_Run_Profile(78) = "29.92"
-            Gs_Run_Profile(24) = "0.75"
+            Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = "29.92"
+            Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE) = "0.75"
         Else
-            Gs_Run_Profile(78) = "760"
-            Gs_Run_Profile(24) = "20"
+            Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = "760"
+            Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE) = "20"
         End If
 
-        Gs_Run_Profile(25) = ""
+        Gs_Run_Profile(PRO_DEL_P_AVG) = ""
 
         System.Windows.Forms.Application.DoEvents()
 

@@ -71,12 +71,12 @@ Partial Module _Public
 
                 ' Standard conditions follow profile item 3, not Gb_English_Unit, so the header
                 ' can use a different unit system from the rows below.
-                If Gs_Run_Profile(3) = "M" Then
-                    sr.Write("Standard Pressure " & "(" & "mmHg" & ")" & ": " & Gs_Run_Profile(4) & sNEWLINE)
-                    sr.Write("Standard Temperature " & "(" & "C" & ")" & ": " & Gs_Run_Profile(5) & sNEWLINE)
+                If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
+                    sr.Write("Standard Pressure " & "(" & "mmHg" & ")" & ": " & Gs_Run_Profile(PRO_STANDARD_PRESSURE) & sNEWLINE)
+                    sr.Write("Standard Temperature " & "(" & "C" & ")" & ": " & Gs_Run_Profile(PRO_STANDARD_TEMPERATURE) & sNEWLINE)
                 Else
-                    sr.Write("Standard Pressure " & "(" & "inHg" & ")" & ": " & Format4Two(Conv_mm2in(Gs_Run_Profile(4))) & sNEWLINE)
-                    sr.Write("Standard Temperature " & "(" & "F" & ")" & ": " & Conv_C2F(Gs_Run_Profile(5)) & sNEWLINE)
+                    sr.Write("Standard Pressure " & "(" & "inHg" & ")" & ": " & Format4Two(Conv_mm2in(Gs_Run_Profile(PRO_STANDARD_PRESSURE))) & sNEWLINE)
+                    sr.Write("Standard Temperature " & "(" & "F" & ")" & ": " & Conv_C2F(Gs_Run_Profile(PRO_STANDARD_TEMPERATURE)) & sNEWLINE)
                 End If
 
                 sr.Write("===================================================================================" & sNEWLINE)
@@ -224,11 +224,11 @@ Partial Module _Public
                 d_Stack_TempBeg = Gd_TC_Stack + d_KELVIN
 
                 'grab Kp constant for calculations
-                d_Kp = Gs_Run_Profile(76)
+                d_Kp = Gs_Run_Profile(PRO_CP)
 
                 'calculate denominator
-                d_Denom = (Gs_Run_Profile(10) *
-                        (1.0 - Gs_Run_Profile(86))) + (18.0 * Gs_Run_Profile(86))
+                d_Denom = (Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY) *
+                        (1.0 - Gs_Run_Profile(PRO_NOZZLE_BWS))) + (18.0 * Gs_Run_Profile(PRO_NOZZLE_BWS))
 
                 ' v = 34.96 * Kp * sqrt(Ts * dP / (Pb * Md)), with Ts in kelvin and Md = item10 *
                 ' (1 - item86) + 18 * item86. For example, item 10 = 29 and item 86 = 0.1 give Md
@@ -286,11 +286,11 @@ Partial Module _Public
         iVol = Gd_DGM_in_Litre - dOld_DGM
         dOld_DGM = Gd_DGM_in_Litre
 
-        dKm3 = 0.386 * iVol * ((Gs_Run_Profile(78) + Gd_Delta_H_A / 13.6) / (Gd_TC_Stack_A + d_KELVIN))
+        dKm3 = 0.386 * iVol * ((Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) + Gd_Delta_H_A / 13.6) / (Gd_TC_Stack_A + d_KELVIN))
 
         dTsMSA_3 = (Gd_TC_Stack_A + d_KELVIN)
-        dTS = Gs_Run_Profile(76)
-        dMd = Gs_Run_Profile(10) * (1 - Gs_Run_Profile(86)) + 18 * Gs_Run_Profile(86)
+        dTS = Gs_Run_Profile(PRO_CP)
+        dMd = Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY) * (1 - Gs_Run_Profile(PRO_NOZZLE_BWS)) + 18 * Gs_Run_Profile(PRO_NOZZLE_BWS)
 
         dPmsa = (dTsMSA_3 * Gd_Delta_P_A) / (Gd_Baro_A * dMd)
         dPmsa = dPmsa ^ 0.5
@@ -298,8 +298,8 @@ Partial Module _Public
 
         dAs = 549600000.0
         dCp = 1
-        dDs = Gs_Run_Profile(88)
-        dPs_3 = Gs_Run_Profile(86)
+        dDs = Gs_Run_Profile(PRO_NOZZLE_USED)
+        dPs_3 = Gs_Run_Profile(PRO_NOZZLE_BWS)
 
         dIso = dAs * dTsMSA_3 * dKm3
         dIso = dIso / (dCp * dVs * dDs * dDs * (100 - dPs_3))

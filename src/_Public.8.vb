@@ -515,7 +515,7 @@ Partial Module _Public
                 iCnt = iCnt + 1
             Loop
             ' Entry 3 set to "M" selects metric units. Any other value selects English units.
-            If Gs_Run_Profile(3) = "M" Then
+            If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
                 Gb_English_Unit = False
             Else
                 Gb_English_Unit = True

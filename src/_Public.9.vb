@@ -410,8 +410,8 @@ Partial Module _Public
 
         ' Slots 129 and 130 are set by number; they lie between PRO_ALARMS_MASTER and
         ' PRO_ALARMS_TBD_3.
-        Gs_Run_Profile(129) = "0,0,0,0,0"
-        Gs_Run_Profile(130) = "0,0,0,0,0"
+        Gs_Run_Profile(PRO_ALARMS_TBD_1) = "0,0,0,0,0"
+        Gs_Run_Profile(PRO_ALARMS_TBD_2) = "0,0,0,0,0"
         Gs_Run_Profile(PRO_ALARMS_TBD_3) = "0,0,0,0,0"
         Gs_Run_Profile(PRO_ALARMS_TBD_4) = "0,0,0,0,0"
         ' The TC unit entry starts with 1 here and 0 in the English set.
@@ -439,8 +439,8 @@ Partial Module _Public
 
         ' Master is blank in this set, and DISABLE sits in slot 129 instead.
         Gs_Run_Profile(PRO_ALARMS_MASTER) = ""
-        Gs_Run_Profile(129) = "0,0,0,0,DISABLE"
-        Gs_Run_Profile(130) = "0,0,0,0,0"
+        Gs_Run_Profile(PRO_ALARMS_TBD_1) = "0,0,0,0,DISABLE"
+        Gs_Run_Profile(PRO_ALARMS_TBD_2) = "0,0,0,0,0"
         Gs_Run_Profile(PRO_ALARMS_TBD_3) = "0,0,0,0,0"
         Gs_Run_Profile(PRO_ALARMS_TBD_4) = "0,0,0,0,0"
         Gs_Run_Profile(PRO_ALARMS_TC_UNIT) = "0,0,0,0,0"
