@@ -195,7 +195,7 @@ Partial Public Class Audit
         b_Local_English = Gb_English_Unit
         Dim sUnit() As String = {"(oF)", "(in-H2O)", "inch", "(in-Hg)", "in-Hg", "inch"}
         If Not b_Local_English Then sUnit = {"(oC)", "(mm-H2O)", "mm", "(mm-Hg)", "mm-Hg", "mm"}
-        If Not b_Local_English And Trim(Gs_Run_Profile(113)) = "True" Then sUnit = {"(oC)", "(Pa)", "Pa", "(kPa)", "kPa", "kPa"}
+        If Not b_Local_English And Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then sUnit = {"(oC)", "(Pa)", "Pa", "(kPa)", "kPa", "kPa"}
         Label_TC_Unit.Text = sUnit(0) : Label_TC_Unit_.Text = sUnit(0)
         Label_Delta_P_Unit.Text = sUnit(1) : Label_Delta_H_Unit.Text = sUnit(1)
         Label_Delta_P_Unit2.Text = sUnit(2) : Label_Delta_H_Unit2.Text = sUnit(2)

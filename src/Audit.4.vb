@@ -256,7 +256,7 @@ Partial Public Class Audit
                     Else
                         ' Run profile entry 113 set to "True" selects SI units. ΔP is then shown
                         ' as whole pascals, truncated by Int.
-                        If Trim(Gs_Run_Profile(113)) = "True" Then
+                        If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                             sDelta_P = Int(Conv_mmH2O2Pa(Gd_Delta_P))
                         Else
                             sDelta_P = Gd_Delta_P
@@ -338,7 +338,7 @@ Partial Public Class Audit
                 If b_Local_English = True Then
                     sBaro = Format4Two(Conv_mm2in(Gd_Baro))
                 Else
-                    If Trim(Gs_Run_Profile(113)) = "True" Then
+                    If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                         sBaro = Format4One(Conv_mmHg2kPa(Gd_Baro))
                     Else
                         sBaro = Gd_Baro
@@ -412,7 +412,7 @@ Partial Public Class Audit
                             sDelta_H = "0.00"
                         End If
                     Else
-                        If Trim(Gs_Run_Profile(113)) = "True" Then
+                        If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                             sDelta_H = Int(Conv_mmH2O2Pa(Gd_Delta_H))
                         Else
                             ' Without SI units, ΔH is cut to whole units by Int, so 12.9 is shown
@@ -498,7 +498,7 @@ Partial Public Class Audit
                             sVac_x = "0.0"
                         End If
                     Else
-                        If Trim(Gs_Run_Profile(113)) = "True" Then
+                        If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                             sVac_x = Format4One(Conv_mmHg2kPa(Gd_Vac))
                         Else
                             sVac_x = Format4One(Gd_Vac)

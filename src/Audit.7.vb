@@ -206,11 +206,11 @@ Partial Public Class Audit
         If ((i_DGM_Audit_Active = 3) AndAlso (CheckBox_Vol_Already_Std_3.Checked = True)) Then b_Flag = True
 
         ' When the volume is already standard, the reference volume gets no temperature
-        ' correction. The audit volume is corrected instead, by sBaro / Gs_Run_Profile(4) and
-        ' 273.15 / TempInC. Example: WTM 10, audit 10, sBaro equal to Gs_Run_Profile(4), 293.15 K
+        ' correction. The audit volume is corrected instead, by sBaro / Gs_Run_Profile(PRO_STANDARD_PRESSURE) and
+        ' 273.15 / TempInC. Example: WTM 10, audit 10, sBaro equal to Gs_Run_Profile(PRO_STANDARD_PRESSURE), 293.15 K
         ' gives 10 / (10 * 273.15 / 293.15) = 1.0732.
         If (b_Flag) Then
-            AuditFlow = (WTM_Abs_Ave) / (AuditVol * sBaro * 273.15 / Gs_Run_Profile(4) / TempInC)
+            AuditFlow = (WTM_Abs_Ave) / (AuditVol * sBaro * 273.15 / Gs_Run_Profile(PRO_STANDARD_PRESSURE) / TempInC)
         Else
             ' Otherwise each volume is divided by its own absolute temperature. Example: WTM 10 at
             ' 294.15 K against DGM 10 at 293.15 K gives (10 / 294.15) / (10 / 293.15) = 0.9966.

@@ -9,7 +9,7 @@ Partial Public Class Delta_H_Target_201a
     Private Sub Delta_H_Target_201a_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Load_All_Cal_Values_From_String(Gs_Cal_String)
 
-        If Gs_Run_Profile(156) = "PM10" Then
+        If Gs_Run_Profile(PRO_201A_PM_TYPE) = "PM10" Then
             RadioButton_PM10.Checked = True
         Else
             RadioButton_PM25.Checked = True
@@ -18,25 +18,25 @@ Partial Public Class Delta_H_Target_201a
         If Gb_English_Unit = True Then
             Label_Delta_H_Target.Visible = False
             Label_Uint_Delta_H_Target.Visible = False
-            TextBox_Abs_Stack_Pressure.Text = Gs_Run_Profile(78)   '  " Abs. Stack Pressure    inHg"
+            TextBox_Abs_Stack_Pressure.Text = Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE)   '  " Abs. Stack Pressure    inHg"
         Else
             Label_Delta_H_Target.Visible = True
             Label_Uint_Delta_H_Target.Visible = True
-            TextBox_Abs_Stack_Pressure.Text = Gs_Run_Profile(78)  '   " Abs. Stack Pressure    mmHG"
+            TextBox_Abs_Stack_Pressure.Text = Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE)  '   " Abs. Stack Pressure    mmHG"
         End If
 
-        TextBox_CO2.Text = Gs_Run_Profile(6)                             '6	3-pt Dry_CO2 (%)
-        TextBox_O2.Text = Gs_Run_Profile(7)                              '7	3-pt_Dry_O2 (%)
+        TextBox_CO2.Text = Gs_Run_Profile(PRO_CO2)                             '6	3-pt Dry_CO2 (%)
+        TextBox_O2.Text = Gs_Run_Profile(PRO_O2)                              '7	3-pt_Dry_O2 (%)
         ' The profile holds Bws as a fraction, and the box shows percent, so 0.12 is shown as 12.
-        TextBox_Moisture_Content.Text = Val(Gs_Run_Profile(86)) * 100#     '86	Bws_Target 
-        TextBox_P_Bar.Text = Gs_Run_Profile(141)                          '141 Pbar_Used
-        TextBox_Pg_Static.Text = Gs_Run_Profile(142)                      '142  Pg_Static_U
-        TextBox_DGM_Del_H_Abs.Text = Gs_Run_Profile(147)             '147 Delta_H_Abs.
-        TextBox_Sqr_Delta_P_Avg_NATIVE.Text = Trim(Gs_Run_Profile(24))     '24 Square_Root_Delta_P_Avg
-        TextBox_Cp.Text = Gs_Run_Profile(76)                              '76 Cp
-        TextBox_TM_.Text = Gs_Run_Profile(148)                            '148
+        TextBox_Moisture_Content.Text = Val(Gs_Run_Profile(PRO_NOZZLE_BWS)) * 100#     '86	Bws_Target 
+        TextBox_P_Bar.Text = Gs_Run_Profile(PRO_P_BAR)                          '141 Pbar_Used
+        TextBox_Pg_Static.Text = Gs_Run_Profile(PRO_PG_STATIC)                      '142  Pg_Static_U
+        TextBox_DGM_Del_H_Abs.Text = Gs_Run_Profile(PRO_201A_METER_DEL_H_ABS)             '147 Delta_H_Abs.
+        TextBox_Sqr_Delta_P_Avg_NATIVE.Text = Trim(Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE))     '24 Square_Root_Delta_P_Avg
+        TextBox_Cp.Text = Gs_Run_Profile(PRO_CP)                              '76 Cp
+        TextBox_TM_.Text = Gs_Run_Profile(PRO_NATIVE_201A_METER_TEMP_USED)                            '148
 
-        TextBox_TS_.Text = Gs_Run_Profile(77)                             '77  Avg Stack Temp 
+        TextBox_TS_.Text = Gs_Run_Profile(PRO_NATIVE_STACK_TEMP)                             '77  Avg Stack Temp 
         Try
             TextBox_TS_.Text = Trim(TextBox_TS_.Text)
             If Gb_English_Unit = True Then
@@ -51,8 +51,8 @@ Partial Public Class Delta_H_Target_201a
         Catch ex As Exception
 
         End Try
-        TextBox_Delta_P_1.Text = Extract_Dp_n_Temperature_Val_(Gs_Run_Profile(26), 1) '26 Delta_P_first
-        TextBox_Delta_P_Avg.Text = Gs_Run_Profile(25)                      '25  Delta_P_Squared_Avg
+        TextBox_Delta_P_1.Text = Extract_Dp_n_Temperature_Val_(Gs_Run_Profile(PRO_DEL_P_TP1), 1) '26 Delta_P_first
+        TextBox_Delta_P_Avg.Text = Gs_Run_Profile(PRO_DEL_P_AVG)                      '25  Delta_P_Squared_Avg
 
         TextBox_Md_Dry.Text = Md_Dry_From_Profile()
 
@@ -71,7 +71,7 @@ Partial Public Class Delta_H_Target_201a
 
         Init_Page()
 
-        If Gs_Run_Profile(156) = "PM10" Then
+        If Gs_Run_Profile(PRO_201A_PM_TYPE) = "PM10" Then
             RadioButton_PM10.Checked = True
         Else
             RadioButton_PM25.Checked = True
@@ -98,8 +98,8 @@ Partial Public Class Delta_H_Target_201a
             Label_Not_Average.Visible = False
             Label_Not_Avg2.Visible = False
             ' Outside a run, stack and meter temperatures come back to the stored profile values.
-            TextBox_TS_.Text = Gs_Run_Profile(77)             '77  Avg Stack Temp 
-            TextBox_TM_.Text = Gs_Run_Profile(148)
+            TextBox_TS_.Text = Gs_Run_Profile(PRO_NATIVE_STACK_TEMP)             '77  Avg Stack Temp 
+            TextBox_TM_.Text = Gs_Run_Profile(PRO_NATIVE_201A_METER_TEMP_USED)
 
         End If
 
@@ -269,7 +269,7 @@ Partial Public Class Delta_H_Target_201a
                 ' Cal returns its results through the Gs_201a_* and Gd_201a_* globals, so they are
                 ' read right after the call. If it throws, d_Qs_Used stays 0 and the labels keep
                 ' their last text.
-                Call Del_H_Target_201a_Equations.Cal(Gs_Run_Profile(156), d_Md_Dry, d_Bws, d_Pbar, d_Pg, d_Ts_Abs, d_TM_Abs, d_O2, d_Delta_H_Abs)
+                Call Del_H_Target_201a_Equations.Cal(Gs_Run_Profile(PRO_201A_PM_TYPE), d_Md_Dry, d_Bws, d_Pbar, d_Pg, d_Ts_Abs, d_TM_Abs, d_O2, d_Delta_H_Abs)
                 TextBox_Md_Wet.Text = Gs_201a_Mw
                 d_Md_Wet = Val(Gs_201a_Mw)
                 If Gb_English_Unit = True Then
@@ -350,7 +350,7 @@ Partial Public Class Delta_H_Target_201a
         Label_Qs_Used.ForeColor = c_COLOR_AVG
 
         ' PM10 uses Qs directly. Any other setting picks one of the two flows by Reynolds number.
-        If Gs_Run_Profile(156) = "PM10" Then
+        If Gs_Run_Profile(PRO_201A_PM_TYPE) = "PM10" Then
 
             Label_Qs_.ForeColor = c_COLOR_GOOD
             Label_Qs.ForeColor = c_COLOR_GOOD
@@ -502,9 +502,9 @@ Partial Public Class Delta_H_Target_201a
             Label_Not_Avg2.Visible = False
             ' With live Δp off, these three boxes are reloaded from the profile on every tick, so
             ' edits to them do not last.
-            TextBox_Delta_P_1.Text = Extract_Dp_n_Temperature_Val_(Gs_Run_Profile(26), 1)
-            TextBox_Delta_P_Avg.Text = Gs_Run_Profile(25)
-            TextBox_Sqr_Delta_P_Avg_NATIVE.Text = Trim(Gs_Run_Profile(24))
+            TextBox_Delta_P_1.Text = Extract_Dp_n_Temperature_Val_(Gs_Run_Profile(PRO_DEL_P_TP1), 1)
+            TextBox_Delta_P_Avg.Text = Gs_Run_Profile(PRO_DEL_P_AVG)
+            TextBox_Sqr_Delta_P_Avg_NATIVE.Text = Trim(Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE))
 
 
         End If
@@ -537,7 +537,7 @@ Partial Public Class Delta_H_Target_201a
         Gs_Run_Profile(PRO_STACK_GAS_VELOCITY_NATIVE) = TextBox_Velocity.Text
         Gs_Run_Profile(PRO_201A_TARGET_DELTA_H_inH2O) = TextBox_Delta_H_Target_inH2O.Text
         Gs_Run_Profile(PRO_201A_TARGET_DEL_H_inH2O) = TextBox_Delta_H_Target_inH2O.Text
-        Gs_Run_Profile(149) = TextBox_Abs_Stack_Pressure.Text
+        Gs_Run_Profile(PRO_NATIVE_201A_ABS_STACK_PRESSURE_USED) = TextBox_Abs_Stack_Pressure.Text
         Gs_Run_Profile(PRO_201A_Qs_CFM) = Format4Five(Gd_201a_Qs_Used)
         Gs_Run_Profile(PRO_201A_QS_LPM) = Label_Qs_LPM.Text
         If RadioButton_PM10.Checked Then Gs_Run_Profile(PRO_201A_PM_TYPE) = "PM10" Else Gs_Run_Profile(PRO_201A_PM_TYPE) = "PM2.5"

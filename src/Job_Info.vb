@@ -48,24 +48,24 @@ Public Class Job_Info
             & "The user is responsible for the accuracy of the results.  " _
             & "Apex Instruments assumes no liabilities arising from any errors in the usage this program."
 
-        TextBox_Client_Name.Text = Gs_Run_Profile(0) ' Company Name
-        TextBox_Plant_Name.Text = Gs_Run_Profile(1) ' Plant Name
-        TextBox_Address.Text = Gs_Run_Profile(2) ' Address
-        If Gs_Run_Profile(3) = "M" Then s_Original_Unit_Type = "M" Else s_Original_Unit_Type = "E" 'E/M
-        s_Orginal_Metric_P_Type = Gs_Run_Profile(113) 'True/false: KPa for Metric/in-h2o for metric/inch-Hg
+        TextBox_Client_Name.Text = Gs_Run_Profile(PRO_CLIENT_NAME) ' Company Name
+        TextBox_Plant_Name.Text = Gs_Run_Profile(PRO_PLANT_NAME) ' Plant Name
+        TextBox_Address.Text = Gs_Run_Profile(PRO_PROJECT_ADDRESS) ' Address
+        If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then s_Original_Unit_Type = "M" Else s_Original_Unit_Type = "E" 'E/M
+        s_Orginal_Metric_P_Type = Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) 'True/false: KPa for Metric/in-h2o for metric/inch-Hg
 
         ' Metric defaults for empty fields are 760 mm-Hg and 20 C.
-        If Gs_Run_Profile(3) = "M" Then
+        If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
             RadioButton_Metric.Checked = True
-            If Gs_Run_Profile(4) = "" Then
+            If Gs_Run_Profile(PRO_STANDARD_PRESSURE) = "" Then
                 TextBox_Std_Pressure.Text = "760"
             Else
-                TextBox_Std_Pressure.Text = Gs_Run_Profile(4)
+                TextBox_Std_Pressure.Text = Gs_Run_Profile(PRO_STANDARD_PRESSURE)
             End If
-            If Gs_Run_Profile(5) = "" Then
+            If Gs_Run_Profile(PRO_STANDARD_TEMPERATURE) = "" Then
                 TextBox_Std_Temp.Text = "20"
             Else
-                TextBox_Std_Temp.Text = Gs_Run_Profile(5)
+                TextBox_Std_Temp.Text = Gs_Run_Profile(PRO_STANDARD_TEMPERATURE)
             End If
             Label_Unit.Text = "C"
             Label_Press_Unit.Text = "mm-Hg"
@@ -74,54 +74,54 @@ Public Class Job_Info
             Try
                 ' A stored pressure above 30 is taken as not being inches-Hg and is reset to
                 ' 29.92. Empty text gives 0 through Val, so it is kept here and defaulted below.
-                Dim vTempData As Double = CType(Val(Gs_Run_Profile(4)), Double) : If vTempData > 30.0 Then Gs_Run_Profile(4) = "29.92"
-            Catch exP As Exception : Gs_Run_Profile(4) = "29.92"
+                Dim vTempData As Double = CType(Val(Gs_Run_Profile(PRO_STANDARD_PRESSURE)), Double) : If vTempData > 30.0 Then Gs_Run_Profile(PRO_STANDARD_PRESSURE) = "29.92"
+            Catch exP As Exception : Gs_Run_Profile(PRO_STANDARD_PRESSURE) = "29.92"
             End Try
-            If Gs_Run_Profile(4) = "" Then TextBox_Std_Pressure.Text = "29.92" Else TextBox_Std_Pressure.Text = Gs_Run_Profile(4)
+            If Gs_Run_Profile(PRO_STANDARD_PRESSURE) = "" Then TextBox_Std_Pressure.Text = "29.92" Else TextBox_Std_Pressure.Text = Gs_Run_Profile(PRO_STANDARD_PRESSURE)
             Try
                 ' Any value under 68 is raised to 68, including empty text, which Val reads as 0.
-                Dim vTempData As Double = CType(Val(Gs_Run_Profile(5)), Double) : If vTempData < 68 Then Gs_Run_Profile(5) = "68"
-            Catch exT As Exception : Gs_Run_Profile(5) = "68"
+                Dim vTempData As Double = CType(Val(Gs_Run_Profile(PRO_STANDARD_TEMPERATURE)), Double) : If vTempData < 68 Then Gs_Run_Profile(PRO_STANDARD_TEMPERATURE) = "68"
+            Catch exT As Exception : Gs_Run_Profile(PRO_STANDARD_TEMPERATURE) = "68"
             End Try
-            If Gs_Run_Profile(5) = "" Then TextBox_Std_Temp.Text = "68" Else TextBox_Std_Temp.Text = Gs_Run_Profile(5)
+            If Gs_Run_Profile(PRO_STANDARD_TEMPERATURE) = "" Then TextBox_Std_Temp.Text = "68" Else TextBox_Std_Temp.Text = Gs_Run_Profile(PRO_STANDARD_TEMPERATURE)
             Label_Unit.Text = "F"
             Label_Press_Unit.Text = "inches-Hg"
         End If
 
-        TextBox_Notes.Text = Gs_Run_Profile(94)
+        TextBox_Notes.Text = Gs_Run_Profile(PRO_NOTES)
 
         'Below set Method
         b_Changed_Flag = False
         Do_Pannel_Unit()
         ' "True" selects KPa/Pa, and any other text selects cm/mm.
-        If Trim(Gs_Run_Profile(113)) = "True" Then
+        If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
             RadioButton_Unit_m.Checked = False : RadioButton_Unit_P.Checked = True
         Else
             RadioButton_Unit_m.Checked = True : RadioButton_Unit_P.Checked = False
         End If
         ' Only the exact text "B - Method 201a" selects 201A. Anything else, including empty, is
         ' written back as Method 5 at load, even if the screen is later cancelled.
-        If Gs_Run_Profile(138) = "B - Method 201a" Then
+        If Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a" Then
             RadioButton_Method_201A.Checked = True
         Else
-            Gs_Run_Profile(138) = "A - Method 5"
+            Gs_Run_Profile(PRO_EPA_METHOD) = "A - Method 5"
             RadioButton_Method_5.Checked = True
         End If
 
-        TextBox_Test_Location.Text = Gs_Run_Profile(151)
-        TextBox_Test_Date.Text = Gs_Run_Profile(152)
-        TextBox_Run_Number.Text = Gs_Run_Profile(153)
-        TextBox_Personnel.Text = Gs_Run_Profile(154)
-        TextBox_Project_Number.Text = Gs_Run_Profile(155)
+        TextBox_Test_Location.Text = Gs_Run_Profile(PRO_JOB_INFO_LOCATION)
+        TextBox_Test_Date.Text = Gs_Run_Profile(PRO_JOB_INFO_DATE)
+        TextBox_Run_Number.Text = Gs_Run_Profile(PRO_JOB_INFO_RUN_NUMBER)
+        TextBox_Personnel.Text = Gs_Run_Profile(PRO_JOB_INFO_PERSONNEL)
+        TextBox_Project_Number.Text = Gs_Run_Profile(PRO_JOB_INFO_PROJECT_NUMBER)
         ' Any value other than "PM10" or "PM2.5" is replaced with "PM10" in the profile at load.
-        If Gs_Run_Profile(156) = "PM10" Or Gs_Run_Profile(156) = "PM2.5" Then
-            If Gs_Run_Profile(156) = "PM10" Then
+        If Gs_Run_Profile(PRO_201A_PM_TYPE) = "PM10" Or Gs_Run_Profile(PRO_201A_PM_TYPE) = "PM2.5" Then
+            If Gs_Run_Profile(PRO_201A_PM_TYPE) = "PM10" Then
                 RadioButton_PM10.Checked = True
             Else
                 RadioButton_PM25.Checked = True
             End If
         Else
-            Gs_Run_Profile(156) = "PM10" : RadioButton_PM10.Checked = True
+            Gs_Run_Profile(PRO_201A_PM_TYPE) = "PM10" : RadioButton_PM10.Checked = True
         End If
         ' The form is shown and pending messages processed before Focus, since a control that is
         ' not yet visible cannot take focus.
@@ -129,78 +129,78 @@ Public Class Job_Info
     End Sub
 
     Private Sub Button_Accept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Accept.Click
-        Gb_CheckBox_Job_Info = True : Gs_Run_Profile(139) = 1
-        Gs_Run_Profile(0) = Trim(TextBox_Client_Name.Text) ' Company Name
-        Gs_Run_Profile(1) = Trim(TextBox_Plant_Name.Text) ' Plant Name
-        Gs_Run_Profile(2) = Trim(TextBox_Address.Text) ' Address
-        Gs_Run_Profile(94) = TextBox_Notes.Text
+        Gb_CheckBox_Job_Info = True : Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS) = 1
+        Gs_Run_Profile(PRO_CLIENT_NAME) = Trim(TextBox_Client_Name.Text) ' Company Name
+        Gs_Run_Profile(PRO_PLANT_NAME) = Trim(TextBox_Plant_Name.Text) ' Plant Name
+        Gs_Run_Profile(PRO_PROJECT_ADDRESS) = Trim(TextBox_Address.Text) ' Address
+        Gs_Run_Profile(PRO_NOTES) = TextBox_Notes.Text
         ' Slot 82 and the alarm defaults are reset on every Accept, even when the unit system is
         ' unchanged.
         If RadioButton_Metric.Checked Then '******************M*******************
             Gb_English_Unit = False
-            Gs_Run_Profile(3) = "M"
-            Gs_Run_Profile(82) = 21.2
+            Gs_Run_Profile(PRO_UNIT_TYPE) = "M"
+            Gs_Run_Profile(PRO_NOZZLE_QM) = 21.2
             Alarm_Default_Metrics()
         Else '******************E*******************
             Gb_English_Unit = True
-            Gs_Run_Profile(3) = "E"
-            Gs_Run_Profile(82) = 0.75
+            Gs_Run_Profile(PRO_UNIT_TYPE) = "E"
+            Gs_Run_Profile(PRO_NOZZLE_QM) = 0.75
             Alarm_Default_English()
         End If
-        Gs_Run_Profile(4) = Trim(TextBox_Std_Pressure.Text) ' Lab standard pressure
-        Gs_Run_Profile(5) = Trim(TextBox_Std_Temp.Text) 'Lab standard temperature
+        Gs_Run_Profile(PRO_STANDARD_PRESSURE) = Trim(TextBox_Std_Pressure.Text) ' Lab standard pressure
+        Gs_Run_Profile(PRO_STANDARD_TEMPERATURE) = Trim(TextBox_Std_Temp.Text) 'Lab standard temperature
 
         ' The Boolean is stored and later compared as the text "True".
-        Gs_Run_Profile(113) = RadioButton_Unit_P.Checked
+        Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = RadioButton_Unit_P.Checked
 
         ' Conversion runs only when the unit system or pressure type differs from the values
         ' captured at load. ConvertValues itself acts only on a change of unit system, so
         ' switching pressure type alone converts nothing.
-        If s_Original_Unit_Type = Gs_Run_Profile(3) And s_Orginal_Metric_P_Type = Gs_Run_Profile(113) Then
+        If s_Original_Unit_Type = Gs_Run_Profile(PRO_UNIT_TYPE) And s_Orginal_Metric_P_Type = Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) Then
             'do nothing
         Else : ConvertValues()
         End If
 
         ' A five-flag string set from the unit system and pressure type.
         If Gb_English_Unit Then
-            Gs_Run_Profile(133) = "0,0,0,0,0"
-        ElseIf Trim(Gs_Run_Profile(113)) = "True" Then
-            Gs_Run_Profile(133) = "1,1,0,0,0"
+            Gs_Run_Profile(PRO_ALARMS_TC_UNIT) = "0,0,0,0,0"
+        ElseIf Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
+            Gs_Run_Profile(PRO_ALARMS_TC_UNIT) = "1,1,0,0,0"
         Else 'koPa + kg/h
-            Gs_Run_Profile(133) = "1,0,0,0,0"
+            Gs_Run_Profile(PRO_ALARMS_TC_UNIT) = "1,0,0,0,0"
         End If
 
         ' These defaults are applied after ConvertValues, so they are written directly in the new
         ' unit system and are not converted again. Slot 78 is tested for "0" rather than empty.
         If Gb_Not_Connected Then
 
-            If Gs_Run_Profile(10) = "" Then Gs_Run_Profile(10) = "29" '29 if metric cm Hg
-            If Gs_Run_Profile(86) = "" Then Gs_Run_Profile(86) = "0.1" '0.1 for metric cm H2O
-            If Gs_Run_Profile(21) = "" Then Gs_Run_Profile(21) = "10" '10 if metric mm
-            If Gs_Run_Profile(76) = "" Then Gs_Run_Profile(76) = "0.84" '0.84 if metric cm2
-            If Gs_Run_Profile(85) = "" Then Gs_Run_Profile(85) = "0" '0 if metric cm
+            If Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY) = "" Then Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY) = "29" '29 if metric cm Hg
+            If Gs_Run_Profile(PRO_NOZZLE_BWS) = "" Then Gs_Run_Profile(PRO_NOZZLE_BWS) = "0.1" '0.1 for metric cm H2O
+            If Gs_Run_Profile(PRO_SEC_2_NOTIFY) = "" Then Gs_Run_Profile(PRO_SEC_2_NOTIFY) = "10" '10 if metric mm
+            If Gs_Run_Profile(PRO_CP) = "" Then Gs_Run_Profile(PRO_CP) = "0.84" '0.84 if metric cm2
+            If Gs_Run_Profile(PRO_NOZZLE_BWM) = "" Then Gs_Run_Profile(PRO_NOZZLE_BWM) = "0" '0 if metric cm
             If RadioButton_English.Checked Then
-                If Gs_Run_Profile(78) = "0" Then Gs_Run_Profile(78) = "29.92"
-                If Gs_Run_Profile(92) = "" Then Gs_Run_Profile(92) = "1.9" 'Default in-H2O
-                If Gs_Run_Profile(77) = "" Then Gs_Run_Profile(77) = "212" 'Default F
+                If Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = "0" Then Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = "29.92"
+                If Gs_Run_Profile(PRO_K_ORIF_COEF) = "" Then Gs_Run_Profile(PRO_K_ORIF_COEF) = "1.9" 'Default in-H2O
+                If Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = "" Then Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = "212" 'Default F
             Else
-                If Gs_Run_Profile(78) = "0" Then Gs_Run_Profile(78) = "760"
-                If Gs_Run_Profile(92) = "" Then Gs_Run_Profile(92) = "48.26" 'Default mm-H2O
-                If Gs_Run_Profile(77) = "" Then Gs_Run_Profile(77) = "100" 'Default C
+                If Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = "0" Then Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = "760"
+                If Gs_Run_Profile(PRO_K_ORIF_COEF) = "" Then Gs_Run_Profile(PRO_K_ORIF_COEF) = "48.26" 'Default mm-H2O
+                If Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = "" Then Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = "100" 'Default C
             End If
         End If
         ' Runs after ConvertValues, so slot 83 always ends up equal to the standard pressure as
         ' typed, whatever the conversion wrote there.
-        Gs_Run_Profile(83) = Gs_Run_Profile(4)
+        Gs_Run_Profile(PRO_NOZZLE_PM) = Gs_Run_Profile(PRO_STANDARD_PRESSURE)
 
-        If RadioButton_Method_5.Checked Then Gs_Run_Profile(138) = "A - Method 5" Else Gs_Run_Profile(138) = "B - Method 201a"
+        If RadioButton_Method_5.Checked Then Gs_Run_Profile(PRO_EPA_METHOD) = "A - Method 5" Else Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a"
 
-        Gs_Run_Profile(151) = Trim(TextBox_Test_Location.Text)
-        Gs_Run_Profile(152) = Trim(TextBox_Test_Date.Text)
-        Gs_Run_Profile(153) = Trim(TextBox_Run_Number.Text)
-        Gs_Run_Profile(154) = Trim(TextBox_Personnel.Text)
-        Gs_Run_Profile(155) = Trim(TextBox_Project_Number.Text)
-        If RadioButton_PM10.Checked Then Gs_Run_Profile(156) = "PM10" Else Gs_Run_Profile(156) = "PM2.5"
+        Gs_Run_Profile(PRO_JOB_INFO_LOCATION) = Trim(TextBox_Test_Location.Text)
+        Gs_Run_Profile(PRO_JOB_INFO_DATE) = Trim(TextBox_Test_Date.Text)
+        Gs_Run_Profile(PRO_JOB_INFO_RUN_NUMBER) = Trim(TextBox_Run_Number.Text)
+        Gs_Run_Profile(PRO_JOB_INFO_PERSONNEL) = Trim(TextBox_Personnel.Text)
+        Gs_Run_Profile(PRO_JOB_INFO_PROJECT_NUMBER) = Trim(TextBox_Project_Number.Text)
+        If RadioButton_PM10.Checked Then Gs_Run_Profile(PRO_201A_PM_TYPE) = "PM10" Else Gs_Run_Profile(PRO_201A_PM_TYPE) = "PM2.5"
 
         Take_Care_of_Config_file()
         Run_Profile_Save(Gs_Default_Profile, "j")
@@ -218,69 +218,69 @@ Public Class Job_Info
     Public Sub ConvertValues()
         ' The pressure branch is chosen by the current value of slot 113, not by the value
         ' captured at load.
-        If s_Original_Unit_Type <> Gs_Run_Profile(3) Then
-            If Gs_Run_Profile(3) = "M" Then
-                Try : Gs_Run_Profile(13) = Conv_in2m(CType(Val(Gs_Run_Profile(13)), Double)) : Catch ex As Exception : Gs_Run_Profile(13) = 0 : End Try
-                Try : Gs_Run_Profile(14) = Conv_in2m(CType(Val(Gs_Run_Profile(14)), Double)) : Catch ex As Exception : Gs_Run_Profile(14) = 0 : End Try
-                Try : Gs_Run_Profile(15) = Conv_in2m(CType(Val(Gs_Run_Profile(15)), Double)) : Catch ex As Exception : Gs_Run_Profile(15) = 0 : End Try
-                Try : Gs_Run_Profile(16) = Conv_ft2m(CType(Val(Gs_Run_Profile(16)), Double)) : Catch ex As Exception : Gs_Run_Profile(16) = 0 : End Try
-                Try : Gs_Run_Profile(17) = Conv_ft2m(CType(Val(Gs_Run_Profile(17)), Double)) : Catch ex As Exception : Gs_Run_Profile(17) = 0 : End Try
-                Try : Gs_Run_Profile(79) = Conv_ft2m(CType(Val(Gs_Run_Profile(79)), Double)) : Catch ex As Exception : Gs_Run_Profile(79) = 0 : End Try
-                Gs_Run_Profile(82) = 21.2 'Metric: Average velocity
+        If s_Original_Unit_Type <> Gs_Run_Profile(PRO_UNIT_TYPE) Then
+            If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
+                Try : Gs_Run_Profile(PRO_DIST_LFW) = Conv_in2m(CType(Val(Gs_Run_Profile(PRO_DIST_LFW)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_DIST_LFW) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_DIST_LNW) = Conv_in2m(CType(Val(Gs_Run_Profile(PRO_DIST_LNW)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_DIST_LNW) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_DIST_LW) = Conv_in2m(CType(Val(Gs_Run_Profile(PRO_DIST_LW)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_DIST_LW) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_DIST_DOWNSTREAM) = Conv_ft2m(CType(Val(Gs_Run_Profile(PRO_DIST_DOWNSTREAM)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_DIST_DOWNSTREAM) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_DIST_UPSTREAM) = Conv_ft2m(CType(Val(Gs_Run_Profile(PRO_DIST_UPSTREAM)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_DIST_UPSTREAM) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_STACK_VELOCITY) = Conv_ft2m(CType(Val(Gs_Run_Profile(PRO_STACK_VELOCITY)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_STACK_VELOCITY) = 0 : End Try
+                Gs_Run_Profile(PRO_NOZZLE_QM) = 21.2 'Metric: Average velocity
                 For Each j As Integer In {77, 84, 148} ' stack and meter temperatures
                     If Is_a_Number(Gs_Run_Profile(j)) Then Gs_Run_Profile(j) = Format4One(Conv_F2C(Val(Gs_Run_Profile(j))))
                 Next
-                Try : Gs_Run_Profile(87) = Conv_in2mm(CType(Val(Gs_Run_Profile(87)), Double)) : Catch ex As Exception : Gs_Run_Profile(87) = 0 : End Try
-                Try : Gs_Run_Profile(88) = Conv_in2mm(CType(Val(Gs_Run_Profile(88)), Double)) : Catch ex As Exception : Gs_Run_Profile(88) = 0 : End Try
-                If Trim(Gs_Run_Profile(113)) = "True" Then 'Convert from inches-H2O to kPa
-                    Try : Gs_Run_Profile(92) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
-                    Try : Gs_Run_Profile(24) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(24)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
-                    Try : Gs_Run_Profile(25) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(25)), Double))) : Catch ex As Exception : Gs_Run_Profile(25) = 0 : End Try
-                    Try : Gs_Run_Profile(78) = Format4Two(Conv_inHg2kPa(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
-                    Try : Gs_Run_Profile(83) = Format4Two(Conv_inHg2kPa(CType(Val(Gs_Run_Profile(83)), Double))) : Catch ex As Exception : Gs_Run_Profile(83) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_NOZZLE_CAL_VAL) = Conv_in2mm(CType(Val(Gs_Run_Profile(PRO_NOZZLE_CAL_VAL)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_NOZZLE_CAL_VAL) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_NOZZLE_USED) = Conv_in2mm(CType(Val(Gs_Run_Profile(PRO_NOZZLE_USED)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_NOZZLE_USED) = 0 : End Try
+                If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then 'Convert from inches-H2O to kPa
+                    Try : Gs_Run_Profile(PRO_K_ORIF_COEF) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(PRO_K_ORIF_COEF)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_K_ORIF_COEF) = 0 : End Try 'zero
+                    Try : Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_DEL_P_AVG) = Format4Two(Conv_inH202Pa(CType(Val(Gs_Run_Profile(PRO_DEL_P_AVG)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_DEL_P_AVG) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = Format4Two(Conv_inHg2kPa(CType(Val(Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_NOZZLE_PM) = Format4Two(Conv_inHg2kPa(CType(Val(Gs_Run_Profile(PRO_NOZZLE_PM)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_NOZZLE_PM) = 0 : End Try
                     ' Slot 24 holds a square root, so its square is converted. Slots 26 to 74 get
                     ' the same conversion as 25 but are not passed through Format4Two.
                     For j As Integer = 26 To 74
                         Try : Gs_Run_Profile(j) = Point_Entry(Conv_inH202Pa(CType(Val(Gs_Run_Profile(j)), Double)), Gs_Run_Profile(j)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
                     Next
                 Else 'Convert from inches-H2O to cm-H2O
-                    Try : Gs_Run_Profile(92) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
-                    Try : Gs_Run_Profile(24) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(24)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
-                    Try : Gs_Run_Profile(25) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(25)), Double))) : Catch ex As Exception : Gs_Run_Profile(25) = 0 : End Try
-                    Try : Gs_Run_Profile(78) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
-                    Try : Gs_Run_Profile(83) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(83)), Double))) : Catch ex As Exception : Gs_Run_Profile(83) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_K_ORIF_COEF) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(PRO_K_ORIF_COEF)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_K_ORIF_COEF) = 0 : End Try 'zero
+                    Try : Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_DEL_P_AVG) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(PRO_DEL_P_AVG)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_DEL_P_AVG) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_NOZZLE_PM) = Format4Two(Conv_in2mm(CType(Val(Gs_Run_Profile(PRO_NOZZLE_PM)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_NOZZLE_PM) = 0 : End Try
                     For j As Integer = 26 To 74
                         Try : Gs_Run_Profile(j) = Point_Entry(Conv_in2mm(CType(Val(Gs_Run_Profile(j)), Double)), Gs_Run_Profile(j)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
                     Next
                 End If
             Else 'ENGLISH
-                Try : Gs_Run_Profile(13) = Conv_m2in(CType(Val(Gs_Run_Profile(13)), Double)) : Catch ex As Exception : Gs_Run_Profile(13) = 0 : End Try
-                Try : Gs_Run_Profile(14) = Conv_m2in(CType(Val(Gs_Run_Profile(14)), Double)) : Catch ex As Exception : Gs_Run_Profile(14) = 0 : End Try
-                Try : Gs_Run_Profile(15) = Conv_m2in(CType(Val(Gs_Run_Profile(15)), Double)) : Catch ex As Exception : Gs_Run_Profile(15) = 0 : End Try
-                Try : Gs_Run_Profile(16) = Conv_m2ft(CType(Val(Gs_Run_Profile(16)), Double)) : Catch ex As Exception : Gs_Run_Profile(16) = 0 : End Try
-                Try : Gs_Run_Profile(17) = Conv_m2ft(CType(Val(Gs_Run_Profile(17)), Double)) : Catch ex As Exception : Gs_Run_Profile(17) = 0 : End Try
-                Try : Gs_Run_Profile(79) = Conv_m2ft(CType(Val(Gs_Run_Profile(79)), Double)) : Catch ex As Exception : Gs_Run_Profile(79) = 0 : End Try
-                Gs_Run_Profile(82) = 0.75 'English: Average velocity
+                Try : Gs_Run_Profile(PRO_DIST_LFW) = Conv_m2in(CType(Val(Gs_Run_Profile(PRO_DIST_LFW)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_DIST_LFW) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_DIST_LNW) = Conv_m2in(CType(Val(Gs_Run_Profile(PRO_DIST_LNW)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_DIST_LNW) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_DIST_LW) = Conv_m2in(CType(Val(Gs_Run_Profile(PRO_DIST_LW)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_DIST_LW) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_DIST_DOWNSTREAM) = Conv_m2ft(CType(Val(Gs_Run_Profile(PRO_DIST_DOWNSTREAM)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_DIST_DOWNSTREAM) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_DIST_UPSTREAM) = Conv_m2ft(CType(Val(Gs_Run_Profile(PRO_DIST_UPSTREAM)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_DIST_UPSTREAM) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_STACK_VELOCITY) = Conv_m2ft(CType(Val(Gs_Run_Profile(PRO_STACK_VELOCITY)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_STACK_VELOCITY) = 0 : End Try
+                Gs_Run_Profile(PRO_NOZZLE_QM) = 0.75 'English: Average velocity
                 For Each j As Integer In {77, 84, 148} ' stack and meter temperatures
                     If Is_a_Number(Gs_Run_Profile(j)) Then Gs_Run_Profile(j) = Format4One(Conv_C2F(Val(Gs_Run_Profile(j))))
                 Next
-                Try : Gs_Run_Profile(87) = Conv_mm2in(CType(Val(Gs_Run_Profile(87)), Double)) : Catch ex As Exception : Gs_Run_Profile(87) = 0 : End Try
-                Try : Gs_Run_Profile(88) = Conv_mm2in(CType(Val(Gs_Run_Profile(88)), Double)) : Catch ex As Exception : Gs_Run_Profile(88) = 0 : End Try
-                If Trim(Gs_Run_Profile(113)) = "True" Then 'Convert from kPa to inches-H2O
-                    Try : Gs_Run_Profile(92) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
-                    Try : Gs_Run_Profile(24) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(24)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
-                    Try : Gs_Run_Profile(25) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(25)), Double))) : Catch ex As Exception : Gs_Run_Profile(25) = 0 : End Try
-                    Try : Gs_Run_Profile(78) = Format4Two(Conv_kPaHg2in(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
-                    Try : Gs_Run_Profile(83) = Format4Two(Conv_kPaHg2in(CType(Val(Gs_Run_Profile(83)), Double))) : Catch ex As Exception : Gs_Run_Profile(83) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_NOZZLE_CAL_VAL) = Conv_mm2in(CType(Val(Gs_Run_Profile(PRO_NOZZLE_CAL_VAL)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_NOZZLE_CAL_VAL) = 0 : End Try
+                Try : Gs_Run_Profile(PRO_NOZZLE_USED) = Conv_mm2in(CType(Val(Gs_Run_Profile(PRO_NOZZLE_USED)), Double)) : Catch ex As Exception : Gs_Run_Profile(PRO_NOZZLE_USED) = 0 : End Try
+                If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then 'Convert from kPa to inches-H2O
+                    Try : Gs_Run_Profile(PRO_K_ORIF_COEF) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(PRO_K_ORIF_COEF)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_K_ORIF_COEF) = 0 : End Try 'zero
+                    Try : Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_DEL_P_AVG) = Format4Two(Conv_PaH202in(CType(Val(Gs_Run_Profile(PRO_DEL_P_AVG)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_DEL_P_AVG) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = Format4Two(Conv_kPaHg2in(CType(Val(Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_NOZZLE_PM) = Format4Two(Conv_kPaHg2in(CType(Val(Gs_Run_Profile(PRO_NOZZLE_PM)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_NOZZLE_PM) = 0 : End Try
                     For j As Integer = 26 To 74
                         Try : Gs_Run_Profile(j) = Point_Entry(Conv_PaH202in(CType(Val(Gs_Run_Profile(j)), Double)), Gs_Run_Profile(j)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
                     Next
                 Else 'Convert from cm-H2O to inches-H2O
-                    Try : Gs_Run_Profile(92) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(92)), Double))) : Catch ex As Exception : Gs_Run_Profile(92) = 0 : End Try 'zero
-                    Try : Gs_Run_Profile(24) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(24)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(24) = 0 : End Try
-                    Try : Gs_Run_Profile(25) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(25)), Double))) : Catch ex As Exception : Gs_Run_Profile(25) = 0 : End Try
-                    Try : Gs_Run_Profile(78) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(78)), Double))) : Catch ex As Exception : Gs_Run_Profile(78) = 0 : End Try
-                    Try : Gs_Run_Profile(83) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(83)), Double))) : Catch ex As Exception : Gs_Run_Profile(83) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_K_ORIF_COEF) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(PRO_K_ORIF_COEF)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_K_ORIF_COEF) = 0 : End Try 'zero
+                    Try : Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE)), Double) ^ 2) ^ 0.5) : Catch ex As Exception : Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_DEL_P_AVG) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(PRO_DEL_P_AVG)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_DEL_P_AVG) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = 0 : End Try
+                    Try : Gs_Run_Profile(PRO_NOZZLE_PM) = Format4Two(Conv_mm2in(CType(Val(Gs_Run_Profile(PRO_NOZZLE_PM)), Double))) : Catch ex As Exception : Gs_Run_Profile(PRO_NOZZLE_PM) = 0 : End Try
                     For j As Integer = 26 To 74
                         Try : Gs_Run_Profile(j) = Point_Entry(Conv_mm2in(CType(Val(Gs_Run_Profile(j)), Double)), Gs_Run_Profile(j)) : Catch ex As Exception : Gs_Run_Profile(j) = 0 : End Try
                     Next
@@ -298,7 +298,7 @@ Public Class Job_Info
         If Extract_Dp_n_Temperature_Val_(sEntry, 1) = "" Then Return sEntry
         Dim sTemp As String = Extract_Dp_n_Temperature_Val_(sEntry, 2)
         If Is_a_Number(sTemp) Then
-            If Gs_Run_Profile(3) = "M" Then sTemp = Format4One(Conv_F2C(Val(sTemp))) Else sTemp = Format4One(Conv_C2F(Val(sTemp)))
+            If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then sTemp = Format4One(Conv_F2C(Val(sTemp))) Else sTemp = Format4One(Conv_C2F(Val(sTemp)))
         End If
         If sTemp = "" Then Return CStr(d_Delta_P)
         Return CStr(d_Delta_P) & sDP_TEMPERATURE_SEP_CHAR & sTemp
@@ -343,7 +343,7 @@ Public Class Job_Info
                 Label_Z_Vacuum.Text = s_Temp
             Else
                 Label_Zero_Unit.Text = "Pa"
-                If Trim(Gs_Run_Profile(113)) = "True" Then
+                If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                     Dim s_Temp As String = Format4One(Gd_Delta_P) : If s_Temp = "-0.0" Then s_Temp = "0.0"
                     ' The reading is rounded to one decimal, then converted and cut to whole Pa.
                     ' Int floors, so a negative value such as -1.5 shows as -2.
@@ -409,32 +409,32 @@ Public Class Job_Info
         ' Also runs when Load sets the radio, so slots 75, 95 and 96 can change on opening the
         ' screen even if Cancel is pressed. Slots 95 and 96 are kept within 200 to 400, defaulting
         ' to 248.
-        b_Changed_Flag = True : Gs_Run_Profile(75) = 85.486 'Yes for English, 85.486 is the %
+        b_Changed_Flag = True : Gs_Run_Profile(PRO_KP) = 85.486 'Yes for English, 85.486 is the %
         Do_Pannel_Unit()
 
         Try
-            Dim Ith As Integer = CInt(Val(Gs_Run_Profile(95)))
-            If Ith < 200 Or Ith > 400 Then Gs_Run_Profile(95) = "248"
-            Ith = CInt(Val(Gs_Run_Profile(96)))
-            If Ith < 200 Or Ith > 400 Then Gs_Run_Profile(96) = "248"
+            Dim Ith As Integer = CInt(Val(Gs_Run_Profile(PRO_SET_TEMP_PROBE)))
+            If Ith < 200 Or Ith > 400 Then Gs_Run_Profile(PRO_SET_TEMP_PROBE) = "248"
+            Ith = CInt(Val(Gs_Run_Profile(PRO_SET_TEMP_FILTER)))
+            If Ith < 200 Or Ith > 400 Then Gs_Run_Profile(PRO_SET_TEMP_FILTER) = "248"
         Catch ex As Exception
-            Gs_Run_Profile(95) = "248" : Gs_Run_Profile(96) = "248"
+            Gs_Run_Profile(PRO_SET_TEMP_PROBE) = "248" : Gs_Run_Profile(PRO_SET_TEMP_FILTER) = "248"
         End Try
     End Sub
 
     Private Sub RadioButton_Metric_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Metric.CheckedChanged
         ' Also runs when Load sets the radio. Slots 95 and 96 are kept within 100 to 200,
         ' defaulting to 121.
-        b_Changed_Flag = True : Gs_Run_Profile(75) = 34.96 '34.96 is the %
+        b_Changed_Flag = True : Gs_Run_Profile(PRO_KP) = 34.96 '34.96 is the %
         Do_Pannel_Unit()
 
         Try
-            Dim Ith As Integer = CInt(Val(Gs_Run_Profile(95)))
-            If Ith < 100 Or Ith > 200 Then Gs_Run_Profile(95) = "121"
-            Ith = CInt(Val(Gs_Run_Profile(96)))
-            If Ith < 100 Or Ith > 200 Then Gs_Run_Profile(96) = "121"
+            Dim Ith As Integer = CInt(Val(Gs_Run_Profile(PRO_SET_TEMP_PROBE)))
+            If Ith < 100 Or Ith > 200 Then Gs_Run_Profile(PRO_SET_TEMP_PROBE) = "121"
+            Ith = CInt(Val(Gs_Run_Profile(PRO_SET_TEMP_FILTER)))
+            If Ith < 100 Or Ith > 200 Then Gs_Run_Profile(PRO_SET_TEMP_FILTER) = "121"
         Catch ex As Exception
-            Gs_Run_Profile(95) = "121" : Gs_Run_Profile(96) = "121"
+            Gs_Run_Profile(PRO_SET_TEMP_PROBE) = "121" : Gs_Run_Profile(PRO_SET_TEMP_FILTER) = "121"
         End Try
     End Sub
 

@@ -13,7 +13,7 @@ Public Class K_Factor_Cal
             If (Gb_Not_Connected) Then
                 TextBox_Orifice_Coeff.Enabled = True
                 TextBox_Orifice_Coeff.BackColor = Color.LightYellow
-                TextBox_Orifice_Coeff.Text = Gs_Run_Profile(92)
+                TextBox_Orifice_Coeff.Text = Gs_Run_Profile(PRO_K_ORIF_COEF)
                 TextBox_Ps.BackColor = Color.LightYellow
                 TextBox_Ts.BackColor = Color.LightYellow
                 TextBox_Tm.BackColor = Color.LightYellow
@@ -54,7 +54,7 @@ Public Class K_Factor_Cal
             Panel_Delta_H_Abs.Visible = True
             Label_Est_Flow_Unit.Text = "(CFM)"
         Else
-            If (Trim(Gs_Run_Profile(113)) = "True") Then
+            If (Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True") Then
                 Label_Stack_Abs_Pressure.Text = "kPa"
                 Label_Absolute_Pressure.Text = "kPa"
                 Panel_Delta_H_Abs.Visible = False
@@ -74,10 +74,10 @@ Public Class K_Factor_Cal
             Label_Est_Flow_Unit.Text = "(LPM)"
         End If
         ' A blank stored K shows as a blank label until the Timer computes one.
-        If (Trim(Gs_Run_Profile(93)) = "") Then
+        If (Trim(Gs_Run_Profile(PRO_K_K)) = "") Then
             Label_K.Text = ""
         Else
-            Label_K.Text = Gs_Run_Profile(93)
+            Label_K.Text = Gs_Run_Profile(PRO_K_K)
         End If
         ' The form is shown and pending messages are handled first, because Focus has no effect on
         ' a control that is not yet visible.
@@ -87,53 +87,53 @@ Public Class K_Factor_Cal
         CheckBox_Stack_Temp_Live.Focus()
     End Sub
     Public Sub Populate_Text_Boxes()
-        If (Gs_Run_Profile(78) = "") Then
+        If (Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = "") Then
             If (Gb_English_Unit) Then
                 ' The defaults are paired across units: 29.92 in-Hg and 760 mm-Hg are the same
                 ' standard atmosphere, 350 °F ≈ 177 °C, and 68 °F = 20 °C.
                 TextBox_Ps.Text = "29.92"
             Else
-                If (Gs_Run_Profile(113) = "True") Then
+                If (Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = "True") Then
                     TextBox_Ps.Text = Format4One(Conv_mmHg2kPa(760))
                 Else
                     TextBox_Ps.Text = "760"
                 End If
             End If
         Else
-            TextBox_Ps.Text = Gs_Run_Profile(78)
+            TextBox_Ps.Text = Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE)
         End If
-        If (Gs_Run_Profile(77) = "") Then
+        If (Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = "") Then
             If (Gb_English_Unit) Then
                 TextBox_Ts.Text = "350"
             Else
                 TextBox_Ts.Text = "177"
             End If
         Else
-            TextBox_Ts.Text = Gs_Run_Profile(77)
+            TextBox_Ts.Text = Gs_Run_Profile(PRO_NATIVE_STACK_TEMP)
         End If
-        If (Gs_Run_Profile(84) = "") Then
+        If (Gs_Run_Profile(PRO_NOZZLE_TM) = "") Then
             If (Gb_English_Unit) Then
                 TextBox_Tm.Text = "68"
             Else
                 TextBox_Tm.Text = "20"
             End If
         Else
-            TextBox_Tm.Text = Gs_Run_Profile(84)
+            TextBox_Tm.Text = Gs_Run_Profile(PRO_NOZZLE_TM)
         End If
-        If (Gs_Run_Profile(83) = "") Then
+        If (Gs_Run_Profile(PRO_NOZZLE_PM) = "") Then
             If (Gb_English_Unit) Then
                 TextBox_Pm.Text = "29.92"
             Else
-                If (Gs_Run_Profile(113) = "True") Then
+                If (Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = "True") Then
                     TextBox_Pm.Text = Format4One(Conv_mmHg2kPa(760))
                 Else
                     TextBox_Pm.Text = "760"
                 End If
             End If
         Else
-            TextBox_Pm.Text = Gs_Run_Profile(83)
+            TextBox_Pm.Text = Gs_Run_Profile(PRO_NOZZLE_PM)
         End If
-        TextBox_DN.Text = Gs_Run_Profile(88)
+        TextBox_DN.Text = Gs_Run_Profile(PRO_NOZZLE_USED)
 
         Dim Diff_ab_Press As Double
         Diff_ab_Press = Get_Delta_H_Abs_Average()
@@ -146,7 +146,7 @@ Public Class K_Factor_Cal
             If (Gb_English_Unit) Then
                 TextBox_Orifice_Coeff.Text = Format4Three(Conv_mm2in(Diff_ab_Press))
             Else
-                If (Gs_Run_Profile(113) = "True") Then
+                If (Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = "True") Then
                     TextBox_Orifice_Coeff.Text = CStr(Conv_mmH2O2Pa(Diff_ab_Press))
                 Else
                     TextBox_Orifice_Coeff.Text = CStr(Diff_ab_Press)
@@ -155,53 +155,53 @@ Public Class K_Factor_Cal
         End If
 
 
-        If (Trim(Gs_Run_Profile(76)) = "") Then
+        If (Trim(Gs_Run_Profile(PRO_CP)) = "") Then
             TextBox_Cp.Text = "0.84"
         Else
-            TextBox_Cp.Text = Gs_Run_Profile(76)
+            TextBox_Cp.Text = Gs_Run_Profile(PRO_CP)
         End If
-        If (Gs_Run_Profile(86) = "") Then
+        If (Gs_Run_Profile(PRO_NOZZLE_BWS) = "") Then
             TextBox_Bws.Text = "18"
         Else
             Try
                 ' The profile stores moisture as a fraction and the box shows a percent: 0.18
                 ' becomes 18. Accept divides it back before saving.
-                TextBox_Bws.Text = CStr(Val(Gs_Run_Profile(86)) * 100)
+                TextBox_Bws.Text = CStr(Val(Gs_Run_Profile(PRO_NOZZLE_BWS)) * 100)
             Catch ex As Exception
                 TextBox_Bws.Text = "18"
             End Try
         End If
-        If (Trim(Gs_Run_Profile(10)) = "") Then
+        If (Trim(Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY)) = "") Then
             TextBox_Md.Text = "30"
         Else
-            TextBox_Md.Text = Gs_Run_Profile(10)
+            TextBox_Md.Text = Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY)
         End If
-        If (Gs_Run_Profile(109) = "T") Then
+        If (Gs_Run_Profile(PRO_LIVE_K_TS_BOOLEAN) = "T") Then
             CheckBox_Stack_Temp_Live.Checked = True
         Else
             CheckBox_Stack_Temp_Live.Checked = False
         End If
-        If (Gs_Run_Profile(110) = "T") Then
+        If (Gs_Run_Profile(PRO_LIVE_K_TM_BOOLEAN) = "T") Then
             CheckBox_DGM_Temp_Live.Checked = True
         Else
             CheckBox_DGM_Temp_Live.Checked = False
         End If
-        If (Gs_Run_Profile(111) = "T") Then
+        If (Gs_Run_Profile(PRO_LIVE_K_PM_BOOLEAN) = "T") Then
             CheckBox_NOT_USED_Stack_Pressure_Live.Checked = True
         Else
             CheckBox_NOT_USED_Stack_Pressure_Live.Checked = False
         End If
-        If (Gs_Run_Profile(108) = "Dynamic") Then
+        If (Gs_Run_Profile(PRO_WHICH_K) = "Dynamic") Then
             RadioButton_Dynamic.Checked = True
         Else
             RadioButton_Fixed.Checked = True
         End If
 
         ' An empty manual K is written back into the profile as "1.0", not only into the box.
-        If (Gs_Run_Profile(112) = "") Then
-            Gs_Run_Profile(112) = "1.0"
+        If (Gs_Run_Profile(PRO_MANUAL_K_VAL) = "") Then
+            Gs_Run_Profile(PRO_MANUAL_K_VAL) = "1.0"
         End If
-        Label_K_Manual.Text = Gs_Run_Profile(112)
+        Label_K_Manual.Text = Gs_Run_Profile(PRO_MANUAL_K_VAL)
     End Sub
 
     Public Sub Cal_K()
@@ -237,7 +237,7 @@ Public Class K_Factor_Cal
                 Ts = Val(TextBox_Ts.Text) + 273.15
                 ' In kPa mode the pressures are taken back to mm-Hg and the orifice value from Pa
                 ' to mm of water, so the one metric constant covers both pressure modes.
-                If (Gs_Run_Profile(113) = "True") Then
+                If (Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = "True") Then
                     Ps = Conv_kPaHg2mm(Val(TextBox_Ps.Text))
                     Pm = Conv_kPaHg2mm(Val(TextBox_Pm.Text))
                     Deflection_Exponent = Conv_PaH2O2mm(Val(TextBox_Orifice_Coeff.Text))
@@ -274,59 +274,59 @@ Public Class K_Factor_Cal
 
     Private Sub Button_Accept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Accept.Click
         Gb_CheckBox_K_Factor_Calculation = True
-        Gs_Run_Profile(139) = 6   'We are using all the tabs
-        Gs_Run_Profile(78) = TextBox_Ps.Text
-        Gs_Run_Profile(77) = TextBox_Ts.Text
-        Gs_Run_Profile(84) = TextBox_Tm.Text
-        Gs_Run_Profile(83) = TextBox_Pm.Text
+        Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS) = 6   'We are using all the tabs
+        Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = TextBox_Ps.Text
+        Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = TextBox_Ts.Text
+        Gs_Run_Profile(PRO_NOZZLE_TM) = TextBox_Tm.Text
+        Gs_Run_Profile(PRO_NOZZLE_PM) = TextBox_Pm.Text
 
-        Gs_Run_Profile(92) = TextBox_Orifice_Coeff.Text
-        Gs_Run_Profile(78) = Strings.Left(Gs_Run_Profile(78), 9) '30 characters on info file.. cal's need 8 char... and a space
-        Gs_Run_Profile(92) = Strings.Left(Gs_Run_Profile(92), 9)
+        Gs_Run_Profile(PRO_K_ORIF_COEF) = TextBox_Orifice_Coeff.Text
+        Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = Strings.Left(Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE), 9) '30 characters on info file.. cal's need 8 char... and a space
+        Gs_Run_Profile(PRO_K_ORIF_COEF) = Strings.Left(Gs_Run_Profile(PRO_K_ORIF_COEF), 9)
 
-        Gs_Run_Profile(76) = TextBox_Cp.Text
-        Gs_Run_Profile(76) = Strings.Left(Gs_Run_Profile(76), 9)
+        Gs_Run_Profile(PRO_CP) = TextBox_Cp.Text
+        Gs_Run_Profile(PRO_CP) = Strings.Left(Gs_Run_Profile(PRO_CP), 9)
 
         ' This stores the fraction form of the percent in the box, e.g. 18 becomes 0.18.
-        Gs_Run_Profile(86) = CStr(Val(TextBox_Bws.Text) / 100)
+        Gs_Run_Profile(PRO_NOZZLE_BWS) = CStr(Val(TextBox_Bws.Text) / 100)
 
-        Gs_Run_Profile(86) = Strings.Left(Gs_Run_Profile(86), 9)
+        Gs_Run_Profile(PRO_NOZZLE_BWS) = Strings.Left(Gs_Run_Profile(PRO_NOZZLE_BWS), 9)
 
-        Gs_Run_Profile(10) = TextBox_Md.Text
-        Gs_Run_Profile(10) = Strings.Left(Gs_Run_Profile(10), 9)
-        Gs_Run_Profile(93) = Label_K.Text
-        Gs_Run_Profile(88) = TextBox_DN.Text
-        Gf_Nozzle_Size_Selected = Gs_Run_Profile(88)
-        Gf_Orifice_Coefficient = Gs_Run_Profile(92)
-        Gf_Pitot_Tube_Coeff = Gs_Run_Profile(76)
-        Gf_Moisture_Content = Val(Gs_Run_Profile(86))
-        Gf_Molecular_Weight = Gs_Run_Profile(10)
-        Gf_Meter_Temperature = Gs_Run_Profile(84)
-        Gf_Stack_Absolute_Pressure = Gs_Run_Profile(78)
-        Gf_Stack_Temperature = Gs_Run_Profile(77)
-        Gf_K_Value = Gs_Run_Profile(93)
+        Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY) = TextBox_Md.Text
+        Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY) = Strings.Left(Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY), 9)
+        Gs_Run_Profile(PRO_K_K) = Label_K.Text
+        Gs_Run_Profile(PRO_NOZZLE_USED) = TextBox_DN.Text
+        Gf_Nozzle_Size_Selected = Gs_Run_Profile(PRO_NOZZLE_USED)
+        Gf_Orifice_Coefficient = Gs_Run_Profile(PRO_K_ORIF_COEF)
+        Gf_Pitot_Tube_Coeff = Gs_Run_Profile(PRO_CP)
+        Gf_Moisture_Content = Val(Gs_Run_Profile(PRO_NOZZLE_BWS))
+        Gf_Molecular_Weight = Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY)
+        Gf_Meter_Temperature = Gs_Run_Profile(PRO_NOZZLE_TM)
+        Gf_Stack_Absolute_Pressure = Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE)
+        Gf_Stack_Temperature = Gs_Run_Profile(PRO_NATIVE_STACK_TEMP)
+        Gf_K_Value = Gs_Run_Profile(PRO_K_K)
         If (CheckBox_Stack_Temp_Live.Checked) Then
-            Gs_Run_Profile(109) = "T"
+            Gs_Run_Profile(PRO_LIVE_K_TS_BOOLEAN) = "T"
         Else
-            Gs_Run_Profile(109) = "F"
+            Gs_Run_Profile(PRO_LIVE_K_TS_BOOLEAN) = "F"
         End If
         If (CheckBox_DGM_Temp_Live.Checked) Then
-            Gs_Run_Profile(110) = "T"
+            Gs_Run_Profile(PRO_LIVE_K_TM_BOOLEAN) = "T"
         Else
-            Gs_Run_Profile(110) = "F"
+            Gs_Run_Profile(PRO_LIVE_K_TM_BOOLEAN) = "F"
         End If
         If (CheckBox_NOT_USED_Stack_Pressure_Live.Checked) Then
-            Gs_Run_Profile(111) = "T"
+            Gs_Run_Profile(PRO_LIVE_K_PM_BOOLEAN) = "T"
         Else
-            Gs_Run_Profile(111) = "F"
+            Gs_Run_Profile(PRO_LIVE_K_PM_BOOLEAN) = "F"
         End If
         If (RadioButton_Dynamic.Checked) Then
-            Gs_Run_Profile(108) = "Dynamic"
+            Gs_Run_Profile(PRO_WHICH_K) = "Dynamic"
         Else
-            Gs_Run_Profile(108) = "Manual"
+            Gs_Run_Profile(PRO_WHICH_K) = "Manual"
         End If
-        Gs_Run_Profile(112) = Trim(Label_K_Manual.Text)
-        Gs_Run_Profile(112) = Strings.Left(Gs_Run_Profile(112), 9)
+        Gs_Run_Profile(PRO_MANUAL_K_VAL) = Trim(Label_K_Manual.Text)
+        Gs_Run_Profile(PRO_MANUAL_K_VAL) = Strings.Left(Gs_Run_Profile(PRO_MANUAL_K_VAL), 9)
         ' The profile is saved before the info file is updated and before Do_exit closes the
         ' form.
         Run_Profile_Save(Gs_Default_Profile, "k")
@@ -422,7 +422,7 @@ Public Class K_Factor_Cal
             ' Ts here holds the meter temperature from TextBox_Tm, not the stack temperature. It
             ' is taken to Celsius and then to Kelvin below, and net_K and Pm are brought to mm.
             Ts = Val(TextBox_Tm.Text) 'User enters meter temp
-            net_K = Val(Gs_Run_Profile(25))
+            net_K = Val(Gs_Run_Profile(PRO_DEL_P_AVG))
             Pm = Val(TextBox_Pm.Text)
             If (Gb_English_Unit) Then
                 Ts = Conv_F2C(Val(TextBox_Tm.Text))
@@ -430,7 +430,7 @@ Public Class K_Factor_Cal
                 Pm = Conv_in2mm(Pm)
 
             Else
-                If (Trim(Gs_Run_Profile(113)) = "True") Then
+                If (Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True") Then
                     Pm = Conv_kPaHg2mm(Pm)
                 End If
             End If
@@ -446,14 +446,14 @@ Public Class K_Factor_Cal
                 Orifice_Coeff_Kp = Conv_in2mm(Val(TextBox_Orifice_Coeff.Text))
             Else
                 Orifice_Coeff_Kp = Val(TextBox_Orifice_Coeff.Text)
-                If (Gs_Run_Profile(113) = "True") Then
+                If (Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = "True") Then
                     Orifice_Coeff_Kp = Conv_PaH2O2mm(Orifice_Coeff_Kp)
                 End If
             End If
             ' A zero orifice value makes 1 / Orifice_Coeff_Kp infinite rather than throwing, and a
             ' negative product under the square root gives NaN.
             Est_Flow = 183.7 * (1 / Orifice_Coeff_Kp) ^ 0.5 * (Ts * Velocity_Fsp / (Pm * ms_Stack_Molec_Weight)) ^ 0.5
-            Est_Flow_Total = Est_Flow * (Val(Gs_Run_Profile(20)) / 60) * Val(Gs_Run_Profile(18)) * Val(Gs_Run_Profile(19))
+            Est_Flow_Total = Est_Flow * (Val(Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS)) / 60) * Val(Gs_Run_Profile(PRO_PORTS_USE)) * Val(Gs_Run_Profile(PRO_POINTS_USE))
             If (Gb_English_Unit) Then
                 Est_Flow = Conv_L2CF(Est_Flow)
                 Est_Flow_Total = Conv_L2CF(Est_Flow_Total)
@@ -512,17 +512,17 @@ Public Class K_Factor_Cal
     Private Sub CheckBox_Stack_Pressure_Live_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_NOT_USED_Stack_Pressure_Live.CheckedChanged
         b_Changed_Flag = True
         If (CheckBox_NOT_USED_Stack_Pressure_Live.Checked) Then
-            Gs_Run_Profile(111) = "T"
+            Gs_Run_Profile(PRO_LIVE_K_PM_BOOLEAN) = "T"
         Else
-            Gs_Run_Profile(111) = "F"
+            Gs_Run_Profile(PRO_LIVE_K_PM_BOOLEAN) = "F"
         End If
     End Sub
     Private Sub CheckBox_DGM_Temp_Live_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_DGM_Temp_Live.CheckedChanged
         b_Changed_Flag = True
         If (CheckBox_DGM_Temp_Live.Checked) Then
-            Gs_Run_Profile(110) = "T"
+            Gs_Run_Profile(PRO_LIVE_K_TM_BOOLEAN) = "T"
         Else
-            Gs_Run_Profile(110) = "F"
+            Gs_Run_Profile(PRO_LIVE_K_TM_BOOLEAN) = "F"
         End If
     End Sub
     Private Sub CheckBox_Stack_Temp_Live_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Stack_Temp_Live.CheckedChanged
@@ -530,9 +530,9 @@ Public Class K_Factor_Cal
         ' The profile entry is written at once, ahead of Accept, so Cancel leaves this setting
         ' changed in Gs_Run_Profile.
         If (CheckBox_Stack_Temp_Live.Checked) Then
-            Gs_Run_Profile(109) = "T"
+            Gs_Run_Profile(PRO_LIVE_K_TS_BOOLEAN) = "T"
         Else
-            Gs_Run_Profile(109) = "F"
+            Gs_Run_Profile(PRO_LIVE_K_TS_BOOLEAN) = "F"
         End If
     End Sub
     Public Sub Do_exit()

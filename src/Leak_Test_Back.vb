@@ -109,7 +109,7 @@ Public Class Leak_Test_Back
             If sD0 = "-0.00" Then sD0 = "0.00"
             Label_Delta_H.Text = sD0
         Else   'Metric Unit is selected
-            If Trim(Gs_Run_Profile(113)) = "True" Then      'True = P / False = mm H2O 'Use Pa for delta H.
+            If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then      'True = P / False = mm H2O 'Use Pa for delta H.
                 Label_Delta_H_Unit.Text = "(Pa)"
                 sD0 = Format4One(d_Delta_H)
                 If sD0 = "-0.0" Then sD0 = "0.0"

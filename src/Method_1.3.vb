@@ -59,7 +59,7 @@ Partial Public Class Method_1
             End If
 
             ' "M" selects metric units. Any other value falls back to feet.
-            If Gs_Run_Profile(3) = "M" Then
+            If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
                 Label_Eq.Text = "(m)"
             Else
                 Label_Eq.Text = "(ft.)"
@@ -122,7 +122,7 @@ Partial Public Class Method_1
                 Panel_Min_Disturbance.Visible = False
             End If
 
-            If Gs_Run_Profile(3) = "M" Then
+            If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
                 Label_Eq.Text = "(m - equivalent)"
             Else
                 Label_Eq.Text = "(ft. - equivalent)"
@@ -146,7 +146,7 @@ Partial Public Class Method_1
             ' Zero selects one duration for the whole test, and any other value selects a duration
             ' per point. Val turns non-numeric text into 0. The Catch covers values that CInt
             ' cannot hold and defaults to the per-test setting.
-            If CInt(Val(Gs_Run_Profile(20))) = 0 Then
+            If CInt(Val(Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS))) = 0 Then
                 RadioButton_Duration_Test.Checked = True
                 RadioButton_Duration_Point.Checked = False
             Else
@@ -179,7 +179,7 @@ Partial Public Class Method_1
         End If
 
         ' "R" selects rectangular. Any other value, including blank, selects circular.
-        If Gs_Run_Profile(12) = "R" Then 'TP_Type: R or C
+        If Gs_Run_Profile(PRO_STACK_GEOMETRY) = "R" Then 'TP_Type: R or C
             RadioButton_Rectangular.Checked = True
             Select_Rectangular()
         Else
@@ -451,7 +451,7 @@ Partial Public Class Method_1
 
         ' Method 201a hides the duration panel and stores 9999. Other methods replace a leftover
         ' 9999 with 1, so that value does not carry over to them.
-        If Gs_Run_Profile(138) = "B - Method 201a" Then
+        If Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a" Then
             Panel_Test_Duration.Visible = False
             TextBox_Sample_Duration_Min.Text = "9999"
         Else
@@ -512,7 +512,7 @@ Partial Public Class Method_1
         If fTemp >= 100 Then
             Return CStr(Int(fTemp + 0.5))
         Else
-            If Gs_Run_Profile(3) = "M" Then
+            If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
                 Return Format4Three(fTemp)
             Else
                 Return Format4One(fTemp)

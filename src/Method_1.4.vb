@@ -212,10 +212,10 @@ Partial Public Class Method_1
         'Validate sample time
         Try
             ' The sample time is stored as total seconds, so 5 min 30 sec becomes 330.
-            Gs_Run_Profile(20) = ((CInt(Val(TextBox_Sample_Duration_Min.Text)) * 60) + CInt(Val(TextBox_Sample_Duration_Sec.Text)))
+            Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS) = ((CInt(Val(TextBox_Sample_Duration_Min.Text)) * 60) + CInt(Val(TextBox_Sample_Duration_Sec.Text)))
             ' Anything under 60 seconds stops here, before anything is flagged or saved, and the
             ' form stays open.
-            If CInt(Val(Gs_Run_Profile(20))) < 60 Then
+            If CInt(Val(Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS))) < 60 Then
                 MsgBox("ERROR: The Sample Time MUST be greater or equal to 1 minute.")
                 Exit Sub
             End If
@@ -225,20 +225,20 @@ Partial Public Class Method_1
         End Try
 
         Gb_CheckBox_Method_1 = True
-        Gs_Run_Profile(139) = 4
+        Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS) = 4
 
         ' Items 23 and 12 are set only here, not in Update_Run_Profile, so they must be written
         ' before that call saves the profile.
         If RadioButton_YES.Checked Then
-            Gs_Run_Profile(23) = "Y"
+            Gs_Run_Profile(PRO_OVERRIDE_MIN) = "Y"
         Else
-            Gs_Run_Profile(23) = "N"
+            Gs_Run_Profile(PRO_OVERRIDE_MIN) = "N"
         End If
 
         If RadioButton_Circular.Checked Then
-            Gs_Run_Profile(12) = "C"
+            Gs_Run_Profile(PRO_STACK_GEOMETRY) = "C"
         Else
-            Gs_Run_Profile(12) = "R"
+            Gs_Run_Profile(PRO_STACK_GEOMETRY) = "R"
         End If
 
         ' Update_Run_Profile saves to disk, so it must run before Do_exit disposes the form and
@@ -274,60 +274,60 @@ Partial Public Class Method_1
     Public Sub Common_Items()
 
         'Add variables to textboxes and fix errors.
-        TextBox_FW.Text = Trim(Gs_Run_Profile(13))
+        TextBox_FW.Text = Trim(Gs_Run_Profile(PRO_DIST_LFW))
         If TextBox_FW.Text = "0" Then
             TextBox_FW.Text = ""
         End If
 
-        TextBox_NW.Text = Trim(Gs_Run_Profile(14))
+        TextBox_NW.Text = Trim(Gs_Run_Profile(PRO_DIST_LNW))
         If TextBox_NW.Text = "0" Then
             TextBox_NW.Text = ""
         End If
 
-        TextBox_Width.Text = Trim(Gs_Run_Profile(15))
+        TextBox_Width.Text = Trim(Gs_Run_Profile(PRO_DIST_LW))
         If TextBox_Width.Text = "0" Then
             TextBox_Width.Text = ""
         End If
 
-        TextBox_DN_Dist.Text = Trim(Gs_Run_Profile(16))
+        TextBox_DN_Dist.Text = Trim(Gs_Run_Profile(PRO_DIST_DOWNSTREAM))
         If TextBox_DN_Dist.Text = "0" Then
             TextBox_DN_Dist.Text = ""
         End If
 
-        TextBox_UP_Dist.Text = Trim(Gs_Run_Profile(17))
+        TextBox_UP_Dist.Text = Trim(Gs_Run_Profile(PRO_DIST_UPSTREAM))
         If TextBox_UP_Dist.Text = "0" Then
             TextBox_UP_Dist.Text = ""
         End If
 
         ' Item 18 is the port count and 19 is the points per port.
-        ComboBox_Ports.Text = Gs_Run_Profile(18)
-        ComboBox_Points.Text = Gs_Run_Profile(19)
+        ComboBox_Ports.Text = Gs_Run_Profile(PRO_PORTS_USE)
+        ComboBox_Points.Text = Gs_Run_Profile(PRO_POINTS_USE)
 
         Try
 
             ' Item 20 is split back into minutes and seconds, so 330 shows as 5 and 30. If it
             ' cannot be read, the fields fall back to 1 minute 0 seconds.
-            TextBox_Sample_Duration_Min.Text = Int(Val(CInt(Val(Gs_Run_Profile(20))) / 60))
-            TextBox_Sample_Duration_Sec.Text = Int(Val(CInt(Val(Gs_Run_Profile(20))) Mod 60))
+            TextBox_Sample_Duration_Min.Text = Int(Val(CInt(Val(Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS))) / 60))
+            TextBox_Sample_Duration_Sec.Text = Int(Val(CInt(Val(Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS))) Mod 60))
 
         Catch e As Exception
             TextBox_Sample_Duration_Min.Text = 1
             TextBox_Sample_Duration_Sec.Text = 0
         End Try
 
-        TextBox_Change_Pt_Notification.Text = Gs_Run_Profile(21)
+        TextBox_Change_Pt_Notification.Text = Gs_Run_Profile(PRO_SEC_2_NOTIFY)
 
         'Check radio buttons
         Try
             ' Pause codes are 0 = per port, 1 = per point, 2 = no pause, the same codes
             ' Update_Run_Profile writes. Any other value leaves the pause buttons as they are.
-            If Val(Gs_Run_Profile(22)) = 0 Then
+            If Val(Gs_Run_Profile(PRO_AUTO_PAUSE)) = 0 Then
                 RadioButton_Port_Pause.Checked = True
             End If
-            If Val(Gs_Run_Profile(22)) = 1 Then
+            If Val(Gs_Run_Profile(PRO_AUTO_PAUSE)) = 1 Then
                 RadioButton_Point_Pause.Checked = True
             End If
-            If Val(Gs_Run_Profile(22)) = 2 Then
+            If Val(Gs_Run_Profile(PRO_AUTO_PAUSE)) = 2 Then
                 RadioButton_Do_NOT_Pause.Checked = True
             End If
         Catch e As Exception
@@ -335,7 +335,7 @@ Partial Public Class Method_1
         End Try
 
         ' Any value other than "Y" selects NO.
-        If Gs_Run_Profile(23) = "Y" Then
+        If Gs_Run_Profile(PRO_OVERRIDE_MIN) = "Y" Then
             RadioButton_YES.Checked = True
         Else
             RadioButton_NO.Checked = True
@@ -390,28 +390,28 @@ Partial Public Class Method_1
 
     Public Sub Update_Run_Profile()
 
-        Gs_Run_Profile(13) = TextBox_FW.Text
-        Gs_Run_Profile(14) = TextBox_NW.Text
-        Gs_Run_Profile(15) = TextBox_Width.Text
-        Gs_Run_Profile(16) = TextBox_DN_Dist.Text
-        Gs_Run_Profile(17) = TextBox_UP_Dist.Text
-        Gs_Run_Profile(18) = ComboBox_Ports.Text
-        Gs_Run_Profile(19) = ComboBox_Points.Text
+        Gs_Run_Profile(PRO_DIST_LFW) = TextBox_FW.Text
+        Gs_Run_Profile(PRO_DIST_LNW) = TextBox_NW.Text
+        Gs_Run_Profile(PRO_DIST_LW) = TextBox_Width.Text
+        Gs_Run_Profile(PRO_DIST_DOWNSTREAM) = TextBox_DN_Dist.Text
+        Gs_Run_Profile(PRO_DIST_UPSTREAM) = TextBox_UP_Dist.Text
+        Gs_Run_Profile(PRO_PORTS_USE) = ComboBox_Ports.Text
+        Gs_Run_Profile(PRO_POINTS_USE) = ComboBox_Points.Text
         ' Same total-seconds rule as in Process_Accept_Button, minutes * 60 + seconds.
-        Gs_Run_Profile(20) = ((CInt(Val(TextBox_Sample_Duration_Min.Text)) * 60) + CInt(Val(TextBox_Sample_Duration_Sec.Text)))
-        Gs_Run_Profile(21) = TextBox_Change_Pt_Notification.Text
+        Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS) = ((CInt(Val(TextBox_Sample_Duration_Min.Text)) * 60) + CInt(Val(TextBox_Sample_Duration_Sec.Text)))
+        Gs_Run_Profile(PRO_SEC_2_NOTIFY) = TextBox_Change_Pt_Notification.Text
 
         ' Starts at "0" (per-port pause). One of the later checks replaces it if a different pause
         ' button is checked.
-        Gs_Run_Profile(22) = "0"
+        Gs_Run_Profile(PRO_AUTO_PAUSE) = "0"
         If RadioButton_Point_Pause.Checked Then
-            Gs_Run_Profile(22) = "1"
+            Gs_Run_Profile(PRO_AUTO_PAUSE) = "1"
         End If
         If RadioButton_Do_NOT_Pause.Checked Then
-            Gs_Run_Profile(22) = "2"
+            Gs_Run_Profile(PRO_AUTO_PAUSE) = "2"
         End If
 
-        ' Gs_Run_Profile(23) is set depending upon the YES or NO radio buttons.
+        ' Gs_Run_Profile(PRO_OVERRIDE_MIN) is set depending upon the YES or NO radio buttons.
 
         ' Save Run_Profile data.
         Call Run_Profile_Save(Gs_Default_Profile, "e")

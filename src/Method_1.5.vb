@@ -49,7 +49,7 @@ Partial Public Class Method_1
         End If
 
         Try
-            If Gs_Run_Profile(3) = "M" Then
+            If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
                 d_TextBox_FW = Val(TextBox_FW.Text)
             Else
                 ' Val reads only the leading numeric part of the text, so empty or non-numeric
@@ -61,7 +61,7 @@ Partial Public Class Method_1
         End Try
 
         Try
-            If Gs_Run_Profile(3) = "M" Then
+            If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
                 d_TextBox_NW = Val(TextBox_NW.Text)
             Else
                 d_TextBox_NW = Val(TextBox_NW.Text) / 12
@@ -71,7 +71,7 @@ Partial Public Class Method_1
         End Try
 
         Try
-            If Gs_Run_Profile(3) = "M" Then
+            If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
                 d_TextBox_Width = Val(TextBox_Width.Text)
             Else
                 d_TextBox_Width = Val(TextBox_Width.Text) / 12
@@ -81,7 +81,7 @@ Partial Public Class Method_1
         End Try
 
         Try
-            If Gs_Run_Profile(3) = "M" Then
+            If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
                 d_Label_D = Val(Label_D.Text)
             Else
                 ' Label_D is shown in feet in imperial mode. Example: 2.5 ft * 12 = 30 inches.
@@ -144,7 +144,7 @@ Partial Public Class Method_1
         End Try
 
 
-        If Gs_Run_Profile(3) = "M" Then
+        If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
             Label_Unit_Type_1.Text = "meters"
             Label_Unit_Type_2.Text = "meters"
             Label_Unit_Type_3.Text = "meters"
@@ -256,7 +256,7 @@ Partial Public Class Method_1
                 If dGT12_2 >= 6 And dGT12_2 < 7 Then Label_Up_Particulate.Text = 16      'Added 25 JAN 2012
                 If dGT12_2 >= 7 And dGT12_2 < 8 Then Label_Up_Particulate.Text = 12      'Added 25 JAN 2012
                 If dGT12_2 >= 8 Then
-                    If Gs_Run_Profile(3) = "M" Then
+                    If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
                         ' At 8 or more diameters, the count depends on duct size: 12 points above
                         ' 0.62 m, otherwise 8.
                         If Val(Label_D.Text) > 0.62 Then
@@ -292,7 +292,7 @@ Partial Public Class Method_1
                 If dGT12_2 >= 7 And dGT12_2 < 8 Then Label_Up_Velocity.Text = 12
                 If dGT12_2 >= 8 Then
                     Label_Up_Velocity.Text = ""
-                    If Gs_Run_Profile(3) = "M" Then
+                    If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
                         If Val(Label_D.Text) > 0.62 Then
                             Label_Up_Velocity.Text = 12
                         Else
@@ -319,7 +319,7 @@ Partial Public Class Method_1
                 If dGT12_2 >= 1.5 And dGT12_2 < 1.75 Then Label_Dn_Particulate.Text = 12
                 If dGT12_2 >= 1.75 And dGT12_2 < 2 Then Label_Dn_Particulate.Text = 12
                 If dGT12_2 >= 2 Then
-                    If Gs_Run_Profile(3) = "M" Then
+                    If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
                         If Val(Label_D.Text) > 0.62 Then
                             Label_Dn_Particulate.Text = 12
                         Else
@@ -345,7 +345,7 @@ Partial Public Class Method_1
                 If dGT12_2 >= 1.5 And dGT12_2 < 1.75 Then Label_Dn_Velocity.Text = 12
                 If dGT12_2 >= 1.75 And dGT12_2 < 2 Then Label_Dn_Velocity.Text = 12
                 If dGT12_2 >= 2 Then
-                    If Gs_Run_Profile(3) = "M" Then
+                    If Gs_Run_Profile(PRO_UNIT_TYPE) = "M" Then
                         If Val(Label_D.Text) > 0.62 Then
                             Label_Dn_Velocity.Text = 12
                         Else

@@ -115,7 +115,7 @@ Partial Public Class Method_1
         Dim a_x As Exception
 
         ' Only this exact profile text selects the 12-point limit. Every other profile uses 24.
-        If Gs_Run_Profile(138) = "B - Method 201a" Then      'if a Method 201a is setup as the run profile.
+        If Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a" Then      'if a Method 201a is setup as the run profile.
 
             Try
                 If Label_TP_Used.Text <> "" Then

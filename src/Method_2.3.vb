@@ -17,8 +17,8 @@ Partial Public Class Method_2
         Try
             ' The trimmed value is written back so the pressure box at 149 shows it trimmed. If
             ' the value does not parse, Gd_Stack_Static_in keeps its earlier value.
-            Gs_Run_Profile(78) = Trim(Gs_Run_Profile(78))
-            Gd_Stack_Static_in = CDbl(Gs_Run_Profile(78))
+            Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = Trim(Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE))
+            Gd_Stack_Static_in = CDbl(Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE))
         Catch error_l As Exception
 
         End Try
@@ -57,7 +57,7 @@ Partial Public Class Method_2
             Label_Stack_Temperature.Text = "°F"
             ' A stored Kp equal to the metric constant is switched to the English one, and 141
             ' does the reverse. This keeps the stored Kp matching the unit label.
-            If Gs_Run_Profile(75) = 34.96 Then Gs_Run_Profile(75) = 85.486
+            If Gs_Run_Profile(PRO_KP) = 34.96 Then Gs_Run_Profile(PRO_KP) = 85.486
         Else
             Label_Stack_Vel_Unit.Text = "m/sec"
             Label_Kp.Text = "  [ " & 34.96 & " ]"
@@ -65,7 +65,7 @@ Partial Public Class Method_2
             Label_Stack_Temperature.Text = "°C"
             ' Profile 113 set to "True" selects Pa and kPa, and only in that case are the H2O
             ' labels hidden. Otherwise the mm units are used.
-            If Trim(Gs_Run_Profile(113)) = "True" Then
+            If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                 Label_Unit_Type.Text = "Pa"
                 Label_Unit_Del_P.Text = "Pa*"
                 Label_Unit_Pressure.Text = "kPa"
@@ -78,22 +78,22 @@ Partial Public Class Method_2
                 Label_Unit_Pressure.Text = "mm-Hg"
             End If
 
-            If Gs_Run_Profile(75) = 85.486 Then Gs_Run_Profile(75) = 34.96
+            If Gs_Run_Profile(PRO_KP) = 85.486 Then Gs_Run_Profile(PRO_KP) = 34.96
         End If
         Try
-            TextBox_Stack_Temp_Avg.Text = Gs_Run_Profile(77)
+            TextBox_Stack_Temp_Avg.Text = Gs_Run_Profile(PRO_NATIVE_STACK_TEMP)
         Catch error_l As Exception
             TextBox_Stack_Temp_Avg.Text = ""
         End Try
         Try
-            TextBox_Stack_Absolute_Pressure.Text = Gs_Run_Profile(78)
+            TextBox_Stack_Absolute_Pressure.Text = Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE)
         Catch error_l As Exception
             ' These fallbacks are used only when reading profile 78 throws. The kPa default is the
             ' same 760 mm-Hg passed through Conv_mmHg2kPa.
             If Gb_English_Unit Then
                 TextBox_Stack_Absolute_Pressure.Text = "29.92"
             Else
-                If Trim(Gs_Run_Profile(113)) = "True" Then
+                If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                     TextBox_Stack_Absolute_Pressure.Text = Format4One(Conv_mmHg2kPa(760))
                 Else
                     TextBox_Stack_Absolute_Pressure.Text = "760"
@@ -101,7 +101,7 @@ Partial Public Class Method_2
             End If
         End Try
         Try
-            TextBox_SQR_Delta_P_Avg.Text = Trim(Gs_Run_Profile(24))
+            TextBox_SQR_Delta_P_Avg.Text = Trim(Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE))
             ' A zero or non-numeric average is shown as blank rather than "0".
             If Val(TextBox_SQR_Delta_P_Avg.Text) = 0 Then TextBox_SQR_Delta_P_Avg.Text = ""
         Catch error_l As Exception
@@ -111,20 +111,20 @@ Partial Public Class Method_2
 
         ' The stored fraction is shown as a percent, so 0.05 displays as 5.
         Try
-            TextBox_BWS.Text = CDbl(Gs_Run_Profile(86)) * 100.0#
+            TextBox_BWS.Text = CDbl(Gs_Run_Profile(PRO_NOZZLE_BWS)) * 100.0#
         Catch error_l As Exception
             TextBox_BWS.Text = ""
         End Try
-        TextBox_Md.Text = Gs_Run_Profile(10)
-        TextBox_Stack_Velocity.Text = Gs_Run_Profile(79)
+        TextBox_Md.Text = Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY)
+        TextBox_Stack_Velocity.Text = Gs_Run_Profile(PRO_STACK_VELOCITY)
 
         Try
-            Gf_Molecular_Weight = CDbl(Gs_Run_Profile(10))
+            Gf_Molecular_Weight = CDbl(Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY))
         Catch error_l As Exception
 
         End Try
-        Label_Delta_P_Avg_.Text = Gs_Run_Profile(25)
-        Label_Delta_P_Avg.Text = Gs_Run_Profile(25)
+        Label_Delta_P_Avg_.Text = Gs_Run_Profile(PRO_DEL_P_AVG)
+        Label_Delta_P_Avg.Text = Gs_Run_Profile(PRO_DEL_P_AVG)
         ' Per-point entries sit at profile indices 26 to 74; point i maps to 26 + i - 1, so point
         ' 1 is 26 and point 49 is 74. A blank entry hides that whole row. Otherwise the entry is
         ' split into the point value and the temperature.
@@ -143,13 +143,13 @@ Partial Public Class Method_2
         Next
 
         TextBox_TEMP1.Visible = True
-        TextBox_Cp.Text = Trim(Gs_Run_Profile(76))
+        TextBox_Cp.Text = Trim(Gs_Run_Profile(PRO_CP))
         ' A blank Cp defaults to 0.85.
         If TextBox_Cp.Text = "" Then TextBox_Cp.Text = "0.85"
-        TextBox_Kp.Text = Gs_Run_Profile(75)
-        Gs_Run_Profile(81) = "F" ' Until I can confirm Live Absolute Pressure Let's keep this at a False
+        TextBox_Kp.Text = Gs_Run_Profile(PRO_KP)
+        Gs_Run_Profile(PRO_STACK_PRESSURE_LIVE_BOOLEAN) = "F" ' Until I can confirm Live Absolute Pressure Let's keep this at a False
 
-        If Gs_Run_Profile(81) = "T" Then
+        If Gs_Run_Profile(PRO_STACK_PRESSURE_LIVE_BOOLEAN) = "T" Then
             CheckBox_Stack_Pressure_Live.Checked = True
         Else
             CheckBox_Stack_Pressure_Live.Checked = False
@@ -158,7 +158,7 @@ Partial Public Class Method_2
         Try
             ' Val turns non-numeric text into 0, which gives a limit of 0. If the multiply throws,
             ' the limit keeps its earlier value.
-            iMaxium_Sample_Pts = CInt(Val(Gs_Run_Profile(18))) * CInt(Val(Gs_Run_Profile(19)))
+            iMaxium_Sample_Pts = CInt(Val(Gs_Run_Profile(PRO_PORTS_USE))) * CInt(Val(Gs_Run_Profile(PRO_POINTS_USE)))
         Catch ex As Exception
 
         End Try
@@ -183,7 +183,7 @@ Partial Public Class Method_2
         End If
         ' Row 1 is always made visible with an empty point, so entry can start even when every row
         ' was hidden above.
-        If Trim(Gs_Run_Profile(26)) = "" Then
+        If Trim(Gs_Run_Profile(PRO_DEL_P_TP1)) = "" Then
             Label_TP1.Visible = True
             Button1.Visible = True
             TextBox_TEMP(1).Visible = True
@@ -192,7 +192,7 @@ Partial Public Class Method_2
             TextBox_POINT(1).Text = ""
         End If
 
-        If Gs_Run_Profile(138) = "B - Method 201a" Then
+        If Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a" Then
             Label_201a_Required.Visible = True
             Label_Delta_P_Avg_Measuring.Text = "  Delta-P Average by Direct Measuring"
         Else
@@ -210,7 +210,7 @@ Partial Public Class Method_2
             TextBox_POINT(i).Text = ""
         Next
 
-        If Gs_Run_Profile(138) = "B - Method 201a" Then
+        If Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a" Then
             Button_Set_Sample_Time.Visible = True
             Panel_Line_9.Visible = False
             Panel_Line_10.Visible = False
@@ -275,7 +275,7 @@ Partial Public Class Method_2
     Public Sub Enable_Use_NOT()
         ' Outside Method 201a this does nothing. Panel_Line_19 is never hidden here, even though
         ' Enable_Use shows it.
-        If Gs_Run_Profile(138) = "B - Method 201a" Then
+        If Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a" Then
             Button_Use_This_Number.Visible = False
             Panel_Line_1.Visible = False
             Panel_Line_2.Visible = False

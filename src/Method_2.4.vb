@@ -40,7 +40,7 @@ Partial Public Class Method_2
             Else
                 Dim obj As Object = Gd_Stack_Static_mm
                 ' Profile slot 113 set to "True" selects kPa/Pa display in metric mode.
-                If Trim(Gs_Run_Profile(113)) = "True" Then
+                If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                     TextBox_Stack_Absolute_Pressure.Text = Format4Two(Conv_mmHg2kPa(obj))
                 Else
                     TextBox_Stack_Absolute_Pressure.Text = Format4One(obj)
@@ -91,7 +91,7 @@ Partial Public Class Method_2
 
             ' Despite its name, a True bError enables use. Under 201a every point up to
             ' iMaxium_Sample_Pts needs a numeric Delta-P and temperature.
-            If Gs_Run_Profile(138) = "B - Method 201a" Then         ' EPA Method = 201a
+            If Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a" Then         ' EPA Method = 201a
                 Dim iIndex As Integer
                 For iIndex = 1 To iMaxium_Sample_Pts
                     If (Is_a_Number(TextBox_POINT(iIndex).Text)) And (Trim(TextBox_POINT(iIndex).Text) <> "") And (Is_a_Number(TextBox_TEMP(iIndex).Text)) And (Trim(TextBox_TEMP(iIndex).Text) <> "") Then
@@ -169,7 +169,7 @@ Partial Public Class Method_2
             Else
                 Dim s_Del_P As String = Format4One(Gd_Delta_P)
                 If s_Del_P = "-0.0" Then s_Del_P = "0.0"
-                If Trim(Gs_Run_Profile(113)) = "True" Then
+                If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                     ' Pa readings are shown as whole numbers, truncated.
                     Label_Current_Del_P.Text = Int(Val(Conv_mmH2O2Pa(s_Del_P)))
                 Else
@@ -178,7 +178,7 @@ Partial Public Class Method_2
                 End If
 
                 If CheckBox_Stack_Pressure_Live.Checked Then
-                    If Trim(Gs_Run_Profile(113)) = "True" Then
+                    If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                         TextBox_Stack_Absolute_Pressure.Text = Format4One(Conv_mmHg2kPa(Gd_Baro))
                     Else
                         ' Int floors, so adding 0.5 rounds to the nearest whole mmHg. For example,
@@ -213,7 +213,7 @@ Partial Public Class Method_2
                         If Gb_English_Unit Then
                             Pa = Val(TextBox_Stack_Absolute_Pressure.Text)
                         Else
-                            If Trim(Gs_Run_Profile(113)) = "True" Then
+                            If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                                 ' In kPa/Pa mode, pressures are converted back to mmHg and mmH2O
                                 ' so the formula always runs in one unit set.
                                 Pa = Conv_kPaHg2mm(Val(TextBox_Stack_Absolute_Pressure.Text))
@@ -249,7 +249,7 @@ Partial Public Class Method_2
             End Try
 
             Label_Items_Count.Text = Count_Active_Items() & " of " & iMaxium_Sample_Pts
-            If Gs_Run_Profile(138) = "B - Method 201a" Then                            ' EPA Method = 201a
+            If Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a" Then                            ' EPA Method = 201a
                 If Count_Active_Items() = iMaxium_Sample_Pts Then
                     Label_Items_Count.BackColor = Color.LightGreen
                 Else
@@ -412,33 +412,33 @@ Partial Public Class Method_2
         Next
 
         Gb_CheckBox_Method_2 = True
-        Gs_Run_Profile(139) = 5         '5 =  method 2 calibration (52-17)
+        Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS) = 5         '5 =  method 2 calibration (52-17)
 
 
-        Gs_Run_Profile(75) = Trim(TextBox_Kp.Text)
-        Gs_Run_Profile(76) = Trim(TextBox_Cp.Text)
-        Gs_Run_Profile(24) = TextBox_SQR_Delta_P_Avg.Text
+        Gs_Run_Profile(PRO_KP) = Trim(TextBox_Kp.Text)
+        Gs_Run_Profile(PRO_CP) = Trim(TextBox_Cp.Text)
+        Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE) = TextBox_SQR_Delta_P_Avg.Text
 
         ' BWS is stored as a fraction, for example 12.5 becomes 0.125, cut to 9 characters.
-        Gs_Run_Profile(86) = Val(TextBox_BWS.Text) / 100
-        Gs_Run_Profile(86) = Microsoft.VisualBasic.Left(Gs_Run_Profile(86), 9)
+        Gs_Run_Profile(PRO_NOZZLE_BWS) = Val(TextBox_BWS.Text) / 100
+        Gs_Run_Profile(PRO_NOZZLE_BWS) = Microsoft.VisualBasic.Left(Gs_Run_Profile(PRO_NOZZLE_BWS), 9)
 
-        Gs_Run_Profile(10) = TextBox_Md.Text
-        Gs_Run_Profile(10) = Microsoft.VisualBasic.Left(Gs_Run_Profile(10), 9)
+        Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY) = TextBox_Md.Text
+        Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY) = Microsoft.VisualBasic.Left(Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY), 9)
 
-        Gs_Run_Profile(77) = Label_Stack_Temp.Text
-        Gs_Run_Profile(78) = TextBox_Stack_Absolute_Pressure.Text
-        Gs_Run_Profile(79) = TextBox_Stack_Velocity.Text
+        Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = Label_Stack_Temp.Text
+        Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = TextBox_Stack_Absolute_Pressure.Text
+        Gs_Run_Profile(PRO_STACK_VELOCITY) = TextBox_Stack_Velocity.Text
 
-        Gs_Run_Profile(78) = Microsoft.VisualBasic.Left(Gs_Run_Profile(78), 9)
+        Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = Microsoft.VisualBasic.Left(Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE), 9)
 
         If CheckBox_Stack_Pressure_Live.Checked Then
-            Gs_Run_Profile(81) = "T"
+            Gs_Run_Profile(PRO_STACK_PRESSURE_LIVE_BOOLEAN) = "T"
         Else
-            Gs_Run_Profile(81) = "F"
+            Gs_Run_Profile(PRO_STACK_PRESSURE_LIVE_BOOLEAN) = "F"
         End If
 
-        Gs_Run_Profile(25) = Label_Delta_P_Avg.Text
+        Gs_Run_Profile(PRO_DEL_P_AVG) = Label_Delta_P_Avg.Text
 
         Accept_Current_Configuration = True
     End Function
@@ -452,11 +452,11 @@ Partial Public Class Method_2
 
         Dim db_Delta_P_Avg As Double
 
-        If Gs_Run_Profile(138) = "B - Method 201a" Then                            ' EPA Method = 201a
+        If Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a" Then                            ' EPA Method = 201a
             Try
                 ' Under 201a, a zero or non-numeric value in profile slot 140 blocks Accept until
                 ' the sample-time step is done.
-                db_Delta_P_Avg = Gs_Run_Profile(140)
+                db_Delta_P_Avg = Gs_Run_Profile(PRO_201A_FIRST_PT_TRAVERSE_TIME)
                 If db_Delta_P_Avg = 0 Then
                     MsgBox("Since this is EPA Method 201a, you must complete the [Set_Sample_Time] requirement.")
                     Exit Sub

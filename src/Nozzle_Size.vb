@@ -61,7 +61,7 @@ Public Class Nozzle_Size
             Label_Meter_Temp.Text = "C"
             Label_Stack_Temp.Text = "C"
 
-            If Trim(Gs_Run_Profile(113)) = "True" Then
+            If Trim(Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE)) = "True" Then
                 Label_Abs_Pressure.Text = "kPa"
                 Label_Stack_Abs_Pressure.Text = "kPa"
                 Label_Del_P_Avg.Text = "Pa"
@@ -81,31 +81,31 @@ Public Class Nozzle_Size
             Label_Dn_Const.Text = "0.03575"
             ' Meter flow swaps with the unit system, but only while it still holds the other
             ' system's default (21.2 or 0.75).
-            If Gs_Run_Profile(82) = 21.2 Then Gs_Run_Profile(82) = 0.75
+            If Gs_Run_Profile(PRO_NOZZLE_QM) = 21.2 Then Gs_Run_Profile(PRO_NOZZLE_QM) = 0.75
         Else
             Label_Dn_Const.Text = " 0.6071"
-            If Gs_Run_Profile(82) = 0.75 Then Gs_Run_Profile(82) = 21.2
+            If Gs_Run_Profile(PRO_NOZZLE_QM) = 0.75 Then Gs_Run_Profile(PRO_NOZZLE_QM) = 21.2
         End If
-        TextBox_QM_.Text = Gs_Run_Profile(82)
+        TextBox_QM_.Text = Gs_Run_Profile(PRO_NOZZLE_QM)
 
         Dim x As Exception
 
         Try
             If Gb_English_Unit = True Then
-                TextBox_PM_.Text = Gs_Run_Profile(83)
+                TextBox_PM_.Text = Gs_Run_Profile(PRO_NOZZLE_PM)
             Else
                 ' Metric meter pressure is rounded to a whole number, so 760.4 becomes 760.
-                TextBox_PM_.Text = Int(Val(Val(Gs_Run_Profile(83)) + 0.5))
+                TextBox_PM_.Text = Int(Val(Val(Gs_Run_Profile(PRO_NOZZLE_PM)) + 0.5))
             End If
         Catch x
             TextBox_PM_.Text = "1"
         End Try
 
 
-        TextBox_TM_.Text = Gs_Run_Profile(84)
+        TextBox_TM_.Text = Gs_Run_Profile(PRO_NOZZLE_TM)
 
-        TextBox_CP_.Text = Gs_Run_Profile(76)
-        TextBox_BWM_.Text = Trim(Gs_Run_Profile(85))
+        TextBox_CP_.Text = Gs_Run_Profile(PRO_CP)
+        TextBox_BWM_.Text = Trim(Gs_Run_Profile(PRO_NOZZLE_BWM))
 
         Dim y As Exception
 
@@ -113,53 +113,53 @@ Public Class Nozzle_Size
 
         ' Entry 86 holds BWS as a fraction and is shown as a percentage, so 0.18 shows as 18.
         ' Empty or non-numeric text shows 18.
-        If Gs_Run_Profile(86) = "" Then
+        If Gs_Run_Profile(PRO_NOZZLE_BWS) = "" Then
             TextBox_BWS_.Text = "18"
         Else
             Try
-                TextBox_BWS_.Text = Gs_Run_Profile(86) * 100
+                TextBox_BWS_.Text = Gs_Run_Profile(PRO_NOZZLE_BWS) * 100
             Catch y
                 TextBox_BWS_.Text = "18"
             End Try
         End If
-        TextBox_TS_.Text = Gs_Run_Profile(77)
-        TextBox_Md_.Text = Gs_Run_Profile(10)
-        TextBox_PS_.Text = Gs_Run_Profile(78)
+        TextBox_TS_.Text = Gs_Run_Profile(PRO_NATIVE_STACK_TEMP)
+        TextBox_Md_.Text = Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY)
+        TextBox_PS_.Text = Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE)
 
         Dim z As Exception
         Try
             If Gb_English_Unit = True Then
-                TextBox_DEL_P_.Text = Format4Two(Val(Gs_Run_Profile(25)))
+                TextBox_DEL_P_.Text = Format4Two(Val(Gs_Run_Profile(PRO_DEL_P_AVG)))
             Else
-                TextBox_DEL_P_.Text = Format4One(Val(Gs_Run_Profile(25)))
+                TextBox_DEL_P_.Text = Format4One(Val(Gs_Run_Profile(PRO_DEL_P_AVG)))
             End If
 
         Catch z
             TextBox_DEL_P_.Text = 0
         End Try
 
-        Label_Cal_Nozzle.Text = Gs_Run_Profile(87)
+        Label_Cal_Nozzle.Text = Gs_Run_Profile(PRO_NOZZLE_CAL_VAL)
 
         Dim zz As Exception
 
-        Try : TextBox_Selected_Nozzle_Size.Text = Gs_Run_Profile(88)
+        Try : TextBox_Selected_Nozzle_Size.Text = Gs_Run_Profile(PRO_NOZZLE_USED)
         Catch zz : TextBox_Selected_Nozzle_Size.Text = "5" : End Try
 
         ' Entries 89 to 91 hold the live flags as "T" or "F", and any other value leaves the box
         ' unchecked.
-        If Gs_Run_Profile(89) = "T" Then
+        If Gs_Run_Profile(PRO_NOZZLE_PRESSURE_LIVE_BOOLEAN) = "T" Then
             CheckBox_Stack_Pressure_Live.Checked = True
         Else
             CheckBox_Stack_Pressure_Live.Checked = False
         End If
 
-        If Gs_Run_Profile(90) = "T" Then
+        If Gs_Run_Profile(PRO_NOZZLE_DGM_TEMP_LIVE_BOOLEAN) = "T" Then
             CheckBox_DGM_Temp_Live.Checked = True
         Else
             CheckBox_DGM_Temp_Live.Checked = False
         End If
 
-        If Gs_Run_Profile(91) = "T" Then
+        If Gs_Run_Profile(PRO_NOZZLE_STACK_TEMP_LIVE_BOOLEAN) = "T" Then
             CheckBox_Stack_Temp_Live.Checked = True
         Else
             CheckBox_Stack_Temp_Live.Checked = False
@@ -206,7 +206,7 @@ Public Class Nozzle_Size
 
                 ' In kPa mode the pressures are converted to mm-Hg and mm-water first, so the one
                 ' metric constant 0.6071 serves both metric pressure settings.
-                If Gs_Run_Profile(113) = "True" Then
+                If Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = "True" Then
                     Pm = Conv_kPaHg2mm(Val(TextBox_PM_.Text))
                     Ps = Conv_kPaHg2mm(Val(TextBox_PS_.Text))
                     Del_P = Conv_PaH2O2mm(Val(TextBox_DEL_P_.Text))
@@ -272,62 +272,62 @@ Public Class Nozzle_Size
         Try
             Gf_Pitot_Tube_Coeff = Val(TextBox_CP_.Text)
 
-            Gs_Run_Profile(82) = Trim(TextBox_QM_.Text)
-            Gs_Run_Profile(76) = Trim(TextBox_CP_.Text)
+            Gs_Run_Profile(PRO_NOZZLE_QM) = Trim(TextBox_QM_.Text)
+            Gs_Run_Profile(PRO_CP) = Trim(TextBox_CP_.Text)
             ' Stored values are cut to nine characters.
-            Gs_Run_Profile(76) = Microsoft.VisualBasic.Left(Gs_Run_Profile(76), 9)
-            Gs_Run_Profile(85) = Trim(TextBox_BWM_.Text)
-            Gs_Run_Profile(85) = Microsoft.VisualBasic.Left(Gs_Run_Profile(85), 9)
-            Gs_Run_Profile(10) = Trim(TextBox_Md_.Text)
-            Gs_Run_Profile(10) = Microsoft.VisualBasic.Left(Gs_Run_Profile(10), 9)
-            Gs_Run_Profile(77) = Trim(TextBox_TS_.Text)
-            Gs_Run_Profile(78) = Trim(TextBox_PS_.Text)
-            Gs_Run_Profile(78) = Microsoft.VisualBasic.Left(Gs_Run_Profile(78), 9)
-            Gs_Run_Profile(87) = Trim(Label_Cal_Nozzle.Text)
-            Gs_Run_Profile(88) = TextBox_Selected_Nozzle_Size.Text
-            Gf_Nozzle_Size_Selected = Val(Gs_Run_Profile(88))
-            Gs_Run_Profile(83) = Trim(TextBox_PM_.Text)
+            Gs_Run_Profile(PRO_CP) = Microsoft.VisualBasic.Left(Gs_Run_Profile(PRO_CP), 9)
+            Gs_Run_Profile(PRO_NOZZLE_BWM) = Trim(TextBox_BWM_.Text)
+            Gs_Run_Profile(PRO_NOZZLE_BWM) = Microsoft.VisualBasic.Left(Gs_Run_Profile(PRO_NOZZLE_BWM), 9)
+            Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY) = Trim(TextBox_Md_.Text)
+            Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY) = Microsoft.VisualBasic.Left(Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY), 9)
+            Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = Trim(TextBox_TS_.Text)
+            Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = Trim(TextBox_PS_.Text)
+            Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = Microsoft.VisualBasic.Left(Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE), 9)
+            Gs_Run_Profile(PRO_NOZZLE_CAL_VAL) = Trim(Label_Cal_Nozzle.Text)
+            Gs_Run_Profile(PRO_NOZZLE_USED) = TextBox_Selected_Nozzle_Size.Text
+            Gf_Nozzle_Size_Selected = Val(Gs_Run_Profile(PRO_NOZZLE_USED))
+            Gs_Run_Profile(PRO_NOZZLE_PM) = Trim(TextBox_PM_.Text)
 
             ' Entries 84, 77 and 78 are rewritten from Val of their boxes, so non-numeric text is
             ' stored as 0. Entry 78 is cut to nine characters again below.
             Gf_Meter_Temperature = Val(TextBox_TM_.Text)
-            Gs_Run_Profile(84) = Gf_Meter_Temperature
+            Gs_Run_Profile(PRO_NOZZLE_TM) = Gf_Meter_Temperature
             Gf_Stack_Temperature = Val(TextBox_TS_.Text)
-            Gs_Run_Profile(77) = Gf_Stack_Temperature
+            Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = Gf_Stack_Temperature
             Gf_Stack_Absolute_Pressure = Val(TextBox_PS_.Text)
-            Gs_Run_Profile(78) = Gf_Stack_Absolute_Pressure
-            Gs_Run_Profile(86) = Val(TextBox_BWS_.Text) / 100 'Store BWS as a fraction TextBox_BWS_.Text
+            Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = Gf_Stack_Absolute_Pressure
+            Gs_Run_Profile(PRO_NOZZLE_BWS) = Val(TextBox_BWS_.Text) / 100 'Store BWS as a fraction TextBox_BWS_.Text
 
-            If Gs_Run_Profile(138) = "B - Method 201a" Then
+            If Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a" Then
                 'Dont change Del_P
             Else
-                Gs_Run_Profile(25) = Trim(TextBox_DEL_P_.Text)
+                Gs_Run_Profile(PRO_DEL_P_AVG) = Trim(TextBox_DEL_P_.Text)
             End If
 
-            Gs_Run_Profile(78) = Microsoft.VisualBasic.Left(Gs_Run_Profile(78), 9)
+            Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE) = Microsoft.VisualBasic.Left(Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE), 9)
 
             If CheckBox_Stack_Pressure_Live.Checked = True Then
-                Gs_Run_Profile(89) = "T"
+                Gs_Run_Profile(PRO_NOZZLE_PRESSURE_LIVE_BOOLEAN) = "T"
             Else
-                Gs_Run_Profile(89) = "F"
+                Gs_Run_Profile(PRO_NOZZLE_PRESSURE_LIVE_BOOLEAN) = "F"
             End If
 
             If CheckBox_DGM_Temp_Live.Checked = True Then
-                Gs_Run_Profile(90) = "T"
+                Gs_Run_Profile(PRO_NOZZLE_DGM_TEMP_LIVE_BOOLEAN) = "T"
             Else
-                Gs_Run_Profile(90) = "F"
+                Gs_Run_Profile(PRO_NOZZLE_DGM_TEMP_LIVE_BOOLEAN) = "F"
             End If
 
             If CheckBox_Stack_Temp_Live.Checked = True Then
-                Gs_Run_Profile(91) = "T"
+                Gs_Run_Profile(PRO_NOZZLE_STACK_TEMP_LIVE_BOOLEAN) = "T"
             Else
-                Gs_Run_Profile(91) = "F"
+                Gs_Run_Profile(PRO_NOZZLE_STACK_TEMP_LIVE_BOOLEAN) = "F"
             End If
 
             Gb_CheckBox_Nozzle_Size_Selection = True
 
             'Estimate Nozzle Size
-            Gs_Run_Profile(139) = 6
+            Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS) = 6
 
             ' If any assignment above throws, the profile is still saved with "g", so values set
             ' before the failure are written.
@@ -359,7 +359,7 @@ Public Class Nozzle_Size
         ' pressure off, and the status then returns to 0.
         If Gb_Nozzle_Screen_Update_Pm = True Then
             Gb_Nozzle_Screen_Update_Pm = False
-            TextBox_PM_.Text = Gs_Run_Profile(83)
+            TextBox_PM_.Text = Gs_Run_Profile(PRO_NOZZLE_PM)
 
             If Gi_Nozzle_Screen_Status = 4 Then
                 CheckBox_Stack_Pressure_Live.Checked = False
@@ -551,7 +551,7 @@ Public Class Nozzle_Size
         ' Status 1 hides the live pressure box and stops live Pm until the timer sees status 0
         ' again. Pm is passed through entry 83 only when it is a number.
         Gi_Nozzle_Screen_Status = 1
-        If is_a_Number(TextBox_PM_.Text) Then Gs_Run_Profile(83) = TextBox_PM_.Text
+        If is_a_Number(TextBox_PM_.Text) Then Gs_Run_Profile(PRO_NOZZLE_PM) = TextBox_PM_.Text
         Dim f_Nozzle_Size_Pm As New Nozzle_Size_Pm
         f_Nozzle_Size_Pm.StartPosition = FormStartPosition.CenterScreen
         f_Nozzle_Size_Pm.ShowDialog()

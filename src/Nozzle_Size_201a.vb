@@ -29,16 +29,16 @@ Public Class Nozzle_Size_201a
     ''' </summary>
     Private Sub Nozzle_Size_201a_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        TextBox_Selected_Nozzle_Size.Text = Gs_Run_Profile(88)
-        Label_Tm.Text = Gs_Run_Profile(148)
-        Label_Ts.Text = Gs_Run_Profile(77)
-        Label_Ps.Text = Gs_Run_Profile(149)
-        Label_Pb.Text = Gs_Run_Profile(141)
-        Label_Del_H.Text = Gs_Run_Profile(146)
+        TextBox_Selected_Nozzle_Size.Text = Gs_Run_Profile(PRO_NOZZLE_USED)
+        Label_Tm.Text = Gs_Run_Profile(PRO_NATIVE_201A_METER_TEMP_USED)
+        Label_Ts.Text = Gs_Run_Profile(PRO_NATIVE_STACK_TEMP)
+        Label_Ps.Text = Gs_Run_Profile(PRO_NATIVE_201A_ABS_STACK_PRESSURE_USED)
+        Label_Pb.Text = Gs_Run_Profile(PRO_P_BAR)
+        Label_Del_H.Text = Gs_Run_Profile(PRO_201A_TARGET_DELTA_H_inH2O)
 
-        Label_Bws.Text = Gs_Run_Profile(86)
+        Label_Bws.Text = Gs_Run_Profile(PRO_NOZZLE_BWS)
 
-        Label_Cp.Text = Gs_Run_Profile(76)
+        Label_Cp.Text = Gs_Run_Profile(PRO_CP)
 
 
         Dim d_P1 As Double
@@ -46,7 +46,7 @@ Public Class Nozzle_Size_201a
 
         If Gb_English_Unit Then  'If Gb_English_Unit then ------------------------------------------------------------
 
-            TextBox_Delta_H_Target.Text = Gs_Run_Profile(146)
+            TextBox_Delta_H_Target.Text = Gs_Run_Profile(PRO_201A_TARGET_DELTA_H_inH2O)
 
             Label_Unit_Qs.Text = "ft3/min"
             Label_Unit_Qs_2.Visible = False
@@ -71,7 +71,7 @@ Public Class Nozzle_Size_201a
 
         Else        'If Not Gb_English_Unit then ---------------------------------------------------------------------
 
-            TextBox_Delta_H_Target.Text = Format4One(Conv_in2mm(Val(Gs_Run_Profile(146))))
+            TextBox_Delta_H_Target.Text = Format4One(Conv_in2mm(Val(Gs_Run_Profile(PRO_201A_TARGET_DELTA_H_inH2O))))
             Label_Del_H.Text = TextBox_Delta_H_Target.Text     ' 146 holds inches; the label shows mm here
 
             Label_Unit_Qs.Text = "m3/min"
@@ -90,9 +90,9 @@ Public Class Nozzle_Size_201a
 
         End If     '-------------------------------If Gb_English_Unit then---------------------------------------------
 
-        d_Qs = Gs_Run_Profile(157)
+        d_Qs = Gs_Run_Profile(PRO_201A_Qs_CFM)
 
-        d_Vs = Gs_Run_Profile(144)
+        d_Vs = Gs_Run_Profile(PRO_STACK_GAS_VELOCITY_NATIVE)
         ' The equations work in °F, inHg and inH2O, so metric label values are converted here.
         ' Non-numeric label text throws, which skips the rest of the block and leaves those fields
         ' at their earlier values (0 on first load).
@@ -122,31 +122,31 @@ Public Class Nozzle_Size_201a
         Dim d_V_m As Double
 
         d_Mw_Dry = Md_Dry_From_Profile()
-        d_Bws_percent = Gs_Run_Profile(86) * 100
-        d_Pm = Val(Gs_Run_Profile(7))
-        d_Bws = Gs_Run_Profile(86)
+        d_Bws_percent = Gs_Run_Profile(PRO_NOZZLE_BWS) * 100
+        d_Pm = Val(Gs_Run_Profile(PRO_O2))
+        d_Bws = Gs_Run_Profile(PRO_NOZZLE_BWS)
 
         If Gb_English_Unit Then 'If English units are selected
             ' Rankine is °F + 459.67. For example, 250 °F gives 709.67 °R.
-            d_Stack_Temp_R = Gs_Run_Profile(77) + 459.67
-            d_Meter_Temp_R = Gs_Run_Profile(148) + 459.67
+            d_Stack_Temp_R = Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) + 459.67
+            d_Meter_Temp_R = Gs_Run_Profile(PRO_NATIVE_201A_METER_TEMP_USED) + 459.67
 
-            d_V_m = Gs_Run_Profile(147)
+            d_V_m = Gs_Run_Profile(PRO_201A_METER_DEL_H_ABS)
 
 
-            d_P1 = Val(Gs_Run_Profile(141))
-            d_P2 = Val(Gs_Run_Profile(142))
+            d_P1 = Val(Gs_Run_Profile(PRO_P_BAR))
+            d_P2 = Val(Gs_Run_Profile(PRO_PG_STATIC))
         Else    'Must be metric units.
-            d_Stack_Temp_R = Conv_C2F(Gs_Run_Profile(77)) + 459.67
-            d_Meter_Temp_R = Conv_C2F(Gs_Run_Profile(148)) + 459.67
+            d_Stack_Temp_R = Conv_C2F(Gs_Run_Profile(PRO_NATIVE_STACK_TEMP)) + 459.67
+            d_Meter_Temp_R = Conv_C2F(Gs_Run_Profile(PRO_NATIVE_201A_METER_TEMP_USED)) + 459.67
 
-            d_V_m = Conv_mm2in(Val(Gs_Run_Profile(147)))
+            d_V_m = Conv_mm2in(Val(Gs_Run_Profile(PRO_201A_METER_DEL_H_ABS)))
 
-            d_P1 = Conv_mm2in(Val(Gs_Run_Profile(141)))
-            d_P2 = Conv_mm2in(Val(Gs_Run_Profile(142)))
+            d_P1 = Conv_mm2in(Val(Gs_Run_Profile(PRO_P_BAR)))
+            d_P2 = Conv_mm2in(Val(Gs_Run_Profile(PRO_PG_STATIC)))
         End If
 
-        Del_H_Target_201a_Equations.Cal(Gs_Run_Profile(156), d_Mw_Dry, d_Bws, d_P1, d_P2, d_Stack_Temp_R, d_Meter_Temp_R, d_Pm, d_V_m)
+        Del_H_Target_201a_Equations.Cal(Gs_Run_Profile(PRO_201A_PM_TYPE), d_Mw_Dry, d_Bws, d_P1, d_P2, d_Stack_Temp_R, d_Meter_Temp_R, d_Pm, d_V_m)
         Label_u.Text = Gs_201a_us
         Label_Mw.Text = Gs_201a_Mw
 
@@ -168,9 +168,9 @@ Public Class Nozzle_Size_201a
         End Try
 
         ' Only Accept writes the run profile. Cancel disposes without saving.
-        Gs_Run_Profile(88) = TextBox_Selected_Nozzle_Size.Text
+        Gs_Run_Profile(PRO_NOZZLE_USED) = TextBox_Selected_Nozzle_Size.Text
         Gb_CheckBox_K_Factor_Calculation = True
-        Gs_Run_Profile(139) = 7 'Off
+        Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS) = 7 'Off
 
         Run_Profile_Save(Gs_Default_Profile, "eef")
 
@@ -244,22 +244,22 @@ Public Class Nozzle_Size_201a
         Try
             If Gb_English_Unit Then 'If Gb_English_Unit
                 'Ideal Nozzle Size
-                d_Tm = Val(Gs_Run_Profile(148)) + 459.67
-                d_Ts = Val(Gs_Run_Profile(77)) + 459.67
-                d_Ps = Val(Gs_Run_Profile(149))
-                d_Pb = Val(Gs_Run_Profile(141))
-                d_delH = Val(Gs_Run_Profile(146))
-                d_Bws = Val(Gs_Run_Profile(86))
+                d_Tm = Val(Gs_Run_Profile(PRO_NATIVE_201A_METER_TEMP_USED)) + 459.67
+                d_Ts = Val(Gs_Run_Profile(PRO_NATIVE_STACK_TEMP)) + 459.67
+                d_Ps = Val(Gs_Run_Profile(PRO_NATIVE_201A_ABS_STACK_PRESSURE_USED))
+                d_Pb = Val(Gs_Run_Profile(PRO_P_BAR))
+                d_delH = Val(Gs_Run_Profile(PRO_201A_TARGET_DELTA_H_inH2O))
+                d_Bws = Val(Gs_Run_Profile(PRO_NOZZLE_BWS))
 
             Else  'Must be metric
 
                 'Ideal Nozzle Size
-                d_Tm = Val(Format4One(Conv_C2F(Val(Gs_Run_Profile(148)) + 459.67)))
-                d_Ts = Val(Format4One(Conv_C2F(Val(Gs_Run_Profile(77)))) + 459.67)
-                d_Ps = Val(Format4Three(Conv_mm2in(Val(Gs_Run_Profile(149)))))
-                d_Pb = Val(Format4Three(Conv_mm2in(Val(Gs_Run_Profile(141)))))
-                d_delH = Val(Format4Three(Conv_mm2in(Val(Gs_Run_Profile(146)))))
-                d_Bws = Val(Gs_Run_Profile(86))
+                d_Tm = Val(Format4One(Conv_C2F(Val(Gs_Run_Profile(PRO_NATIVE_201A_METER_TEMP_USED)) + 459.67)))
+                d_Ts = Val(Format4One(Conv_C2F(Val(Gs_Run_Profile(PRO_NATIVE_STACK_TEMP)))) + 459.67)
+                d_Ps = Val(Format4Three(Conv_mm2in(Val(Gs_Run_Profile(PRO_NATIVE_201A_ABS_STACK_PRESSURE_USED)))))
+                d_Pb = Val(Format4Three(Conv_mm2in(Val(Gs_Run_Profile(PRO_P_BAR)))))
+                d_delH = Val(Format4Three(Conv_mm2in(Val(Gs_Run_Profile(PRO_201A_TARGET_DELTA_H_inH2O)))))
+                d_Bws = Val(Gs_Run_Profile(PRO_NOZZLE_BWS))
             End If
         Catch ex As Exception
 
@@ -267,10 +267,10 @@ Public Class Nozzle_Size_201a
 
         Try
             'D50 calculations
-            TextBox_Velocity.Text = Format4Two(Gs_Run_Profile(144))
+            TextBox_Velocity.Text = Format4Two(Gs_Run_Profile(PRO_STACK_GAS_VELOCITY_NATIVE))
 
             If Gb_English_Unit Then 'If Gb_English_Unit
-                TextBox_Qs.Text = Gs_Run_Profile(157)
+                TextBox_Qs.Text = Gs_Run_Profile(PRO_201A_Qs_CFM)
 
                 Label_Unit_Tm.Text = "°F"
                 Label_Unit_Ts.Text = "°F"
@@ -279,8 +279,8 @@ Public Class Nozzle_Size_201a
                 Label_Unit_Del_H.Text = "inH2O"
 
             Else ' Must be Metric
-                TextBox_Qs.Text = Format4Five(Conv_CF2L(Gs_Run_Profile(157)) / 1000)
-                TextBox_Qs_LPM.Text = Format4Three(Conv_CF2L(Gs_Run_Profile(157)))
+                TextBox_Qs.Text = Format4Five(Conv_CF2L(Gs_Run_Profile(PRO_201A_Qs_CFM)) / 1000)
+                TextBox_Qs_LPM.Text = Format4Three(Conv_CF2L(Gs_Run_Profile(PRO_201A_Qs_CFM)))
 
 
                 Label_Unit_Tm.Text = "°C"

@@ -23,9 +23,9 @@ Public Class Nozzle_Size_Pm
         End If
 
         If Gb_English_Unit = True Then
-            TextBox_Pm.Text = Gs_Run_Profile(83)
+            TextBox_Pm.Text = Gs_Run_Profile(PRO_NOZZLE_PM)
         Else
-            TextBox_Pm.Text = Int(Val(Val(Gs_Run_Profile(83)) + 0.5))
+            TextBox_Pm.Text = Int(Val(Val(Gs_Run_Profile(PRO_NOZZLE_PM)) + 0.5))
         End If
     End Sub
 
@@ -47,7 +47,7 @@ Public Class Nozzle_Size_Pm
             ' Only English values are reformatted to two decimals; metric text is stored as typed.
             TextBox_Pm.Text = Format4Two(TextBox_Pm.Text)
         End If
-        Gs_Run_Profile(83) = TextBox_Pm.Text
+        Gs_Run_Profile(PRO_NOZZLE_PM) = TextBox_Pm.Text
         Gi_Nozzle_Screen_Status = 4
     End Sub
 

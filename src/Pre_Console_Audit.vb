@@ -47,7 +47,7 @@ Public Class Pre_Console_Audit
           System.Windows.Forms.Application.DoEvents()
         End While
         _Public.Gb_CheckBox_Pre_Console_Audit = True
-        _Public.Gs_Run_Profile(139) = 2
+        _Public.Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS) = 2
         _Public.Run_Profile_Save(_Public.Gs_Default_Profile, "d")
 
 
@@ -126,7 +126,7 @@ Public Class Pre_Console_Audit
   Private Sub Button_Skip_Click(sender As System.Object, e As System.EventArgs) Handles Button_Skip.Click
     ' Skipping marks the step done the same way Accept does.
     _Public.Gb_CheckBox_Pre_Console_Audit = True
-    _Public.Gs_Run_Profile(139) = 2
+    _Public.Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS) = 2
     Do_exit()
   End Sub
 

@@ -18,7 +18,7 @@ Partial Public Class Set_Sample_Time_201a
 
         ' Total rows are ports (slot 18) times points per port (slot 19), used only when no count
         ' is set yet.
-        If Gi_Total_Sample_Pt = 0 Then Gi_Total_Sample_Pt = CInt(Val(Gs_Run_Profile(18))) * CInt(Val(Gs_Run_Profile(19)))
+        If Gi_Total_Sample_Pt = 0 Then Gi_Total_Sample_Pt = CInt(Val(Gs_Run_Profile(PRO_PORTS_USE))) * CInt(Val(Gs_Run_Profile(PRO_POINTS_USE)))
         Label_TP = ControlArrayUtils.getControlArray(TableLayoutPanel1, "Label_TP", "")
         Label_PORT = ControlArrayUtils.getControlArray(TableLayoutPanel1, "Label_PORT", "")
         Label_POINT = ControlArrayUtils.getControlArray(TableLayoutPanel1, "Label_POINT", "")
@@ -55,8 +55,8 @@ Partial Public Class Set_Sample_Time_201a
         ' Port is the running row index. Rows go port by port, so with 2 ports of 3 points, row 4
         ' is port 2, point 1.
         Port = 1
-        For Max_Port = 1 To Gs_Run_Profile(18)
-            For Max_Pt = 1 To Gs_Run_Profile(19)
+        For Max_Port = 1 To Gs_Run_Profile(PRO_PORTS_USE)
+            For Max_Pt = 1 To Gs_Run_Profile(PRO_POINTS_USE)
                 Label_PORT(Port).Text = Max_Port
                 Label_POINT(Port).Text = Max_Pt
                 Port = Port + 1
@@ -88,7 +88,7 @@ Partial Public Class Set_Sample_Time_201a
         Try
             ' Slot 140 holds the preferred duration. A value that is not positive, or cannot be
             ' converted, leaves the box empty.
-            tt = CDbl(Gs_Run_Profile(140))
+            tt = CDbl(Gs_Run_Profile(PRO_201A_FIRST_PT_TRAVERSE_TIME))
             If tt > 0.0 Then
                 TextBox_First_PT_Traverse_Time.Text = tt
             Else
@@ -184,7 +184,7 @@ Partial Public Class Set_Sample_Time_201a
                 iAvg_TS_Count = 0
 
                 If Gi_Console_Mode = 1 Then
-                    Gi_Total_Sample_Pt = CInt(Val(Gs_Run_Profile(18))) * CInt(Val(Gs_Run_Profile(19)))
+                    Gi_Total_Sample_Pt = CInt(Val(Gs_Run_Profile(PRO_PORTS_USE))) * CInt(Val(Gs_Run_Profile(PRO_POINTS_USE)))
                 End If
 
                 For i = 1 To Gi_Total_Sample_Pt
@@ -216,7 +216,7 @@ Partial Public Class Set_Sample_Time_201a
 
         If Gi_Console_Mode = 1 Then
             Try
-                Gi_Total_Sample_Pt = CInt(Val(Gs_Run_Profile(18))) * CInt(Val(Gs_Run_Profile(19)))
+                Gi_Total_Sample_Pt = CInt(Val(Gs_Run_Profile(PRO_PORTS_USE))) * CInt(Val(Gs_Run_Profile(PRO_POINTS_USE)))
             Catch ex As Exception
                 ' Falls back to 12 points if the profile values cannot be converted.
                 Gi_Total_Sample_Pt = 12
@@ -333,7 +333,7 @@ Partial Public Class Set_Sample_Time_201a
                         ii = Gi_Current_Sample_Pt - 1
                     End If
 
-                    If Gi_Console_Mode = 1 Then ii = CInt(Val(Gs_Run_Profile(18))) * CInt(Val(Gs_Run_Profile(19)))
+                    If Gi_Console_Mode = 1 Then ii = CInt(Val(Gs_Run_Profile(PRO_PORTS_USE))) * CInt(Val(Gs_Run_Profile(PRO_POINTS_USE)))
 
                     For i = 1 To ii
                         If Gb_English_Unit = True Then
@@ -405,11 +405,11 @@ Partial Public Class Set_Sample_Time_201a
             Exit Sub
         End Try
 
-        Gs_Run_Profile(140) = TextBox_First_PT_Traverse_Time.Text
+        Gs_Run_Profile(PRO_201A_FIRST_PT_TRAVERSE_TIME) = TextBox_First_PT_Traverse_Time.Text
         ' Slot 20 gets whole minutes as seconds. Example: 3.6 rounds to 4, which gives 240.
-        Gs_Run_Profile(20) = CInt(Val(TextBox_First_PT_Traverse_Time.Text)) * 60
+        Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS) = CInt(Val(TextBox_First_PT_Traverse_Time.Text)) * 60
         ' Takes the total as the timer last showed it, which may be "-?-".
-        Gs_Run_Profile(150) = Label_Total_Minutes.Text
+        Gs_Run_Profile(PRO_201A_ESTIMATE_RUN_TIME) = Label_Total_Minutes.Text
 
         Gb_Set_Sample_Time_Active = False
         Me.Close()
