@@ -8,7 +8,7 @@ Public Class AuditTests
 
     ''' <summary>A metric (or English) console in mode 1 with a DGM gamma of 1.0000 and Delta H@ of 4.6 mm.</summary>
     Private Shared Function New_Audit(Optional ByVal bEnglish As Boolean = False) As Audit
-        Gi_Console_Mode = 1 : Gb_English_Unit = bEnglish : Gs_Run_Profile(113) = ""
+        Gi_Console_Mode = 1 : Gb_English_Unit = bEnglish : Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = ""
         Dim aCal(199) As Integer
         aCal(118) = 10
         For i = 127 To 147 Step 5 : aCal(i) = 46 : Next
@@ -26,7 +26,7 @@ Public Class AuditTests
         Gd_Delta_P = 0 : Gd_Baro = 0 : Gd_TC_Stack = 0 : Gd_TC_AUX = 0 : Gd_TC_DGM = 0 : Gd_DGM_m3 = 0 : Gd_DGM_in_Litre = 0
         Gi_Del_H_To_Get_To = 0 : Gb_Pump_Audit = False : Gi_Alive_TX_Audit = 0 : Gi_Audit_Cal_Manual_Control = 0
         Gs_Str_2_Print = Nothing : Gs_Pre_Console_Audit = Nothing : Gb_CheckBox_Pre_Console_Audit = False
-        Gs_Run_Profile(113) = Nothing : Gs_Run_Profile(139) = Nothing : Gi_Orifice_Vales_Alive = 0
+        Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = Nothing : Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS) = Nothing : Gi_Orifice_Vales_Alive = 0
         Clear_TX_Queues()
     End Sub
 

@@ -304,9 +304,9 @@ Public Class CalibrationTests
                                                         Assert.Equal(dK, Val(f.Label_K.Text), 2)
                                                         f.Button_Accept.PerformClick()
                                                     End Sub))
-                       Assert.Equal(dK, Val(Gs_Run_Profile(93)), 2)
+                       Assert.Equal(dK, Val(Gs_Run_Profile(PRO_K_K)), 2)
                        Assert.Equal(760.0, Gf_Stack_Absolute_Pressure)
-                       Assert.Contains(Gs_Run_Profile(93), File.ReadAllText(Gs_Default_Profile))
+                       Assert.Contains(Gs_Run_Profile(PRO_K_K), File.ReadAllText(Gs_Default_Profile))
                    Finally
                        File.Delete(Gs_Default_Profile)
                        Gs_Default_Profile = sProfile

@@ -89,7 +89,7 @@ Public Class ExportTests
                        Assert.False(File.Exists(sFile))
 
                        Gb_CheckBox_Pre_Leak_Test = True
-                       Gs_Run_Profile(18) = "1" : Gs_Run_Profile(19) = "2" : Gs_Run_Profile(20) = "1"
+                       Gs_Run_Profile(PRO_PORTS_USE) = "1" : Gs_Run_Profile(PRO_POINTS_USE) = "2" : Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS) = "1"
                        Run_Profile_Save(sProfile, "")
                        Assert.True(WaitFor(Function() Not Gb_Still_Saving_2_Console, 30000))
                        Set_Oper_Mode_With_Retries(Gi_MODE_SAMPLING)

@@ -65,7 +65,7 @@ Public Class MainFormTests
                       Dim sSettings As String = IO.Directory.GetFiles(".", "*_Config.txt")(0)
                       Dim aSettings = IO.File.ReadAllBytes(sSettings)
                       Gs_Default_Profile = IO.Path.GetTempFileName()
-                      Gs_Run_Profile(3) = "E" : Gs_Run_Profile(4) = "" : Gs_Run_Profile(138) = ""
+                      Gs_Run_Profile(PRO_UNIT_TYPE) = "E" : Gs_Run_Profile(PRO_STANDARD_PRESSURE) = "" : Gs_Run_Profile(PRO_EPA_METHOD) = ""
                       Dim tm As New System.Windows.Forms.Timer With {.Interval = 100}
                       AddHandler tm.Tick, Sub()
                                               Dim ji = Application.OpenForms.OfType(Of Job_Info)().FirstOrDefault()
@@ -80,7 +80,7 @@ Public Class MainFormTests
                       Try
                           Click(f.Button_Job_Info)
                           Assert.Equal({"Acme", "Plant 7", "M", "760", "B - Method 201a", "3", "PM2.5", "1"},
-                                       {Gs_Run_Profile(0), Gs_Run_Profile(1), Gs_Run_Profile(3), Gs_Run_Profile(4), Gs_Run_Profile(138), Gs_Run_Profile(153), Gs_Run_Profile(156), CStr(Gs_Run_Profile(139))})
+                                       {Gs_Run_Profile(PRO_CLIENT_NAME), Gs_Run_Profile(PRO_PLANT_NAME), Gs_Run_Profile(PRO_UNIT_TYPE), Gs_Run_Profile(PRO_STANDARD_PRESSURE), Gs_Run_Profile(PRO_EPA_METHOD), Gs_Run_Profile(PRO_JOB_INFO_RUN_NUMBER), Gs_Run_Profile(PRO_201A_PM_TYPE), CStr(Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS))})
                           Assert.True(Gb_CheckBox_Job_Info)
                           Assert.False(Gb_English_Unit)
                           Assert.EndsWith(": Plant 7", IO.File.ReadAllLines(Gs_Default_Profile)(1))
@@ -96,12 +96,12 @@ Public Class MainFormTests
     <Fact>
     Public Sub NewProject_ClearsProfileAndChecklist_ThenJobInfoForNewProject()
         With_Form(Sub(f)
-                      Gs_Run_Profile(1) = "Old job"
+                      Gs_Run_Profile(PRO_PLANT_NAME) = "Old job"
                       Gb_CheckBox_Job_Info = True
                       f.TextBox_Notes.Text = "old note"
                       Assert.NotNull(Opened(Of Job_Info)(Sub() Click(f.Button_New_Project)))
-                      Assert.Equal("", Gs_Run_Profile(1))
-                      Assert.Equal("760", Gs_Run_Profile(4))
+                      Assert.Equal("", Gs_Run_Profile(PRO_PLANT_NAME))
+                      Assert.Equal("760", Gs_Run_Profile(PRO_STANDARD_PRESSURE))
                       Assert.False(Gb_CheckBox_Job_Info)
                       Assert.Equal("", f.TextBox_Notes.Text)
                       Assert.False(Gb_Job_Info_New_Project_Flag)
@@ -132,12 +132,12 @@ Public Class MainFormTests
                                           End Sub
                       tm.Start()
                       Try
-                          Gs_Run_Profile(1) = "Plant 7" : Gs_Run_Profile(3) = "M" : Gs_Run_Profile(13) = "1.52" : Gs_Run_Profile(139) = "4"
+                          Gs_Run_Profile(PRO_PLANT_NAME) = "Plant 7" : Gs_Run_Profile(PRO_UNIT_TYPE) = "M" : Gs_Run_Profile(PRO_DIST_LFW) = "1.52" : Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS) = "4"
                           Click(f.Button_Save_Project)
                           Assert.True(IO.File.Exists(sFile))
-                          Gs_Run_Profile(1) = "" : Gs_Run_Profile(3) = "E" : Gs_Run_Profile(13) = "" : Gs_Run_Profile(139) = "1"
+                          Gs_Run_Profile(PRO_PLANT_NAME) = "" : Gs_Run_Profile(PRO_UNIT_TYPE) = "E" : Gs_Run_Profile(PRO_DIST_LFW) = "" : Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS) = "1"
                           Click(f.Button_Load_Project)
-                          Assert.Equal({"Plant 7", "M", "1.52", "4"}, {Gs_Run_Profile(1), Gs_Run_Profile(3), Gs_Run_Profile(13), Gs_Run_Profile(139)})
+                          Assert.Equal({"Plant 7", "M", "1.52", "4"}, {Gs_Run_Profile(PRO_PLANT_NAME), Gs_Run_Profile(PRO_UNIT_TYPE), Gs_Run_Profile(PRO_DIST_LFW), Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS)})
                           Assert.False(Gb_English_Unit)
                           Assert.True(Gb_CheckBox_Other_Pre_Test_Data And Gb_CheckBox_Method_1)
                           Assert.False(Gb_CheckBox_Method_2)
@@ -244,7 +244,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub ReCalTargetDelH_Sends201aTargetAfterTheCountdown()
         With_Form(Sub(f)
-                      Gs_Run_Profile(146) = "1.5"
+                      Gs_Run_Profile(PRO_201A_TARGET_DELTA_H_inH2O) = "1.5"
                       Click(f.CheckBox_ReCal_Tar_Del_H)
                       Assert.False(f.CheckBox_ReCal_Tar_Del_H.Enabled)
                       For i As Integer = 1 To 3
@@ -252,7 +252,7 @@ Public Class MainFormTests
                       Next
                       Assert.Equal("h0381", Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET))
                       Assert.True(f.CheckBox_ReCal_Tar_Del_H.Enabled)
-                      Gs_Run_Profile(146) = ""
+                      Gs_Run_Profile(PRO_201A_TARGET_DELTA_H_inH2O) = ""
                   End Sub)
     End Sub
 
@@ -296,7 +296,7 @@ Public Class MainFormTests
         With_Form(Sub(f)
                       Dim b_Was As Boolean = Gb_English_Unit
                       Gb_English_Unit = False
-                      Gs_Run_Profile(113) = ""
+                      Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = ""
                       f.TabControl1.SelectedIndex = 1
                       Click(f.Button_Delta_H_Options)
                       Assert.True(f.Panel_Del_H.Visible)
@@ -458,10 +458,10 @@ Public Class MainFormTests
                       f.Update_Target_Flow()
                       Assert.Equal("1.50", f.Label_Del_H_Target.Text)
                       Gb_English_Unit = False
-                      Gs_Run_Profile(113) = "True"
+                      Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = "True"
                       f.Update_Target_Flow()
                       Assert.Equal("373", f.Label_Del_H_Target.Text)
-                      Gs_Run_Profile(113) = ""
+                      Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = ""
                       f.Update_Target_Flow()
                       Assert.Equal("38.1", f.Label_Del_H_Target.Text)
                       Gb_English_Unit = b_Was

@@ -56,7 +56,7 @@ Public Class SetupScreensTests
                 od.TextBox_Moisture_Content.Text = "10"
                 WaitFor(Function() od.TextBox_Molecular_Weight.Text = "30.16")
                 od.Button_Accept.PerformClick()
-                Assert.Equal({"30.16", "0.1", "3"}, {Gs_Run_Profile(10), Gs_Run_Profile(86), Gs_Run_Profile(139)})
+                Assert.Equal({"30.16", "0.1", "3"}, {Gs_Run_Profile(PRO_STACK_GAS_MOL_WEIGHT_DRY), Gs_Run_Profile(PRO_NOZZLE_BWS), Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS)})
                 Assert.Equal("H120,120", Gs_TX_Queue(Gi_Q_SET_TEMPERATURE))
                 Assert.True(Gb_CheckBox_Other_Pre_Test_Data)
                 Assert.Contains(": 30.16", File.ReadAllText(Gs_Default_Profile))
@@ -69,7 +69,7 @@ Public Class SetupScreensTests
                 nz.Cal_Nozzle()
                 Assert.Equal("0.2249", nz.Label_Cal_Nozzle.Text)
                 nz.Button_Accept.PerformClick()
-                Assert.Equal({"0.25", "0.2249", "6"}, {Gs_Run_Profile(88), Gs_Run_Profile(87), CStr(Gs_Run_Profile(139))})
+                Assert.Equal({"0.25", "0.2249", "6"}, {Gs_Run_Profile(PRO_NOZZLE_USED), Gs_Run_Profile(PRO_NOZZLE_CAL_VAL), CStr(Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS))})
                 Assert.True(Gb_CheckBox_Nozzle_Size_Selection)
             End Sub)
     End Sub
@@ -92,8 +92,8 @@ Public Class SetupScreensTests
                 Assert.True(Val(sTarget) > 0)
                 Assert.Equal(Format4One(Conv_in2mm(Val(sTarget))), dh.Label_Delta_H_Target.Text)
                 dh.Button_Accept2.PerformClick()
-                Assert.Equal({sTarget, "13.76", "760.0", "6"}, {Gs_Run_Profile(146), Gs_Run_Profile(144), Gs_Run_Profile(149), CStr(Gs_Run_Profile(139))})
-                Assert.Equal(Format4Five(Gd_201a_Qs_Used), Gs_Run_Profile(157))
+                Assert.Equal({sTarget, "13.76", "760.0", "6"}, {Gs_Run_Profile(PRO_201A_TARGET_DELTA_H_inH2O), Gs_Run_Profile(PRO_STACK_GAS_VELOCITY_NATIVE), Gs_Run_Profile(PRO_NATIVE_201A_ABS_STACK_PRESSURE_USED), CStr(Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS))})
+                Assert.Equal(Format4Five(Gd_201a_Qs_Used), Gs_Run_Profile(PRO_201A_Qs_CFM))
                 Assert.True(Gb_CheckBox_Nozzle_Size_Selection)
 
                 ' Ideal nozzle: Dn = sqrt(3.056 Qs / Vs) in inches from cfm and ft/s
@@ -103,7 +103,7 @@ Public Class SetupScreensTests
                 WaitFor(Function() nz.TextBox_Ideal_Nozzle_Size.Text <> "")
                 Assert.InRange(Val(nz.TextBox_Ideal_Nozzle_Size.Text) - Conv_in2mm(Math.Sqrt(3.056 * Gd_201a_Qs_Used / Conv_m2ft(13.76))), -0.06, 0.06)
                 nz.Button_Accept.PerformClick()
-                Assert.Equal({"6", "7"}, {Gs_Run_Profile(88), CStr(Gs_Run_Profile(139))})
+                Assert.Equal({"6", "7"}, {Gs_Run_Profile(PRO_NOZZLE_USED), CStr(Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS))})
                 Assert.True(Gb_CheckBox_K_Factor_Calculation)
             End Sub)
     End Sub
@@ -118,7 +118,7 @@ Public Class SetupScreensTests
         Job(Sub()
                 Dim f = Global.WelteTra.My.Forms.WelteTra
                 f.Show()
-                Gs_Run_Profile(3) = "E" : Gb_English_Unit = True : Gs_Run_Profile(12) = "C" : Gs_Run_Profile(20) = "60"
+                Gs_Run_Profile(PRO_UNIT_TYPE) = "E" : Gb_English_Unit = True : Gs_Run_Profile(PRO_STACK_GEOMETRY) = "C" : Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS) = "60"
                 Gb_CheckBox_Other_Pre_Test_Data = True
                 Dim aShown() As String = Nothing
                 Dim tm As New Timer With {.Interval = 100}
@@ -138,8 +138,8 @@ Public Class SetupScreensTests
                 f.Button_Method_1.PerformClick()
                 f.Close()
                 Assert.Equal({"12", "12", "2.6", "8.8", "17.8", "4.6"}, aShown)
-                Assert.Equal({"C", "62", "2", "15", "45", "2", "6", "120", "4"}, {Gs_Run_Profile(12), Gs_Run_Profile(13), Gs_Run_Profile(14), Gs_Run_Profile(16),
-                             Gs_Run_Profile(17), Gs_Run_Profile(18), Gs_Run_Profile(19), Gs_Run_Profile(20), CStr(Gs_Run_Profile(139))})
+                Assert.Equal({"C", "62", "2", "15", "45", "2", "6", "120", "4"}, {Gs_Run_Profile(PRO_STACK_GEOMETRY), Gs_Run_Profile(PRO_DIST_LFW), Gs_Run_Profile(PRO_DIST_LNW), Gs_Run_Profile(PRO_DIST_DOWNSTREAM),
+                             Gs_Run_Profile(PRO_DIST_UPSTREAM), Gs_Run_Profile(PRO_PORTS_USE), Gs_Run_Profile(PRO_POINTS_USE), Gs_Run_Profile(PRO_SAMPLE_TIME_IN_SECONDS), CStr(Gs_Run_Profile(PRO_NO_CONNECTION_PROGRESS))})
                 Assert.True(Gb_CheckBox_Method_1)
                 Assert.EndsWith(": 6", File.ReadAllLines(Gs_Default_Profile)(19))
             End Sub)
@@ -199,10 +199,10 @@ Public Class SetupScreensTests
                                 Dim sSqrt As String = Format4Two(aDp.Average(Function(d) Math.Sqrt(d)))
                                 Dim dTs As Double = Val(Format4One(aTs.Average())), dPs As Double = Val(Format4One(Gd_Stack_Static_mm))
                                 Assert.InRange(dPs, 740.0, 781.0)
-                                Assert.Equal({sSqrt, Format4One(dTs), Format4One(dPs)}, {Gs_Run_Profile(24), Gs_Run_Profile(77), Gs_Run_Profile(78)})
-                                Assert.Equal(Format4Two(34.96 * 0.84 * Val(sSqrt) * Math.Sqrt((dTs + 273.15) / (dPs * 27.9))), Gs_Run_Profile(79))
+                                Assert.Equal({sSqrt, Format4One(dTs), Format4One(dPs)}, {Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE), Gs_Run_Profile(PRO_NATIVE_STACK_TEMP), Gs_Run_Profile(PRO_STACK_ABSOLUTE_PRESSURE)})
+                                Assert.Equal(Format4Two(34.96 * 0.84 * Val(sSqrt) * Math.Sqrt((dTs + 273.15) / (dPs * 27.9))), Gs_Run_Profile(PRO_STACK_VELOCITY))
                                 Assert.True(Gb_CheckBox_Method_2)
-                                Assert.Contains(": " & Gs_Run_Profile(79), File.ReadAllText(Gs_Default_Profile))
+                                Assert.Contains(": " & Gs_Run_Profile(PRO_STACK_VELOCITY), File.ReadAllText(Gs_Default_Profile))
 
                                 ' Closed, the screen saves the profile no more.
                                 File.Delete(Gs_Default_Profile)
@@ -274,7 +274,7 @@ Public Class SetupScreensTests
                     Gs_Run_Profile(p(0)) = p(1)
                 Next
                 Assert.Equal("30.16", Md_Dry_From_Profile())
-                Gs_Run_Profile(136) = "TRUE"
+                Gs_Run_Profile(PRO_OTHER_DATA_MANUAL_MD) = "TRUE"
                 Assert.Equal("29.50", Md_Dry_From_Profile())
 
                 ' Pm = Pbar + Delta H@ / 13.6 (Delta H@ 48.26 mm from the calibration): inHg, kPa or mm.
@@ -285,20 +285,20 @@ Public Class SetupScreensTests
                 Gd_Baro = 760
                 Gb_English_Unit = True
                 Assert.Equal("30.06", Calculate_Pm())
-                Gb_English_Unit = False : Gs_Run_Profile(113) = "True"
+                Gb_English_Unit = False : Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = "True"
                 Assert.Equal("101.80", Calculate_Pm())
-                Gs_Run_Profile(113) = "False"
+                Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = "False"
                 Assert.Equal("764", Calculate_Pm())
 
                 ' A change of units converts each traverse point's Delta P and its temperature, the
                 ' stack temperature, and the average square root of Delta P by its square.
-                Gs_Run_Profile(3) = "E" : Gs_Run_Profile(26) = "1|212" : Gs_Run_Profile(27) = "|"
-                Gs_Run_Profile(77) = "212" : Gs_Run_Profile(24) = "1"
+                Gs_Run_Profile(PRO_UNIT_TYPE) = "E" : Gs_Run_Profile(PRO_DEL_P_TP1) = "1|212" : Gs_Run_Profile(PRO_DEL_P_TP2) = "|"
+                Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = "212" : Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE) = "1"
                 Dim ji As New Job_Info
                 ji.Show()
-                Gs_Run_Profile(3) = "M"
+                Gs_Run_Profile(PRO_UNIT_TYPE) = "M"
                 ji.ConvertValues()
-                Assert.Equal({"25.4|100.0", "|", "100.0", "5.04"}, {Gs_Run_Profile(26), Gs_Run_Profile(27), Gs_Run_Profile(77), Gs_Run_Profile(24)})
+                Assert.Equal({"25.4|100.0", "|", "100.0", "5.04"}, {Gs_Run_Profile(PRO_DEL_P_TP1), Gs_Run_Profile(PRO_DEL_P_TP2), Gs_Run_Profile(PRO_NATIVE_STACK_TEMP), Gs_Run_Profile(PRO_SQR_DEL_P_AVG_NATIVE)})
                 ji.Dispose()
             End Sub)
     End Sub
