@@ -184,7 +184,7 @@ Partial Public Class Audit
         ' Computed once from two calibration words as (high × 10000 + low) / 100000. Words 1 and
         ' 2345 give 12345 / 100000 = 0.12345. A zero result is computed again on every tick.
         If d_Console_Gamma = 0 Then
-            d_Console_Gamma = ((Gi_Calibration_Val_(118) * 10000) + Gi_Calibration_Val_(119)) / 100000
+            d_Console_Gamma = ((Gi_Calibration_Val_(Gi_CAL_DGM_GAMMA_H) * 10000) + Gi_Calibration_Val_(Gi_CAL_DGM_GAMMA_L)) / 100000
 
         End If
         ' These values are written before the read-only and text-input exits, so they are renewed

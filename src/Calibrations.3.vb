@@ -106,22 +106,22 @@ Partial Public Class Calibrations
     Sub Fill_in_Cal_Temperature_Pts()
 
         '**** First record the Temp 1 and Temp 2 thermocouples
-        TC_Cal_Pts(1) = Gi_Calibration_Val_(89)
+        TC_Cal_Pts(1) = Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_1)
         ' Calibration point n comes from Gi_Calibration_Val_(n + 88), covering 89 through 99.
-        TC_Cal_Pts(2) = Gi_Calibration_Val_(90)
+        TC_Cal_Pts(2) = Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_2)
 
         '**** Now the  PCB_Heater, PCB, Flask Canister Module, Reagent, Main_Gas, Upper_Bath, and Lower_Bath Temps
-        TC_Cal_Pts(3) = Gi_Calibration_Val_(91)
-        TC_Cal_Pts(4) = Gi_Calibration_Val_(92)
-        TC_Cal_Pts(5) = Gi_Calibration_Val_(93)
+        TC_Cal_Pts(3) = Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_3)
+        TC_Cal_Pts(4) = Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_4)
+        TC_Cal_Pts(5) = Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_5)
 
-        TC_Cal_Pts(6) = Gi_Calibration_Val_(94)
-        TC_Cal_Pts(7) = Gi_Calibration_Val_(95)
-        TC_Cal_Pts(8) = Gi_Calibration_Val_(96)
+        TC_Cal_Pts(6) = Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_6)
+        TC_Cal_Pts(7) = Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_7)
+        TC_Cal_Pts(8) = Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_8)
 
-        TC_Cal_Pts(9) = Gi_Calibration_Val_(97)
-        TC_Cal_Pts(10) = Gi_Calibration_Val_(98)
-        TC_Cal_Pts(11) = Gi_Calibration_Val_(99)
+        TC_Cal_Pts(9) = Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_9)
+        TC_Cal_Pts(10) = Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_10)
+        TC_Cal_Pts(11) = Gi_Calibration_Val_(Gi_CAL_TC_TEMP_PT_11)
 
         '**** Now take out the negative sign
         For k As Integer = 1 To 11

@@ -27,29 +27,29 @@ Public Class Gammas_Del_H_abs
         ' before this call.
         Clear_Values()
 
-        TextBox_Del_H_1.Text = Gi_Calibration_Val_(124) / 10
+        TextBox_Del_H_1.Text = Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_1) / 10
         ' This reverses the split in Save_To_Mem: 951 * 10000 + 2345 = 9512345, and dividing by
         ' 100000 gives 95.12345.
-        TextBox_Abs_1.Text = ((Val(Gi_Calibration_Val_(127) * 10000.0) + Val(Gi_Calibration_Val_(128)))) / 100000
+        TextBox_Abs_1.Text = ((Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_1) * 10000.0) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_1)))) / 100000
 
-        TextBox_Del_H_2.Text = Gi_Calibration_Val_(129) / 10
-        TextBox_Abs_2.Text = ((Val(Gi_Calibration_Val_(132) * 10000.0) + Val(Gi_Calibration_Val_(133)))) / 100000
+        TextBox_Del_H_2.Text = Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_2) / 10
+        TextBox_Abs_2.Text = ((Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_2) * 10000.0) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_2)))) / 100000
 
-        TextBox_Del_H_3.Text = Gi_Calibration_Val_(134) / 10
-        TextBox_Abs_3.Text = ((Val(Gi_Calibration_Val_(137) * 10000.0) + Val(Gi_Calibration_Val_(138)))) / 100000
+        TextBox_Del_H_3.Text = Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_3) / 10
+        TextBox_Abs_3.Text = ((Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_3) * 10000.0) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_3)))) / 100000
 
-        TextBox_Del_H_4.Text = Gi_Calibration_Val_(139) / 10
-        TextBox_Abs_4.Text = ((Val(Gi_Calibration_Val_(142) * 10000.0) + Val(Gi_Calibration_Val_(143)))) / 100000
+        TextBox_Del_H_4.Text = Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_4) / 10
+        TextBox_Abs_4.Text = ((Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_4) * 10000.0) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_4)))) / 100000
 
-        TextBox_Del_H_5.Text = Gi_Calibration_Val_(144) / 10
-        TextBox_Abs_5.Text = ((Val(Gi_Calibration_Val_(147) * 10000.0) + Val(Gi_Calibration_Val_(148)))) / 100000
+        TextBox_Del_H_5.Text = Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_5) / 10
+        TextBox_Abs_5.Text = ((Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_5) * 10000.0) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_5)))) / 100000
 
         ' value is stored multiplied by 100000
         Dim L_Gamma As Double
 
         Try
             ' If the stored parts cannot be read, gamma falls back to 1.
-            L_Gamma = Val(Gi_Calibration_Val_(118) * 10000 + Gi_Calibration_Val_(119))
+            L_Gamma = Val(Gi_Calibration_Val_(Gi_CAL_DGM_GAMMA_H) * 10000 + Gi_Calibration_Val_(Gi_CAL_DGM_GAMMA_L))
             L_Gamma = L_Gamma / 100000
         Catch ex As Exception
             L_Gamma = 1
@@ -58,7 +58,7 @@ Public Class Gammas_Del_H_abs
         TextBox_DGM_Gamma.Text = L_Gamma
 
         Try
-            Dim Enc_Counts_Per_Rev As Double = Gi_Calibration_Val_(149)
+            Dim Enc_Counts_Per_Rev As Double = Gi_Calibration_Val_(Gi_CAL_ENCODER_COUNTS_PER_REVOLUTION)
             ' A stored 0 means no count was saved, so 720 is shown instead.
             If Enc_Counts_Per_Rev = 0 Then Enc_Counts_Per_Rev = 720
 
@@ -78,53 +78,53 @@ Public Class Gammas_Del_H_abs
 
         ' Read the calibration Delta_H and the Absorbence from the form text boxes
         ' and save them into the global array
-        Gi_Calibration_Val_(124) = Val(Val(TextBox_Del_H_1.Text) * 10) ' One digit after decimal point
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_1) = Val(Val(TextBox_Del_H_1.Text) * 10) ' One digit after decimal point
 
-        Gi_Calibration_Val_(125) = Int(Val(K_Gamma / 10000))
-        Gi_Calibration_Val_(126) = K_Gamma Mod 10000
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_GAMMA_H_1) = Int(Val(K_Gamma / 10000))
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_GAMMA_L_1) = K_Gamma Mod 10000
 
 
         ' Each Delta_H@ value is stored times 100000 and split across two slots, high part and
         ' remainder of 10000. For example, 95.12345 becomes 9512345, stored as 951 and 2345.
         K = CInt(Val(Val(TextBox_Abs_1.Text) * 100000))
-        Gi_Calibration_Val_(127) = Int(Val(K / 10000))
-        Gi_Calibration_Val_(128) = K Mod 10000
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_1) = Int(Val(K / 10000))
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_1) = K Mod 10000
 
         ' -----Delta_H 2nd Calibration Point------
 
-        Gi_Calibration_Val_(129) = Val(Val(TextBox_Del_H_2.Text) * 10)
-        Gi_Calibration_Val_(130) = Int(Val(K_Gamma / 10000))
-        Gi_Calibration_Val_(131) = K_Gamma Mod 10000
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_2) = Val(Val(TextBox_Del_H_2.Text) * 10)
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_GAMMA_H_2) = Int(Val(K_Gamma / 10000))
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_GAMMA_L_2) = K_Gamma Mod 10000
 
         K = CInt(Val(Val(TextBox_Abs_2.Text) * 100000))
-        Gi_Calibration_Val_(132) = Int(Val(K / 10000))
-        Gi_Calibration_Val_(133) = K Mod 10000
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_2) = Int(Val(K / 10000))
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_2) = K Mod 10000
 
         ' -----Delta_H 3th Calibration Point---------------------------------
-        Gi_Calibration_Val_(134) = Val(Val(TextBox_Del_H_3.Text) * 10)
-        Gi_Calibration_Val_(135) = Int(Val(K_Gamma / 10000))
-        Gi_Calibration_Val_(136) = K_Gamma Mod 10000
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_3) = Val(Val(TextBox_Del_H_3.Text) * 10)
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_GAMMA_H_3) = Int(Val(K_Gamma / 10000))
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_GAMMA_L_3) = K_Gamma Mod 10000
 
         K = CInt(Val(Val(TextBox_Abs_3.Text) * 100000))
-        Gi_Calibration_Val_(137) = Int(Val(K / 10000))
-        Gi_Calibration_Val_(138) = K Mod 10000
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_3) = Int(Val(K / 10000))
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_3) = K Mod 10000
         ' -----Delta_H 4th Calibration Point-----------------------------------------
-        Gi_Calibration_Val_(139) = Val(Val(TextBox_Del_H_4.Text) * 10)
-        Gi_Calibration_Val_(140) = Int(Val(K_Gamma / 10000))
-        Gi_Calibration_Val_(141) = K_Gamma Mod 10000
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_4) = Val(Val(TextBox_Del_H_4.Text) * 10)
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_GAMMA_H_4) = Int(Val(K_Gamma / 10000))
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_GAMMA_L_4) = K_Gamma Mod 10000
 
         K = CInt(Val(Val(TextBox_Abs_4.Text) * 100000))
-        Gi_Calibration_Val_(142) = Int(Val(K / 10000))
-        Gi_Calibration_Val_(143) = K Mod 10000
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_4) = Int(Val(K / 10000))
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_4) = K Mod 10000
 
         ' -----Delta_H 5th Calibration Point-------------------------------------
-        Gi_Calibration_Val_(144) = Val(Val(TextBox_Del_H_5.Text) * 10)
-        Gi_Calibration_Val_(145) = Int(Val(K_Gamma / 10000))
-        Gi_Calibration_Val_(146) = K_Gamma Mod 10000
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_5) = Val(Val(TextBox_Del_H_5.Text) * 10)
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_GAMMA_H_5) = Int(Val(K_Gamma / 10000))
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_GAMMA_L_5) = K_Gamma Mod 10000
 
         K = CInt(Val(Val(TextBox_Abs_5.Text) * 100000))
-        Gi_Calibration_Val_(147) = Int(Val(K / 10000))
-        Gi_Calibration_Val_(148) = K Mod 10000
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_5) = Int(Val(K / 10000))
+        Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_5) = K Mod 10000
 
         TextBox_DGM_Gamma.Text = Trim(TextBox_DGM_Gamma.Text)
 
@@ -133,16 +133,16 @@ Public Class Gammas_Del_H_abs
         Try
             ' Gamma uses the same split. For example, 1.00234 becomes 100234, stored as 10 and
             ' 234.
-            Gi_Calibration_Val_(118) = Val(Int(Val(TextBox_DGM_Gamma.Text) * 100000 / 10000))
-            Gi_Calibration_Val_(119) = Val(CLng(Val(Val(TextBox_DGM_Gamma.Text) * 100000)) Mod 10000)
+            Gi_Calibration_Val_(Gi_CAL_DGM_GAMMA_H) = Val(Int(Val(TextBox_DGM_Gamma.Text) * 100000 / 10000))
+            Gi_Calibration_Val_(Gi_CAL_DGM_GAMMA_L) = Val(CLng(Val(Val(TextBox_DGM_Gamma.Text) * 100000)) Mod 10000)
         Catch ex As Exception
-            Gi_Calibration_Val_(118) = 0
-            Gi_Calibration_Val_(119) = 0
+            Gi_Calibration_Val_(Gi_CAL_DGM_GAMMA_H) = 0
+            Gi_Calibration_Val_(Gi_CAL_DGM_GAMMA_L) = 0
         End Try
 
 
         ' Val stores 0 for non-numeric text, and the next Load shows 0 as 720.
-        Gi_Calibration_Val_(149) = Val(TextBox_Enc_Counts_Per_Rev.Text)
+        Gi_Calibration_Val_(Gi_CAL_ENCODER_COUNTS_PER_REVOLUTION) = Val(TextBox_Enc_Counts_Per_Rev.Text)
     End Sub
 
     Public Sub Clear_Values()

@@ -5,11 +5,11 @@ Public Class Nozzle_Size_Pm
         Call Load_All_Cal_Values_From_String(Gs_Cal_String)
         ' Each pair builds one reading: first value times 10000 plus second, over 100000. Example:
         ' 1 and 2345 give 0.12345. Five pairs are summed, then divided by 5 below.
-        dr = dr + ((Val(Gi_Calibration_Val_(127) * 10000) + Val(Gi_Calibration_Val_(128))) / 100000)
-        dr = dr + ((Val(Gi_Calibration_Val_(132) * 10000) + Val(Gi_Calibration_Val_(133))) / 100000)
-        dr = dr + ((Val(Gi_Calibration_Val_(137) * 10000) + Val(Gi_Calibration_Val_(138))) / 100000)
-        dr = dr + ((Val(Gi_Calibration_Val_(142) * 10000) + Val(Gi_Calibration_Val_(143))) / 100000)
-        dr = dr + ((Val(Gi_Calibration_Val_(147) * 10000) + Val(Gi_Calibration_Val_(148))) / 100000)
+        dr = dr + ((Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_1) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_1))) / 100000)
+        dr = dr + ((Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_2) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_2))) / 100000)
+        dr = dr + ((Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_3) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_3))) / 100000)
+        dr = dr + ((Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_4) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_4))) / 100000)
+        dr = dr + ((Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_5) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_5))) / 100000)
         If Gb_English_Unit = True Then
             Label_Pb_Units.Text = "inHg"
             Label_Del_H_abs_Units.Text = "inH2O"

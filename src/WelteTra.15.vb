@@ -39,11 +39,11 @@ Partial Public Class WelteTra
         ' Each gamma is stored as a whole part and a fractional part in two calibration slots, and
         ' the sum is scaled by 100000. For example, slots 1 and 234 give (10000 + 234) / 100000 =
         ' 0.10234.
-        dGamma_AVG += (Val(Gi_Calibration_Val_(127) * 10000) + Val(Gi_Calibration_Val_(128))) / 100000     'Gamma 1
-        dGamma_AVG += (Val(Gi_Calibration_Val_(132) * 10000) + Val(Gi_Calibration_Val_(133))) / 100000     'Gamma 2
-        dGamma_AVG += (Val(Gi_Calibration_Val_(137) * 10000) + Val(Gi_Calibration_Val_(138))) / 100000     'Gamma 3
-        dGamma_AVG += (Val(Gi_Calibration_Val_(142) * 10000) + Val(Gi_Calibration_Val_(143))) / 100000     'Gamma 4
-        dGamma_AVG += (Val(Gi_Calibration_Val_(147) * 10000) + Val(Gi_Calibration_Val_(148))) / 100000     'Gamma 5
+        dGamma_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_1) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_1))) / 100000     'Gamma 1
+        dGamma_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_2) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_2))) / 100000     'Gamma 2
+        dGamma_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_3) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_3))) / 100000     'Gamma 3
+        dGamma_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_4) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_4))) / 100000     'Gamma 4
+        dGamma_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_5) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_5))) / 100000     'Gamma 5
         ' All five pairs always enter the average. An empty pair counts as zero and pulls the
         ' average down.
         dGamma_AVG = dGamma_AVG / 5

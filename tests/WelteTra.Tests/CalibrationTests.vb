@@ -106,11 +106,11 @@ Public Class CalibrationTests
                        Dim f As New Calibrations
                        f.Show()
                        Set_Valid_Table()
-                       Gi_Calibration_Val_(101) = 7613
+                       Gi_Calibration_Val_(Gi_CAL_BARO_mmHG) = 7613
                        Boxes_Closed(Sub() Save_Calibrations(sFile, "SN-9", "DGM-8", "Name 7"))
                        Array.Clear(Gi_Calibration_Val_, 0, Gi_Calibration_Val_.Length)
                        f.Restore_From_File(sFile)
-                       Assert.Equal(7613, Gi_Calibration_Val_(101))
+                       Assert.Equal(7613, Gi_Calibration_Val_(Gi_CAL_BARO_mmHG))
                        Assert.Equal(1088, Gi_Calibration_Val_(88))
                        Assert.Equal("761.3", f.TextBox_Baro_mmHg.Text)
                        Assert.Equal("-40", f.TextBox_Calib_pt_1.Text)
@@ -118,9 +118,9 @@ Public Class CalibrationTests
                        Assert.Equal("not saved", f.Label_Msg.Text)
 
                        File.WriteAllText(sFile, File.ReadAllText(sFile).Replace("7613", "7614"))
-                       Gi_Calibration_Val_(101) = 0
+                       Gi_Calibration_Val_(Gi_CAL_BARO_mmHG) = 0
                        Assert.Equal(1, Boxes_Closed(Sub() f.Restore_From_File(sFile)))
-                       Assert.Equal(0, Gi_Calibration_Val_(101))
+                       Assert.Equal(0, Gi_Calibration_Val_(Gi_CAL_BARO_mmHG))
                        f.Dispose()
                    Finally
                        File.Delete(sFile)
