@@ -11,7 +11,7 @@ Partial Public Class WelteTra
     ''' plus comma, or by SEP in the per-point rows.
     ''' </summary>
     Function Get_201a_Values(ByVal sRun_Profile As Object) As String
-        Dim dGamma_AVG As Double = 0
+        Dim dDel_H_Abs_AVG As Double = 0
         Dim sTempString As String
         Dim del_H_absl As Double
 
@@ -39,14 +39,14 @@ Partial Public Class WelteTra
         ' Each gamma is stored as a whole part and a fractional part in two calibration slots, and
         ' the sum is scaled by 100000. For example, slots 1 and 234 give (10000 + 234) / 100000 =
         ' 0.10234.
-        dGamma_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_1) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_1))) / 100000     'Gamma 1
-        dGamma_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_2) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_2))) / 100000     'Gamma 2
-        dGamma_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_3) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_3))) / 100000     'Gamma 3
-        dGamma_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_4) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_4))) / 100000     'Gamma 4
-        dGamma_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_5) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_5))) / 100000     'Gamma 5
+        dDel_H_Abs_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_1) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_1))) / 100000     'Delta H@ 1
+        dDel_H_Abs_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_2) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_2))) / 100000     'Delta H@ 2
+        dDel_H_Abs_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_3) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_3))) / 100000     'Delta H@ 3
+        dDel_H_Abs_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_4) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_4))) / 100000     'Delta H@ 4
+        dDel_H_Abs_AVG += (Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_H_5) * 10000) + Val(Gi_Calibration_Val_(Gi_CAL_TABLE_DEL_H_ABS_L_5))) / 100000     'Delta H@ 5
         ' All five pairs always enter the average. An empty pair counts as zero and pulls the
         ' average down.
-        dGamma_AVG = dGamma_AVG / 5
+        dDel_H_Abs_AVG = dDel_H_Abs_AVG / 5
 
         ' Marker row for sheet 1. Each "Import Color" row carries the same colours as the data
         ' rows.
@@ -81,7 +81,7 @@ Partial Public Class WelteTra
 
         ' The gamma average is written here as Meter dH@ and again on the second sheet as
         ' Del_H_abs.
-        sTempString = sTempString & "->Meter dH@:" & vbTab & "," & "I" & vbTab & "," & "27" & vbTab & "," & Format4Four(dGamma_AVG) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+        sTempString = sTempString & "->Meter dH@:" & vbTab & "," & "I" & vbTab & "," & "27" & vbTab & "," & Format4Four(dDel_H_Abs_AVG) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
         sTempString = sTempString & "->Meter Temp.:" & vbTab & "," & "I" & vbTab & "," & "28" & vbTab & "," & Get_Content_In_Profile(148, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
         sTempString = sTempString & "->Number of Points:" & vbTab & "," & "I" & vbTab & "," & "29" & vbTab & "," & iNum_of_Pts & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
         sTempString = sTempString & "->Desired Run Time:" & vbTab & "," & "I" & vbTab & "," & "30" & vbTab & "," & Get_Content_In_Profile(150, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
@@ -222,7 +222,7 @@ Partial Public Class WelteTra
         sTempString = sTempString & "->Pstatic:" & vbTab & "," & "I" & vbTab & "," & "11" & vbTab & "," & Gs_Run_Profile(PRO_PG_STATIC) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
         sTempString = sTempString & "->Standard_Temperature:" & vbTab & "," & "I" & vbTab & "," & "12" & vbTab & "," & Gs_Run_Profile(PRO_STANDARD_TEMPERATURE) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
         sTempString = sTempString & "->Standard_Pressure:" & vbTab & "," & "I" & vbTab & "," & "13" & vbTab & "," & Gs_Run_Profile(PRO_STANDARD_PRESSURE) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
-        sTempString = sTempString & "->Del_H_abs:" & vbTab & "," & "G" & vbTab & "," & "10" & vbTab & "," & Format4Four(dGamma_AVG) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Del_H_abs:" & vbTab & "," & "G" & vbTab & "," & "10" & vbTab & "," & Format4Four(dDel_H_Abs_AVG) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
 
         ' Gamma is always exported as 1.0000 and does not depend on the calibration values.
         sTempString = sTempString & "->Gamma:" & vbTab & "," & "G" & vbTab & "," & "11" & vbTab & "," & Format4Four(1) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
