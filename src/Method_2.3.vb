@@ -129,16 +129,16 @@ Partial Public Class Method_2
         ' 1 is 26 and point 49 is 74. A blank entry hides that whole row. Otherwise the entry is
         ' split into the point value and the temperature.
         For i = 1 To 49
-            sDebug = Gs_Run_Profile(26 + i - 1)
-            iDebug = Len(Gs_Run_Profile(26 + i - 1))
-            If Trim(Gs_Run_Profile(26 + i - 1)) = "" Then
+            sDebug = Gs_Run_Profile(PRO_DEL_P_TP1 + i - 1)
+            iDebug = Len(Gs_Run_Profile(PRO_DEL_P_TP1 + i - 1))
+            If Trim(Gs_Run_Profile(PRO_DEL_P_TP1 + i - 1)) = "" Then
                 TextBox_TEMP(i).Visible = False
                 TextBox_POINT(i).Visible = False
                 T_Label_TP(i).Visible = False
                 T_Button(i).Visible = False
             Else
-                TextBox_POINT(i).Text = Extract_Dp_n_Temperature_Val_(Gs_Run_Profile(26 + i - 1), 1)
-                TextBox_TEMP(i).Text = Extract_Dp_n_Temperature_Val_(Gs_Run_Profile(26 + i - 1), 2)
+                TextBox_POINT(i).Text = Extract_Dp_n_Temperature_Val_(Gs_Run_Profile(PRO_DEL_P_TP1 + i - 1), 1)
+                TextBox_TEMP(i).Text = Extract_Dp_n_Temperature_Val_(Gs_Run_Profile(PRO_DEL_P_TP1 + i - 1), 2)
             End If
         Next
 
@@ -167,11 +167,11 @@ Partial Public Class Method_2
         ' A table holding "0" at all 49 entries counts as empty. The entries are reset to "" and
         ' their rows hidden, so the table starts blank instead of showing zeros.
         For i = 1 To 49
-            If Trim(Gs_Run_Profile(26 + i - 1)) = "0" Then j += 1
+            If Trim(Gs_Run_Profile(PRO_DEL_P_TP1 + i - 1)) = "0" Then j += 1
         Next
         If j = 49 Then
             For i = 1 To 49
-                Gs_Run_Profile(26 + i - 1) = ""
+                Gs_Run_Profile(PRO_DEL_P_TP1 + i - 1) = ""
                 T_Label_TP(i).Visible = False
                 T_Button(i).Visible = False
                 TextBox_POINT(i).Visible = False

@@ -31,7 +31,7 @@ Partial Public Class WelteTra
         ' Points = profile field 18 times field 19, the port and point counts used by the
         ' numbering loop below. A non-numeric field gives 0, and then every per-point loop is
         ' skipped.
-        iNum_of_Pts = CInt(Val(Get_Content_In_Profile(18, sRun_Profile))) * CInt(Val(Get_Content_In_Profile(19, sRun_Profile)))
+        iNum_of_Pts = CInt(Val(Get_Content_In_Profile(PRO_PORTS_USE, sRun_Profile))) * CInt(Val(Get_Content_In_Profile(PRO_POINTS_USE, sRun_Profile)))
 
         ' The calibration string must be loaded before Gi_Calibration_Val_ is read below.
         Call Load_All_Cal_Values_From_String(Gs_Cal_String)
@@ -61,40 +61,40 @@ Partial Public Class WelteTra
 
         ' "C" in field 12 means a round stack. Its diameter is field 13 minus field 14, so 48.5
         ' and 0.5 give 48.000. Otherwise width and depth are exported as stored.
-        If Get_Content_In_Profile(12, sRun_Profile) = "C" Then
-            o = Val(Get_Content_In_Profile(13, sRun_Profile)) - Val(Get_Content_In_Profile(14, sRun_Profile))
+        If Get_Content_In_Profile(PRO_STACK_GEOMETRY, sRun_Profile) = "C" Then
+            o = Val(Get_Content_In_Profile(PRO_DIST_LFW, sRun_Profile)) - Val(Get_Content_In_Profile(PRO_DIST_LNW, sRun_Profile))
             sTempString = sTempString & "->Diameter of Stack:" & vbTab & "," & "E" & vbTab & "," & "8" & vbTab & "," & Format4Three(o) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
         Else
-            sTempString = sTempString & "->Width:" & vbTab & "," & "H" & vbTab & "," & "8" & vbTab & "," & Get_Content_In_Profile(15, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
-            sTempString = sTempString & "->Depth:" & vbTab & "," & "H" & vbTab & "," & "9" & vbTab & "," & Get_Content_In_Profile(13, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+            sTempString = sTempString & "->Width:" & vbTab & "," & "H" & vbTab & "," & "8" & vbTab & "," & Get_Content_In_Profile(PRO_DIST_LW, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+            sTempString = sTempString & "->Depth:" & vbTab & "," & "H" & vbTab & "," & "9" & vbTab & "," & Get_Content_In_Profile(PRO_DIST_LFW, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
 
         End If
 
-        sTempString = sTempString & "->CO2:" & vbTab & "," & "I" & vbTab & "," & "21" & vbTab & "," & Get_Content_In_Profile(6, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
-        sTempString = sTempString & "->O2:" & vbTab & "," & "I" & vbTab & "," & "22" & vbTab & "," & Get_Content_In_Profile(7, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+        sTempString = sTempString & "->CO2:" & vbTab & "," & "I" & vbTab & "," & "21" & vbTab & "," & Get_Content_In_Profile(PRO_CO2, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+        sTempString = sTempString & "->O2:" & vbTab & "," & "I" & vbTab & "," & "22" & vbTab & "," & Get_Content_In_Profile(PRO_O2, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
         ' Bws is stored as a fraction and exported as a percentage, so 0.035 becomes 3.5.
-        sTempString = sTempString & "->Bws:" & vbTab & "," & "I" & vbTab & "," & "23" & vbTab & "," & (Val(Get_Content_In_Profile(86, sRun_Profile)) * 100) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+        sTempString = sTempString & "->Bws:" & vbTab & "," & "I" & vbTab & "," & "23" & vbTab & "," & (Val(Get_Content_In_Profile(PRO_NOZZLE_BWS, sRun_Profile)) * 100) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
 
-        sTempString = sTempString & "->Pbar:" & vbTab & "," & "I" & vbTab & "," & "24" & vbTab & "," & Get_Content_In_Profile(141, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
-        sTempString = sTempString & "->Pg Static:" & vbTab & "," & "I" & vbTab & "," & "25" & vbTab & "," & Get_Content_In_Profile(142, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
-        sTempString = sTempString & "->Pitot Coeff.:" & vbTab & "," & "I" & vbTab & "," & "26" & vbTab & "," & Get_Content_In_Profile(76, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+        sTempString = sTempString & "->Pbar:" & vbTab & "," & "I" & vbTab & "," & "24" & vbTab & "," & Get_Content_In_Profile(PRO_P_BAR, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+        sTempString = sTempString & "->Pg Static:" & vbTab & "," & "I" & vbTab & "," & "25" & vbTab & "," & Get_Content_In_Profile(PRO_PG_STATIC, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+        sTempString = sTempString & "->Pitot Coeff.:" & vbTab & "," & "I" & vbTab & "," & "26" & vbTab & "," & Get_Content_In_Profile(PRO_CP, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
 
         ' The gamma average is written here as Meter dH@ and again on the second sheet as
         ' Del_H_abs.
         sTempString = sTempString & "->Meter dH@:" & vbTab & "," & "I" & vbTab & "," & "27" & vbTab & "," & Format4Four(dDel_H_Abs_AVG) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
-        sTempString = sTempString & "->Meter Temp.:" & vbTab & "," & "I" & vbTab & "," & "28" & vbTab & "," & Get_Content_In_Profile(148, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+        sTempString = sTempString & "->Meter Temp.:" & vbTab & "," & "I" & vbTab & "," & "28" & vbTab & "," & Get_Content_In_Profile(PRO_NATIVE_201A_METER_TEMP_USED, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
         sTempString = sTempString & "->Number of Points:" & vbTab & "," & "I" & vbTab & "," & "29" & vbTab & "," & iNum_of_Pts & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
-        sTempString = sTempString & "->Desired Run Time:" & vbTab & "," & "I" & vbTab & "," & "30" & vbTab & "," & Get_Content_In_Profile(150, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+        sTempString = sTempString & "->Desired Run Time:" & vbTab & "," & "I" & vbTab & "," & "30" & vbTab & "," & Get_Content_In_Profile(PRO_201A_ESTIMATE_RUN_TIME, sRun_Profile) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
 
         For i = 1 To iNum_of_Pts
             ' Field 26 + (i - 1) holds the combined pre-test reading for point i. Part 1 is Dp and
             ' part 2 is temperature. Point i goes to row i + 23.
-            sTempString = sTempString & ("->Pre-Test Dp:" & vbTab & "," & "D" & vbTab & ",").Replace(":", i & ":") & i + 23 & SEP & Extract_Dp_n_Temperature_Val_(Get_Content_In_Profile(26 + (i - 1), sRun_Profile), 1) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+            sTempString = sTempString & ("->Pre-Test Dp:" & vbTab & "," & "D" & vbTab & ",").Replace(":", i & ":") & i + 23 & SEP & Extract_Dp_n_Temperature_Val_(Get_Content_In_Profile(PRO_DEL_P_TP1 + (i - 1), sRun_Profile), 1) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
 
         Next
 
         For i = 1 To iNum_of_Pts
-            sTempString = sTempString & ("->Pre-Test Temperature:" & vbTab & "," & "E" & vbTab & ",").Replace(":", i & ":") & i + 23 & SEP & Extract_Dp_n_Temperature_Val_(Get_Content_In_Profile(26 + (i - 1), sRun_Profile), 2) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
+            sTempString = sTempString & ("->Pre-Test Temperature:" & vbTab & "," & "E" & vbTab & ",").Replace(":", i & ":") & i + 23 & SEP & Extract_Dp_n_Temperature_Val_(Get_Content_In_Profile(PRO_DEL_P_TP1 + (i - 1), sRun_Profile), 2) & sCFF & sCBF & vbTab & "," & "1" & vbCrLf
 
         Next
 
@@ -174,16 +174,16 @@ Partial Public Class WelteTra
 
         ' Text fields are wrapped in double quotes so that commas inside them do not split the
         ' field.
-        sTempString = sTempString & "->Clinet Name:" & vbTab & "," & "E" & vbTab & "," & "3" & vbTab & "," & Chr(34) & Get_Content_In_Profile(0, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
-        sTempString = sTempString & "->Plant Name:" & vbTab & "," & "E" & vbTab & "," & "4" & vbTab & "," & Chr(34) & Get_Content_In_Profile(1, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
-        sTempString = sTempString & "->Plant Address:" & vbTab & "," & "E" & vbTab & "," & "5" & vbTab & "," & Chr(34) & Get_Content_In_Profile(2, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
-        sTempString = sTempString & "->Test Location:" & vbTab & "," & "E" & vbTab & "," & "6" & vbTab & "," & Chr(34) & Get_Content_In_Profile(151, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Clinet Name:" & vbTab & "," & "E" & vbTab & "," & "3" & vbTab & "," & Chr(34) & Get_Content_In_Profile(PRO_CLIENT_NAME, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Plant Name:" & vbTab & "," & "E" & vbTab & "," & "4" & vbTab & "," & Chr(34) & Get_Content_In_Profile(PRO_PLANT_NAME, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Plant Address:" & vbTab & "," & "E" & vbTab & "," & "5" & vbTab & "," & Chr(34) & Get_Content_In_Profile(PRO_PROJECT_ADDRESS, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Test Location:" & vbTab & "," & "E" & vbTab & "," & "6" & vbTab & "," & Chr(34) & Get_Content_In_Profile(PRO_JOB_INFO_LOCATION, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
 
-        sTempString = sTempString & "->Date of Test:" & vbTab & "," & "E" & vbTab & "," & "7" & vbTab & "," & Chr(34) & Get_Content_In_Profile(152, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
-        sTempString = sTempString & "->Run Number:" & vbTab & "," & "L" & vbTab & "," & "3" & vbTab & "," & Chr(34) & Get_Content_In_Profile(153, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Date of Test:" & vbTab & "," & "E" & vbTab & "," & "7" & vbTab & "," & Chr(34) & Get_Content_In_Profile(PRO_JOB_INFO_DATE, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Run Number:" & vbTab & "," & "L" & vbTab & "," & "3" & vbTab & "," & Chr(34) & Get_Content_In_Profile(PRO_JOB_INFO_RUN_NUMBER, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
 
-        sTempString = sTempString & "->Project Number:" & vbTab & "," & "L" & vbTab & "," & "4" & vbTab & "," & Chr(34) & Get_Content_In_Profile(155, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
-        sTempString = sTempString & "->Personnel:" & vbTab & "," & "L" & vbTab & "," & "5" & vbTab & "," & Chr(34) & Get_Content_In_Profile(154, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Project Number:" & vbTab & "," & "L" & vbTab & "," & "4" & vbTab & "," & Chr(34) & Get_Content_In_Profile(PRO_JOB_INFO_PROJECT_NUMBER, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Personnel:" & vbTab & "," & "L" & vbTab & "," & "5" & vbTab & "," & Chr(34) & Get_Content_In_Profile(PRO_JOB_INFO_PERSONNEL, sRun_Profile) & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
 
         sTempString = sTempString & "->Test Start:" & vbTab & "," & "P" & vbTab & "," & "4" & vbTab & "," & Chr(34) & Gs_201a_Test_Start & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
         sTempString = sTempString & "->Test END:" & vbTab & "," & "P" & vbTab & "," & "5" & vbTab & "," & Chr(34) & Gs_201a_Test_End & Chr(34) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
@@ -229,7 +229,7 @@ Partial Public Class WelteTra
 
         sTempString = sTempString & "->Pitot_Coef:" & vbTab & "," & "G" & vbTab & "," & "12" & vbTab & "," & Gs_Run_Profile(PRO_CP) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
 
-        sTempString = sTempString & "->Bws:" & vbTab & "," & "G" & vbTab & "," & "16" & vbTab & "," & (Val(Get_Content_In_Profile(86, sRun_Profile)) * 100) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
+        sTempString = sTempString & "->Bws:" & vbTab & "," & "G" & vbTab & "," & "16" & vbTab & "," & (Val(Get_Content_In_Profile(PRO_NOZZLE_BWS, sRun_Profile)) * 100) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
 
         sTempString = sTempString & "->CO2:" & vbTab & "," & "P" & vbTab & "," & "11" & vbTab & "," & Gs_Run_Profile(PRO_CO2) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf
         sTempString = sTempString & "->O2:" & vbTab & "," & "P" & vbTab & "," & "13" & vbTab & "," & Gs_Run_Profile(PRO_O2) & sCFF & sCBF & vbTab & "," & "2" & vbCrLf

@@ -694,7 +694,7 @@ Partial Module _Public
 
         ' Clears indices 26 to 74: i = 1 gives 26, i = 49 gives 74.
         For i = 1 To 49
-            Gs_Run_Profile(26 + i - 1) = ""
+            Gs_Run_Profile(PRO_DEL_P_TP1 + i - 1) = ""
         Next
         Gs_Run_Profile(PRO_K_K) = ""
         Gs_Run_Profile(PRO_MANUAL_K_VAL) = "1.0"
