@@ -124,10 +124,7 @@ Partial Public Class WelteTra
     ''' command uses slot 11, and assigning replaces whatever the slot held.
     ''' </summary>
     Public Sub Request_Calibration_String()
-        Dim sTemp As String = ""
-
-        sTemp = "G"
-        Gs_TX_Queue(Gi_Q_GET_CAL_STRING) = sTemp
+        Gs_TX_Queue(Gi_Q_GET_CAL_STRING) = "G"
     End Sub
 
     Public Sub Update_Port_Point_Display()

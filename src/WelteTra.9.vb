@@ -523,7 +523,6 @@ Partial Public Class WelteTra
         Dim lo_Del_H_WA As Double '11Jan2013 was single, then uint32
         Dim lo_Del_H_As_Trans As Double
         Dim lo_tempstr As String
-        Dim s_Valves As String = ""
 
         Try
             Lo_K_Factor = Val(d_K_Factor)
@@ -548,9 +547,7 @@ Partial Public Class WelteTra
                 lo_tempstr = "0" & lo_tempstr
             End While
 
-            s_Valves = "V"
-
-            Return s_Valves & lo_tempstr & " " & CStr(lo_Del_H_As_Trans)
+            Return "V" & lo_tempstr & " " & CStr(lo_Del_H_As_Trans)
 
         Catch
             ' Any conversion failure returns an empty string instead of a partial command.
