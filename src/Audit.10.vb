@@ -160,7 +160,7 @@ Partial Public Class Audit
         sTitle = Label_Title.Text
 
         ' As on the Calibrations screen, the console runs the audit only in mode 1.
-        If Gi_Console_Mode <> 1 Then
+        If Gi_Console_Mode <> Gi_MODE_SETUP Then
             b_Read_Only = True
             Panel_Audit_Flow_Control.Enabled = False
         End If

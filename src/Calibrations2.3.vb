@@ -20,7 +20,7 @@ Partial Public Class Calibrations2
         ' Only console mode 1 leaves the page editable. Any other mode falls through and shows the
         ' read-only banner. The text boxes are filled before this check, so the values appear in
         ' both cases.
-        If Gi_Console_Mode = 1 Then Exit Sub
+        If Gi_Console_Mode = Gi_MODE_SETUP Then Exit Sub
 
         Label_Read_ONLY.BackColor = Go_Read_ONLY_Back_Color
         Label_Read_ONLY.Visible = True

@@ -19,12 +19,12 @@ Public Class Job_Info
     '************************************************************************************************************************************************
 
     Private Sub Job_Info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If Gi_Console_Mode = 1 Then
+        If Gi_Console_Mode = Gi_MODE_SETUP Then
             If (Gi_Current_Point > 1 Or Gi_Current_Port > 1) Then Job_TX_Job_Init_2_Console()
         End If
         ' The Zero panel appears only in console mode 1 while connected. The notes box is narrowed
         ' to 512 so it ends before the panel at x=543, and otherwise widened to span that space.
-        If Gi_Console_Mode = 1 And Not Gb_Not_Connected Then
+        If Gi_Console_Mode = Gi_MODE_SETUP And Not Gb_Not_Connected Then
             Panel_Zero.Visible = True
             TextBox_Notes.Size = New System.Drawing.Size(512, 64)
         Else
@@ -33,7 +33,7 @@ Public Class Job_Info
         End If
         ' Modes other than 0 and 1 open read-only unless Gb_OK_While_Updating is set. That flag
         ' lasts one opening only, because it is cleared here.
-        If Gi_Console_Mode = 1 Or Gi_Console_Mode = 0 Or Gb_OK_While_Updating Then
+        If Gi_Console_Mode = Gi_MODE_SETUP Or Gi_Console_Mode = Gi_MODE_DONT_KNOW Or Gb_OK_While_Updating Then
             Gb_OK_While_Updating = False
             Panel_Job_Info_Main.Enabled = True
         Else
@@ -366,7 +366,7 @@ Public Class Job_Info
         ' Accept is enabled for a new project, or for edits once the start-up delay has run out in
         ' console mode 0 or 1. Otherwise b_Changed_Flag is cleared on every tick, so the change
         ' events raised while Load fills the controls are dropped during the first ticks.
-        If Gb_Job_Info_New_Project_Flag Or (b_Changed_Flag And iAccept_Button_Delay = 0 And (Gi_Console_Mode = 1 Or Gi_Console_Mode = 0)) Then
+        If Gb_Job_Info_New_Project_Flag Or (b_Changed_Flag And iAccept_Button_Delay = 0 And (Gi_Console_Mode = Gi_MODE_SETUP Or Gi_Console_Mode = Gi_MODE_DONT_KNOW)) Then
             Button_Accept.Enabled = True
         Else
             Button_Accept.Enabled = False : b_Changed_Flag = False

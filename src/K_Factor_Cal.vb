@@ -8,7 +8,7 @@ Public Class K_Factor_Cal
         b_Changed_Flag = True
         iAccept_Button_Delay = 0
         Load_All_Cal_Values_From_String(Gs_Cal_String) 'Reload the original calibration data so we don't backup locations into the 'Ps' field.
-        If (Gi_Console_Mode = 1 Or Gi_Console_Mode = 0 Or Gb_OK_While_Updating = True) Then
+        If (Gi_Console_Mode = Gi_MODE_SETUP Or Gi_Console_Mode = Gi_MODE_DONT_KNOW Or Gb_OK_While_Updating = True) Then
             Gb_OK_While_Updating = False
             If (Gb_Not_Connected) Then
                 TextBox_Orifice_Coeff.Enabled = True
@@ -345,7 +345,7 @@ Public Class K_Factor_Cal
 
         ' Accept is enabled only in console modes 0 and 1. It stays enabled while the flag stays
         ' set, and any tick that fails this test clears the flag.
-        If (b_Changed_Flag = True And iAccept_Button_Delay = 0 And (Gi_Console_Mode = 1 Or Gi_Console_Mode = 0)) Then
+        If (b_Changed_Flag = True And iAccept_Button_Delay = 0 And (Gi_Console_Mode = Gi_MODE_SETUP Or Gi_Console_Mode = Gi_MODE_DONT_KNOW)) Then
             Button_Accept.Enabled = True
         Else
             Button_Accept.Enabled = False

@@ -134,7 +134,7 @@ Partial Public Class Method_1
 
     Private Sub Method_1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        If Gi_Console_Mode = 1 Then
+        If Gi_Console_Mode = Gi_MODE_SETUP Then
             ' This runs only in console mode 1, and only once the run has moved past the first
             ' point or the first port.
             If Gi_Current_Point > 1 Or Gi_Current_Port > 1 Then
@@ -161,7 +161,7 @@ Partial Public Class Method_1
         ' Modes 0 and 1, or a pending updating flag, leave the inputs editable. The flag is
         ' cleared here, so it applies to one load only. Every other mode disables the inputs and
         ' shows the read-only banner.
-        If Gi_Console_Mode = 1 Or Gi_Console_Mode = 0 Or Gb_OK_While_Updating = True Then
+        If Gi_Console_Mode = Gi_MODE_SETUP Or Gi_Console_Mode = Gi_MODE_DONT_KNOW Or Gb_OK_While_Updating = True Then
             Gb_OK_While_Updating = False
         Else
             Panel_TP_Points.Enabled = False

@@ -31,7 +31,7 @@ Partial Public Class Method_1
 
         ' Uses And, not AndAlso, so all three Is_a_Number checks run every call. Any failed test
         ' disables Accept and clears the changed flag.
-        If b_Changed_Flag = True And iAccept_Button_Delay = False And (Gi_Console_Mode = 1 Or Gi_Console_Mode = 0) And _
+        If b_Changed_Flag = True And iAccept_Button_Delay = False And (Gi_Console_Mode = Gi_MODE_SETUP Or Gi_Console_Mode = Gi_MODE_DONT_KNOW) And _
             Is_a_Number(TextBox_Sample_Duration_Min.Text) = True And _
             Is_a_Number(TextBox_Sample_Duration_Sec.Text) = True And _
             Is_a_Number(TextBox_Change_Pt_Notification.Text) = True And b_Traverse_Pts_Error = False Then

@@ -6,7 +6,7 @@ Partial Public Class Method_2
     Private Sub Method_2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Set_Sample_Time_201a.StartPosition = FormStartPosition.CenterScreen
         iAccept_Button_Delay = 0
-        If Gi_Console_Mode = 1 Then
+        If Gi_Console_Mode = Gi_MODE_SETUP Then
             ' The job init is resent only after the first point or port; at point 1, port 1 it is
             ' skipped.
             If (Gi_Current_Point > 1) Or (Gi_Current_Port > 1) Then
@@ -35,7 +35,7 @@ Partial Public Class Method_2
 
         ' Editing is allowed in console modes 0 and 1, or when Gb_OK_While_Updating is set. That
         ' flag is cleared here, so it grants only one load.
-        If (Gi_Console_Mode = 1) Or (Gi_Console_Mode = 0) Or Gb_OK_While_Updating Then
+        If (Gi_Console_Mode = Gi_MODE_SETUP) Or (Gi_Console_Mode = Gi_MODE_DONT_KNOW) Or Gb_OK_While_Updating Then
             Gb_OK_While_Updating = False
             Button_Pitot.Enabled = True
         Else

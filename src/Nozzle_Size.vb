@@ -21,7 +21,7 @@ Public Class Nozzle_Size
         ' Editing is allowed in console mode 0 or 1, or when Gb_OK_While_Updating is set. That
         ' flag is cleared here, so it covers this opening only. Otherwise the inputs are disabled
         ' and marked read only.
-        If Gi_Console_Mode = 1 Or Gi_Console_Mode = 0 Or Gb_OK_While_Updating = True Then
+        If Gi_Console_Mode = Gi_MODE_SETUP Or Gi_Console_Mode = Gi_MODE_DONT_KNOW Or Gb_OK_While_Updating = True Then
             Gb_OK_While_Updating = False
         Else
             TextBox_QM_.Enabled = False
@@ -383,7 +383,7 @@ Public Class Nozzle_Size
         ' change. Otherwise the flag is cleared, so a change made while Accept is disabled does
         ' not enable it later.
         If b_Changed_Flag = True And iAccept_Button_Delay = 0 And _
-            (Gi_Console_Mode = 1 Or Gi_Console_Mode = 0) Then
+            (Gi_Console_Mode = Gi_MODE_SETUP Or Gi_Console_Mode = Gi_MODE_DONT_KNOW) Then
             Button_Accept.Enabled = True
         Else : Button_Accept.Enabled = False : b_Changed_Flag = False
         End If

@@ -21,7 +21,7 @@ Public Class Other_Data
 
         ' This is re-checked on every tick, so Accept follows console mode changes while the form
         ' is open. Only modes 0 and 1 allow editing.
-        If Gi_Console_Mode = 1 Or Gi_Console_Mode = 0 Then
+        If Gi_Console_Mode = Gi_MODE_SETUP Or Gi_Console_Mode = Gi_MODE_DONT_KNOW Then
             Button_Accept.Enabled = True
         Else
             Button_Accept.Enabled = False
@@ -178,7 +178,7 @@ Public Class Other_Data
 
     Private Sub Other_Data_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        If Gi_Console_Mode = 1 Then
+        If Gi_Console_Mode = Gi_MODE_SETUP Then
             If Gi_Current_Point > 1 Or Gi_Current_Port > 1 Then
                 ' send port command again so console will make new screen.
                 Job_TX_Job_Init_2_Console()
@@ -186,7 +186,7 @@ Public Class Other_Data
         End If
 
         'put form is correct state based on current console mode:
-        If Gi_Console_Mode = 1 Or Gi_Console_Mode = 0 Or Gb_OK_While_Updating Then
+        If Gi_Console_Mode = Gi_MODE_SETUP Or Gi_Console_Mode = Gi_MODE_DONT_KNOW Or Gb_OK_While_Updating Then
             ' This is a one-shot override. It is cleared so the next opening follows the console
             ' mode again.
             Gb_OK_While_Updating = False

@@ -84,7 +84,7 @@ Public Class Pre_Console_Audit
   End Sub
 
   Private Sub Pre_Console_Audit_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-    If _Public.Gi_Console_Mode = 1 Then
+    If _Public.Gi_Console_Mode = Gi_MODE_SETUP Then
       If (_Public.Gi_Current_Point > 1) Or (_Public.Gi_Current_Port > 1) Then
         _Public.Job_TX_Job_Init_2_Console()
       End If
@@ -96,7 +96,7 @@ Public Class Pre_Console_Audit
     Button_Accept.Enabled = False
     ' Loading is allowed in modes 0 and 1, or when Gb_OK_While_Updating is set; the flag is
     ' cleared here so it covers only this opening.
-    If (_Public.Gi_Console_Mode = 1) Or (_Public.Gi_Console_Mode = 0) Or (_Public.Gb_OK_While_Updating = True) Then
+    If (_Public.Gi_Console_Mode = Gi_MODE_SETUP) Or (_Public.Gi_Console_Mode = Gi_MODE_DONT_KNOW) Or (_Public.Gb_OK_While_Updating = True) Then
       _Public.Gb_OK_While_Updating = False
     Else
       Button_Load_Pre_Audit_File.Enabled = False

@@ -8,7 +8,7 @@ Partial Public Class Set_Sample_Time_201a
 
         ' In modes above 1, the duration entry is hidden and the button caption becomes "Close",
         ' which is the flag the button handler tests.
-        If Gi_Console_Mode > 1 Then
+        If Gi_Console_Mode > Gi_MODE_SETUP Then
             'for port change
             Panel_Sample_Time.Visible = False
             Panel_Main.Top = 40
@@ -183,7 +183,7 @@ Partial Public Class Set_Sample_Time_201a
                 dAvg_TS_Sum = 0.0
                 iAvg_TS_Count = 0
 
-                If Gi_Console_Mode = 1 Then
+                If Gi_Console_Mode = Gi_MODE_SETUP Then
                     Gi_Total_Sample_Pt = CInt(Val(Gs_Run_Profile(PRO_PORTS_USE))) * CInt(Val(Gs_Run_Profile(PRO_POINTS_USE)))
                 End If
 
@@ -214,7 +214,7 @@ Partial Public Class Set_Sample_Time_201a
 
         Gi_Set_Sample_Time_Active = 5
 
-        If Gi_Console_Mode = 1 Then
+        If Gi_Console_Mode = Gi_MODE_SETUP Then
             Try
                 Gi_Total_Sample_Pt = CInt(Val(Gs_Run_Profile(PRO_PORTS_USE))) * CInt(Val(Gs_Run_Profile(PRO_POINTS_USE)))
             Catch ex As Exception
@@ -252,7 +252,7 @@ Partial Public Class Set_Sample_Time_201a
                     ' because Old_Sample_Pt is updated at the end. The new row is painted first,
                     ' then the previous row gets its stripe colour back.
                     If Old_Sample_Pt <> Gi_Current_Sample_Pt Then
-                        If Gi_Console_Mode <> 4 Then
+                        If Gi_Console_Mode <> Gi_MODE_DONE Then
                             ' A current point of 0 is written back to the shared value as 1, so
                             ' row 1 is highlighted before sampling starts.
                             If Gi_Current_Sample_Pt = 0 Then Gi_Current_Sample_Pt = 1
@@ -324,16 +324,16 @@ Partial Public Class Set_Sample_Time_201a
             ' I start displaying the 'Actual' value when actually sample.
             Dim ii As Integer
             Try
-                If Gi_Console_Mode > 1 Then
+                If Gi_Console_Mode > Gi_MODE_SETUP Then
                     ' In mode 4 the current point counts as finished; in the other modes above 1,
                     ' rows stop one before the current point, which gets its live values below.
-                    If Gi_Console_Mode = 4 Then
+                    If Gi_Console_Mode = Gi_MODE_DONE Then
                         ii = Gi_Current_Sample_Pt
                     Else
                         ii = Gi_Current_Sample_Pt - 1
                     End If
 
-                    If Gi_Console_Mode = 1 Then ii = CInt(Val(Gs_Run_Profile(PRO_PORTS_USE))) * CInt(Val(Gs_Run_Profile(PRO_POINTS_USE)))
+                    If Gi_Console_Mode = Gi_MODE_SETUP Then ii = CInt(Val(Gs_Run_Profile(PRO_PORTS_USE))) * CInt(Val(Gs_Run_Profile(PRO_POINTS_USE)))
 
                     For i = 1 To ii
                         If Gb_English_Unit = True Then

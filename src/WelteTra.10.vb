@@ -25,7 +25,7 @@ Partial Public Class WelteTra
         End If
 
         ' Modes 2 and 3 are paused and sampling, as shown by Display_Stat.
-        If Gi_Console_Mode = 3 Or Gi_Console_Mode = 2 Then
+        If Gi_Console_Mode = Gi_MODE_SAMPLING Or Gi_Console_Mode = Gi_MODE_PAUSED Then
             ProgressBar_Fast_ISO.Visible = True
             If Gi_Inbound(IB_MANUAL_DEL_H_TARGET) = 0 Then      ' manual adj pos DH 
                 Label_Adjust.Visible = True
@@ -172,7 +172,7 @@ Partial Public Class WelteTra
                 End If
             End If
 
-            If Gi_Console_Mode <> 4 Then
+            If Gi_Console_Mode <> Gi_MODE_DONE Then
                 If Gi_Port_Next = 0 Then
                     Label_Next_.Visible = False
                     Label_Next_Port.Visible = False
@@ -285,9 +285,9 @@ Partial Public Class WelteTra
     Public Sub Send_Pause(ByVal iTemp As Integer)
         Gi_Auto_Set_Mode_Delay = 0
         If iTemp = 0 Then
-            Set_Oper_Mode_With_Retries(3)
+            Set_Oper_Mode_With_Retries(Gi_MODE_SAMPLING)
         Else
-            Set_Oper_Mode_With_Retries(2)
+            Set_Oper_Mode_With_Retries(Gi_MODE_PAUSED)
         End If
     End Sub
 
@@ -305,7 +305,7 @@ Partial Public Class WelteTra
 
     Public Sub Do_Button_Pause_Click()
         ' Only mode 2 resumes; every other mode, including init, setup and done, sends a pause.
-        If Gi_Console_Mode = 2 Then
+        If Gi_Console_Mode = Gi_MODE_PAUSED Then
             Do_Run()
         Else
             Do_Pause()
@@ -492,7 +492,7 @@ Partial Public Class WelteTra
     Private Sub Button_Pre_Leak_Tests_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Pre_Leak_Tests.Click
         ' Runs before the busy check, so the job init is resent even while a busy message is up,
         ' once the traverse has moved past port 1 point 1.
-        If Gi_Console_Mode = 1 Then
+        If Gi_Console_Mode = Gi_MODE_SETUP Then
             If Gi_Current_Point > 1 Or Gi_Current_Port > 1 Then Job_TX_Job_Init_2_Console()
         End If
 

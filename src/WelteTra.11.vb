@@ -29,7 +29,7 @@ Partial Public Class WelteTra
             Gb_DGM_English_Unit = False
         End If
 
-        If Gi_Console_Mode = 1 Then
+        If Gi_Console_Mode = Gi_MODE_SETUP Then
             ' This wait and the job re-send are skipped on the first point of the first port. They
             ' happen only when the run moves past point 1 or port 1.
             If Gi_Current_Point > 1 Or Gi_Current_Port > 1 Then  'delay a tick
@@ -135,7 +135,7 @@ Partial Public Class WelteTra
             ' The update delay is reloaded from iUPDATE_DELAY both here and after the profile is
             ' applied.
             i_Update_Delay = iUPDATE_DELAY
-            Set_Oper_Mode_With_Retries(1)
+            Set_Oper_Mode_With_Retries(Gi_MODE_SETUP)
 
             Gs_Busy_Msg = "Please Wait"
             ' This is called again after the checklist flags are set, so clearing happens both

@@ -368,7 +368,7 @@ Partial Public Class WelteTra
     End Sub
 
     Public Sub Task_Group_3()
-        If Gi_Console_Mode > 1 Then
+        If Gi_Console_Mode > Gi_MODE_SETUP Then
             'ISO Parameters     
             If f_Iso_Data_Pt > 0 And f_Iso_Data_Pt < 999 Then Label_Iso_Last.Text = Format4One(f_Iso_Data_Pt) Else Label_Iso_Last.Text = "-?-"
 
@@ -387,7 +387,7 @@ Partial Public Class WelteTra
 
         If Gb_Busy_Msg_Active Then Exit Sub
 
-        If Gi_Console_Mode = 1 Or Gi_Console_Mode = 0 Then '0=MODE_READY, 1=MODE PAUSED
+        If Gi_Console_Mode = Gi_MODE_SETUP Or Gi_Console_Mode = Gi_MODE_DONT_KNOW Then '0=MODE_READY, 1=MODE PAUSED
             Panel_Pump_Cntl.Visible = True
             Panel_Main_buttons.Visible = True
             Panel_bypass_buttons.Visible = True 'forget checking
@@ -430,9 +430,9 @@ Partial Public Class WelteTra
         End If
         ' The leak test is offered in modes 1, 2 and 4 unless the post-leak-test box is checked.
         ' Mode 4 colours the button green.
-        If (Gi_Console_Mode = 1 Or Gi_Console_Mode = 2 Or Gi_Console_Mode = 4) And Gb_CheckBox_Post_Leak_Test = False Then
+        If (Gi_Console_Mode = Gi_MODE_SETUP Or Gi_Console_Mode = Gi_MODE_PAUSED Or Gi_Console_Mode = Gi_MODE_DONE) And Gb_CheckBox_Post_Leak_Test = False Then
             Button_Leak_Test.Visible = True
-            If Gi_Console_Mode = 4 Then Button_Leak_Test.BackColor = Color.PaleGreen Else Button_Leak_Test.BackColor = Color.Silver
+            If Gi_Console_Mode = Gi_MODE_DONE Then Button_Leak_Test.BackColor = Color.PaleGreen Else Button_Leak_Test.BackColor = Color.Silver
         Else
             Button_Leak_Test.Visible = False
         End If
@@ -457,7 +457,7 @@ Partial Public Class WelteTra
                     Label_Main_Valve.BackColor = Color.LightGreen
                 End If
 
-                If Gi_Console_Mode = 1 Or Gi_Console_Mode = 0 Or Gi_Console_Mode = 4 Then '0=waiting 1=Paused, 4=Done 
+                If Gi_Console_Mode = Gi_MODE_SETUP Or Gi_Console_Mode = Gi_MODE_DONT_KNOW Or Gi_Console_Mode = Gi_MODE_DONE Then '0=waiting 1=Paused, 4=Done 
                     Label_Sample_Time.Text = ""
                     Label_Time_Remained.Text = ""
                 Else ' during the RUNNING and ADJUSTING modesof sampling
@@ -562,7 +562,7 @@ Partial Public Class WelteTra
             Label_K_Factor.Text = Format4Two(l_Double_02)
         End If
 
-        If Gi_Console_Mode = 4 Then
+        If Gi_Console_Mode = Gi_MODE_DONE Then
             Button_Same_Test.Font = __fSame_Bold
             Button_Same_Test.ForeColor = Color.SaddleBrown
         Else

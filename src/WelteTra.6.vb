@@ -299,7 +299,7 @@ Partial Public Class WelteTra
                         ' Word 62 packs the current point times 100 plus the total. 1520 reads as
                         ' point 15 of 20.
                         Gi_Total_Sample_Pt = Gi_Inbound(IB_CURRENT_TOTAL_SAMPLE_PTS) Mod 100
-                        If Gi_Console_Mode = 2 Or Gi_Console_Mode = 3 Or Gi_Console_Mode = 4 Then
+                        If Gi_Console_Mode = Gi_MODE_PAUSED Or Gi_Console_Mode = Gi_MODE_SAMPLING Or Gi_Console_Mode = Gi_MODE_DONE Then
                             Gi_Current_Sample_Pt = Int(Val(Gi_Inbound(IB_CURRENT_TOTAL_SAMPLE_PTS) / 100))
                             Label_Current_Pt.Text = CStr(Gi_Current_Sample_Pt)
                             Label_Current_Traverse.Text = "of"
@@ -330,7 +330,7 @@ Partial Public Class WelteTra
                         Gi_Seconds_At_Each_Pt = (Gi_Inbound(IB_RUN_PT_SAMPLE_IN_SEC_H) * 10000) + Gi_Inbound(IB_RUN_PT_SAMPLE_IN_SEC_L)
                         Gi_Seconds_Remained = (Gi_Inbound(IB_RUN_CURR_SAMPLE_IN_SEC_H) * 10000) + Gi_Inbound(IB_RUN_CURR_SAMPLE_IN_SEC_L)
                         If Gb_First_Rcvd_Block Then
-                            If Gi_Console_Mode = 2 Then
+                            If Gi_Console_Mode = Gi_MODE_PAUSED Then
                                 Button_Pause.Text = Gs_Lang(53, Gi_Lang)
                                 If Gb_Still_Saving_2_Console Then
                                     Button_Pause.BackColor = Color.LemonChiffon

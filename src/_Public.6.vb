@@ -31,7 +31,7 @@ Partial Module _Public
         Dim dNow As Date
 
         ' Modes 2 and 3 block the clock change unless console debug mode is on.
-        If (Gi_Console_Mode = 3 Or Gi_Console_Mode = 2) And Not Gb_Console_Debug_Mode Then
+        If (Gi_Console_Mode = Gi_MODE_SAMPLING Or Gi_Console_Mode = Gi_MODE_PAUSED) And Not Gb_Console_Debug_Mode Then
             MsgBox("Clock cannot be set while a Job is active.")
             Exit Sub
         End If
@@ -647,12 +647,12 @@ Partial Module _Public
 
     Public Sub New_Project_x(b_Save) ' Added as the console increases.
         Gs_Run_Profile(PRO_ALARMS_MASTER) = "0,0,0,0,DISABLE"
-        Set_Oper_Mode(1)
+        Set_Oper_Mode(Gi_MODE_SETUP)
         Gb_Do_Postleak = False ' This is needed to separate pre and post leaks.
-        Gi_Console_Mode = 1 ' needed this to avoid race condition
+        Gi_Console_Mode = Gi_MODE_SETUP ' needed this to avoid race condition
         Gb_Profile_Was_Loaded = False
 
-        If Not Gb_Not_Connected Then Set_Oper_Mode(1) ' New added 2016_10_09
+        If Not Gb_Not_Connected Then Set_Oper_Mode(Gi_MODE_SETUP) ' New added 2016_10_09
 
         Gs_Run_Profile(PRO_CLIENT_NAME) = ""
         Gs_Run_Profile(PRO_PLANT_NAME) = ""

@@ -584,11 +584,11 @@ Partial Module _Public
         lTimeOutCounter = Gl_100ms_Counter
 
         ' The start sequence runs only when the console is in mode 1.
-        If Gi_Console_Mode = 1 Then
+        If Gi_Console_Mode = Gi_MODE_SETUP Then
             ' Step 1 : Init(how about just send a "I" once and let the main screen do the re-tries)
             Gs_Busy_Msg = Gc_INITIALIZING
             Gb_Launch_Busy_Msg = True
-            Set_Oper_Mode_With_Retries(2)
+            Set_Oper_Mode_With_Retries(Gi_MODE_PAUSED)
 
             ' Waits 7 ticks after requesting mode 2.
             lTimeOutCounter = lTimeOutCounter + 7
