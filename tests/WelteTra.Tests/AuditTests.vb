@@ -8,7 +8,7 @@ Public Class AuditTests
 
     ''' <summary>A metric (or English) console in mode 1 with a DGM gamma of 1.0000 and Delta H@ of 4.6 mm.</summary>
     Private Shared Function New_Audit(Optional ByVal bEnglish As Boolean = False) As Audit
-        Gi_Console_Mode = 1 : Gb_English_Unit = bEnglish : Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = ""
+        Gi_Console_Mode = Gi_MODE_SETUP : Gb_English_Unit = bEnglish : Gs_Run_Profile(PRO_UNIT_IN_METRIC_P_TYPE) = ""
         Dim aCal(199) As Integer
         aCal(118) = 10
         For i = 127 To 147 Step 5 : aCal(i) = 46 : Next
@@ -21,7 +21,7 @@ Public Class AuditTests
     End Function
 
     Private Shared Sub Reset_Globals()
-        Gi_Console_Mode = 0 : Gb_English_Unit = False : Gs_Cal_String = "" : Array.Clear(Gi_Calibration_Val_, 0, Gi_Calibration_Val_.Length)
+        Gi_Console_Mode = Gi_MODE_DONT_KNOW : Gb_English_Unit = False : Gs_Cal_String = "" : Array.Clear(Gi_Calibration_Val_, 0, Gi_Calibration_Val_.Length)
         Gs_Console_Serial_Number = Nothing : Gs_User_Assigned_Console_Name = Nothing
         Gd_Delta_P = 0 : Gd_Baro = 0 : Gd_TC_Stack = 0 : Gd_TC_AUX = 0 : Gd_TC_DGM = 0 : Gd_DGM_m3 = 0 : Gd_DGM_in_Litre = 0
         Gi_Del_H_To_Get_To = 0 : Gb_Pump_Audit = False : Gi_Alive_TX_Audit = 0 : Gi_Audit_Cal_Manual_Control = 0

@@ -24,7 +24,7 @@ Public Class CalibrationTests
         Array.Clear(Gi_Inbound, 0, Gi_Inbound.Length)
         Gs_Cal_String = "" : Gs_Cal_String_TX = Nothing : Gb_TX_Cal = False
         Gs_Console_Serial_Number = Nothing : Gs_DGM_Serial_Number = Nothing : Gs_User_Assigned_Console_Name = Nothing
-        Gi_Console_Mode = 0 : Gb_Alive_Calibration = False : Gb_Calibaration_Changed = False
+        Gi_Console_Mode = Gi_MODE_DONT_KNOW : Gb_Alive_Calibration = False : Gb_Calibaration_Changed = False
         Gi_Alive_TX_Cal_n_Audit = 0 : Gi_Audit_Cal_Manual_Control = 0 : Gb_Pump_Cal = False
         Gb_TX_Heaters = False : Gs_Heaters_String_TX = Nothing
     End Sub
@@ -52,7 +52,7 @@ Public Class CalibrationTests
                        Set_Valid_Table()
                        Gs_Cal_String = Cal_String_TX() & "000000" & "31333030" & "0123456789ABCDEF"
                        Array.Clear(Gi_Calibration_Val_, 0, Gi_Calibration_Val_.Length)
-                       Gi_Console_Mode = 1
+                       Gi_Console_Mode = Gi_MODE_SETUP
                        Gi_Inbound(IB_TC_AUX) = 555 : Gi_Inbound(IB_ADC_BARO) = 1234
                        Dim f As New Calibrations
                        Assert.Equal(0, Boxes_Closed(Sub()
@@ -291,7 +291,7 @@ Public Class CalibrationTests
                        For i As Integer = 127 To 147 Step 5 : Gi_Calibration_Val_(i) = 400 : Next
                        Gs_Cal_String = Cal_String_TX()
                        Gs_Default_Profile = Path.GetTempFileName()
-                       Gb_English_Unit = False : Gi_Console_Mode = 1 : Gb_Not_Connected = True
+                       Gb_English_Unit = False : Gi_Console_Mode = Gi_MODE_SETUP : Gb_Not_Connected = True
                        For Each p As String() In {({"78", "760"}), ({"83", "750"}), ({"77", "177"}), ({"84", "20"}), ({"88", "6"}), ({"92", "40"}),
                                                   ({"76", "0.84"}), ({"86", "0.1"}), ({"10", "30"}), ({"113", ""}), ({"109", "F"}), ({"110", "F"}), ({"108", "Manual"})}
                            Gs_Run_Profile(CInt(p(0))) = p(1)

@@ -175,7 +175,7 @@ Public Class MainFormTests
                       Gi_Console_Mode = Gi_MODE_SETUP
                       Opened(Of Leak_Test)(Sub() Click(f.Button_Leak_Test))
                       Assert.False(Gb_Do_Postleak)
-                      Gi_Console_Mode = 0
+                      Gi_Console_Mode = Gi_MODE_DONT_KNOW
                   End Sub)
     End Sub
 
@@ -430,7 +430,7 @@ Public Class MainFormTests
                       Assert.Same(f.Alerts, f.TabControl1.SelectedTab)
                       f.RadioButton_AL_Disabled.Checked = True
                       Assert.True(f.Ready_2_Sample())
-                      Gi_Console_Mode = 0
+                      Gi_Console_Mode = Gi_MODE_DONT_KNOW
                       On_Stand_In(Sub(g)
                                       Gb_CheckBox_Pre_Leak_Test = True
                                       f.TabControl1.SelectedIndex = 1

@@ -20,7 +20,7 @@ Public Class SetupScreensTests
                        File.Delete(Gs_Default_Profile)
                        Gs_Default_Profile = sDefault : Gs_Cal_String = sCal : Gb_English_Unit = bEnglish
                        aProfile.CopyTo(Gs_Run_Profile, 0) : aQueue.CopyTo(Gs_TX_Queue, 0) : aCal.CopyTo(Gi_Calibration_Val_, 0)
-                       Gi_Console_Mode = 0 : Gb_Connected = False : Gb_Do_Postleak = False : Gd_Delta_H = 0 : Gd_Delta_P = 0 : Gd_Baro = 0
+                       Gi_Console_Mode = Gi_MODE_DONT_KNOW : Gb_Connected = False : Gb_Do_Postleak = False : Gd_Delta_H = 0 : Gd_Delta_P = 0 : Gd_Baro = 0
                        Gb_CheckBox_Other_Pre_Test_Data = False : Gb_CheckBox_Nozzle_Size_Selection = False
                        Gb_CheckBox_K_Factor_Calculation = False : Gb_CheckBox_Pre_Leak_Test = False : Gb_CheckBox_Post_Leak_Test = False
                        Gb_CheckBox_Method_1 = False : Gb_CheckBox_Method_2 = False
@@ -45,7 +45,7 @@ Public Class SetupScreensTests
     <Fact>
     Public Sub Method5JobThroughOtherDataAndNozzleSize()
         Job(Sub()
-                Gi_Console_Mode = 1 : Gb_English_Unit = True
+                Gi_Console_Mode = Gi_MODE_SETUP : Gb_English_Unit = True
                 For Each p In {({3, "E"}), ({138, "A - Method 5"}), ({82, "0.75"}), ({83, "29.92"}), ({84, "90"}), ({76, "0.84"}),
                                ({85, "0"}), ({77, "250"}), ({78, "29.92"}), ({25, "1.00"}), ({95, "248"}), ({96, "248"})}
                     Gs_Run_Profile(p(0)) = p(1)
@@ -77,7 +77,7 @@ Public Class SetupScreensTests
     <Fact>
     Public Sub Method201aJobThroughDeltaHTargetAndNozzle()
         Job(Sub()
-                Gi_Console_Mode = 1 : Gb_English_Unit = False : Gs_Console_Mode = ""
+                Gi_Console_Mode = Gi_MODE_SETUP : Gb_English_Unit = False : Gs_Console_Mode = ""
                 For Each p In {({3, "M"}), ({138, "B - Method 201a"}), ({156, "PM10"}), ({6, "12"}), ({7, "6"}), ({8, "0"}), ({9, "82"}),
                                ({136, "FALSE"}), ({86, "0.1"}), ({141, "760"}), ({142, "0"}), ({147, "48.26"}), ({148, "32"}), ({77, "121"}),
                                ({76, "0.84"}), ({24, "3.5"}), ({25, "12.25"}), ({26, "12.25|121"})}

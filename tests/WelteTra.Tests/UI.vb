@@ -81,7 +81,7 @@ Public Module UI
             Gs_CFG_Target_Port = CStr(oServer.Port) : Gs_Default_Profile = Path.GetTempFileName()
             i_Inbound_Counter = 0 : Gb_Connected = False
             If connect Is Nothing Then f.Connect_2_Console() Else connect(f)
-            Assert.True(WaitFor(Function() Gb_Connected And Gs_Cal_String <> "" And Not Gb_Busy_Msg_Active And Gi_Console_Mode = 1, 30000))
+            Assert.True(WaitFor(Function() Gb_Connected And Gs_Cal_String <> "" And Not Gb_Busy_Msg_Active And Gi_Console_Mode = Gi_MODE_SETUP, 30000))
             body(f)
         Finally
             f.Close()
@@ -93,7 +93,7 @@ Public Module UI
             Gs_Cal_String = "" : Gi_Main_Version = 0 : Gs_facilitator_What2Do = "INIT"
             Gb_Not_Connected = True : Gb_Connected = False : b_Trying_To_Connect = False
             Gb_Busy_Msg_Active = False : Gs_Busy_Msg = "" : Gi_Mode_To_Get_To_Active = 0
-            Gi_Console_Mode = 0 : Gs_Console_Mode = Nothing : i_Inbound_Counter = 0
+            Gi_Console_Mode = Gi_MODE_DONT_KNOW : Gs_Console_Mode = Nothing : i_Inbound_Counter = 0
         End Try
     End Sub
 End Module
