@@ -128,7 +128,7 @@ Public Class ExportTests
                    Dim f = Global.WelteTra.My.Forms.WelteTra
                    Dim aProfile = CType(Gs_Run_Profile.Clone(), String())
                    Try
-                       Gs_Run_Profile(88) = "0.25" : Gs_Run_Profile(156) = ""
+                       Gs_Run_Profile(PRO_NOZZLE_USED) = "0.25" : Gs_Run_Profile(PRO_201A_PM_TYPE) = ""
                        Dim sOut As String = f.Get_201a_Values("18:  1" & vbLf & "19:  2" & vbLf)
                        Assert.Contains("->Run DGM1:" & vbTab & ",F" & vbTab & ",31" & S, sOut)
                        Assert.Contains("->Run DGM2:" & vbTab & ",F" & vbTab & ",32" & S, sOut)

@@ -482,7 +482,7 @@ Public Class MainFormTests
                           f.RadioButton_AL_Disabled.Checked = True
                           f.TextBox_Flow_Tol.Text = "4.6"
                           Click(f.Button_Accept)
-                          Assert.StartsWith("46,0,", Gs_Run_Profile(115))
+                          Assert.StartsWith("46,0,", Gs_Run_Profile(PRO_ALARM_FLOW))
                       Finally
                           IO.File.Delete(Gs_Default_Profile)
                           Gs_Default_Profile = sDefault
@@ -499,13 +499,13 @@ Public Class MainFormTests
     Public Sub ModeLabel_ShowsTheMethodWhateverTheBaseTemperature()
         With_Form(Sub(f)
                       Gb_Connected = True
-                      Gi_Inbound(86) = 1500
+                      Gi_Inbound(IB_CONSOLE_MODE_N_B_TEMP) = 1500
                       f.Task_Group_7()
                       Assert.EndsWith(".M5", f.Label_Mode.Text)
-                      Gi_Inbound(86) = 2750
+                      Gi_Inbound(IB_CONSOLE_MODE_N_B_TEMP) = 2750
                       f.Task_Group_7()
                       Assert.EndsWith(".201a", f.Label_Mode.Text)
-                      Gb_Connected = False : Gi_Inbound(86) = 0
+                      Gb_Connected = False : Gi_Inbound(IB_CONSOLE_MODE_N_B_TEMP) = 0
                   End Sub)
     End Sub
 

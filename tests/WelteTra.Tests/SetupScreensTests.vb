@@ -310,7 +310,7 @@ Public Class SetupScreensTests
     <Fact>
     Public Sub Method1FollowsTheTypedDuct()
         Job(Sub()
-                Gs_Run_Profile(3) = "E" : Gb_English_Unit = True : Gs_Run_Profile(12) = "C"
+                Gs_Run_Profile(PRO_UNIT_TYPE) = "E" : Gb_English_Unit = True : Gs_Run_Profile(PRO_STACK_GEOMETRY) = "C"
                 For i As Integer = 13 To 17
                     Gs_Run_Profile(i) = ""
                 Next
@@ -359,7 +359,7 @@ Public Class SetupScreensTests
     <Fact>
     Public Sub DeltaHTargetTakesASmallStaticPressure()
         Job(Sub()
-                Gi_Console_Mode = 1 : Gb_English_Unit = True : Gs_Console_Mode = ""
+                Gi_Console_Mode = Gi_MODE_SETUP : Gb_English_Unit = True : Gs_Console_Mode = ""
                 For Each p In {({3, "E"}), ({138, "B - Method 201a"}), ({156, "PM10"}), ({6, "12"}), ({7, "6"}), ({8, "0"}), ({9, "82"}),
                                ({136, "FALSE"}), ({86, ""}), ({141, "29.92"}), ({142, "0.3"}), ({147, "1.9"}), ({148, "90"}), ({77, "250"}),
                                ({76, "0.84"}), ({24, "0.7"}), ({25, "0.49"}), ({26, "0.49|250"})}
@@ -379,12 +379,12 @@ Public Class SetupScreensTests
     <Fact>
     Public Sub JobInfoWithoutAUnitTypeKeepsEnglishValues()
         Job(Sub()
-                Gs_Run_Profile(3) = "" : Gs_Run_Profile(13) = "62" : Gs_Run_Profile(77) = "212"
+                Gs_Run_Profile(PRO_UNIT_TYPE) = "" : Gs_Run_Profile(PRO_DIST_LFW) = "62" : Gs_Run_Profile(PRO_NATIVE_STACK_TEMP) = "212"
                 Dim ji As New Job_Info
                 ji.Show()
-                Gs_Run_Profile(3) = "E"
+                Gs_Run_Profile(PRO_UNIT_TYPE) = "E"
                 ji.ConvertValues()
-                Assert.Equal({"62", "212"}, {Gs_Run_Profile(13), Gs_Run_Profile(77)})
+                Assert.Equal({"62", "212"}, {Gs_Run_Profile(PRO_DIST_LFW), Gs_Run_Profile(PRO_NATIVE_STACK_TEMP)})
                 ji.Dispose()
             End Sub)
     End Sub
@@ -396,13 +396,13 @@ Public Class SetupScreensTests
                 Dim sSettings As String = Directory.GetFiles(".", "*_Config.txt")(0)
                 Dim aSettings As Byte() = File.ReadAllBytes(sSettings)
                 Try
-                    Gi_Console_Mode = 1 : Gb_English_Unit = True : Gs_Run_Profile(88) = "0.25" : Gs_Run_Profile(92) = "1.9"
+                    Gi_Console_Mode = Gi_MODE_SETUP : Gb_English_Unit = True : Gs_Run_Profile(PRO_NOZZLE_USED) = "0.25" : Gs_Run_Profile(PRO_K_ORIF_COEF) = "1.9"
                     Dim kf As New K_Factor_Cal
                     kf.Show()
                     kf.TextBox_DN.Text = "0.3125"
                     Assert.True(WaitFor(Function() kf.Button_Accept.Enabled And kf.Label_K.Text <> ""))
                     kf.Button_Accept.PerformClick()
-                    Assert.Equal("0.3125", Gs_Run_Profile(88))
+                    Assert.Equal("0.3125", Gs_Run_Profile(PRO_NOZZLE_USED))
                     Assert.Equal(0.3125, CDbl(Gf_Nozzle_Size_Selected), 4)
                 Finally
                     File.WriteAllBytes(sSettings, aSettings)
@@ -417,7 +417,7 @@ Public Class SetupScreensTests
     <Fact>
     Public Sub NozzleSizeKeepsEnglishSizesAsGiven()
         Job(Sub()
-                Gi_Console_Mode = 1 : Gb_English_Unit = True
+                Gi_Console_Mode = Gi_MODE_SETUP : Gb_English_Unit = True
                 Dim nz As New Nozzle_Size
                 nz.Show()
                 nz.Label_Cal_Nozzle.Text = "0.2249"
@@ -472,10 +472,10 @@ Public Class SetupScreensTests
                 Try
                     Gb_English_Unit = False : Gb_New_Static_Stack_Pressure = False
                     Gd_Stack_Static_Baro_inches = 29.92 : Gd_Stack_Static_Baro_mm = 760 : Gd_Stack_Static_Del_P_mm = -13.6
-                    Gs_Run_Profile(141) = "760" : Gs_Run_Profile(142) = "-13.6"
+                    Gs_Run_Profile(PRO_P_BAR) = "760" : Gs_Run_Profile(PRO_PG_STATIC) = "-13.6"
                     Dim sp As New Stack_Pressure
                     sp.Show()
-                    Assert.Equal({"759.0", "759.0"}, {sp.Label_PS_mm.Text, Gs_Run_Profile(149)})
+                    Assert.Equal({"759.0", "759.0"}, {sp.Label_PS_mm.Text, Gs_Run_Profile(PRO_NATIVE_201A_ABS_STACK_PRESSURE_USED)})
                     sp.Dispose()
                 Finally
                     Gd_Stack_Static_Baro_inches = aOld(0) : Gd_Stack_Static_Baro_mm = aOld(1) : Gd_Stack_Static_Del_P_mm = aOld(2)
