@@ -21,16 +21,6 @@ Public Class ConfigAndScreensTests
         tm.Start()
     End Sub
 
-    ''' <summary>Runs body, then puts the file back as it was (or removes it).</summary>
-    Private Shared Sub KeepFile(ByVal sName As String, ByVal body As Action)
-        Dim old As Byte() = If(File.Exists(sName), File.ReadAllBytes(sName), Nothing)
-        Try
-            body()
-        Finally
-            If old Is Nothing Then File.Delete(sName) Else File.WriteAllBytes(sName, old)
-        End Try
-    End Sub
-
     <Fact>
     Public Sub ConfigFromMainFormSavesTheConsoleAddress()
         UI.Run(Sub()

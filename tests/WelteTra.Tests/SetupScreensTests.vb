@@ -393,9 +393,8 @@ Public Class SetupScreensTests
     <Fact>
     Public Sub KFactorAcceptKeepsTheTypedNozzleDiameter()
         Job(Sub()
-                Dim sSettings As String = Directory.GetFiles(".", "*_Config.txt")(0)
-                Dim aSettings As Byte() = File.ReadAllBytes(sSettings)
-                Try
+                KeepFile(Directory.GetFiles(".", "*_Config.txt")(0),
+                    Sub()
                     Gi_Console_Mode = Gi_MODE_SETUP : Gb_English_Unit = True : Gs_Run_Profile(PRO_NOZZLE_USED) = "0.25" : Gs_Run_Profile(PRO_K_ORIF_COEF) = "1.9"
                     Dim kf As New K_Factor_Cal
                     kf.Show()
@@ -404,9 +403,7 @@ Public Class SetupScreensTests
                     kf.Button_Accept.PerformClick()
                     Assert.Equal("0.3125", Gs_Run_Profile(PRO_NOZZLE_USED))
                     Assert.Equal(0.3125, CDbl(Gf_Nozzle_Size_Selected), 4)
-                Finally
-                    File.WriteAllBytes(sSettings, aSettings)
-                End Try
+                    End Sub)
             End Sub)
     End Sub
 

@@ -46,6 +46,16 @@ Public Module UI
         Return cond()
     End Function
 
+    ''' <summary>Runs body, then puts the file back as it was (or removes it).</summary>
+    Public Sub KeepFile(ByVal sName As String, ByVal body As Action)
+        Dim old As Byte() = If(File.Exists(sName), File.ReadAllBytes(sName), Nothing)
+        Try
+            body()
+        Finally
+            If old Is Nothing Then File.Delete(sName) Else File.WriteAllBytes(sName, old)
+        End Try
+    End Sub
+
     ''' <summary>Runs body while a timer closes every modal box it opens; returns how many it closed.</summary>
     Public Function Boxes_Closed(ByVal body As Action) As Integer
         Dim iClosed As Integer = 0
