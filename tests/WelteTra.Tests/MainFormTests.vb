@@ -66,10 +66,12 @@ Public Class MainFormTests
                       Dim aSettings = IO.File.ReadAllBytes(sSettings)
                       Gs_Default_Profile = IO.Path.GetTempFileName()
                       Gs_Run_Profile(PRO_UNIT_TYPE) = "E" : Gs_Run_Profile(PRO_STANDARD_PRESSURE) = "" : Gs_Run_Profile(PRO_EPA_METHOD) = ""
-                      Dim tm As New System.Windows.Forms.Timer With {.Interval = 100}
+                      Dim tm As New System.Windows.Forms.Timer With {.Interval = 100}, bSeen As Boolean = False
                       AddHandler tm.Tick, Sub()
                                               Dim ji = Application.OpenForms.OfType(Of Job_Info)().FirstOrDefault()
                                               If ji Is Nothing Then Return
+                                              ' Job_Info's Load calls DoEvents, so the first tick that sees it may still be inside Load.
+                                              If Not bSeen Then bSeen = True : Return
                                               tm.Stop()
                                               ji.TextBox_Client_Name.Text = "Acme" : ji.TextBox_Plant_Name.Text = "Plant 7" : ji.TextBox_Run_Number.Text = "3"
                                               ji.RadioButton_Metric.Checked = True : ji.RadioButton_Method_201A.Checked = True : ji.RadioButton_PM25.Checked = True
