@@ -522,9 +522,9 @@ Partial Public Class Audit
         DeltaH0 = Conv_mm2in(AvgDeltaP_Abs) * Conv_mm2in(Gd_Baro) * fFlow * fFlow / (0.0319 * (Conv_C2F(Gd_TC_DGM) + 459.67))
         DeltaH0 = Conv_in2mm(DeltaH0)
 
-        ' Adding 0.5 before CInt rounds halves upward, where CInt alone would round them to even.
+        ' Adding 0.5 before Int rounds halves upward, where CInt alone would round them to even.
         ' For example, 12.5 becomes 13.0 and then 13.
-        Gi_Del_H_To_Get_To = CInt(DeltaH0 + 0.5)
+        Gi_Del_H_To_Get_To = Int(DeltaH0 + 0.5)
 
     End Sub
     Public Sub Stop_Everything()

@@ -86,7 +86,7 @@ Public Class AuditTests
                        Assert.True(WaitFor(Function() Gs_TX_Queue(Gi_Q_CMD_ZERO_DGM) = "D0000", 10000))
                        Gd_DGM_in_Litre = 0 : Gd_DGM_m3 = 0
                        Assert.True(WaitFor(Function() Gs_TX_Queue(Gi_Q_CMD_ZERO_DGM) = "", 10000))
-                       Assert.Equal("h0050", Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET))
+                       Assert.Equal("h0040", Gs_TX_Queue(Gi_Q_CMD_SET_MANUAL_DEL_H_TARGET))   ' Delta H 4.08 mm, rounded to 4
                        Gd_DGM_in_Litre = 10.2 : Gd_DGM_m3 = 0.0102
                        Assert.True(WaitFor(Function() f.Button_DGM1.Text = "Compute" And f.Button_DGM1.Visible, 10000))
                        Assert.Equal({"0.0102", "0"}, {f.Label_Encoder1.Text, CStr(Gi_Del_H_To_Get_To)})
