@@ -826,7 +826,7 @@ Partial Public Class Audit
 
                     Label_Baro.BackColor = Color.DarkGreen
 
-                    Label_Baro.ForeColor = Color.Transparent
+                    Label_Baro.ForeColor = Color.White
                     PictureBox_Baro.Visible = True
 
                 Else
@@ -839,7 +839,7 @@ Partial Public Class Audit
                 If i_Vac_Done = 2 Then
 
                     Label_Vac.BackColor = Color.DarkGreen
-                    Label_Vac.ForeColor = Color.Transparent
+                    Label_Vac.ForeColor = Color.White
                     PictureBox_Vac.Visible = True
 
                 Else
@@ -853,7 +853,7 @@ Partial Public Class Audit
 
                     Label_Del_H.BackColor = Color.DarkGreen
 
-                    Label_Del_H.ForeColor = Color.Transparent
+                    Label_Del_H.ForeColor = Color.White
                     PictureBox_Del_H.Visible = True
 
                 Else
@@ -867,7 +867,7 @@ Partial Public Class Audit
                 If i_Del_P_Done = iDEL_P_ARRAYS Then
 
                     Label_Delta_P.BackColor = Color.DarkGreen
-                    Label_Delta_P.ForeColor = Color.Transparent
+                    Label_Delta_P.ForeColor = Color.White
                     PictureBox_Del_P.Visible = True
 
                 Else
@@ -881,7 +881,7 @@ Partial Public Class Audit
                 If Label_DGM_Result1.Text = "Passed" Then
 
                     Label_DGM1.BackColor = Color.DarkGreen
-                    Label_DGM1.ForeColor = Color.Transparent
+                    Label_DGM1.ForeColor = Color.White
                     PictureBox_DGM1.Visible = True
 
                 Else
@@ -894,7 +894,7 @@ Partial Public Class Audit
                 If Label_DGM_Result2.Text = "Passed" Then
 
                     Label_DGM2.BackColor = Color.DarkGreen
-                    Label_DGM2.ForeColor = Color.Transparent
+                    Label_DGM2.ForeColor = Color.White
                     PictureBox_DGM2.Visible = True
 
                 Else
@@ -907,7 +907,7 @@ Partial Public Class Audit
                 If Label_DGM_Result3.Text = "Passed" Then
 
                     Label_DGM3.BackColor = Color.DarkGreen
-                    Label_DGM3.ForeColor = Color.Transparent
+                    Label_DGM3.ForeColor = Color.White
                     PictureBox_DGM3.Visible = True
 
                 Else

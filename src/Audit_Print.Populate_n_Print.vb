@@ -171,7 +171,7 @@ Partial Public Class Audit_Print
         PictureBox_Del_P.Visible = Get_Str()
         If PictureBox_Del_P.Visible = True Then
             Label_Delta_P.BackColor = Color.DarkGreen
-            Label_Delta_P.ForeColor = Color.Transparent
+            Label_Delta_P.ForeColor = Color.White
         End If
         TextBox_Del_P_Var_Max.Text = Get_Str()
         Label_Delta_P_Unit2.Text = Get_Str()
@@ -264,7 +264,7 @@ Partial Public Class Audit_Print
         PictureBox_Baro.Visible = Get_Str()
         If PictureBox_Baro.Visible = True Then
             Label_Baro.BackColor = Color.DarkGreen
-            Label_Baro.ForeColor = Color.Transparent
+            Label_Baro.ForeColor = Color.White
         End If
         TextBox_Baro_Max.Text = Get_Str()
         Label_Baro_Unit2.Text = Get_Str()
@@ -279,7 +279,7 @@ Partial Public Class Audit_Print
         PictureBox_Del_H.Visible = Get_Str()
         If PictureBox_Del_H.Visible = True Then
             Label_Del_H.BackColor = Color.DarkGreen
-            Label_Del_H.ForeColor = Color.Transparent
+            Label_Del_H.ForeColor = Color.White
         End If
         TextBox_Del_H_Var_Max.Text = Get_Str()
         Label_Delta_H_Unit2.Text = Get_Str()
@@ -330,7 +330,7 @@ Partial Public Class Audit_Print
         PictureBox_Vac.Visible = Get_Str()
         If PictureBox_Vac.Visible = True Then
             Label_Vac.BackColor = Color.DarkGreen
-            Label_Vac.ForeColor = Color.Transparent
+            Label_Vac.ForeColor = Color.White
         End If
         TextBox_Vac_Max.Text = Get_Str()
         Label_Vac_Unit2.Text = Get_Str()
@@ -351,7 +351,7 @@ Partial Public Class Audit_Print
         PictureBox_DGM.Visible = Get_Str()
         If PictureBox_DGM.Visible = True Then
             Label_DGM.BackColor = Color.DarkGreen
-            Label_DGM.ForeColor = Color.Transparent
+            Label_DGM.ForeColor = Color.White
         End If
         Label_DGM_ID.Text = Get_Str()
         TextBox_DGM_Variation.Text = Get_Str()

@@ -112,6 +112,12 @@ Public Class AuditTests
                        f.TextBox_Audit_By.Text = "Me"
                        f.TextBox_Audit_Notes.Text = "line 1" & vbCrLf & "a" & vbTab & ",b"
                        Assert.True(WaitFor(Function() f.Label_Del_P_Result3.Text = "Passed", 10000))
+                       ' a passed heading reads white on dark green, on the screen and printed
+                       f.TextBox_Baro_Ref.Text = "760"
+                       Assert.True(WaitFor(Function() f.Button_Baro.Visible, 10000))
+                       f.Button_Baro.PerformClick()
+                       Assert.True(WaitFor(Function() f.PictureBox_Baro.Visible, 10000))
+                       Assert.Equal(Drawing.Color.White, f.Label_Baro.ForeColor)
                        Boxes_Closed(Sub() f.Save_Audit(sFile))
                        Assert.Equal("YES", File_Validation_Result(sFile))
 
@@ -123,6 +129,7 @@ Public Class AuditTests
                        Assert.Equal("", Gs_Str_2_Print)
                        Assert.Equal({"Me", "12", "Passed", "line 1" & vbCrLf & "a" & vbTab & ",b"}, {p.TextBox_Name.Text, p.Label_Del_P_Con3.Text, p.Label_Del_P_Result3.Text, p.TextBox_Audit_Notes.Text})
                        Assert.Equal("BM", File.ReadAllText(sBmp).Substring(0, 2))
+                       Assert.Equal(Drawing.Color.White, p.Label_Baro.ForeColor)
                        p.Dispose()
                        f.Dispose()
 
