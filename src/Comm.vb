@@ -18,6 +18,8 @@ Public Class Comm
     Dim idt_secs As Integer
     Dim i2c_TCP_Rep As Integer
     Dim iCnt As Integer
+    ' Guards Gs_TCP_Inbound between the read callback's append and GetInbound's read and clear.
+    Shared ReadOnly oInbound_Lock As New Object
 
     Public Sub Write(ByVal sTemp As String)
 
@@ -29,10 +31,12 @@ Public Class Comm
 
         GetInbound = ""
 
-        If Gs_TCP_Inbound <> "" Then
-            GetInbound = Gs_TCP_Inbound
-            Gs_TCP_Inbound = ""
-        End If
+        SyncLock oInbound_Lock
+            If Gs_TCP_Inbound <> "" Then
+                GetInbound = Gs_TCP_Inbound
+                Gs_TCP_Inbound = ""
+            End If
+        End SyncLock
 
     End Function
 
@@ -218,7 +222,9 @@ Public Class Comm
                 Next
 
                 ' Text accumulates until GetInbound returns it and clears it.
-                Gs_TCP_Inbound += sCh
+                SyncLock oInbound_Lock
+                    Gs_TCP_Inbound += sCh
+                End SyncLock
 
                 ' Instanciate an asynchronous read
                 tcpClient.GetStream.BeginRead(bytDataRead, 0, 2048, New AsyncCallback(AddressOf SocketIncomingMsg), tcpClient.GetStream)
