@@ -303,8 +303,9 @@ Public Class Firmware_Upload
             Next i
 
             Select Case memArray(3)
-                ' Data records are stored only while the last type 4 record did not select
-                ' &H300000. Records in that region are dropped.
+                ' Data records are stored only while the last type 4 record did not select an
+                ' upper region, &H200000 and above (ID locations, config &H300000, EEPROM &HF00000).
+                ' Records in those regions are dropped.
                 Case 0 : If extended_Address = 0 Then
                         address = memArray(1) * 256 + memArray(2) + extendedAddress
                         For i = 0 To dataLen - 1
@@ -323,7 +324,7 @@ Public Class Firmware_Upload
                 Case 4 : 'extensive addressing
                     ' Payload 00 30 gives &H300000.
                     extendedAddress = (memArray(4) * 256) + (memArray(5) * 256 * 256)
-                    If extendedAddress = &H300000 Then
+                    If extendedAddress >= &H200000 Then
                         extended_Address = 1
                     Else
                         extended_Address = 0

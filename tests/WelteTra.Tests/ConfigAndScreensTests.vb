@@ -214,14 +214,14 @@ Public Class ConfigAndScreensTests
 
     ''' <summary>
     ''' A hex file goes to the console stand-in as the main form's upload runs it: boot request, then
-    ''' each 64-byte block acknowledged.
+    ''' each 64-byte block acknowledged. ID locations at &H200000 are left out, as config is.
     ''' </summary>
     <Fact>
     Public Sub FirmwareUploadsToTheStandIn()
         Dim oServer As New ConsoleStandIn.StandInServer(0)
         oServer.Start()
         Dim sHex = Path.GetTempFileName()
-        File.WriteAllText(sHex, ":10000000000102030405060708090A0B0C0D0E0F78" & vbCrLf & ":00000001FF" & vbCrLf)
+        File.WriteAllLines(sHex, {":10000000000102030405060708090A0B0C0D0E0F78", ":020000040020DA", ":080000000102030405060708D4", ":00000001FF"})
         UI.Run(Sub()
                    Dim f = Global.WelteTra.My.Forms.WelteTra
                    f.Show()
