@@ -312,8 +312,9 @@ Public Class Firmware_Upload
                             abArray(address + i) = CByte(memArray(i + 4))
                         Next i
                         Dim tData As Integer
-                        tData = address \ 64
-                        indexBlock(tData) = 1
+                        For tData = address \ 64 To (address + dataLen - 1) \ 64
+                            indexBlock(tData) = 1
+                        Next
                     End If
                 Case 1 : Exit Do
 

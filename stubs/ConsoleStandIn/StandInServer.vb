@@ -32,6 +32,8 @@ Public Class StandInServer
     Private ReadOnly qOut As New Queue(Of String)
     Private lLast_Frame, lLast_Sim, lQuiet_Until As Long
     Private bBoot_Mode As Boolean
+    ''' <summary>The 69-byte firmware packets taken in boot mode, in order.</summary>
+    Public ReadOnly Packets As New List(Of String)
     Private iPeriod As Integer = 250
 
     ' Console memory
@@ -208,6 +210,7 @@ Public Class StandInServer
                 For i As Integer = 0 To 68
                     iSum += AscW(sRx(i)) And 255
                 Next
+                Packets.Add(sRx.Substring(0, 69))
                 sRx = sRx.Substring(69)
                 qOut.Enqueue(If(iSum Mod 256 = 0, "K", "N"))
             Loop
