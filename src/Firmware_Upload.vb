@@ -320,7 +320,7 @@ Public Class Firmware_Upload
 
                 Case 2 : 'extensive addressing
                     Update_Upload("hex seg reecord")
-                    extendedAddress = (memArray(4) * 256) + (memArray(5) * 16)
+                    extendedAddress = ((memArray(4) * 256) + memArray(5)) * 16
 
                 Case 4 : 'extensive addressing
                     ' Payload 00 30 gives &H300000.

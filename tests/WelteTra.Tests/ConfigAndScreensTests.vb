@@ -214,15 +214,15 @@ Public Class ConfigAndScreensTests
 
     ''' <summary>
     ''' A hex file goes to the console stand-in as the main form's upload runs it: boot request, then
-    ''' each 64-byte block acknowledged, block 1 too when a record runs into it. ID locations at
-    ''' &H200000 are left out, as config is.
+    ''' each 64-byte block acknowledged, block 1 too when a record runs into it, and a record after
+    ''' segment 1000h at &H10000. ID locations at &H200000 are left out, as config is.
     ''' </summary>
     <Fact>
     Public Sub FirmwareUploadsToTheStandIn()
         Dim oServer As New ConsoleStandIn.StandInServer(0)
         oServer.Start()
         Dim sHex = Path.GetTempFileName()
-        File.WriteAllLines(sHex, {":10000000000102030405060708090A0B0C0D0E0F78", ":10003800101112131415161718191A1B1C1D1E1F40", ":020000040020DA", ":080000000102030405060708D4", ":00000001FF"})
+        File.WriteAllLines(sHex, {":10000000000102030405060708090A0B0C0D0E0F78", ":10003800101112131415161718191A1B1C1D1E1F40", ":020000021000EC", ":02000000AABB99", ":020000040020DA", ":080000000102030405060708D4", ":00000001FF"})
         UI.Run(Sub()
                    Dim f = Global.WelteTra.My.Forms.WelteTra
                    f.Show()
@@ -245,6 +245,7 @@ Public Class ConfigAndScreensTests
                End Sub)
         ' Block 1 (address 0, 0, 64; 64 bytes) starts with the record's bytes past address 63.
         Assert.Contains(oServer.Packets, Function(p) Left(p, 5) = ChrW(0) & ChrW(0) & "@@" & ChrW(&H18))
+        Assert.Contains(oServer.Packets, Function(p) Left(p, 5) = ChrW(1) & ChrW(0) & ChrW(0) & "@" & ChrW(&HAA))
         oServer.Stop()
         File.Delete(sHex)
     End Sub
