@@ -139,4 +139,21 @@ Public Class ExportTests
                    End Try
                End Sub)
     End Sub
+
+    ''' <summary>A metric data point, Delta H 27.2 and target 30.0 (words 13, 15): the 201a Delta H is the measured one.</summary>
+    <Fact>
+    Public Sub MetricDataPointGives201aTheMeasuredDeltaH()
+        UI.Run(Sub()
+                   Dim f As New Global.WelteTra.WelteTra
+                   Dim bEnglish = Gb_English_Unit
+                   Try
+                       f.Clear_Sums()
+                       Gb_English_Unit = False : Gb_First_Time_Parse = True
+                       f.Par_Sub_Blocks(s_BLOCK_PC_START & "260105130509D " & String.Concat(Enumerable.Range(1, 27).Select(Function(i) If(i = 13, "0110", If(i = 15, "012C", "0000")))))
+                       Assert.Equal("27.2", Gs_201a_DEL_H(1))
+                   Finally
+                       Gb_English_Unit = bEnglish : f.Clear_Sums() : f.Dispose()
+                   End Try
+               End Sub)
+    End Sub
 End Class
