@@ -503,8 +503,7 @@ Partial Public Class WelteTra
     End Function
 
     ''' <summary>
-    ''' Clearing goes through Got_Inbounds. The leftover held by Get_Inbound is a Static local
-    ''' there, and this call does not reset it.
+    ''' Clearing goes through Got_Inbounds.
     ''' </summary>
     Sub Clear_Input_Buffer()
         Gs_Got_Inbounds_What2Do = "CLEAR_INPUT_BUFFER"
@@ -512,7 +511,7 @@ Partial Public Class WelteTra
     End Sub
 
     ''' <summary>
-    ''' Returns the newly read text with any leftover from the previous call put in front.
+    ''' Returns the newly read text.
     ''' </summary>
     Function Get_Inbound() As String
 
@@ -520,17 +519,17 @@ Partial Public Class WelteTra
         Dim sTemp As String
 
         Try
-            ' A failed read counts as no new data, so the leftover is still returned.
+            ' A failed read counts as no new data.
             sTemp = moComm.GetInbound()
         Catch ex As Exception
             sTemp = ""
         End Try
 
         sTemp = s_partial_DATA_FROM_PC & sTemp
-        ' Everything before the first start marker is kept for the next call. If the marker is at
-        ' position 1 or absent, nothing is kept. The returned string still includes the kept text.
+        ' Nothing is kept for the next call: all of it is returned now, and in block mode the
+        ' caller appends every read to the block as it comes.
         If InStr(sTemp, s_BLOCK_PC_START) Then
-            s_partial_DATA_FROM_PC = Strings.Left(sTemp, InStr(sTemp, s_BLOCK_PC_START) - 1)
+            s_partial_DATA_FROM_PC = ""
         Else
             s_partial_DATA_FROM_PC = ""
         End If

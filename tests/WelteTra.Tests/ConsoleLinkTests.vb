@@ -123,6 +123,12 @@ Public Class ConsoleLinkTests
                        f.Got_Inbounds("")
                        Assert.Equal(iErr + 1, Gi_Err_Large_Block_CS)
                        Assert.Equal("", Gs_Cal_String)
+
+                       ' An SD dump read in block mode, a sub-block start in it: each read is added to the block once, in order.
+                       Gb_Large_Block_Mode = True : Gs_Large_Block = ""
+                       w.sArriving = "öøAú1" : f.Got_Inbounds("")
+                       w.sArriving = "2õ" : f.Got_Inbounds("")
+                       Assert.Equal("öøAú12õ", Gs_Large_Block)
                        f.Dispose()
                    End Sub)
         Finally
@@ -130,6 +136,7 @@ Public Class ConsoleLinkTests
             Array.Clear(Gi_Inbound, 0, Gi_Inbound.Length) : Array.Clear(Gi_Inbound_RW, 0, Gi_Inbound_RW.Length)
             Array.Clear(Gi_Calibration_Val_, 0, Gi_Calibration_Val_.Length)
             Gi_Main_Version = 0 : Gs_Cal_String = ""
+            Gb_Large_Block_Mode = False : Gb_EOB_Large_Block = False : Gs_Large_Block = ""
         End Try
     End Sub
 
