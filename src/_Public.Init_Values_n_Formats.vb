@@ -113,7 +113,7 @@ Partial Module _Public
         Gs_Run_Profile_Name(89) = "PRO_NOZZLE_PRESSURE_LIVE_BOOLEAN"
 
         Gs_Run_Profile_Name(90) = "PRO_NOZZLE_DGM_TEMP_LIVE_BOOLEAN"
-        Gs_Run_Profile_Name(91) = "PRO_NOZZLE_DGM_TEMP_LIVE_BOOLEAN"
+        Gs_Run_Profile_Name(91) = "PRO_NOZZLE_STACK_TEMP_LIVE_BOOLEAN"
 
         Gs_Run_Profile_Name(PRO_K_ORIF_COEF) = "PRO_K_ORIF_COEF"
         Gs_Run_Profile_Name(PRO_K_K) = "PRO_K_K"

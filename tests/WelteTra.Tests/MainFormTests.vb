@@ -86,6 +86,7 @@ Public Class MainFormTests
                           Assert.True(Gb_CheckBox_Job_Info)
                           Assert.False(Gb_English_Unit)
                           Assert.EndsWith(": Plant 7", IO.File.ReadAllLines(Gs_Default_Profile)(1))
+                          Assert.StartsWith("91. PRO_NOZZLE_STACK_TEMP_LIVE_BOOLEAN.", IO.File.ReadAllLines(Gs_Default_Profile)(91))
                       Finally
                           tm.Dispose()
                           IO.File.Delete(Gs_Default_Profile) : IO.File.WriteAllBytes(sSettings, aSettings)
