@@ -703,7 +703,7 @@ Partial Module _Public
         Gs_Run_Profile(PRO_LIVE_K_TS_BOOLEAN) = "T"
         Gs_Run_Profile(PRO_LIVE_K_TM_BOOLEAN) = "T"
         Gs_Run_Profile(PRO_NOZZLE_DGM_TEMP_LIVE_BOOLEAN) = "T"
-        Gs_Run_Profile(PRO_NOZZLE_DGM_TEMP_LIVE_BOOLEAN) = "T"
+        Gs_Run_Profile(PRO_NOZZLE_STACK_TEMP_LIVE_BOOLEAN) = "T"
         Gs_Run_Profile(PRO_NOZZLE_PRESSURE_LIVE_BOOLEAN) = "T"
 
         If Gb_English_Unit Then

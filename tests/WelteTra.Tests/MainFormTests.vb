@@ -98,6 +98,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub NewProject_ClearsProfileAndChecklist_ThenJobInfoForNewProject()
+        Dim aProfile = CType(Gs_Run_Profile.Clone(), String())
         With_Form(Sub(f)
                       Gs_Run_Profile(PRO_PLANT_NAME) = "Old job"
                       Gb_CheckBox_Job_Info = True
@@ -108,7 +109,14 @@ Public Class MainFormTests
                       Assert.False(Gb_CheckBox_Job_Info)
                       Assert.Equal("", f.TextBox_Notes.Text)
                       Assert.False(Gb_Job_Info_New_Project_Flag)
+                      ' Connected, the new project turns every live flag of Nozzle Size on.
+                      On_Stand_In(Sub(g)
+                                      Assert.NotNull(Opened(Of Job_Info)(Sub() Click(g.Button_New_Project), g))
+                                      Assert.Equal("T", Gs_Run_Profile(PRO_NOZZLE_STACK_TEMP_LIVE_BOOLEAN))
+                                      Assert.True(WaitFor(Function() Not Gb_Still_Saving_2_Console, 30000))
+                                  End Sub)
                   End Sub)
+        aProfile.CopyTo(Gs_Run_Profile, 0)
     End Sub
 
     ''' <summary>
