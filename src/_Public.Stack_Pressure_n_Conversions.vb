@@ -89,14 +89,12 @@ Partial Module _Public
             Gd_Stack_Static_Del_P_mb = Get_Next_Number(sTemp1)
             sTemp1 = Right(sTemp1, Len(sTemp1) - 1)
 
-            ' The seventh and eighth fields go to the same inch and mm globals as the first two,
-            ' so those hold the later values.
             sTemp1 = Right(sTemp1, Len(sTemp1) - InStr(sTemp1, ":"))
-            Gd_Stack_Static_Baro_inches = Get_Next_Number(sTemp1)
+            Gd_Stack_Static_in = Get_Next_Number(sTemp1)
             sTemp1 = Right(sTemp1, Len(sTemp1) - 1)
 
             sTemp1 = Right(sTemp1, Len(sTemp1) - InStr(sTemp1, ":"))
-            Gd_Stack_Static_Baro_mm = Get_Next_Number(sTemp1)
+            Gd_Stack_Static_mm = Get_Next_Number(sTemp1)
             sTemp1 = Right(sTemp1, Len(sTemp1) - 1)
 
 

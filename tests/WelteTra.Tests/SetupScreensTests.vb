@@ -479,4 +479,23 @@ Public Class SetupScreensTests
                 End Try
             End Sub)
     End Sub
+
+    ''' <summary>The block Stack_Pressure saves, read back from the console, keeps the barometer apart from Ps.</summary>
+    <Fact>
+    Public Sub StackPressureBlockReadsBackEachField()
+        Job(Sub()
+                Try
+                    Dim Q As String = Chr(34), sBlock As String = Q & "---[ STACK_STATIC_PRESSURE START ]---" & Q & vbCrLf
+                    For Each r In {({"Barometric:", "29.92", "in-Hg"}), ({":", "760.0", "mm-Hg"}), ({":", "1013", "mb"}), ({"Delta_P:", "-0.54", "in-H2O"}), ({":", "-13.6", "mm-H2O"}),
+                                   ({":", "-1", "mb"}), ({"Stack Pressure (Ps):", "29.88", "in-Hg"}), ({":", "759.0", "mm-Hg"}), ({":", "1012", "mb"})}
+                        sBlock &= Q & r(0) & Gs_Member_Sep & r(1) & Gs_Member_Sep & r(2) & Q & vbCrLf
+                    Next
+                    Get_Stack_Static_Pressure(sBlock & Q & "Complete:" & Gs_Member_Sep & "01/02/24 10:20:30" & Q & vbCrLf & Q & "---[ /STACK_STATIC_PRESSURE END ]---" & Q)
+                    Assert.Equal({29.92, 760.0, 29.88, 759.0}, {Gd_Stack_Static_Baro_inches, Gd_Stack_Static_Baro_mm, Gd_Stack_Static_in, Gd_Stack_Static_mm})
+                    Assert.Equal("01/02/24 10:20:30", Gs_Stack_Static_Date_Time)
+                Finally
+                    Stack_Static_Clear_Values() : Gd_Stack_Static_in = 0 : Gd_Stack_Static_mm = 0
+                End Try
+            End Sub)
+    End Sub
 End Class
