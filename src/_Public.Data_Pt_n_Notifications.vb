@@ -630,7 +630,7 @@ Partial Module _Public
             sTemp1 = Mid(sTemp, k, 1)
 
             If (AscW(sTemp1) < 32) Or (AscW(sTemp1) > PRO_ALARM_TC_DGM) Then
-                If (Not (AscW(sTemp1) = 10) Or Not (AscW(sTemp1) = 13)) Then
+                If (AscW(sTemp1) = 10) Or (AscW(sTemp1) = 13) Then
                 Else
                     sTemp1 = ""
                 End If

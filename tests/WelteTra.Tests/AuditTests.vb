@@ -159,4 +159,20 @@ Public Class AuditTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub CleaningTheInputDropsControlCharactersButKeepsLineBreaks()
+        UI.Run(Sub()
+                   Try
+                       Dim f As Audit = New_Audit()
+                       f.TextBox_Audit_Notes.Text = "a" & Chr(7) & "b""c" & vbCrLf & "d"
+                       f.TextBox_Audit_By.Text = "Me" & vbTab
+                       f.Clean_Input_Strings()
+                       Assert.Equal({"ab'c" & vbCrLf & "d", "Me"}, {f.TextBox_Audit_Notes.Text, f.TextBox_Audit_By.Text})
+                       f.Dispose()
+                   Finally
+                       Reset_Globals()
+                   End Try
+               End Sub)
+    End Sub
+
 End Class
