@@ -1234,7 +1234,7 @@ Partial Public Class WelteTra
 
 
         'sampling line
-        If ComboBox_Impinger_Action.Text <> "DISABLE" Then
+        If ComboBox_SampleLine_Action.Text <> "DISABLE" Then
 
             'SAMPLE LINE LO
             TextBox_SampleLine_Lo.Text = Trim(TextBox_SampleLine_Lo.Text)

@@ -104,6 +104,31 @@ Public Class ConfigAndScreensTests
                End Sub)
     End Sub
 
+    ''' <summary>The sample line alarm is checked when its own action box is on, whatever the impinger's.</summary>
+    <Fact>
+    Public Sub SampleLineAlarmFollowsItsOwnActionBox()
+        UI.Run(Sub()
+                   Dim f = Global.WelteTra.My.Forms.WelteTra, bEng = Gb_English_Unit
+                   f.Show()
+                   Gb_English_Unit = True
+                   f.RadioButton_AL_Disabled.Checked = False
+                   f.TabControl1.SelectedTab = f.Alerts : f.Button_Disable_All.PerformClick()
+                   f.TextBox_SampleLine_Lo.Text = "x"
+                   f.ComboBox_Impinger_Action.Text = "Alert"
+                   f.TextBox_Impinger_Lo.Text = "40" : f.TextBox_Impinger_Hi.Text = "60" : f.TextBox_Impinger_Delay.Text = "0" : f.TextBox_Impinger_Reset.Text = "0"
+                   Dim bImpinger = f.Validate_Alarm_Screen()
+                   f.ComboBox_Impinger_Action.Text = "DISABLE" : f.ComboBox_SampleLine_Action.Text = "Alert"
+                   Dim bLine = f.Validate_Alarm_Screen()
+                   Gb_English_Unit = bEng
+                   Dim es = Application.OpenForms.OfType(Of Error_Screen)().ToList()
+                   Dim sMsg = es.Select(Function(e) e.Label_Message.Text).LastOrDefault()
+                   es.ForEach(Sub(e) e.Close())
+                   f.Close()
+                   Assert.Equal({True, False}, {bImpinger, bLine})
+                   Assert.Equal("Thermocouples SAMPLE_LINE_LO: must be a whole number (no decimal).", sMsg)
+               End Sub)
+    End Sub
+
     ''' <summary>
     ''' The console clock comes back as "date time" in the set formats, and Get_Display_DT (the
     ''' metric clock label) turns it round at the space.
