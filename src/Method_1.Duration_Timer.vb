@@ -112,16 +112,18 @@ Partial Public Class Method_1
         'variables for determining if there have been updates of # of traverse points
         Static i_TMP As Integer = 0                          'intermediate value for # of traverse pts
         Static i_count As Integer = 0                       'counter for the traverse points
+        Static s_Profile As String = ""                     'run profile the count was last checked under
         Dim a_x As Exception
 
+        ' A profile switch forgets the last count and the error, so the new limit is checked at once.
+        If s_Profile <> Gs_Run_Profile(PRO_EPA_METHOD) Then s_Profile = Gs_Run_Profile(PRO_EPA_METHOD) : i_TMP = -1 : b_Traverse_Pts_Error = False
         ' Only this exact profile text selects the 12-point limit. Every other profile uses 24.
         If Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a" Then      'if a Method 201a is setup as the run profile.
 
             Try
                 If Label_TP_Used.Text <> "" Then
-                    ' The check runs only when the count differs from the last value seen. The
-                    ' static i_TMP is shared by both profile branches, so switching profile alone
-                    ' does not re-check an unchanged count.
+                    ' The check runs only when the count differs from the last value seen, or
+                    ' after a profile switch, which clears i_TMP above.
                     If i_TMP <> CInt(Val(Label_TP_Used.Text)) Then    'the Label_TP_Used value has been updated
                         i_TMP = Val(Label_TP_Used.Text)
                         ' Exactly 12 points is allowed; only 13 or more is an error.

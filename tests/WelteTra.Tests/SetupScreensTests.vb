@@ -329,6 +329,25 @@ Public Class SetupScreensTests
             End Sub)
     End Sub
 
+    ''' <summary>16 points are checked again when the profile switches: an error under 201a, none under Method 5.</summary>
+    <Fact>
+    Public Sub Method1RechecksThePointsOnAProfileSwitch()
+        Job(Sub()
+                Gs_Run_Profile(PRO_EPA_METHOD) = "A - Method 5" : Gs_Run_Profile(PRO_UNIT_TYPE) = "E" : Gb_English_Unit = True : Gs_Run_Profile(PRO_STACK_GEOMETRY) = "C"
+                Dim m As New Method_1
+                m.Show()
+                m.TextBox_FW.Text = "62" : m.TextBox_NW.Text = "2" : m.TextBox_DN_Dist.Text = "15" : m.TextBox_UP_Dist.Text = "45"
+                m.ComboBox_Ports.Text = "2" : m.ComboBox_Points.Text = "8" : m.TextBox_Sample_Duration_Min.Text = "2" : m.TextBox_Change_Pt_Notification.Text = "10"
+                Assert.True(WaitFor(Function() m.Label_TP_Used.Text = "16" And m.Button_Accept.Enabled))
+                Gs_Run_Profile(PRO_EPA_METHOD) = "B - Method 201a"
+                Dim bError = WaitFor(Function() m.Label_Many_pts_Warning.Visible And Not m.Button_Accept.Enabled, 2000)
+                Gs_Run_Profile(PRO_EPA_METHOD) = "A - Method 5"
+                Dim bCleared = WaitFor(Function() Not m.Label_Many_pts_Warning.Visible And m.Button_Accept.Enabled, 2000)
+                m.Dispose()
+                Assert.Equal({True, True}, {bError, bCleared})
+            End Sub)
+    End Sub
+
     ''' <summary>
     ''' Method 2 in Pa and kPa with a blank stored moisture: the stored points stay, the velocity
     ''' takes the average square root of Pa to mm H2O by the root of the factor, and a non-numeric
