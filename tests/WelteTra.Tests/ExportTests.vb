@@ -145,14 +145,17 @@ Public Class ExportTests
     Public Sub MetricDataPointGives201aTheMeasuredDeltaH()
         UI.Run(Sub()
                    Dim f As New Global.WelteTra.WelteTra
-                   Dim bEnglish = Gb_English_Unit
+                   Dim bEnglish = Gb_English_Unit, aProfile = CType(Gs_Run_Profile.Clone(), String())
                    Try
+                       For Each i In {PRO_CP, PRO_STACK_GAS_MOL_WEIGHT_DRY, PRO_NOZZLE_BWS, PRO_STACK_ABSOLUTE_PRESSURE, PRO_SAMPLE_TIME_IN_SECONDS, PRO_NOZZLE_USED, PRO_STANDARD_PRESSURE, PRO_STANDARD_TEMPERATURE}
+                           Gs_Run_Profile(i) = "1"
+                       Next
                        f.Clear_Sums()
                        Gb_English_Unit = False : Gb_First_Time_Parse = True
                        f.Par_Sub_Blocks(s_BLOCK_PC_START & "260105130509D " & String.Concat(Enumerable.Range(1, 27).Select(Function(i) If(i = 13, "0110", If(i = 15, "012C", "0000")))))
                        Assert.Equal("27.2", Gs_201a_DEL_H(1))
                    Finally
-                       Gb_English_Unit = bEnglish : f.Clear_Sums() : f.Dispose()
+                       Gb_English_Unit = bEnglish : f.Clear_Sums() : f.Dispose() : aProfile.CopyTo(Gs_Run_Profile, 0)
                    End Try
                End Sub)
     End Sub
