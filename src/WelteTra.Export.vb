@@ -566,12 +566,14 @@ Partial Public Class WelteTra
                             sExp_SvStk = sExp_SvStk & sdH_Temp & Data_Dilimeter
                             Tmp_Str = CStr(Val(Format4One(s_ccc(13) / CType(10, Double))))
                             sExp_SvStk = sExp_SvStk & Tmp_Str & Data_Dilimeter
-                            If V_Skip_END_TEST Then d_Sum_Delta_H = d_Sum_Delta_H + Val(Tmp_Str)
+                            If V_Skip_END_TEST Then
+                                d_Sum_Delta_H = d_Sum_Delta_H + Val(Tmp_Str)
+                                If Gi_201a_Index < 13 Then Gs_201a_DEL_H(Gi_201a_Index) = Tmp_Str
+                            End If
                             Tmp_Str = CStr(Val(Format4One(s_ccc(15) / CType(10, Double))))
                             sExp_SvStk = sExp_SvStk & Tmp_Str & Data_Dilimeter
                             If V_Skip_END_TEST Then
                                 d_Sum_Delta_H_Target = d_Sum_Delta_H_Target + Val(Tmp_Str)
-                                If Gi_201a_Index < 13 Then Gs_201a_DEL_H(Gi_201a_Index) = CStr(Val(Format4One(s_ccc(13) / CType(10, Double))))
                             End If
                             Tmp_Str = Vac_Number_Format(s_ccc(14))
                             sExp_SvStk = sExp_SvStk & Tmp_Str & Data_Dilimeter
